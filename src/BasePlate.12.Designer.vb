@@ -1,0 +1,59 @@
+Partial Class BasePlate
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents P_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label150 As System.Windows.Forms.Label
+    Friend WithEvents Label157 As System.Windows.Forms.Label
+    Friend WithEvents Label159 As System.Windows.Forms.Label
+    Friend WithEvents PointLoad As System.Windows.Forms.Label
+    Friend WithEvents Moment22 As System.Windows.Forms.Label
+    Friend WithEvents Moment33 As System.Windows.Forms.Label
+    Friend WithEvents Shear3 As System.Windows.Forms.Label
+    Friend WithEvents Shear2 As System.Windows.Forms.Label
+    Friend WithEvents Label151 As System.Windows.Forms.Label
+    Friend WithEvents Label152 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents Weight13 As System.Windows.Forms.Label
+    Friend WithEvents Weight1 As System.Windows.Forms.Label
+    Friend WithEvents Weight11 As System.Windows.Forms.Label
+    Friend WithEvents BasePlate23a As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageB As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents ColumnLocation2_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ColLocation3 As System.Windows.Forms.Label
+    Friend WithEvents ColumnLocation3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ColLocation2 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWPlateNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFPlateNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Column_IPB_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents AxisToAxis As System.Windows.Forms.Label
+    Friend WithEvents DistNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Column_IPE_ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents SectinNumber As System.Windows.Forms.Label
+    Friend WithEvents widthWeb1 As System.Windows.Forms.Label
+    Friend WithEvents widthFlange1 As System.Windows.Forms.Label
+    Friend WithEvents thicknessFlange1 As System.Windows.Forms.Label
+    Friend WithEvents thicknessWeb1 As System.Windows.Forms.Label
+    Friend WithEvents hWPlate_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bFPlate_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWboxImNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tWboxINumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFboxINumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents thicknessWeb3 As System.Windows.Forms.Label
+    Friend WithEvents widthWeb2 As System.Windows.Forms.Label
+    Friend WithEvents thicknessWeb2 As System.Windows.Forms.Label
+    Friend WithEvents hWboxI_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents widthFlange2 As System.Windows.Forms.Label
+    Friend WithEvents thicknessFlange2 As System.Windows.Forms.Label
+    Friend WithEvents bFboxINumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents StressPlateButtonB13 As System.Windows.Forms.Button
+    Friend WithEvents StressPlateButtonB23 As System.Windows.Forms.Button
+    Friend WithEvents StressPlateButtonB12 As System.Windows.Forms.Button
+    Friend WithEvents BasePlate23b As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageC As System.Windows.Forms.TabPage
+
+End Class

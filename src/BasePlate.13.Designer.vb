@@ -1,0 +1,50 @@
+Partial Class BasePlate
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StressStiffner2Button2 As System.Windows.Forms.Button
+    Friend WithEvents StressStiffner2Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents bs2_NumericUpDownL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ts2NumericUpDownR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ts2NumericUpDownL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h2s2_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b2s2_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents hs2_NumericUpDownR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bs2_NumericUpDownR As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mStiffenerRight As System.Windows.Forms.Label
+    Friend WithEvents mStiffenerLeft As System.Windows.Forms.Label
+    Friend WithEvents mStiffenerThickness As System.Windows.Forms.Label
+    Friend WithEvents mStiffenerHeight As System.Windows.Forms.Label
+    Friend WithEvents mStiffenerWidth As System.Windows.Forms.Label
+    Friend WithEvents mChamferHeight As System.Windows.Forms.Label
+    Friend WithEvents mChamferWidth As System.Windows.Forms.Label
+    Friend WithEvents h1s2_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1s2_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents hs2_NumericUpDownL As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Weight23 As System.Windows.Forms.Label
+    Friend WithEvents Weight2 As System.Windows.Forms.Label
+    Friend WithEvents Weight21 As System.Windows.Forms.Label
+    Friend WithEvents Stiffness2 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageD As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox47 As System.Windows.Forms.GroupBox
+    Friend WithEvents tp2s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tp1s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h2s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b2s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents hp2s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bp2s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents sStiffenerRight2 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerLeft2 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerThickness2 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerHeight2 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerWidth2 As System.Windows.Forms.Label
+    Friend WithEvents sChamferHeight2 As System.Windows.Forms.Label
+    Friend WithEvents sChamferWidth2 As System.Windows.Forms.Label
+    Friend WithEvents h1s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents hp1s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bp1s3b_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents EndStiffnerButton As System.Windows.Forms.Button
+    Friend WithEvents StressStiffner3Button2 As System.Windows.Forms.Button
+End Class

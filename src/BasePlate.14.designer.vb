@@ -1,0 +1,55 @@
+Partial Class BasePlate
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents StressStiffner3Button1 As System.Windows.Forms.Button
+    Friend WithEvents StiffnerLeftButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents tp2s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tp1s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h2s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b2s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents hp2s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bp2s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents sStiffenerRight1 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerLeft1 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerThickness1 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerHeight1 As System.Windows.Forms.Label
+    Friend WithEvents sStiffenerWidth1 As System.Windows.Forms.Label
+    Friend WithEvents sChamferHeight1 As System.Windows.Forms.Label
+    Friend WithEvents sChamferWidth1 As System.Windows.Forms.Label
+    Friend WithEvents h1s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents hp1s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bp1s3_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents Weight34 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Weight5 As System.Windows.Forms.Label
+    Friend WithEvents Weight4 As System.Windows.Forms.Label
+    Friend WithEvents Weight33 As System.Windows.Forms.Label
+    Friend WithEvents Weight31 As System.Windows.Forms.Label
+    Friend WithEvents StiffnerRightButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox48 As System.Windows.Forms.GroupBox
+    Friend WithEvents Weight3 As System.Windows.Forms.Label
+    Friend WithEvents Weight332 As System.Windows.Forms.Label
+    Friend WithEvents Weight312 As System.Windows.Forms.Label
+    Friend WithEvents Stiffness3 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageE As System.Windows.Forms.TabPage
+    Friend WithEvents HolePictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents yAncerBoltButton As System.Windows.Forms.Button
+    Friend WithEvents yAncerBoltHoleButton As System.Windows.Forms.Button
+    Friend WithEvents AncerBoltGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents dTorNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents lnTorLable As System.Windows.Forms.Label
+    Friend WithEvents ln_NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents dTorLable As System.Windows.Forms.Label
+    Friend WithEvents AncerBoltTypeGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents AncerType3 As System.Windows.Forms.RadioButton
+    Friend WithEvents AncerType2 As System.Windows.Forms.RadioButton
+    Friend WithEvents AncerType1 As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents xAncerBoltHoleButton As System.Windows.Forms.Button
+    Friend WithEvents xAncerBoltButton As System.Windows.Forms.Button
+    Friend WithEvents GroupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+End Class

@@ -1,0 +1,50 @@
+Partial Class BasePlate
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents MenuItemScale10En As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemScale20En As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemScale25En As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItemGridLineEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignCodeToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AISCToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IRANToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LRFDToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolsMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenu As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContentsToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndexToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AboutToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainToolStripEn As System.Windows.Forms.ToolStrip
+    Friend WithEvents NewToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents OpenToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents SaveToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintDrawingToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintPreviewToolStripButtonEn1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PrintCalculationToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintPreviewToolStripButtonEn2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CalcToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents HelpToolStripButtonEn As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ColumnToolStripSplitButtonEn As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents IPBToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPE2ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPE3ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents StiffnerToolStripSplitButtonEn As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents MainStiffnerToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SecondaryStiffnerToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LeftAndRigthStiffnerToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TopAndBottomStiffnerToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BracingPToolStripSplitButtonEn As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents LeftBracingToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RightBracingToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TopBracingToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,83 @@
+Imports System.Math
+Imports System.Drawing.Drawing2D
+Imports System.IO.Path
+
+Partial Public Class BasePlate
+    Inherits System.Windows.Forms.Form
+
+#Region " Variables "
+#End Region
+
+#Region " Print "
+    Public Sub PrintCalculationPrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs) Handles PrintCalculation.PrintPage
+        Dim PaperW As Single
+        Dim PaperH As Single
+        Dim Ai As Single
+        Dim Aj As Single
+        Dim LeftMargin As Single
+        Dim RightMargin As Single
+        Dim TopMargin As Single
+        Dim BottomMargin As Single
+        Dim i As Single
+        Dim j As Single
+        Dim WS As Single = 3.9380953
+        InCrement = WS * 5
+        ' The larger plate side sets the scale so it fits 600 units times WS * 0.1; e.g. bPlate
+        ' 300, dPlate 400 gives Min(2, 1.5) = 1.5 and Scale ≈ 0.59.
+        Dim Scale As Single = WS * 0.1 * Min(600 / bPlate, 600 / dPlate)
+        With CalculationPageSetupDialog.PageSettings
+            If .Landscape Then
+                ' Paper sizes are read portrait-wise, so landscape swaps width and height.
+                PaperW = .PaperSize.Height
+                PaperH = .PaperSize.Width
+                Ai = Int(PaperW / InCrement)
+                Aj = Int(PaperH / InCrement)
+                LeftMargin = .Margins.Left
+                ' The right and bottom edges snap to whole grid cells; e.g. width 850 gives
+                ' Int(43.2) = 43 cells, 846.7, minus the margin.
+                RightMargin = Ai * InCrement - .Margins.Right
+                TopMargin = .Margins.Top
+                BottomMargin = Aj * InCrement - .Margins.Bottom
+            End If
+            If Not .Landscape Then
+                PaperH = .PaperSize.Height
+                PaperW = .PaperSize.Width
+                Ai = Int(PaperW / InCrement)
+                Aj = Int(PaperH / InCrement)
+                LeftMargin = .Margins.Left
+                RightMargin = Ai * InCrement - .Margins.Right
+                TopMargin = .Margins.Top
+                BottomMargin = Aj * InCrement - .Margins.Bottom
+            End If
+        End With
+
+        ' View File Location
+        ev.Graphics.DrawString(MainText(1), oFont4, Brush06, LeftMargin, TopMargin - 0.95 * InCrement, FormatH)
+        ev.Graphics.DrawString("File Location : [ " & BasePlateName & " ]", oFont4, Brush07, RightMargin, TopMargin, FormatV)
+
+        ' Draw GridLines
+        If MenuItemGridLineEn.Checked Then
+            ' The extra 1 keeps the last line at the edge despite Single rounding in the stepped
+            ' loop.
+            For i = LeftMargin To RightMargin + 1 Step InCrement
+                ev.Graphics.DrawLine(Pen06, i, TopMargin, i, BottomMargin)
+            Next
+            For j = TopMargin To BottomMargin + 1 Step InCrement
+                ev.Graphics.DrawLine(Pen06, LeftMargin, j, RightMargin, j)
+            Next
+        End If
+        ' The border is drawn after the grid so it lies on top.
+        ev.Graphics.DrawRectangle(Pen16, LeftMargin, TopMargin, RightMargin - LeftMargin, BottomMargin - TopMargin)
+
+        If AISCToolStripMenuItemEn.Checked Then
+            PrintCalculationAISCandIRAN(ev.Graphics, ev, LeftMargin, RightMargin, TopMargin, BottomMargin,
+                Pen03, Scale, 10)
+        End If
+        If IRANToolStripMenuItemEn.Checked Then
+            PrintCalculationAISCandIRAN(ev.Graphics, ev, LeftMargin, RightMargin, TopMargin, BottomMargin,
+               Pen03, Scale, 10)
+        End If
+    End Sub
+#End Region
+
+End Class

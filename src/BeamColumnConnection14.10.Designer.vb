@@ -1,0 +1,49 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents IPE2Beam3ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator37 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam3ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IBeam3ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStrip360 As System.Windows.Forms.ToolStrip
+    Friend WithEvents IPBBeam4ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator38 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam4ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IPE2Beam4ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator39 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam4ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IBeam4ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents InsertConnectionData2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageB2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageA2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageC2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageD2 As System.Windows.Forms.TabPage
+    Friend WithEvents ToolStrip500 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Plate1Beam2ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plate3Beam2ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plate2Beam2ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Zoom9NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox502 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents n1Sbeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1Sbeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b2Sbeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label64 As System.Windows.Forms.Label
+    Friend WithEvents Label65 As System.Windows.Forms.Label
+    Friend WithEvents Label66 As System.Windows.Forms.Label
+    Friend WithEvents Label67 As System.Windows.Forms.Label
+    Friend WithEvents Label68 As System.Windows.Forms.Label
+    Friend WithEvents t1Sbeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h2Sbeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h1Sbeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox503 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label69 As System.Windows.Forms.Label
+    Friend WithEvents b1pBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents t1pBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label70 As System.Windows.Forms.Label
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents h1pBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox501 As System.Windows.Forms.GroupBox
+    Friend WithEvents t1TopBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1TopBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+End Class

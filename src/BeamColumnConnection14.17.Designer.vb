@@ -1,0 +1,52 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LevelYBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label158 As System.Windows.Forms.Label
+    Friend WithEvents Label160 As System.Windows.Forms.Label
+    Friend WithEvents LevelYBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents LevelYBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label162 As System.Windows.Forms.Label
+    Friend WithEvents LevelYBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents AngleTopLeftBeam2Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleBottomLeftBeam2Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleTopRightBeam1Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleBottomRightBeam1Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleTopRightBeam3Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleBottomRightBeam3Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleTopLeftBeam4Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleBottomLeftBeam4Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox405 As System.Windows.Forms.GroupBox
+    Friend WithEvents AngleTopBeam1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label167 As System.Windows.Forms.Label
+    Friend WithEvents Label170 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthTopBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label171 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox406 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label174 As System.Windows.Forms.Label
+    Friend WithEvents AngleBottomBeam1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label175 As System.Windows.Forms.Label
+    Friend WithEvents Label178 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthBottomBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox505 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label168 As System.Windows.Forms.Label
+    Friend WithEvents AngleTopBeam2ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label169 As System.Windows.Forms.Label
+    Friend WithEvents Label172 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthTopBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox506 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label173 As System.Windows.Forms.Label
+    Friend WithEvents AngleBottomBeam2ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label176 As System.Windows.Forms.Label
+    Friend WithEvents Label177 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthBottomBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox605 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label179 As System.Windows.Forms.Label
+    Friend WithEvents AngleTopBeam3ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label180 As System.Windows.Forms.Label
+    Friend WithEvents Label181 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthTopBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox606 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label182 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AngleBottomBeam3ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label183 As System.Windows.Forms.Label
+    Friend WithEvents Label184 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthBottomBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox706 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label185 As System.Windows.Forms.Label
+    Friend WithEvents AngleBottomBeam4ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label186 As System.Windows.Forms.Label
+    Friend WithEvents Label187 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthBottomBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox705 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label188 As System.Windows.Forms.Label
+    Friend WithEvents AngleTopBeam4ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label189 As System.Windows.Forms.Label
+    Friend WithEvents Label190 As System.Windows.Forms.Label
+    Friend WithEvents AngleLengthTopBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Plate5Beam2ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plate5Beam1ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plate5Beam3ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plate5Beam4ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox407 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label191 As System.Windows.Forms.Label
+    Friend WithEvents bSCTopBeam1LeftNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h1SCTopBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1SCTopBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bSCTopBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label193 As System.Windows.Forms.Label
+    Friend WithEvents Label194 As System.Windows.Forms.Label
+    Friend WithEvents Label195 As System.Windows.Forms.Label
+    Friend WithEvents Label196 As System.Windows.Forms.Label
+    Friend WithEvents Label197 As System.Windows.Forms.Label
+    Friend WithEvents Label198 As System.Windows.Forms.Label
+    Friend WithEvents h1SCTopBeam1LeftNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1SCTopBeam1LeftNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox507 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label192 As System.Windows.Forms.Label
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents bSCTopBeam2LeftNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h1SCTopBeam2RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1SCTopBeam2RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bSCTopBeam2RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label199 As System.Windows.Forms.Label
+    Friend WithEvents Label200 As System.Windows.Forms.Label
+    Friend WithEvents Label202 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+End Class

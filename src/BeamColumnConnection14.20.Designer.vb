@@ -1,0 +1,50 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LeftBeam2ToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RightBeam1ToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TopBeam3ToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BottomBeam4ToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents AngleWebBeam2Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleWebBeam1Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleWebBeam3Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents AngleWebBeam4Button As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox408 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebBeam1ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebLengthBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox508 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebBeam2ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Label226 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebLengthBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox608 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label230 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebBeam3ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label231 As System.Windows.Forms.Label
+    Friend WithEvents Label232 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebLengthBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox708 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label227 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebBeam4ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label228 As System.Windows.Forms.Label
+    Friend WithEvents Label229 As System.Windows.Forms.Label
+    Friend WithEvents AngleWebLengthBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Plate6Beam1ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox409 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label234 As System.Windows.Forms.Label
+    Friend WithEvents t1SCBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents t1SCBeam1LeftNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label235 As System.Windows.Forms.Label
+    Friend WithEvents bSCBeam1LeftNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h1SCBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1SCBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bSCBeam1RightNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label236 As System.Windows.Forms.Label
+    Friend WithEvents Label237 As System.Windows.Forms.Label
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+End Class

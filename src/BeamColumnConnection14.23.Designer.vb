@@ -1,0 +1,51 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Plate3Beam3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate2Beam3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate0Beam3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate1Beam3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AngleTopLeftBeam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents AngleBottomLeftBeam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate5Beam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate3Beam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate2Beam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate0Beam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate1Beam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label166 As System.Windows.Forms.Label
+    Friend WithEvents AngleTopRightBeam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label165 As System.Windows.Forms.Label
+    Friend WithEvents AngleBottomRightBeam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Plate5Beam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label163 As System.Windows.Forms.Label
+    Friend WithEvents Label141 As System.Windows.Forms.Label
+    Friend WithEvents Label140 As System.Windows.Forms.Label
+    Friend WithEvents Label139 As System.Windows.Forms.Label
+    Friend WithEvents Label138 As System.Windows.Forms.Label
+    Friend WithEvents Plate3Beam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate2Beam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate0Beam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Plate1Beam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents BottomBeam4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Label213 As System.Windows.Forms.Label
+    Friend WithEvents Label208 As System.Windows.Forms.Label
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents TopBeam3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RightBeam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents LeftBeam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Beam4CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Beam3CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Beam1CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label262 As System.Windows.Forms.Label
+    Friend WithEvents Beam2CheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents RightBeam1CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents LeftBeam2CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents TopBeam3CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents BottomBeam4CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Rotate23NumericUpDown180 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ColumnCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Label263 As System.Windows.Forms.Label
+End Class

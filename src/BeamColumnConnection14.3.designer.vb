@@ -1,0 +1,54 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents bFPlateColumnNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox201 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWboxImColumnNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tWboxIColumnNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFboxIColumnNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents thicknessWeb3 As System.Windows.Forms.Label
+    Friend WithEvents widthWeb2 As System.Windows.Forms.Label
+    Friend WithEvents thicknessWeb2 As System.Windows.Forms.Label
+    Friend WithEvents hWboxIColumnNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents widthFlange2 As System.Windows.Forms.Label
+    Friend WithEvents thicknessFlange2 As System.Windows.Forms.Label
+    Friend WithEvents bFboxIColumnNumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ColumnSection23 As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageF1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox401 As System.Windows.Forms.GroupBox
+    Friend WithEvents b1TopBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents L1TopBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents mStiffenerThickness As System.Windows.Forms.Label
+    Friend WithEvents mStiffenerHeight As System.Windows.Forms.Label
+    Friend WithEvents mStiffenerWidth As System.Windows.Forms.Label
+    Friend WithEvents mChamferHeight As System.Windows.Forms.Label
+    Friend WithEvents mChamferWidth As System.Windows.Forms.Label
+    Friend WithEvents L3TopBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents L2TopBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b2TopBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RightConnectionTools As System.Windows.Forms.PictureBox
+    Friend WithEvents TabPageH1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox30 As System.Windows.Forms.GroupBox
+    Friend WithEvents TitelGroupBoxFa As System.Windows.Forms.GroupBox
+    Friend WithEvents MapNumber As System.Windows.Forms.Label
+    Friend WithEvents nDWG As System.Windows.Forms.TextBox
+    Friend WithEvents MapTitel As System.Windows.Forms.Label
+    Friend WithEvents Titel As System.Windows.Forms.TextBox
+    Friend WithEvents Consultant As System.Windows.Forms.Label
+    Friend WithEvents Consulting As System.Windows.Forms.TextBox
+    Friend WithEvents ProjectTitel As System.Windows.Forms.Label
+    Friend WithEvents Project As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents RightBeam1ToolStripSplitButtonEn As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents IPBBeam1ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam1ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPE2Beam1ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam1ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IBeam1ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents TabPageC1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox300 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,50 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Zoom4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox402 As System.Windows.Forms.GroupBox
+    Friend WithEvents n1Sbeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b1Sbeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents b2Sbeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents Label23 As System.Windows.Forms.Label
+    Friend WithEvents t1Sbeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h2Sbeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents h1Sbeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents ToolStrip400 As System.Windows.Forms.ToolStrip
+    Friend WithEvents Plate2Beam1ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Plate1Beam1ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Plate3Beam1ToolStripButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox403 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents b1pBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents t1pBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label26 As System.Windows.Forms.Label
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents h1pBeam1NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents PrintCalculationPreviewDialog As System.Windows.Forms.PrintPreviewDialog
+    Friend WithEvents PrintCalculation As System.Drawing.Printing.PrintDocument
+    Friend WithEvents CalculationPageSetupDialog As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents DrawingPageSetupDialog As System.Windows.Forms.PageSetupDialog
+    Friend WithEvents PrintDraw As System.Drawing.Printing.PrintDocument
+    Friend WithEvents PrintCalculationDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents PrintDrawingDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents Zoom5NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NewToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NewToolStripMenuItemFa1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SaveToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SaveAsToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PageSetupCalToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintCalPreviewToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrintCalToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PageSetupDrawToolStripMenuItemFa As System.Windows.Forms.ToolStripMenuItem
+End Class

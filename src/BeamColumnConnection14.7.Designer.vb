@@ -1,0 +1,51 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents LeftBeam2ToolStripSplitButtonFa As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents IPBBeam2ToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam2ToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPE2Beam2ToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam2ToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IBeam2ToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColumnToolStripSplitButtonFa As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents IPBColumnToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPE2ColumnToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPE3ColumnToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxColumnToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IColumnToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlusIColumnToolStripButtonFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainToolStripFa As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStrip300 As System.Windows.Forms.ToolStrip
+    Friend WithEvents IPBBeam1ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator30 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam1ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IPE2Beam1ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam1ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IBeam1ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LeftBeam2ToolStripSplitButtonEn As System.Windows.Forms.ToolStripSplitButton
+    Friend WithEvents IPBBeam2ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator32 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam2ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IPE2Beam2ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator33 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam2ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IBeam2ToolStripButtonEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TabPageB1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageD1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPageE1 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox320 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWPlateBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFPlateBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IPBBeam2ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label25 As System.Windows.Forms.Label
+    Friend WithEvents DistBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IPEBeam2ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label28 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label31 As System.Windows.Forms.Label
+    Friend WithEvents Label32 As System.Windows.Forms.Label
+    Friend WithEvents hWPlateBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bFPlateBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox322 As System.Windows.Forms.GroupBox
+    Friend WithEvents GapXBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label33 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox321 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWboxImBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tWboxIBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFboxIBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label34 As System.Windows.Forms.Label
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents hWboxIBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents bFboxIBeam2NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Beam2Section23 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStrip320 As System.Windows.Forms.ToolStrip
+    Friend WithEvents IPBBeam2ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam2ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IPE2Beam2ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator35 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BoxBeam2ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents IBeam2ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox340 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWPlateBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFPlateBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IPBBeam3ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents DistBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IPEBeam3ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents Label42 As System.Windows.Forms.Label
+    Friend WithEvents Label43 As System.Windows.Forms.Label
+    Friend WithEvents Label44 As System.Windows.Forms.Label
+    Friend WithEvents hWPlateBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bFPlateBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox342 As System.Windows.Forms.GroupBox
+    Friend WithEvents GapXBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label45 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,49 @@
+Partial Class BeamColumnConnection14
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents GroupBox341 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWboxImBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tWboxIBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFboxIBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label46 As System.Windows.Forms.Label
+    Friend WithEvents Label47 As System.Windows.Forms.Label
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents hWboxIBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label49 As System.Windows.Forms.Label
+    Friend WithEvents Label50 As System.Windows.Forms.Label
+    Friend WithEvents bFboxIBeam3NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Beam3Section23 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox360 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWPlateBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFPlateBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IPBBeam4ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label51 As System.Windows.Forms.Label
+    Friend WithEvents DistBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents IPEBeam4ComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents Label52 As System.Windows.Forms.Label
+    Friend WithEvents Label53 As System.Windows.Forms.Label
+    Friend WithEvents Label54 As System.Windows.Forms.Label
+    Friend WithEvents Label55 As System.Windows.Forms.Label
+    Friend WithEvents Label56 As System.Windows.Forms.Label
+    Friend WithEvents hWPlateBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents bFPlateBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupBox362 As System.Windows.Forms.GroupBox
+    Friend WithEvents GapXBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox361 As System.Windows.Forms.GroupBox
+    Friend WithEvents tWboxImBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tWboxIBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents tFboxIBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label59 As System.Windows.Forms.Label
+    Friend WithEvents Label60 As System.Windows.Forms.Label
+    Friend WithEvents hWboxIBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label61 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents bFboxIBeam4NumericUpDown As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Beam4Section23 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolStrip340 As System.Windows.Forms.ToolStrip
+    Friend WithEvents IPBBeam3ToolStripButton2En As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator36 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents IPEBeam3ToolStripButton2En As System.Windows.Forms.ToolStripButton
+End Class
