@@ -59,6 +59,30 @@ Partial Public Class Joist
         BankData(24) = t.Value
         BankData(25) = h.Value
     End Sub
+    ''' <summary>
+    ''' Fills BankData with a new design: the designer's own start values, one joist, the fourth
+    ''' support case, concrete 210 and steel 4000 kg/cm2. SetData then puts them into the controls.
+    ''' </summary>
+    Public Sub NewData()
+        BankData(1) = False
+        BankData(2) = False
+        BankData(3) = False
+        BankData(4) = True
+        BankData(5) = False
+        BankData(6) = True
+
+        BankData(910) = 210
+        BankData(914) = 218820
+        BankData(911) = 4000
+        BankData(912) = 6000
+        BankData(913) = 2100000
+
+        BankData(21) = 400
+        BankData(22) = 10
+        BankData(23) = 50
+        BankData(24) = 7
+        BankData(25) = 20
+    End Sub
     Public Sub SetData()
         Dim I As Integer
         If BankData(1) = True Then

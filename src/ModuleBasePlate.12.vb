@@ -3,7 +3,6 @@ Module ModuleBasePlate
 
     Public DrawScale As Single
 
-    Public FormatH As StringFormat
 
     Sub Welding_1(ByVal ev, ByVal Pen, ByVal x1, ByVal y1, ByVal t, ByVal DrawScale, ByVal C, ByVal dweld)
         If dweld > 0 Then

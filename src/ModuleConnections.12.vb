@@ -14,8 +14,6 @@ Imports SteelConnections2012.ModuleBracings
 Imports System
 Partial Module ModuleConnections
     'The code in this macro is used to draw the connections
-    Public y2, y3, y4, y5, y6, y7, y8, y9, y10, _
-   y11, y12, y13, y14, y15, y16, y17, y18, y19, y20 As Single
 
     '============================================================================
 

@@ -13,6 +13,9 @@ Partial Module ModuleConnections
         x6, x7, x8, y, y2, y3, y4, y5,
         y6, y7, y8 As Single
 
+    ' Angle section row that MainModule.LData fills (size a1L, thickness s1L).
+    Public a1L, s1L As Single
+
     ''' <summary>
     ''' Draws a hidden vertical edge beside a plate of thickness tPlate. It draws only for LeftRight
     ''' of exactly "Left" or "Right", and the Cut parameter hides the module-level Cut.

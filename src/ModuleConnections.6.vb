@@ -1,21 +1,6 @@
 Imports System.Math
 Partial Module ModuleConnections
 
-    Public x As Single
-    Public x2 As Single
-    Public x3 As Single
-    Public x4 As Single
-    Public x5 As Single
-    Public x6 As Single
-    Public x7 As Single
-    Public x8 As Single
-    Public y As Single
-    Public y3 As Single
-    Public y4 As Single
-    Public y5 As Single
-    Public y6 As Single
-    Public y7 As Single
-    Public y8 As Single
 
     Sub DrawPlate4031(ByVal ev, ByVal Pen, ByVal DrawScale, ByVal Brush, ByVal Xc, ByVal Yc, ByVal b1, ByVal b2, ByVal l1, ByVal l2, ByVal l3, ByVal t, ByVal Dimension)
 
