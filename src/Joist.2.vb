@@ -200,7 +200,7 @@ Partial Public Class Joist
     ''' <summary>
     ''' Me.Close raises Closing, which may be cancelled, but the two lines after it run either way.
     ''' </summary>
-    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ExitToolsStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click, ToolStripMenuItem9.Click
         Me.Close()
         ProgramIndex = 0
         TextLanguage()
@@ -466,5 +466,17 @@ Partial Public Class Joist
         PrintPreviewDialog1.StartPosition = FormStartPosition.CenterScreen
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
+    End Sub
+    Private Sub DeadLoadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeadLoadButton.Click, WallDeadLoadButton.Click
+        Main.Enabled = False
+        Deadload01.Show()
+    End Sub
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+        Main.Enabled = False
+        LiveLoad01.Show()
+    End Sub
+    Private Sub MatrialButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MatrialButton.Click
+        MatrialLanguage()
+        Matrial.Show()
     End Sub
 End Class

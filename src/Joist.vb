@@ -84,23 +84,27 @@ Partial Public Class Joist
     End Sub
 
     ' Menu File  New File
-    Private Sub ShowNewForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click, NewToolStripButton.Click
+    Private Sub ShowNewForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles NewToolStripMenuItem.Click, NewToolStripButton.Click, ToolStripMenuItem1.Click
         NewFile()
 
     End Sub
 
     ' Menu File Open File
     Private Sub OpenToolStripButton_Click(ByVal sender As System.Object, _
-                  ByVal e As System.EventArgs) Handles OpenToolStripButton.Click
+                  ByVal e As System.EventArgs) Handles OpenToolStripButton.Click, OpenToolStripMenuItem.Click, ToolStripMenuItem2.Click
 
         OpenFile()
     End Sub
 
     ' Menu  Save 
     Private Sub SaveToolStripButton_Click(ByVal sender As System.Object, _
-            ByVal e As System.EventArgs) Handles SaveToolStripButton.Click
+            ByVal e As System.EventArgs) Handles SaveToolStripButton.Click, SaveToolStripMenuItem.Click, ToolStripMenuItem3.Click
         Save()
 
+    End Sub
+
+    Private Sub SaveAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveAsToolStripMenuItem.Click, ToolStripMenuItem4.Click
+        SaveAs()
     End Sub
 
 
@@ -119,7 +123,7 @@ Partial Public Class Joist
         PrintPreview()
     End Sub
 
-    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
+    Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click, ToolStripMenuItem8.Click
         PrintJoist()
     End Sub
     Public Sub PrintJoist()
@@ -131,17 +135,17 @@ Partial Public Class Joist
         End If
     End Sub
 
-    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click
+    Private Sub PrintPreviewToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintPreviewToolStripMenuItem.Click, ToolStripMenuItem7.Click
         PrintPreview()
     End Sub
 
-    Private Sub PrintSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintSetupToolStripMenuItem.Click
+    Private Sub PrintSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintSetupToolStripMenuItem.Click, ToolStripMenuItem6.Click
         ' The dialog result is not checked. Any settings chosen stay on PrintDialog1.
         PrintDialog1.ShowDialog()
     End Sub
 
 
-    Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click
+    Private Sub PageSetupToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageSetupToolStripMenuItem.Click, ToolStripMenuItem5.Click
         With PageSetupDialog1
             ' Landscape is forced again each time, so the dialog always opens in landscape
             ' whatever was chosen before.

@@ -13,5 +13,7 @@ Public Class LiveLoad01
         Me.Close()
     End Sub
 
-
+    Private Sub LiveLoad01_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        My.Forms.Main.Enabled = True
+    End Sub
 End Class

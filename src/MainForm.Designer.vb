@@ -27,9 +27,11 @@ Partial Class MainForm
         Me.NewToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.New1BasePlateToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.New1SteelConnectionsToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesignOfConcreteJoistToolStripMenuItemEn0 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.Open1BasePlateToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.Open1SteelConnectionsToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesignOfConcreteJoistToolStripMenuItemEn1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.SaveToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.SaveAsToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
@@ -52,6 +54,7 @@ Partial Class MainForm
         Me.NewToolStripButtonEn = New System.Windows.Forms.ToolStripSplitButton()
         Me.New2BasePlateToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.New2SteelStructuresToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesignOfConcreteJoistToolStripMenuItemEn2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenToolStripButtonEn = New System.Windows.Forms.ToolStripSplitButton()
         Me.Open2BasePlateToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.Open2SteelConnectionsToolStripMenuItemEn = New System.Windows.Forms.ToolStripMenuItem()
@@ -71,9 +74,11 @@ Partial Class MainForm
         Me.NewToolStripMenuItemFa = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesignOfColumnBasePlateToolStripMenuItemFa0 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesignOfConcreteJoistToolStripMenuItemFa0 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesignOfColumnBasePlateToolStripMenuItemFa1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesignOfConcreteJoistToolStripMenuItemFa1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator10 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
@@ -97,6 +102,7 @@ Partial Class MainForm
         Me.NewToolStripButtonFa = New System.Windows.Forms.ToolStripSplitButton()
         Me.DesignOfColumnBasePlateToolStripMenuItemFa2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DesignOfConcreteJoistToolStripMenuItemFa2 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripSplitButton()
         Me.Open2BasePlateToolStripMenuItemFa = New System.Windows.Forms.ToolStripMenuItem()
         Me.Open2SteelConnectionsToolStripMenuItemFa = New System.Windows.Forms.ToolStripMenuItem()
@@ -109,16 +115,19 @@ Partial Class MainForm
         Me.HelpToolStripButtonFa = New System.Windows.Forms.ToolStripButton()
         Me.BasePlateToolStripButtonFa = New System.Windows.Forms.ToolStripButton()
         Me.SteelConnectionToolStripButtonFa = New System.Windows.Forms.ToolStripButton()
+        Me.JoistToolStripButtonFa = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripMyLockFa = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripMyInternetFa = New System.Windows.Forms.ToolStripButton()
         Me.ContextMenuStripEn = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.NewBasePlateContextMenuStripEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewSteelConnectionsContextMenuStripEn = New System.Windows.Forms.ToolStripMenuItem()
+        Me.JoistContextMenuStripEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator6 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitContextMenuStripEn = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStripFa = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.BasePlateContextMenuStripFa = New System.Windows.Forms.ToolStripMenuItem()
         Me.ConnectionsContextMenuStripFa = New System.Windows.Forms.ToolStripMenuItem()
+        Me.JoistContextMenuStripFa = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator27 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitContextMenuStripFa = New System.Windows.Forms.ToolStripMenuItem()
         Me.OpenFileDialog = New System.Windows.Forms.OpenFileDialog()
@@ -169,7 +178,7 @@ Partial Class MainForm
         '
         'NewToolStripMenuItemEn
         '
-        Me.NewToolStripMenuItemEn.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.New1BasePlateToolStripMenuItemEn, Me.New1SteelConnectionsToolStripMenuItemEn})
+        Me.NewToolStripMenuItemEn.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.New1BasePlateToolStripMenuItemEn, Me.New1SteelConnectionsToolStripMenuItemEn, Me.DesignOfConcreteJoistToolStripMenuItemEn0})
         Me.NewToolStripMenuItemEn.Image = CType(resources.GetObject("NewToolStripMenuItemEn.Image"), System.Drawing.Image)
         Me.NewToolStripMenuItemEn.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.NewToolStripMenuItemEn.ImageTransparentColor = System.Drawing.Color.Black
@@ -195,9 +204,15 @@ Partial Class MainForm
         Me.New1SteelConnectionsToolStripMenuItemEn.Size = New System.Drawing.Size(268, 30)
         Me.New1SteelConnectionsToolStripMenuItemEn.Text = "New Beam Connections"
         '
+        'DesignOfConcreteJoistToolStripMenuItemEn0
+        '
+        Me.DesignOfConcreteJoistToolStripMenuItemEn0.Name = "DesignOfConcreteJoistToolStripMenuItemEn0"
+        Me.DesignOfConcreteJoistToolStripMenuItemEn0.Size = New System.Drawing.Size(268, 30)
+        Me.DesignOfConcreteJoistToolStripMenuItemEn0.Text = "Joist Designer"
+        '
         'OpenToolStripMenuItemEn
         '
-        Me.OpenToolStripMenuItemEn.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Open1BasePlateToolStripMenuItemEn, Me.Open1SteelConnectionsToolStripMenuItemEn})
+        Me.OpenToolStripMenuItemEn.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Open1BasePlateToolStripMenuItemEn, Me.Open1SteelConnectionsToolStripMenuItemEn, Me.DesignOfConcreteJoistToolStripMenuItemEn1})
         Me.OpenToolStripMenuItemEn.Image = CType(resources.GetObject("OpenToolStripMenuItemEn.Image"), System.Drawing.Image)
         Me.OpenToolStripMenuItemEn.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.OpenToolStripMenuItemEn.ImageTransparentColor = System.Drawing.Color.Black
@@ -222,6 +237,12 @@ Partial Class MainForm
         Me.Open1SteelConnectionsToolStripMenuItemEn.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.Open1SteelConnectionsToolStripMenuItemEn.Size = New System.Drawing.Size(278, 30)
         Me.Open1SteelConnectionsToolStripMenuItemEn.Text = "Open Beam Connections"
+        '
+        'DesignOfConcreteJoistToolStripMenuItemEn1
+        '
+        Me.DesignOfConcreteJoistToolStripMenuItemEn1.Name = "DesignOfConcreteJoistToolStripMenuItemEn1"
+        Me.DesignOfConcreteJoistToolStripMenuItemEn1.Size = New System.Drawing.Size(278, 30)
+        Me.DesignOfConcreteJoistToolStripMenuItemEn1.Text = "Joist Designer"
         '
         'ToolStripSeparator3
         '
@@ -384,7 +405,7 @@ Partial Class MainForm
         'NewToolStripButtonEn
         '
         Me.NewToolStripButtonEn.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.NewToolStripButtonEn.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.New2BasePlateToolStripMenuItemEn, Me.New2SteelStructuresToolStripMenuItemEn})
+        Me.NewToolStripButtonEn.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.New2BasePlateToolStripMenuItemEn, Me.New2SteelStructuresToolStripMenuItemEn, Me.DesignOfConcreteJoistToolStripMenuItemEn2})
         Me.NewToolStripButtonEn.Image = CType(resources.GetObject("NewToolStripButtonEn.Image"), System.Drawing.Image)
         Me.NewToolStripButtonEn.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.NewToolStripButtonEn.ImageTransparentColor = System.Drawing.Color.Magenta
@@ -411,6 +432,12 @@ Partial Class MainForm
         Me.New2SteelStructuresToolStripMenuItemEn.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.New2SteelStructuresToolStripMenuItemEn.Size = New System.Drawing.Size(266, 30)
         Me.New2SteelStructuresToolStripMenuItemEn.Text = "New Steel Connections"
+        '
+        'DesignOfConcreteJoistToolStripMenuItemEn2
+        '
+        Me.DesignOfConcreteJoistToolStripMenuItemEn2.Name = "DesignOfConcreteJoistToolStripMenuItemEn2"
+        Me.DesignOfConcreteJoistToolStripMenuItemEn2.Size = New System.Drawing.Size(266, 30)
+        Me.DesignOfConcreteJoistToolStripMenuItemEn2.Text = "Joist Designer"
         '
         'OpenToolStripButtonEn
         '
@@ -575,7 +602,7 @@ Partial Class MainForm
         '
         'NewToolStripMenuItemFa
         '
-        Me.NewToolStripMenuItemFa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DesignOfColumnBasePlateToolStripMenuItemFa0, Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0})
+        Me.NewToolStripMenuItemFa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DesignOfColumnBasePlateToolStripMenuItemFa0, Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0, Me.DesignOfConcreteJoistToolStripMenuItemFa0})
         Me.NewToolStripMenuItemFa.Image = CType(resources.GetObject("NewToolStripMenuItemFa.Image"), System.Drawing.Image)
         Me.NewToolStripMenuItemFa.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.NewToolStripMenuItemFa.ImageTransparentColor = System.Drawing.Color.Black
@@ -601,9 +628,15 @@ Partial Class MainForm
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0.Size = New System.Drawing.Size(410, 30)
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0.Text = "بازکردن فایل جدید برای طراحی اتصال تیربه ستون"
         '
+        'DesignOfConcreteJoistToolStripMenuItemFa0
+        '
+        Me.DesignOfConcreteJoistToolStripMenuItemFa0.Name = "DesignOfConcreteJoistToolStripMenuItemFa0"
+        Me.DesignOfConcreteJoistToolStripMenuItemFa0.Size = New System.Drawing.Size(410, 30)
+        Me.DesignOfConcreteJoistToolStripMenuItemFa0.Text = "طراح تیرچه"
+        '
         'ToolStripMenuItem6
         '
-        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DesignOfColumnBasePlateToolStripMenuItemFa1, Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1})
+        Me.ToolStripMenuItem6.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DesignOfColumnBasePlateToolStripMenuItemFa1, Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1, Me.DesignOfConcreteJoistToolStripMenuItemFa1})
         Me.ToolStripMenuItem6.Image = CType(resources.GetObject("ToolStripMenuItem6.Image"), System.Drawing.Image)
         Me.ToolStripMenuItem6.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.ToolStripMenuItem6.ImageTransparentColor = System.Drawing.Color.Black
@@ -628,6 +661,12 @@ Partial Class MainForm
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1.Size = New System.Drawing.Size(452, 30)
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1.Text = "بازکردن فایل ذخیره شده برای طراحی اتصال تیربه ستون"
+        '
+        'DesignOfConcreteJoistToolStripMenuItemFa1
+        '
+        Me.DesignOfConcreteJoistToolStripMenuItemFa1.Name = "DesignOfConcreteJoistToolStripMenuItemFa1"
+        Me.DesignOfConcreteJoistToolStripMenuItemFa1.Size = New System.Drawing.Size(452, 30)
+        Me.DesignOfConcreteJoistToolStripMenuItemFa1.Text = "طراح تیرچه"
         '
         'ToolStripSeparator10
         '
@@ -784,7 +823,7 @@ Partial Class MainForm
         'MainToolStripFa
         '
         Me.MainToolStripFa.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.MainToolStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButtonFa, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripSeparator16, Me.ToolStripButton4, Me.ToolStripButton5, Me.ToolStripSeparator17, Me.CalcToolStripButtonFa, Me.HelpToolStripButtonFa, Me.BasePlateToolStripButtonFa, Me.SteelConnectionToolStripButtonFa, Me.ToolStripMyLockFa, Me.ToolStripMyInternetFa})
+        Me.MainToolStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButtonFa, Me.ToolStripButton2, Me.ToolStripButton3, Me.ToolStripSeparator16, Me.ToolStripButton4, Me.ToolStripButton5, Me.ToolStripSeparator17, Me.CalcToolStripButtonFa, Me.HelpToolStripButtonFa, Me.BasePlateToolStripButtonFa, Me.SteelConnectionToolStripButtonFa, Me.JoistToolStripButtonFa, Me.ToolStripMyLockFa, Me.ToolStripMyInternetFa})
         Me.MainToolStripFa.Location = New System.Drawing.Point(0, 567)
         Me.MainToolStripFa.Name = "MainToolStripFa"
         Me.MainToolStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
@@ -795,7 +834,7 @@ Partial Class MainForm
         'NewToolStripButtonFa
         '
         Me.NewToolStripButtonFa.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.NewToolStripButtonFa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DesignOfColumnBasePlateToolStripMenuItemFa2, Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2})
+        Me.NewToolStripButtonFa.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DesignOfColumnBasePlateToolStripMenuItemFa2, Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2, Me.DesignOfConcreteJoistToolStripMenuItemFa2})
         Me.NewToolStripButtonFa.Image = CType(resources.GetObject("NewToolStripButtonFa.Image"), System.Drawing.Image)
         Me.NewToolStripButtonFa.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.NewToolStripButtonFa.ImageTransparentColor = System.Drawing.Color.Lime
@@ -822,6 +861,12 @@ Partial Class MainForm
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2.Size = New System.Drawing.Size(380, 30)
         Me.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2.Text = "بازکردن فایل جدید برای طراحی اتصال تیربه ستون"
+        '
+        'DesignOfConcreteJoistToolStripMenuItemFa2
+        '
+        Me.DesignOfConcreteJoistToolStripMenuItemFa2.Name = "DesignOfConcreteJoistToolStripMenuItemFa2"
+        Me.DesignOfConcreteJoistToolStripMenuItemFa2.Size = New System.Drawing.Size(380, 30)
+        Me.DesignOfConcreteJoistToolStripMenuItemFa2.Text = "طراح تیرچه"
         '
         'ToolStripButton2
         '
@@ -941,6 +986,12 @@ Partial Class MainForm
         Me.SteelConnectionToolStripButtonFa.Size = New System.Drawing.Size(52, 52)
         Me.SteelConnectionToolStripButtonFa.Text = "ToolStripButton1"
         '
+        'JoistToolStripButtonFa
+        '
+        Me.JoistToolStripButtonFa.Name = "JoistToolStripButtonFa"
+        Me.JoistToolStripButtonFa.Size = New System.Drawing.Size(70, 52)
+        Me.JoistToolStripButtonFa.Text = "طراح تیرچه"
+        '
         'ToolStripMyLockFa
         '
         Me.ToolStripMyLockFa.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
@@ -964,7 +1015,7 @@ Partial Class MainForm
         '
         'ContextMenuStripEn
         '
-        Me.ContextMenuStripEn.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewBasePlateContextMenuStripEn, Me.NewSteelConnectionsContextMenuStripEn, Me.ToolStripSeparator6, Me.ExitContextMenuStripEn})
+        Me.ContextMenuStripEn.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewBasePlateContextMenuStripEn, Me.NewSteelConnectionsContextMenuStripEn, Me.JoistContextMenuStripEn, Me.ToolStripSeparator6, Me.ExitContextMenuStripEn})
         Me.ContextMenuStripEn.Name = "ContextMenuStrip1"
         Me.ContextMenuStripEn.Size = New System.Drawing.Size(267, 100)
         '
@@ -990,6 +1041,12 @@ Partial Class MainForm
         Me.NewSteelConnectionsContextMenuStripEn.Size = New System.Drawing.Size(266, 30)
         Me.NewSteelConnectionsContextMenuStripEn.Text = "New Steel Connections"
         '
+        'JoistContextMenuStripEn
+        '
+        Me.JoistContextMenuStripEn.Name = "JoistContextMenuStripEn"
+        Me.JoistContextMenuStripEn.Size = New System.Drawing.Size(266, 30)
+        Me.JoistContextMenuStripEn.Text = "Joist Designer"
+        '
         'ToolStripSeparator6
         '
         Me.ToolStripSeparator6.Name = "ToolStripSeparator6"
@@ -1008,7 +1065,7 @@ Partial Class MainForm
         '
         'ContextMenuStripFa
         '
-        Me.ContextMenuStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BasePlateContextMenuStripFa, Me.ConnectionsContextMenuStripFa, Me.ToolStripSeparator27, Me.ExitContextMenuStripFa})
+        Me.ContextMenuStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BasePlateContextMenuStripFa, Me.ConnectionsContextMenuStripFa, Me.JoistContextMenuStripFa, Me.ToolStripSeparator27, Me.ExitContextMenuStripFa})
         Me.ContextMenuStripFa.Name = "ContextMenuStrip1"
         Me.ContextMenuStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.ContextMenuStripFa.Size = New System.Drawing.Size(411, 100)
@@ -1034,6 +1091,12 @@ Partial Class MainForm
         Me.ConnectionsContextMenuStripFa.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.C), System.Windows.Forms.Keys)
         Me.ConnectionsContextMenuStripFa.Size = New System.Drawing.Size(410, 30)
         Me.ConnectionsContextMenuStripFa.Text = "بازکردن فایل جدید برای طراحی اتصال تیربه ستون"
+        '
+        'JoistContextMenuStripFa
+        '
+        Me.JoistContextMenuStripFa.Name = "JoistContextMenuStripFa"
+        Me.JoistContextMenuStripFa.Size = New System.Drawing.Size(410, 30)
+        Me.JoistContextMenuStripFa.Text = "طراح تیرچه"
         '
         'ToolStripSeparator27
         '
@@ -1149,11 +1212,13 @@ Partial Class MainForm
     Friend WithEvents ContextMenuStripEn As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents NewBasePlateContextMenuStripEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewSteelConnectionsContextMenuStripEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JoistContextMenuStripEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitContextMenuStripEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ContextMenuStripFa As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents BasePlateContextMenuStripFa As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ConnectionsContextMenuStripFa As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JoistContextMenuStripFa As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitContextMenuStripFa As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MainToolStripEn As System.Windows.Forms.ToolStrip
@@ -1167,22 +1232,29 @@ Partial Class MainForm
     Friend WithEvents NewBasePlateToolStripButtonEn As System.Windows.Forms.ToolStripButton
     Friend WithEvents Open1BasePlateToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Open1SteelConnectionsToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignOfConcreteJoistToolStripMenuItemEn1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents New1BasePlateToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents New1SteelConnectionsToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignOfConcreteJoistToolStripMenuItemEn0 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripButtonEn As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents New2BasePlateToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents New2SteelStructuresToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignOfConcreteJoistToolStripMenuItemEn2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesignOfColumnBasePlateToolStripMenuItemFa0 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignOfConcreteJoistToolStripMenuItemFa0 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesignOfColumnBasePlateToolStripMenuItemFa1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignOfConcreteJoistToolStripMenuItemFa1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewToolStripButtonFa As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents DesignOfColumnBasePlateToolStripMenuItemFa2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DesignOfConcreteJoistToolStripMenuItemFa2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MainPictureBox As System.Windows.Forms.PictureBox
     Friend WithEvents NewSteelConnectionToolStripButtonEn As System.Windows.Forms.ToolStripButton
     Friend WithEvents SteelConnectionToolStripButtonFa As System.Windows.Forms.ToolStripButton
+    Friend WithEvents JoistToolStripButtonFa As System.Windows.Forms.ToolStripButton
     Friend WithEvents OptionToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenToolStripButtonEn As System.Windows.Forms.ToolStripSplitButton
     Friend WithEvents Open2BasePlateToolStripMenuItemEn As System.Windows.Forms.ToolStripMenuItem

@@ -156,39 +156,39 @@ Public Class MainForm
     End Sub
 
 #End Region
-    Private Sub DesignOfConcreteJoistToolStripMenuItemEn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DesignOfConcreteJoistToolStripMenuItemEn0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignOfConcreteJoistToolStripMenuItemEn0.Click
         JoistBeam1()
     End Sub
 
-    Private Sub DesignOfConcreteJoistToolStripMenuItemEn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DesignOfConcreteJoistToolStripMenuItemEn1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignOfConcreteJoistToolStripMenuItemEn1.Click
         JoistBeam1()
     End Sub
 
-    Private Sub DesignOfConcreteJoistToolStripMenuItemEn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DesignOfConcreteJoistToolStripMenuItemEn2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignOfConcreteJoistToolStripMenuItemEn2.Click
         JoistBeam1()
     End Sub
 
-    Private Sub DesignOfConcreteJoistToolStripMenuItemFa0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DesignOfConcreteJoistToolStripMenuItemFa0_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignOfConcreteJoistToolStripMenuItemFa0.Click
         JoistBeam1()
     End Sub
 
-    Private Sub DesignOfConcreteJoistToolStripMenuItemFa1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DesignOfConcreteJoistToolStripMenuItemFa1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignOfConcreteJoistToolStripMenuItemFa1.Click
         JoistBeam1()
     End Sub
 
-    Private Sub DesignOfConcreteJoistToolStripMenuItemFa2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DesignOfConcreteJoistToolStripMenuItemFa2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DesignOfConcreteJoistToolStripMenuItemFa2.Click
         JoistBeam1()
     End Sub
 
-    Private Sub JoistToolStripButtonFa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JoistToolStripButtonFa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JoistToolStripButtonFa.Click
         JoistBeam1()
     End Sub
 
-    Private Sub JoistContextMenuStripEn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JoistContextMenuStripEn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JoistContextMenuStripEn.Click
         JoistBeam1()
     End Sub
 
-    Private Sub JoistContextMenuStripFa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub JoistContextMenuStripFa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles JoistContextMenuStripFa.Click
         JoistBeam1()
     End Sub
 

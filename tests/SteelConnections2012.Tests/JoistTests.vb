@@ -1,0 +1,181 @@
+Imports System.Reflection
+Imports SteelConnections2012.My
+
+''' <summary>
+''' The joist designer: opened from MainForm, its checks, its file and its load tables, through the
+''' program's default form instances.
+''' </summary>
+Public Class JoistTests
+
+    ' Opens the joist screen as MainForm.JoistBeam1 does after its Yes, then starts a new design
+    ' as Joist's Load does (NewData, SetData), without the unsaved-changes prompt.
+    Private Shared Function OpenJoist() As Joist
+        Dim m = MyProject.Forms.Main
+        m.Show()
+        Dim f = MyProject.Forms.Joist
+        If Not f.Visible Then
+            f.MdiParent = m
+            f.Show()
+        End If
+        f.NewData()
+        f.SetData()
+        Return f
+    End Function
+
+    ' The names of the methods joined to a menu item's or button's Click event.
+    Private Shared Function ClickHandlers(ByVal item As ToolStripItem) As List(Of String)
+        Dim events = CType(GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), System.ComponentModel.EventHandlerList)
+        Dim names As New List(Of String)
+        For Each key In GetType(ToolStripItem).GetFields(BindingFlags.NonPublic Or BindingFlags.Static)
+            If key.Name.Contains("Click") AndAlso Not key.Name.Contains("Double") Then
+                Dim d = events(key.GetValue(Nothing))
+                If d IsNot Nothing Then names.AddRange(d.GetInvocationList().Select(Function(x) x.Method.Name))
+            End If
+        Next
+        Return names
+    End Function
+
+    <Fact>
+    Public Sub JoistDesignerOpensFromMainFormCommands()
+        MyProject.Forms.Main.Show()
+        Dim mf = MyProject.Forms.MainForm
+        ' Each joist command stands beside its connection twin and is joined to its handler,
+        ' which calls JoistBeam1 (its Yes/No prompt is modal, so it is not clicked here).
+        Dim pairs As ToolStripItem(,) = {
+            {mf.DesignOfConcreteJoistToolStripMenuItemEn0, mf.New1SteelConnectionsToolStripMenuItemEn},
+            {mf.DesignOfConcreteJoistToolStripMenuItemEn1, mf.Open1SteelConnectionsToolStripMenuItemEn},
+            {mf.DesignOfConcreteJoistToolStripMenuItemEn2, mf.New2SteelStructuresToolStripMenuItemEn},
+            {mf.DesignOfConcreteJoistToolStripMenuItemFa0, mf.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0},
+            {mf.DesignOfConcreteJoistToolStripMenuItemFa1, mf.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1},
+            {mf.DesignOfConcreteJoistToolStripMenuItemFa2, mf.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2},
+            {mf.JoistToolStripButtonFa, mf.SteelConnectionToolStripButtonFa},
+            {mf.JoistContextMenuStripEn, mf.NewSteelConnectionsContextMenuStripEn},
+            {mf.JoistContextMenuStripFa, mf.ConnectionsContextMenuStripFa}}
+        For i = 0 To pairs.GetLength(0) - 1
+            Assert.Same(pairs(i, 1).Owner, pairs(i, 0).Owner)
+            Assert.Contains(pairs(i, 0).Name & "_Click", ClickHandlers(pairs(i, 0)))
+        Next
+
+        ' After Yes, JoistBeam1 makes Joist a child of Main and shows it with a new design.
+        Dim f = OpenJoist()
+        Assert.True(f.Visible)
+        Assert.Same(MyProject.Forms.Main, f.MdiParent)
+        Assert.Equal(400D, f.L.Value)
+        Assert.True(f.Radio4.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub RibDeeperThanThreeAndAHalfWidthsFailsAndOneWithinPasses()
+        Dim f = OpenJoist()
+        f.b.Value = 10
+        f.h.Value = 36
+        Assert.Same(f.Bad.BackgroundImage, f.hChecked.BackgroundImage)
+        f.h.Value = 35
+        Assert.Same(f.Good.BackgroundImage, f.hChecked.BackgroundImage)
+    End Sub
+
+    <Fact>
+    Public Sub TotalDepthIsCheckedAgainstTheSpanOverTheSupportCaseDivisor()
+        Dim f = OpenJoist()
+        ' h + t = 27; L = 400 with Fy = 4000 needs 38.85 for the first case (L / 10) and 19.42
+        ' for the fourth (L / 20).
+        f.Radio1.Checked = True
+        Assert.Equal(27.0, h2)
+        Assert.Equal(38.85, h3)
+        Assert.Same(f.Bad.BackgroundImage, f.hiCheckeed.BackgroundImage)
+        Assert.Equal("<", f.Checker1.Text)
+        f.Radio4.Checked = True
+        Assert.Equal(19.42, h3)
+        Assert.Same(f.Good.BackgroundImage, f.hiCheckeed.BackgroundImage)
+        Assert.Equal(">", f.Checker1.Text)
+    End Sub
+
+    <Fact>
+    Public Sub SpanOver800FailsForOneJoistAndPassesForTwo()
+        Dim f = OpenJoist()
+        f.L.Value = 900
+        Assert.Same(f.Bad.BackgroundImage, f.LChecked.BackgroundImage)
+        f.TowJoist.PerformClick()
+        Assert.False(f.TowJoist.Enabled)
+        Assert.Same(f.Good.BackgroundImage, f.LChecked.BackgroundImage)
+        f.OneJoist.PerformClick()
+        Assert.Same(f.Bad.BackgroundImage, f.LChecked.BackgroundImage)
+    End Sub
+
+    <Fact>
+    Public Sub SaveNewOpenGivesTheSameValuesBack()
+        Dim f = OpenJoist()
+        f.L.Value = 520
+        f.b.Value = 12
+        f.d.Value = 60
+        f.t.Value = 8
+        f.h.Value = 25
+        f.Radio2.Checked = True
+        Dim path = IO.Path.Combine(IO.Path.GetTempPath(), "JoistTests.Jst")
+        ' The name the save dialog would give; Save then writes without asking.
+        JoistFileName = path
+        f.Save()
+        Assert.True(IO.File.Exists(path))
+
+        f.NewFile()
+        Assert.Equal("", JoistFileName)
+        Assert.Equal(400D, f.L.Value)
+        Assert.True(f.Radio4.Checked)
+
+        ' What OpenFile does once its dialog names the file.
+        JoistFileName = path
+        FileOpen(2, JoistFileName, OpenMode.Input)
+        For i = 1 To Ndata
+            Input(2, BankData(i))
+        Next
+        FileClose(2)
+        f.SetData()
+        Assert.Equal(520D, f.L.Value)
+        Assert.Equal(12D, f.b.Value)
+        Assert.Equal(60D, f.d.Value)
+        Assert.Equal(8D, f.t.Value)
+        Assert.Equal(25D, f.h.Value)
+        Assert.True(f.Radio2.Checked)
+        IO.File.Delete(path)
+    End Sub
+
+    <Fact>
+    Public Sub LoadTablesOpenFromTheirButtonsWithMainDisabledAndSendStepsSetCode()
+        Dim f = OpenJoist()
+        Dim m = MyProject.Forms.Main
+
+        f.DeadLoadButton.PerformClick()
+        Assert.True(MyProject.Forms.Deadload01.Visible)
+        Assert.False(m.Enabled)
+        MyProject.Forms.Deadload01.ExitToolStripMenuItem.PerformClick()
+        Assert.True(m.Enabled)
+
+        JoistModule.SetCode = 0
+        f.Button7.PerformClick()
+        Dim live = MyProject.Forms.LiveLoad01
+        Assert.True(live.Visible)
+        Assert.False(m.Enabled)
+        live.SendToolStripMenuItem.PerformClick()
+        Assert.Equal(1, JoistModule.SetCode)
+        Assert.False(live.Visible)
+        Assert.True(m.Enabled)
+
+        ' Send moves SetCode on only from its own step.
+        f.Button7.PerformClick()
+        MyProject.Forms.LiveLoad01.SendToolStripMenuItem.PerformClick()
+        Assert.Equal(1, JoistModule.SetCode)
+    End Sub
+
+    <Fact>
+    Public Sub MaterialButtonOpensTheMaterialScreenWithTheJoistValues()
+        Dim f = OpenJoist()
+        f.MatrialButton.PerformClick()
+        Dim mat = MyProject.Forms.Matrial
+        Assert.True(mat.Visible)
+        Assert.Equal(4000D, mat.FyNumericUpDown.Value)
+        Assert.Equal(210D, mat.FcNumericUpDown.Value)
+        mat.FyNumericUpDown.Value = 3000
+        mat.OkButtom.PerformClick()
+        Assert.Equal(3000.0, Fy)
+    End Sub
+End Class
