@@ -467,6 +467,13 @@ Partial Public Class Joist
         PrintPreviewDialog1.Document = PrintDocument1
         PrintPreviewDialog1.ShowDialog()
     End Sub
+    Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
+        Dim Y As Single = e.MarginBounds.Top
+        For Each Line In {Label12.Text, Label1.Text & L.Value, Label2.Text & b.Value, Label3.Text & d.Value, Label4.Text & t.Value, Label5.Text & h.Value, Hi2.Text & " " & Checker1.Text & " " & Hi3.Text}
+            e.Graphics.DrawString(Line, oFont1, Brush03, e.MarginBounds.Left, Y)
+            Y = Y + 25
+        Next
+    End Sub
     Private Sub DeadLoadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeadLoadButton.Click, WallDeadLoadButton.Click
         Main.Enabled = False
         Deadload01.Show()

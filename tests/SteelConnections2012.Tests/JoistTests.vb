@@ -6,6 +6,26 @@ Imports SteelConnections2012.My
 ''' program's default form instances.
 ''' </summary>
 Public Class JoistTests
+    Implements IDisposable
+
+    Private ReadOnly Caption As String
+
+    Public Sub New()
+        MyProject.Forms.Main.Show()
+        Caption = MyProject.Forms.Main.Text
+    End Sub
+
+    ' Each test leaves Main as the start shows it: the joist screen closed with nothing unsaved
+    ' (so Closing asks nothing) and Main's caption, which New and Save rename, as it was.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Dim f = MyProject.Forms.Joist
+        If f.Visible Then
+            f.NewData()
+            f.SetData()
+            f.Close()
+        End If
+        MyProject.Forms.Main.Text = Caption
+    End Sub
 
     ' Opens the joist screen as MainForm.JoistBeam1 does after its Yes, then starts a new design
     ' as Joist's Load does (NewData, SetData), without the unsaved-changes prompt.
@@ -137,6 +157,28 @@ Public Class JoistTests
         Assert.Equal(25D, f.h.Value)
         Assert.True(f.Radio2.Checked)
         IO.File.Delete(path)
+    End Sub
+
+    ' The print document's page as the preview shows it, as PNG bytes.
+    Private Shared Function PrintedPage(ByVal f As Joist) As Byte()
+        Dim c As New Drawing.Printing.PreviewPrintController()
+        f.PrintDocument1.PrintController = c
+        f.PrintDocument1.Print()
+        Dim pages = c.GetPreviewPageInfo()
+        Assert.Single(pages)
+        Dim s As New IO.MemoryStream()
+        Using bmp As New Drawing.Bitmap(pages(0).Image)
+            bmp.Save(s, Drawing.Imaging.ImageFormat.Png)
+        End Using
+        Return s.ToArray()
+    End Function
+
+    <Fact>
+    Public Sub PrintPageShowsTheDesignsValues()
+        Dim f = OpenJoist()
+        Dim first = PrintedPage(f)
+        f.L.Value = 520
+        Assert.NotEqual(first, PrintedPage(f))
     End Sub
 
     <Fact>
