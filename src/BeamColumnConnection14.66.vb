@@ -490,8 +490,8 @@ Partial Public Class BeamColumnConnection14
         ChangedAll()
     End Sub
     Private Sub t1SCBottomBeam2RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles t1SCBottomBeam2RightNumericUpDown.ValueChanged
-        t1SCTopBeam2Right = t1SCBottomBeam2RightNumericUpDown.Value
-        BankData(159) = t1SCTopBeam2Right
+        t1SCBottomBeam2Right = t1SCBottomBeam2RightNumericUpDown.Value
+        BankData(159) = t1SCBottomBeam2Right
     End Sub
 
     Private Sub b1SCBottomBeam2RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles b1SCBottomBeam2RightNumericUpDown.MouseUp
