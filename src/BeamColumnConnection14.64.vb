@@ -131,6 +131,21 @@ Partial Public Class BeamColumnConnection14
             Zoom7NumericUpDown.Value = CDec(Zoom08)
         End If
     End Sub
+
+    Private Sub Rotate12NumericUpDown180_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rotate12NumericUpDown180.ValueChanged
+        BankData(50) = Rotate12NumericUpDown180.Value
+        If mkhControl1 = 2 Then Changed12()
+    End Sub
+
+    Private Sub Rotate13NumericUpDown180_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rotate13NumericUpDown180.ValueChanged
+        BankData(51) = Rotate13NumericUpDown180.Value
+        If mkhControl1 = 2 Then Changed13()
+    End Sub
+
+    Private Sub Rotate23NumericUpDown180_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Rotate23NumericUpDown180.ValueChanged
+        BankData(52) = Rotate23NumericUpDown180.Value
+        If mkhControl1 = 2 Then ChangedAll()
+    End Sub
 #End Region
 
 #Region "ToolbarNew"

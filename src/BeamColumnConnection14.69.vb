@@ -580,4 +580,125 @@ Partial Public Class BeamColumnConnection14
     Private Sub L1TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam1NumericUpDown.MouseUp
         ChangedAll()
     End Sub
+    Private Sub L1TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam1NumericUpDown.ValueChanged
+        L1TopBeam1 = Convert.ToSingle(L1TopBeam1NumericUpDown.Value)
+        BankData(352) = L1TopBeam1
+        LTopPlate1Beam1 = L1TopBeam1 + L2TopBeam1 + L3TopBeam1
+    End Sub
+    Private Sub L2TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam1NumericUpDown.ValueChanged
+        L2TopBeam1 = Convert.ToSingle(L2TopBeam1NumericUpDown.Value)
+        BankData(353) = L2TopBeam1
+        LTopPlate1Beam1 = L1TopBeam1 + L2TopBeam1 + L3TopBeam1
+    End Sub
+    Private Sub L3TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam1NumericUpDown.ValueChanged
+        L3TopBeam1 = Convert.ToSingle(L3TopBeam1NumericUpDown.Value)
+        BankData(354) = L3TopBeam1
+        LTopPlate1Beam1 = L1TopBeam1 + L2TopBeam1 + L3TopBeam1
+    End Sub
+    Private Sub t1TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam1NumericUpDown.ValueChanged
+        t1TopBeam1 = Convert.ToSingle(t1TopBeam1NumericUpDown.Value)
+        BankData(355) = t1TopBeam1
+    End Sub
+    Private Sub L1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam2NumericUpDown.ValueChanged
+        L1TopBeam2 = Convert.ToSingle(L1TopBeam2NumericUpDown.Value)
+        BankData(552) = L1TopBeam2
+        LTopPlate1Beam2 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+    End Sub
+    Private Sub L2TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam2NumericUpDown.ValueChanged
+        L2TopBeam2 = Convert.ToSingle(L2TopBeam2NumericUpDown.Value)
+        BankData(553) = L2TopBeam2
+        LTopPlate1Beam2 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+    End Sub
+    Private Sub L3TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam2NumericUpDown.ValueChanged
+        L3TopBeam2 = Convert.ToSingle(L3TopBeam2NumericUpDown.Value)
+        BankData(554) = L3TopBeam2
+        LTopPlate1Beam2 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+    End Sub
+    Private Sub t1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam2NumericUpDown.ValueChanged
+        t1TopBeam2 = Convert.ToSingle(t1TopBeam2NumericUpDown.Value)
+        BankData(555) = t1TopBeam2
+    End Sub
+    Private Sub L1TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam3NumericUpDown.ValueChanged
+        L1TopBeam3 = Convert.ToSingle(L1TopBeam3NumericUpDown.Value)
+        BankData(652) = L1TopBeam3
+        LTopPlate1Beam3 = L1TopBeam3 + L2TopBeam3 + L3TopBeam3
+    End Sub
+    Private Sub L2TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam3NumericUpDown.ValueChanged
+        L2TopBeam3 = Convert.ToSingle(L2TopBeam3NumericUpDown.Value)
+        BankData(653) = L2TopBeam3
+        LTopPlate1Beam3 = L1TopBeam3 + L2TopBeam3 + L3TopBeam3
+    End Sub
+    Private Sub L3TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam3NumericUpDown.ValueChanged
+        L3TopBeam3 = Convert.ToSingle(L3TopBeam3NumericUpDown.Value)
+        BankData(654) = L3TopBeam3
+        LTopPlate1Beam3 = L1TopBeam3 + L2TopBeam3 + L3TopBeam3
+    End Sub
+    Private Sub t1TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam3NumericUpDown.ValueChanged
+        t1TopBeam3 = Convert.ToSingle(t1TopBeam3NumericUpDown.Value)
+        BankData(655) = t1TopBeam3
+    End Sub
+    Private Sub L1TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam4NumericUpDown.ValueChanged
+        L1TopBeam4 = Convert.ToSingle(L1TopBeam4NumericUpDown.Value)
+        BankData(752) = L1TopBeam4
+        LTopPlate1Beam4 = L1TopBeam4 + L2TopBeam4 + L3TopBeam4
+    End Sub
+    Private Sub L2TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam4NumericUpDown.ValueChanged
+        L2TopBeam4 = Convert.ToSingle(L2TopBeam4NumericUpDown.Value)
+        BankData(753) = L2TopBeam4
+        LTopPlate1Beam4 = L1TopBeam4 + L2TopBeam4 + L3TopBeam4
+    End Sub
+    Private Sub L3TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam4NumericUpDown.ValueChanged
+        L3TopBeam4 = Convert.ToSingle(L3TopBeam4NumericUpDown.Value)
+        BankData(754) = L3TopBeam4
+        LTopPlate1Beam4 = L1TopBeam4 + L2TopBeam4 + L3TopBeam4
+    End Sub
+    Private Sub t1TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam4NumericUpDown.ValueChanged
+        t1TopBeam4 = Convert.ToSingle(t1TopBeam4NumericUpDown.Value)
+        BankData(755) = t1TopBeam4
+    End Sub
 End Class

@@ -767,5 +767,41 @@ Partial Public Class BeamColumnConnection14
     Private Sub IBeam4ToolStripButtonfa_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles IBeam4ToolStripButtonFa.Click
         Call Beam4TypeI()
     End Sub
+    Public Sub Beam4TypeI()
+        BottomBeam4ToolStripSplitButtonEn.Image = IBeam4ToolStripButtonEn.Image
+        BottomBeam4ToolStripSplitButtonFa.Image = IBeam4ToolStripButtonFa.Image
+
+        GroupBox360.Visible = False
+        GroupBox361.Location = New System.Drawing.Point(3, 33)
+        GroupBox361.Visible = True
+        tWboxIBeam4NumericUpDown.Enabled = False
+        Label60.Enabled = False
+
+        IPBBeam4ToolStripButtonEn.Checked = False
+        IPEBeam4ToolStripButtonEn.Checked = False
+        IPE2Beam4ToolStripButtonEn.Checked = False
+        BoxBeam4ToolStripButtonEn.Checked = False
+        IBeam4ToolStripButtonEn.Checked = True
+
+        IPBBeam4ToolStripButtonFa.Checked = False
+        IPEBeam4ToolStripButtonFa.Checked = False
+        IPE2Beam4ToolStripButtonFa.Checked = False
+        BoxBeam4ToolStripButtonFa.Checked = False
+        IBeam4ToolStripButtonFa.Checked = True
+
+        IPBBeam4ToolStripButton2En.Checked = False
+        IPEBeam4ToolStripButton2En.Checked = False
+        IPE2Beam4ToolStripButton2En.Checked = False
+        BoxBeam4ToolStripButton2En.Checked = False
+        IBeam4ToolStripButton2En.Checked = True
+
+        BankData(709) = 0
+        BankData(710) = 0
+        BankData(711) = 0
+        BankData(712) = 0
+        BankData(713) = 1
+
+        Call ChangedAll()
+    End Sub
 
 End Class

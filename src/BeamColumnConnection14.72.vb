@@ -44,6 +44,66 @@ Partial Public Class BeamColumnConnection14
         t1BottomBeam1 = t1BottomBeam1NumericUpDown.Value
         BankData(385) = t1BottomBeam1
     End Sub
+    Private Sub b1BottomBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1BottomBeam1NumericUpDown.ValueChanged
+        b1BottomBeam1 = Convert.ToSingle(b1BottomBeam1NumericUpDown.Value)
+        BankData(380) = b1BottomBeam1
+        If b1BottomBeam1 < b2BottomBeam1 Then b1BottomBeam1NumericUpDown.Value = b2BottomBeam1
+    End Sub
+    Private Sub b2BottomBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2BottomBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub b2BottomBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b2BottomBeam1NumericUpDown.ValueChanged
+        b2BottomBeam1 = Convert.ToSingle(b2BottomBeam1NumericUpDown.Value)
+        BankData(381) = b2BottomBeam1
+        If b2BottomBeam1 > b1BottomBeam1 Then b2BottomBeam1NumericUpDown.Value = b1BottomBeam1
+    End Sub
+    Private Sub b1BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1BottomBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub b1BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1BottomBeam2NumericUpDown.ValueChanged
+        b1BottomBeam2 = Convert.ToSingle(b1BottomBeam2NumericUpDown.Value)
+        BankData(580) = b1BottomBeam2
+        If b1BottomBeam2 < b2BottomBeam2 Then b1BottomBeam2NumericUpDown.Value = b2BottomBeam2
+    End Sub
+    Private Sub b2BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2BottomBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub b2BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b2BottomBeam2NumericUpDown.ValueChanged
+        b2BottomBeam2 = Convert.ToSingle(b2BottomBeam2NumericUpDown.Value)
+        BankData(581) = b2BottomBeam2
+        If b2BottomBeam2 > b1BottomBeam2 Then b2BottomBeam2NumericUpDown.Value = b1BottomBeam2
+    End Sub
+    Private Sub L1BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1BottomBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1BottomBeam2NumericUpDown.ValueChanged
+        L1BottomBeam2 = Convert.ToSingle(L1BottomBeam2NumericUpDown.Value)
+        BankData(582) = L1BottomBeam2
+        LBottomPlate0Beam2 = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
+    End Sub
+    Private Sub L2BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2BottomBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2BottomBeam2NumericUpDown.ValueChanged
+        L2BottomBeam2 = Convert.ToSingle(L2BottomBeam2NumericUpDown.Value)
+        BankData(583) = L2BottomBeam2
+        LBottomPlate0Beam2 = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
+    End Sub
+    Private Sub L3BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3BottomBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3BottomBeam2NumericUpDown.ValueChanged
+        L3BottomBeam2 = Convert.ToSingle(L3BottomBeam2NumericUpDown.Value)
+        BankData(584) = L3BottomBeam2
+        LBottomPlate0Beam2 = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
+    End Sub
+    Private Sub t1BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1BottomBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1BottomBeam2NumericUpDown.ValueChanged
+        t1BottomBeam2 = Convert.ToSingle(t1BottomBeam2NumericUpDown.Value)
+        BankData(585) = t1BottomBeam2
+    End Sub
 
 
     Private Sub b1BottomBeam3NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1BottomBeam3NumericUpDown.MouseUp

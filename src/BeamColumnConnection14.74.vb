@@ -471,6 +471,78 @@ Partial Class BeamColumnConnection14
         End If
 
     End Sub
+    Private Sub RightBeam1CheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightBeam1CheckBox.CheckedChanged
+        RightBeam1()
+    End Sub
+    Private Sub RightBeam1CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RightBeam1CheckBox1.CheckedChanged
+        RightBeam1CheckBox.Checked = RightBeam1CheckBox1.Checked
+    End Sub
+    Private Sub LeftBeam2CheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeftBeam2CheckBox.CheckedChanged
+        LeftBeam2()
+    End Sub
+    Private Sub LeftBeam2CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LeftBeam2CheckBox1.CheckedChanged
+        LeftBeam2CheckBox.Checked = LeftBeam2CheckBox1.Checked
+    End Sub
+    Private Sub TopBeam3CheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TopBeam3CheckBox.CheckedChanged
+        TopBeam3()
+    End Sub
+    Private Sub TopBeam3CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TopBeam3CheckBox1.CheckedChanged
+        TopBeam3CheckBox.Checked = TopBeam3CheckBox1.Checked
+    End Sub
+    Private Sub BottomBeam4CheckBox_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BottomBeam4CheckBox.CheckedChanged
+        BottomBeam4()
+    End Sub
+    Private Sub BottomBeam4CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BottomBeam4CheckBox1.CheckedChanged
+        BottomBeam4CheckBox.Checked = BottomBeam4CheckBox1.Checked
+    End Sub
+    ''' <summary>
+    ''' A beam on or off: its flag (BankData 10 to 13), its check box twin, its section split buttons and
+    ''' menu items follow its check box, then its tab pages and the views.
+    ''' </summary>
+    Sub RightBeam1()
+        If RightBeam1CheckBox.Checked = True Then BankData(10) = 1 Else BankData(10) = 0
+        RightBeam1CheckBox1.Checked = RightBeam1CheckBox.Checked
+        RightBeam1ToolStripSplitButtonEn.Visible = RightBeam1CheckBox.Checked
+        RightBeam1ToolStripSplitButtonFa.Visible = RightBeam1CheckBox.Checked
+        RightBeam1ToolStripMenuItemEn.Checked = RightBeam1CheckBox.Checked
+        RightBeam1ToolStripMenuItemFa.Checked = RightBeam1CheckBox.Checked
+        NewTabPage1()
+        NewTabPage2()
+        ChangedAll()
+    End Sub
+    Sub LeftBeam2()
+        If LeftBeam2CheckBox.Checked = True Then BankData(11) = 1 Else BankData(11) = 0
+        LeftBeam2CheckBox1.Checked = LeftBeam2CheckBox.Checked
+        LeftBeam2ToolStripSplitButtonEn.Visible = LeftBeam2CheckBox.Checked
+        LeftBeam2ToolStripSplitButtonFa.Visible = LeftBeam2CheckBox.Checked
+        LeftBeam2ToolStripMenuItemEn.Checked = LeftBeam2CheckBox.Checked
+        LeftBeam2ToolStripMenuItemFa.Checked = LeftBeam2CheckBox.Checked
+        NewTabPage1()
+        NewTabPage2()
+        ChangedAll()
+    End Sub
+    Sub TopBeam3()
+        If TopBeam3CheckBox.Checked = True Then BankData(12) = 1 Else BankData(12) = 0
+        TopBeam3CheckBox1.Checked = TopBeam3CheckBox.Checked
+        TopBeam3ToolStripSplitButtonEn.Visible = TopBeam3CheckBox.Checked
+        TopBeam3ToolStripSplitButtonFa.Visible = TopBeam3CheckBox.Checked
+        TopBeam3ToolStripMenuItemEn.Checked = TopBeam3CheckBox.Checked
+        TopBeam3ToolStripMenuItemFa.Checked = TopBeam3CheckBox.Checked
+        NewTabPage1()
+        NewTabPage2()
+        ChangedAll()
+    End Sub
+    Sub BottomBeam4()
+        If BottomBeam4CheckBox.Checked = True Then BankData(13) = 1 Else BankData(13) = 0
+        BottomBeam4CheckBox1.Checked = BottomBeam4CheckBox.Checked
+        BottomBeam4ToolStripSplitButtonEn.Visible = BottomBeam4CheckBox.Checked
+        BottomBeam4ToolStripSplitButtonFa.Visible = BottomBeam4CheckBox.Checked
+        BottomBeam4ToolStripMenuItemEn.Checked = BottomBeam4CheckBox.Checked
+        BottomBeam4ToolStripMenuItemFa.Checked = BottomBeam4CheckBox.Checked
+        NewTabPage1()
+        NewTabPage2()
+        ChangedAll()
+    End Sub
     ''' <summary>
     ''' Setting Checked to False raises CheckedChanged only where the box was checked. For beam 4
     ''' parts that handler writes BankData and calls ChangedAll, so each cleared part redraws once.
