@@ -5,7 +5,7 @@ Partial Public Class BeamColumnConnection14
     ''' Calls NewConnection011 before NewTabPage1, so the first page is set up after the new
     ''' connection has started.
     ''' </summary>
-    Private Sub BeamColumnConnection011_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub BeamColumnConnection011_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         NewConnection011()
         NewTabPage1()
     End Sub

@@ -340,7 +340,7 @@ Partial Public Class BeamColumnConnection14
 #End Region
 
 #Region "SteelConnection_Closing"
-    Public Sub SteelConnection_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
+    Public Sub SteelConnection_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         Dim MsgBoxAnswer As MsgBoxResult
         Dim I As Integer
         For I = 1 To Ndata
