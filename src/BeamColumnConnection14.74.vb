@@ -717,8 +717,7 @@ Partial Class BeamColumnConnection14
         If FSO.ShowDialog = Windows.Forms.DialogResult.OK Then
             If Len(FSO.FileName) = 0 Then Exit Sub
             ExportConnectionName = FSO.FileName
-            FileOpen(1, ExportConnectionName, OpenMode.Output)
-            FileClose(1)
+            Call ExportDrawing()
         End If
     End Sub
 

@@ -88,6 +88,22 @@ Partial Module ModuleConnections
 
     End Sub
 
+    ''' <summary>
+    ''' A plate cut in section between two corners (x1, y1) and (x2, y2), given in either order, like
+    ''' DrawPlateV; nothing is drawn when the plate has no thickness tP.
+    ''' </summary>
+    Public Sub DrawPlateSection1(ev, Pen, Brush, DrawScale, x1, y1, x2, y2, tP)
+
+        If tP > 0 Then
+
+            ev.fillRectangle(Brush, Math.Min(x1, x2), Math.Min(y1, y2), Math.Abs(x2 - x1), Math.Abs(y2 - y1))
+
+            ev.DrawRectangle(Pen, Math.Min(x1, x2), Math.Min(y1, y2), Math.Abs(x2 - x1), Math.Abs(y2 - y1))
+
+        End If
+
+    End Sub
+
     Public Sub DrawHidnPlateV(Grp, X, Y, Pen, DrawScale, L1, tPlate, Cut)
 
         Dim p11x, pm1x, p1y, p2y As Single
