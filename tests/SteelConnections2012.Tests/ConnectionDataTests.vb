@@ -1,0 +1,145 @@
+Imports SteelConnections2012.My
+
+''' <summary>
+''' The connection screen's data: a new design's defaults, beams on and off with their sections, the file round trip.
+''' </summary>
+Public Class ConnectionDataTests
+    Implements IDisposable
+
+    ''' <summary>Opens the screen as MainForm.DesignSteelConnection14 (New connection) does.</summary>
+    Private Shared Function OpenConnectionScreen() As BeamColumnConnection14
+        MyProject.Forms.Main.Show()
+        Dim f = MyProject.Forms.BeamColumnConnection14
+        f.MdiParent = MyProject.Forms.Main
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Answers the next modal dialog (Mono's file dialogs and message boxes are modal forms) as a user
+    ''' would: OK presses its accept button, another answer the button that gives it, Cancel closes it.
+    ''' Dispose the timer once the call that shows the dialog is back.
+    ''' </summary>
+    Private Shared Function AnswerNextDialog(ByVal answer As DialogResult) As Timer
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms
+                                   If d.Modal Then
+                                       t.Stop()
+                                       Dim b = If(answer = DialogResult.OK, CType(d.AcceptButton, Button),
+                                                  d.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = answer))
+                                       If b Is Nothing Then d.Close() Else b.PerformClick()
+                                       Exit For
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    ''' <summary>Leaves the screen through its Exit, not saving, so that the next test finds the main window.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Using AnswerNextDialog(DialogResult.No)
+            MyProject.Forms.BeamColumnConnection14.ExitToolStripMenuItemEn.PerformClick()
+        End Using
+    End Sub
+
+    Private Shared Function Pages(ByVal f As BeamColumnConnection14) As IEnumerable(Of TabPage)
+        Return f.InsertConnectionData1.TabPages.Cast(Of TabPage)()
+    End Function
+
+    <Fact>
+    Public Sub NewConnectionHoldsItsDefaultsInTheBeamFields()
+        Dim f = OpenConnectionScreen()
+        Assert.True(f.RightBeam1CheckBox1.Checked)
+        Assert.True(f.RightBeam1ToolStripMenuItemEn.Checked)
+        Assert.False(f.LeftBeam2CheckBox1.Checked)
+        Assert.Contains(f.TabPageC1, Pages(f))
+        Assert.DoesNotContain(f.TabPageB1, Pages(f))
+        Assert.True(f.IBeam1ToolStripButtonEn.Checked)
+        Assert.Equal(360.0F, hWboxIBeam1)
+        Assert.Equal(100.0F, L1TopBeam1)
+        Assert.Equal(100.0F + 35.0F + 90.0F, LTopPlate1Beam1)
+        Assert.Equal(20.0F, t1TopBeam1)
+        Assert.Equal(230.0F, b1BottomBeam1)
+        Assert.Equal(12.0F, t1pBeam1)
+    End Sub
+
+    <Fact>
+    Public Sub BeamSwitchedOnWithAnIpeSizeGetsThatProfile()
+        Dim f = OpenConnectionScreen()
+        f.TopBeam3CheckBox.Checked = True
+        Assert.Equal(1, CInt(BankData(12)))
+        Assert.True(f.TopBeam3CheckBox1.Checked)
+        Assert.Contains(f.TabPageD1, Pages(f))
+
+        f.IPEBeam3ToolStripButtonEn.PerformClick()
+        f.IPEBeam3ComboBox.SelectedIndex = 5
+        Assert.Equal(360.0F, hPBeam3)
+        Assert.Equal(170.0F, bPBeam3)
+        Assert.Equal(1, CInt(BankData(610)))
+        Assert.Equal(5, CInt(BankData(78)))
+
+        f.TopBeam3CheckBox1.Checked = False
+        Assert.False(f.TopBeam3CheckBox.Checked)
+        Assert.Equal(0, CInt(BankData(12)))
+        Assert.DoesNotContain(f.TabPageD1, Pages(f))
+    End Sub
+
+    <Fact>
+    Public Sub SaveNewOpenGivesTheDesignBack()
+        Dim f = OpenConnectionScreen()
+        f.LeftBeam2CheckBox.Checked = True
+        f.IPEBeam2ToolStripButtonEn.PerformClick()
+        f.IPEBeam2ComboBox.SelectedIndex = 10
+        f.L2TopBeam2NumericUpDown.Value = 123
+        f.t1BottomBeam2NumericUpDown.Value = 14
+        f.Rotate23NumericUpDown180.Value = 180
+        f.Project.Text = "Round trip"
+
+        Dim file = Path.Combine(Path.GetTempPath(), "ConnectionDataTests.Sco")
+        ConnectionName = file
+        f.ToolBarSave()
+
+        f.ToolbarNew()
+        Assert.Equal("Unknown", ConnectionName)
+        Assert.False(f.LeftBeam2CheckBox.Checked)
+        Assert.Equal(0D, f.Rotate23NumericUpDown180.Value)
+        Assert.Equal(35.0F, L2TopBeam2)
+
+        f.OpenFileDialog.FileName = file
+        Using AnswerNextDialog(DialogResult.OK)
+            f.ToolbarOpen()
+        End Using
+        Assert.Equal(file, ConnectionName)
+        Assert.True(f.LeftBeam2CheckBox.Checked)
+        Assert.Contains(f.TabPageB1, Pages(f))
+        Assert.True(f.IPEBeam2ToolStripButtonEn.Checked)
+        Assert.Equal(10, f.IPEBeam2ComboBox.SelectedIndex)
+        Assert.Equal(220.0F, hPBeam2)
+        Assert.Equal(123D, f.L2TopBeam2NumericUpDown.Value)
+        Assert.Equal(123.0F, L2TopBeam2)
+        Assert.Equal(14.0F, t1BottomBeam2)
+        Assert.Equal(180D, f.Rotate23NumericUpDown180.Value)
+        Assert.Equal("Round trip", f.Project.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledOpenLeavesTheDesign()
+        Dim f = OpenConnectionScreen()
+        f.BottomBeam4CheckBox.Checked = True
+        f.t1TopBeam4NumericUpDown.Value = 17
+        Dim file = Path.Combine(Path.GetTempPath(), "ConnectionDataTests.Cancel.Sco")
+        ConnectionName = file
+        f.ToolBarSave()
+
+        Using AnswerNextDialog(DialogResult.Cancel)
+            f.ToolbarOpen()
+        End Using
+        Assert.Equal(file, ConnectionName)
+        Assert.True(f.BottomBeam4CheckBox.Checked)
+        Assert.Contains(f.TabPageE1, Pages(f))
+        Assert.Equal(17.0F, t1TopBeam4)
+        Assert.Equal(17, CInt(BankData(755)))
+    End Sub
+End Class
