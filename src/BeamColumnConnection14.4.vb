@@ -790,6 +790,7 @@ Partial Public Class BeamColumnConnection14
 
         ' mkhControl1 goes to 2 only after every value is restored, just before the recalculation.
         mkhControl1 = 2
+        solsalioControl1 = 2
 
         ' This is called only after every control, flag and Control slot above has been set.
         Call ChangedAll()
