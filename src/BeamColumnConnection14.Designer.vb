@@ -1510,14 +1510,14 @@ Partial Public Class BeamColumnConnection14
         '
         'InsertConnectionData1
         '
-        Me.InsertConnectionData1.Controls.Add(Me.TabPageG1)
         Me.InsertConnectionData1.Controls.Add(Me.TabPageA1)
-        Me.InsertConnectionData1.Controls.Add(Me.TabPageF1)
-        Me.InsertConnectionData1.Controls.Add(Me.TabPageH1)
-        Me.InsertConnectionData1.Controls.Add(Me.TabPageC1)
         Me.InsertConnectionData1.Controls.Add(Me.TabPageB1)
+        Me.InsertConnectionData1.Controls.Add(Me.TabPageC1)
         Me.InsertConnectionData1.Controls.Add(Me.TabPageD1)
         Me.InsertConnectionData1.Controls.Add(Me.TabPageE1)
+        Me.InsertConnectionData1.Controls.Add(Me.TabPageF1)
+        Me.InsertConnectionData1.Controls.Add(Me.TabPageG1)
+        Me.InsertConnectionData1.Controls.Add(Me.TabPageH1)
         Me.InsertConnectionData1.Location = New System.Drawing.Point(3, 52)
         Me.InsertConnectionData1.Multiline = True
         Me.InsertConnectionData1.Name = "InsertConnectionData1"
@@ -4094,8 +4094,8 @@ Partial Public Class BeamColumnConnection14
         '
         'InsertConnectionData2
         '
-        Me.InsertConnectionData2.Controls.Add(Me.TabPageB2)
         Me.InsertConnectionData2.Controls.Add(Me.TabPageA2)
+        Me.InsertConnectionData2.Controls.Add(Me.TabPageB2)
         Me.InsertConnectionData2.Controls.Add(Me.TabPageC2)
         Me.InsertConnectionData2.Controls.Add(Me.TabPageD2)
         Me.InsertConnectionData2.Location = New System.Drawing.Point(318, 52)

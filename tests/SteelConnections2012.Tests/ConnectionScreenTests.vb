@@ -1,0 +1,55 @@
+Imports SteelConnections2012.My
+
+''' <summary>
+''' The connection screen as its designer lays it out: opened from MainForm's New connection command.
+''' </summary>
+Public Class ConnectionScreenTests
+
+    ''' <summary>
+    ''' A fresh screen opened as MainForm's New connection opens it, with Main shown first. A test closes it
+    ''' again (nothing changed, so no save prompt), which gives Main and MainForm back their own texts.
+    ''' </summary>
+    Private Shared Function NewConnectionScreen() As BeamColumnConnection14
+        MyProject.Forms.Main.Show()
+        MyProject.Forms.BeamColumnConnection14 = Nothing
+        MyProject.Forms.MainForm.DesignSteelConnection14()
+        Return MyProject.Forms.BeamColumnConnection14
+    End Function
+
+    <Fact>
+    Public Sub NewConnectionOpensTheScreenWithTheDefaultsInItsControls()
+        Dim f = NewConnectionScreen()
+        Try
+            Assert.True(f.Visible)
+            Assert.Same(MyProject.Forms.Main, f.MdiParent)
+            Assert.Equal("Unknown", ConnectionName)
+            Assert.True(f.RightBeam1CheckBox.Checked)
+            Assert.Equal(12, f.ColumnIPBComboBox.SelectedIndex)
+            Assert.Equal(180D, f.DistColumnNumericUpDown.Value)
+            Assert.Equal(360D, f.hWboxIBeam1NumericUpDown.Value)
+            Assert.Equal(0.6D, f.Zoom3NumericUpDown.Value)
+            Assert.Equal(14D, f.K1.Value)
+            Assert.True(f.AISCToolStripMenuItemEn.Checked)
+            Assert.Equal("Hartwell's Building", f.Project.Text)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LanguageSwitchShowsTheScreensOtherStrips()
+        Dim f = NewConnectionScreen()
+        Dim m = MyProject.Forms.Main
+        Try
+            m.FarsiToolStripMenuItem.PerformClick()
+            Assert.True(f.MenuStripFa.Visible)
+            Assert.True(f.MainToolStripFa.Visible)
+            Assert.False(f.MenuStripEn.Visible)
+            m.EnglishToolStripMenuItem.PerformClick()
+            Assert.True(f.MainToolStripEn.Visible)
+            Assert.False(f.MainToolStripFa.Visible)
+        Finally
+            f.Close()
+        End Try
+    End Sub
+End Class
