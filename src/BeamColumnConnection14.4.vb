@@ -344,6 +344,9 @@ Partial Public Class BeamColumnConnection14
         If BankData(311) = 1 Then Beam1Type2IPE()
         If BankData(312) = 1 Then Beam1TypeBox()
         If BankData(313) = 1 Then Beam1TypeI()
+        bFPlateBeam1NumericUpDown.Maximum = 2500
+        bFPlateBeam1NumericUpDown.Minimum = 0
+        hWPlateBeam1NumericUpDown.Maximum = 2500
 
         bFPlateBeam1NumericUpDown.Value = BankData(317)
         tFPlateBeam1NumericUpDown.Value = BankData(318)
@@ -427,12 +430,13 @@ Partial Public Class BeamColumnConnection14
         If BankData(512) = 1 Then Beam2TypeBox()
         If BankData(513) = 1 Then Beam2TypeI()
 
-        ' Only Beam 2 widens this range before its value is set. A NumericUpDown throws
-        ' ArgumentOutOfRangeException when Value falls outside Minimum..Maximum. These lines come
-        ' after the Beam2 type routines, so 0..2500 is the range in force when slot 517 is
-        ' applied.
+        ' Each beam widens its plate ranges, which an earlier section choice may have narrowed,
+        ' before its values are set. A NumericUpDown throws ArgumentOutOfRangeException when
+        ' Value falls outside Minimum..Maximum. These lines come after the type routines, so
+        ' 0..2500 is the range in force when slot 517 is applied.
         bFPlateBeam2NumericUpDown.Maximum = 2500
         bFPlateBeam2NumericUpDown.Minimum = 0
+        hWPlateBeam2NumericUpDown.Maximum = 2500
 
         bFPlateBeam2NumericUpDown.Value = BankData(517)
         tFPlateBeam2NumericUpDown.Value = BankData(518)
@@ -496,6 +500,9 @@ Partial Public Class BeamColumnConnection14
         If BankData(611) = 1 Then Beam3Type2IPE()
         If BankData(612) = 1 Then Beam3TypeBOX()
         If BankData(613) = 1 Then Beam3TypeI()
+        bFPlateBeam3NumericUpDown.Maximum = 2500
+        bFPlateBeam3NumericUpDown.Minimum = 0
+        hWPlateBeam3NumericUpDown.Maximum = 2500
 
         bFPlateBeam3NumericUpDown.Value = BankData(617)
         tFPlateBeam3NumericUpDown.Value = BankData(618)
@@ -560,6 +567,9 @@ Partial Public Class BeamColumnConnection14
         If BankData(711) = 1 Then Beam4Type2IPE()
         If BankData(712) = 1 Then Beam4TypeBOX()
         If BankData(713) = 1 Then Beam4TypeI()
+        bFPlateBeam4NumericUpDown.Maximum = 2500
+        bFPlateBeam4NumericUpDown.Minimum = 0
+        hWPlateBeam4NumericUpDown.Maximum = 2500
 
         bFPlateBeam4NumericUpDown.Value = BankData(717)
         tFPlateBeam4NumericUpDown.Value = BankData(718)

@@ -89,6 +89,7 @@ Public Class ConnectionDataTests
     <Fact>
     Public Sub SaveNewOpenGivesTheDesignBack()
         Dim f = OpenConnectionScreen()
+        f.IPBBeam1ToolStripButtonEn.PerformClick()
         f.LeftBeam2CheckBox.Checked = True
         f.IPEBeam2ToolStripButtonEn.PerformClick()
         f.IPEBeam2ComboBox.SelectedIndex = 10
@@ -103,6 +104,8 @@ Public Class ConnectionDataTests
 
         f.ToolbarNew()
         Assert.Equal("Unknown", ConnectionName)
+        Assert.True(f.IBeam1ToolStripButtonEn.Checked)
+        Assert.Equal(180D, f.hWPlateBeam1NumericUpDown.Value)
         Assert.False(f.LeftBeam2CheckBox.Checked)
         Assert.Equal(0D, f.Rotate23NumericUpDown180.Value)
         Assert.Equal(35.0F, L2TopBeam2)
@@ -112,6 +115,7 @@ Public Class ConnectionDataTests
             f.ToolbarOpen()
         End Using
         Assert.Equal(file, ConnectionName)
+        Assert.True(f.IPBBeam1ToolStripButtonEn.Checked)
         Assert.True(f.LeftBeam2CheckBox.Checked)
         Assert.Contains(f.TabPageB1, Pages(f))
         Assert.True(f.IPEBeam2ToolStripButtonEn.Checked)
