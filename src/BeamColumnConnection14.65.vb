@@ -830,11 +830,12 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub DistColumnNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DistColumnNumericUpDown.ValueChanged
 
-        ' The raw value is stored in BankData(16) before the clamp. When the clamp applies, the
-        ' assignment to Value re-enters this handler, which then stores the clamped value. The
-        ' second pass does not clamp again, because a11 then equals bPColumn.
+        ' The raw value is stored in BankData(16) before the clamp, except while NewData2 restores
+        ' a design. When the clamp applies, the assignment to Value re-enters this handler, which
+        ' then stores the clamped value. The second pass does not clamp again, because a11 then
+        ' equals bPColumn.
         a11 = System.Convert.ToSingle(DistColumnNumericUpDown.Value)
-        BankData(16) = a11
+        If mkhControl1 = 2 Then BankData(16) = a11
         If a11 < bPColumn Then
             a11 = bPColumn
             DistColumnNumericUpDown.Value = System.Convert.ToDecimal(a11)
@@ -873,7 +874,7 @@ Partial Public Class BeamColumnConnection14
         ' Stores the flange-plate width in BankData(117). Slots 117 to 120 hold the flange width,
         ' flange thickness, web height and web thickness.
         bFPlateColumn = System.Convert.ToSingle(bFPlateColumnNumericUpDown.Value)
-        BankData(117) = bFPlateColumn
+        If mkhControl1 = 2 Then BankData(117) = bFPlateColumn
 
 
     End Sub
@@ -899,7 +900,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub hWPlateColumnNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles hWPlateColumnNumericUpDown.ValueChanged
 
         hWPlateColumn = System.Convert.ToSingle(hWPlateColumnNumericUpDown.Value)
-        BankData(119) = hWPlateColumn
+        If mkhControl1 = 2 Then BankData(119) = hWPlateColumn
 
     End Sub
     Private Sub tWPlateColumnNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tWPlateColumnNumericUpDown.MouseUp

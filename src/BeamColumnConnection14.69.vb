@@ -85,28 +85,28 @@ Partial Public Class BeamColumnConnection14
         ' new per-beam value needs the same offset in all four blocks, or one beam's data will
         ' land in another's slot.
         bFPlateBeam1 = Convert.ToSingle(bFPlateBeam1NumericUpDown.Value)
-        BankData(317) = bFPlateBeam1
+        If mkhControl1 = 2 Then BankData(317) = bFPlateBeam1
     End Sub
     Private Sub bFPlateBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bFPlateBeam2NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub bFPlateBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bFPlateBeam2NumericUpDown.ValueChanged
         bFPlateBeam2 = Convert.ToSingle(bFPlateBeam2NumericUpDown.Value)
-        BankData(517) = bFPlateBeam2
+        If mkhControl1 = 2 Then BankData(517) = bFPlateBeam2
     End Sub
     Private Sub bFPlateBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bFPlateBeam3NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub bFPlateBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bFPlateBeam3NumericUpDown.ValueChanged
         bFPlateBeam3 = Convert.ToSingle(bFPlateBeam3NumericUpDown.Value)
-        BankData(617) = bFPlateBeam3
+        If mkhControl1 = 2 Then BankData(617) = bFPlateBeam3
     End Sub
     Private Sub bFPlateBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bFPlateBeam4NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub bFPlateBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bFPlateBeam4NumericUpDown.ValueChanged
         bFPlateBeam4 = Convert.ToSingle(bFPlateBeam4NumericUpDown.Value)
-        BankData(717) = bFPlateBeam4
+        If mkhControl1 = 2 Then BankData(717) = bFPlateBeam4
     End Sub
     Private Sub tFPlateBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tFPlateBeam1NumericUpDown.MouseUp
         ChangedAll()
@@ -143,28 +143,28 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub hWPlateBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam1NumericUpDown.ValueChanged
         hWPlateBeam1 = Convert.ToSingle(hWPlateBeam1NumericUpDown.Value)
-        BankData(319) = hWPlateBeam1
+        If mkhControl1 = 2 Then BankData(319) = hWPlateBeam1
     End Sub
     Private Sub hWPlateBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles hWPlateBeam2NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub hWPlateBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam2NumericUpDown.ValueChanged
         hWPlateBeam2 = Convert.ToSingle(hWPlateBeam2NumericUpDown.Value)
-        BankData(519) = hWPlateBeam2
+        If mkhControl1 = 2 Then BankData(519) = hWPlateBeam2
     End Sub
     Private Sub hWPlateBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles hWPlateBeam3NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub hWPlateBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam3NumericUpDown.ValueChanged
         hWPlateBeam3 = Convert.ToSingle(hWPlateBeam3NumericUpDown.Value)
-        BankData(619) = hWPlateBeam3
+        If mkhControl1 = 2 Then BankData(619) = hWPlateBeam3
     End Sub
     Private Sub hWPlateBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles hWPlateBeam4NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub hWPlateBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam4NumericUpDown.ValueChanged
         hWPlateBeam4 = Convert.ToSingle(hWPlateBeam4NumericUpDown.Value)
-        BankData(719) = hWPlateBeam4
+        If mkhControl1 = 2 Then BankData(719) = hWPlateBeam4
     End Sub
     Private Sub tWPlateBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tWPlateBeam1NumericUpDown.MouseUp
         ChangedAll()
