@@ -90,6 +90,8 @@ Public Class ConnectionDataTests
     Public Sub SaveNewOpenGivesTheDesignBack()
         Dim f = OpenConnectionScreen()
         f.IPBBeam1ToolStripButtonEn.PerformClick()
+        f.IPBBeam1ComboBox.SelectedIndex = 20
+        f.hWPlateBeam1NumericUpDown.Value = 80
         f.LeftBeam2CheckBox.Checked = True
         f.IPEBeam2ToolStripButtonEn.PerformClick()
         f.IPEBeam2ComboBox.SelectedIndex = 10
@@ -116,6 +118,8 @@ Public Class ConnectionDataTests
         End Using
         Assert.Equal(file, ConnectionName)
         Assert.True(f.IPBBeam1ToolStripButtonEn.Checked)
+        Assert.Equal(80D, f.hWPlateBeam1NumericUpDown.Value)
+        Assert.Equal(140.0F, hPBeam1)
         Assert.True(f.LeftBeam2CheckBox.Checked)
         Assert.Contains(f.TabPageB1, Pages(f))
         Assert.True(f.IPEBeam2ToolStripButtonEn.Checked)
