@@ -102,7 +102,7 @@ Partial Public Class BeamColumnConnection14
         b1SCTopBeam2LeftNumericUpDown.Value = b1SCTopBeam1Left
         b1SCTopBeam3LeftNumericUpDown.Value = b1SCTopBeam1Left
         b1SCTopBeam4LeftNumericUpDown.Value = b1SCTopBeam1Left
-        BankData(141) = b1SCTopBeam1Left
+        If mkhControl1 = 2 Then BankData(141) = b1SCTopBeam1Left
         ' The cap from bSCTopBeam1Left is reapplied here. Setting Maximum to its existing value
         ' changes nothing.
         b1SCTopBeam1LeftNumericUpDown.Maximum = bSCTopBeam1Left
@@ -123,7 +123,7 @@ Partial Public Class BeamColumnConnection14
         h1SCTopBeam2LeftNumericUpDown.Value = h1SCTopBeam1Left
         h1SCTopBeam3LeftNumericUpDown.Value = h1SCTopBeam1Left
         h1SCTopBeam4LeftNumericUpDown.Value = h1SCTopBeam1Left
-        BankData(142) = h1SCTopBeam1Left
+        If mkhControl1 = 2 Then BankData(142) = h1SCTopBeam1Left
         h1SCTopBeam1LeftNumericUpDown.Maximum = b1SCTopBeam1Left
     End Sub
 
@@ -163,7 +163,7 @@ Partial Public Class BeamColumnConnection14
         b1SCTopBeam2RightNumericUpDown.Value = b1SCTopBeam1Right
         b1SCTopBeam3RightNumericUpDown.Value = b1SCTopBeam1Right
         b1SCTopBeam4RightNumericUpDown.Value = b1SCTopBeam1Right
-        BankData(144) = b1SCTopBeam1Right
+        If mkhControl1 = 2 Then BankData(144) = b1SCTopBeam1Right
         b1SCTopBeam1RightNumericUpDown.Maximum = bSCTopBeam1Right
         h1SCTopBeam1RightNumericUpDown.Maximum = b1SCTopBeam1Right
     End Sub
@@ -176,7 +176,7 @@ Partial Public Class BeamColumnConnection14
         h1SCTopBeam2RightNumericUpDown.Value = h1SCTopBeam1Right
         h1SCTopBeam3RightNumericUpDown.Value = h1SCTopBeam1Right
         h1SCTopBeam4RightNumericUpDown.Value = h1SCTopBeam1Right
-        BankData(145) = h1SCTopBeam1Right
+        If mkhControl1 = 2 Then BankData(145) = h1SCTopBeam1Right
         h1SCTopBeam1RightNumericUpDown.Maximum = b1SCTopBeam1Right
     End Sub
     Private Sub bSCBottomBeam1LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles bSCBottomBeam1LeftNumericUpDown.MouseUp
@@ -214,7 +214,7 @@ Partial Public Class BeamColumnConnection14
     ''' </summary>
     Private Sub b1SCBottomBeam1LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles b1SCBottomBeam1LeftNumericUpDown.ValueChanged
         b1SCBottomBeam1Left = b1SCBottomBeam1LeftNumericUpDown.Value
-        BankData(132) = b1SCBottomBeam1Left
+        If mkhControl1 = 2 Then BankData(132) = b1SCBottomBeam1Left
         h1SCBottomBeam1LeftNumericUpDown.Maximum = b1SCBottomBeam1Left
     End Sub
     Private Sub h1SCBottomBeam1LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles h1SCBottomBeam1LeftNumericUpDown.MouseUp
@@ -222,7 +222,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub h1SCBottomBeam1LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles h1SCBottomBeam1LeftNumericUpDown.ValueChanged
         h1SCBottomBeam1Left = h1SCBottomBeam1LeftNumericUpDown.Value
-        BankData(133) = h1SCBottomBeam1Left
+        If mkhControl1 = 2 Then BankData(133) = h1SCBottomBeam1Left
     End Sub
 
     Private Sub bSCBottomBeam1RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles bSCBottomBeam1RightNumericUpDown.MouseUp
@@ -245,7 +245,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub b1SCBottomBeam1RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles b1SCBottomBeam1RightNumericUpDown.ValueChanged
         b1SCBottomBeam1Right = b1SCBottomBeam1RightNumericUpDown.Value
-        BankData(136) = b1SCBottomBeam1Right
+        If mkhControl1 = 2 Then BankData(136) = b1SCBottomBeam1Right
         h1SCBottomBeam1RightNumericUpDown.Maximum = b1SCBottomBeam1Right
     End Sub
     Private Sub h1SCBottomBeam1RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles h1SCBottomBeam1RightNumericUpDown.MouseUp
@@ -253,7 +253,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub h1SCBottomBeam1RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles h1SCBottomBeam1RightNumericUpDown.ValueChanged
         h1SCBottomBeam1Right = h1SCBottomBeam1RightNumericUpDown.Value
-        BankData(137) = h1SCBottomBeam1Right
+        If mkhControl1 = 2 Then BankData(137) = h1SCBottomBeam1Right
     End Sub
     'beam----------------------------------------------------------------------------------
     Private Sub bSCBeam1LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles bSCBeam1LeftNumericUpDown.MouseUp
@@ -296,7 +296,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub b1SCBeam1LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles b1SCBeam1LeftNumericUpDown.ValueChanged
         b1SCBeam1Left = b1SCBeam1LeftNumericUpDown.Value
-        BankData(210) = b1SCBeam1Left
+        If mkhControl1 = 2 Then BankData(210) = b1SCBeam1Left
         h1SCBeam1LeftNumericUpDown.Maximum = b1SCBeam1Left
     End Sub
     Private Sub b1SCBeam1RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles b1SCBeam1RightNumericUpDown.MouseUp
@@ -304,7 +304,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub b1SCBeam1RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles b1SCBeam1RightNumericUpDown.ValueChanged
         b1SCBeam1Right = b1SCBeam1RightNumericUpDown.Value
-        BankData(211) = b1SCBeam1Right
+        If mkhControl1 = 2 Then BankData(211) = b1SCBeam1Right
         h1SCBeam1RightNumericUpDown.Maximum = b1SCBeam1Right
     End Sub
     Private Sub h1SCBeam1LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles h1SCBeam1LeftNumericUpDown.MouseUp
@@ -312,14 +312,14 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub h1SCBeam1LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles h1SCBeam1LeftNumericUpDown.ValueChanged
         h1SCBeam1Left = h1SCBeam1LeftNumericUpDown.Value
-        BankData(212) = h1SCBeam1Left
+        If mkhControl1 = 2 Then BankData(212) = h1SCBeam1Left
     End Sub
     Private Sub h1SCBeam1RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles h1SCBeam1RightNumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub h1SCBeam1RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles h1SCBeam1RightNumericUpDown.ValueChanged
         h1SCBeam1Right = h1SCBeam1RightNumericUpDown.Value
-        BankData(213) = h1SCBeam1Right
+        If mkhControl1 = 2 Then BankData(213) = h1SCBeam1Right
     End Sub
     'top flange ------------------------------------------------------------------------------------------------------
     Private Sub bSCTopBeam2LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles bSCTopBeam2LeftNumericUpDown.MouseUp
@@ -467,7 +467,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub b1SCBottomBeam2LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles b1SCBottomBeam2LeftNumericUpDown.ValueChanged
         b1SCBottomBeam2Left = b1SCBottomBeam2LeftNumericUpDown.Value
-        BankData(152) = b1SCBottomBeam2Left
+        If mkhControl1 = 2 Then BankData(152) = b1SCBottomBeam2Left
         h1SCBottomBeam2LeftNumericUpDown.Maximum = b1SCBottomBeam2Left
     End Sub
     Private Sub h1SCBottomBeam2LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles h1SCBottomBeam2LeftNumericUpDown.MouseUp
@@ -475,7 +475,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub h1SCBottomBeam2LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles h1SCBottomBeam2LeftNumericUpDown.ValueChanged
         h1SCBottomBeam2Left = h1SCBottomBeam2LeftNumericUpDown.Value
-        BankData(153) = h1SCBottomBeam2Left
+        If mkhControl1 = 2 Then BankData(153) = h1SCBottomBeam2Left
     End Sub
 
     Private Sub bSCBottomBeam2RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles bSCBottomBeam2RightNumericUpDown.MouseUp

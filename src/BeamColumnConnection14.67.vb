@@ -16,7 +16,7 @@ Partial Public Class BeamColumnConnection14
     ''' </summary>
     Private Sub b1SCBottomBeam2RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBottomBeam2RightNumericUpDown.ValueChanged
         b1SCBottomBeam2Right = b1SCBottomBeam2RightNumericUpDown.Value
-        BankData(156) = b1SCBottomBeam2Right
+        If mkhControl1 = 2 Then BankData(156) = b1SCBottomBeam2Right
         ' Lowering Maximum below h1's current value makes NumericUpDown clamp that value down, and
         ' Minimum drops too if it was higher. The clamp raises h1's ValueChanged, which rewrites
         ' slot 157. Raising Maximum moves nothing. Example: h1 at 150 and b1 set to 120 leaves h1
@@ -38,7 +38,7 @@ Partial Public Class BeamColumnConnection14
     ''' </summary>
     Private Sub h1SCBottomBeam2RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBottomBeam2RightNumericUpDown.ValueChanged
         h1SCBottomBeam2Right = h1SCBottomBeam2RightNumericUpDown.Value
-        BankData(157) = h1SCBottomBeam2Right
+        If mkhControl1 = 2 Then BankData(157) = h1SCBottomBeam2Right
     End Sub
 
     Private Sub bSCBeam2LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCBeam2LeftNumericUpDown.MouseUp
@@ -91,7 +91,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub b1SCBeam2LeftNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBeam2LeftNumericUpDown.ValueChanged
         b1SCBeam2Left = b1SCBeam2LeftNumericUpDown.Value
-        BankData(220) = b1SCBeam2Left
+        If mkhControl1 = 2 Then BankData(220) = b1SCBeam2Left
         h1SCBeam2LeftNumericUpDown.Maximum = b1SCBeam2Left
     End Sub
 
@@ -101,7 +101,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub b1SCBeam2RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBeam2RightNumericUpDown.ValueChanged
         b1SCBeam2Right = b1SCBeam2RightNumericUpDown.Value
-        BankData(221) = b1SCBeam2Right
+        If mkhControl1 = 2 Then BankData(221) = b1SCBeam2Right
         h1SCBeam2RightNumericUpDown.Maximum = b1SCBeam2Right
     End Sub
 
@@ -111,7 +111,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub h1SCBeam2LeftNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBeam2LeftNumericUpDown.ValueChanged
         h1SCBeam2Left = h1SCBeam2LeftNumericUpDown.Value
-        BankData(222) = h1SCBeam2Left
+        If mkhControl1 = 2 Then BankData(222) = h1SCBeam2Left
     End Sub
 
     Private Sub h1SCBeam2RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles h1SCBeam2RightNumericUpDown.MouseUp
@@ -120,7 +120,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub h1SCBeam2RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBeam2RightNumericUpDown.ValueChanged
         h1SCBeam2Right = h1SCBeam2RightNumericUpDown.Value
-        BankData(223) = h1SCBeam2Right
+        If mkhControl1 = 2 Then BankData(223) = h1SCBeam2Right
     End Sub
 
     Private Sub bSCTopBeam3LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCTopBeam3LeftNumericUpDown.MouseUp
@@ -288,7 +288,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub b1SCBottomBeam3LeftNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBottomBeam3LeftNumericUpDown.ValueChanged
         b1SCBottomBeam3Left = b1SCBottomBeam3LeftNumericUpDown.Value
-        BankData(172) = b1SCBottomBeam3Left
+        If mkhControl1 = 2 Then BankData(172) = b1SCBottomBeam3Left
         h1SCBottomBeam3LeftNumericUpDown.Maximum = b1SCBottomBeam3Left
     End Sub
 
@@ -298,7 +298,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub h1SCBottomBeam3LeftNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBottomBeam3LeftNumericUpDown.ValueChanged
         h1SCBottomBeam3Left = h1SCBottomBeam3LeftNumericUpDown.Value
-        BankData(173) = h1SCBottomBeam3Left
+        If mkhControl1 = 2 Then BankData(173) = h1SCBottomBeam3Left
     End Sub
 
     Private Sub bSCBottomBeam3RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCBottomBeam3RightNumericUpDown.MouseUp
@@ -330,7 +330,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub b1SCBottomBeam3RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBottomBeam3RightNumericUpDown.ValueChanged
         b1SCBottomBeam3Right = b1SCBottomBeam3RightNumericUpDown.Value
-        BankData(176) = b1SCBottomBeam3Right
+        If mkhControl1 = 2 Then BankData(176) = b1SCBottomBeam3Right
         h1SCBottomBeam3RightNumericUpDown.Maximum = b1SCBottomBeam3Right
     End Sub
 
@@ -340,7 +340,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub h1SCBottomBeam3RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBottomBeam3RightNumericUpDown.ValueChanged
         h1SCBottomBeam3Right = h1SCBottomBeam3RightNumericUpDown.Value
-        BankData(177) = h1SCBottomBeam3Right
+        If mkhControl1 = 2 Then BankData(177) = h1SCBottomBeam3Right
     End Sub
 
     Private Sub bSCBeam3LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCBeam3LeftNumericUpDown.MouseUp
@@ -390,7 +390,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub b1SCBeam3LeftNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBeam3LeftNumericUpDown.ValueChanged
         b1SCBeam3Left = b1SCBeam3LeftNumericUpDown.Value
-        BankData(230) = b1SCBeam3Left
+        If mkhControl1 = 2 Then BankData(230) = b1SCBeam3Left
         h1SCBeam3LeftNumericUpDown.Maximum = b1SCBeam3Left
     End Sub
 
@@ -400,7 +400,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub b1SCBeam3RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b1SCBeam3RightNumericUpDown.ValueChanged
         b1SCBeam3Right = b1SCBeam3RightNumericUpDown.Value
-        BankData(231) = b1SCBeam3Right
+        If mkhControl1 = 2 Then BankData(231) = b1SCBeam3Right
         h1SCBeam3RightNumericUpDown.Maximum = b1SCBeam3Right
     End Sub
 
@@ -410,7 +410,7 @@ Partial Public Class BeamColumnConnection14
 
     Private Sub h1SCBeam3LeftNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBeam3LeftNumericUpDown.ValueChanged
         h1SCBeam3Left = h1SCBeam3LeftNumericUpDown.Value
-        BankData(232) = h1SCBeam3Left
+        If mkhControl1 = 2 Then BankData(232) = h1SCBeam3Left
     End Sub
 
     Private Sub h1SCBeam3RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles h1SCBeam3RightNumericUpDown.MouseUp
@@ -418,7 +418,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub h1SCBeam3RightNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles h1SCBeam3RightNumericUpDown.ValueChanged
         h1SCBeam3Right = h1SCBeam3RightNumericUpDown.Value
-        BankData(233) = h1SCBeam3Right
+        If mkhControl1 = 2 Then BankData(233) = h1SCBeam3Right
     End Sub
 
     Private Sub bSCTopBeam4LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCTopBeam4LeftNumericUpDown.MouseUp

@@ -11,7 +11,7 @@ Partial Class BeamColumnConnection14
 Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1SCBottomBeam4LeftNumericUpDown.ValueChanged
 
         b1SCBottomBeam4Left = Convert.ToSingle(b1SCBottomBeam4LeftNumericUpDown.Value)
-        BankData(192) = b1SCBottomBeam4Left
+        If mkhControl1 = 2 Then BankData(192) = b1SCBottomBeam4Left
         ' Lowering this Maximum clamps the h1 value when it is larger, which raises h1's
         ' ValueChanged and also rewrites BankData(193). This keeps h1 no greater than b1.
         h1SCBottomBeam4LeftNumericUpDown.Maximum = b1SCBottomBeam4Left
@@ -23,7 +23,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     Private Sub h1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles h1SCBottomBeam4LeftNumericUpDown.ValueChanged
 
         h1SCBottomBeam4Left = Convert.ToSingle(h1SCBottomBeam4LeftNumericUpDown.Value)
-        BankData(193) = h1SCBottomBeam4Left
+        If mkhControl1 = 2 Then BankData(193) = h1SCBottomBeam4Left
 
     End Sub
     Private Sub bSCBottomBeam4RightNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCBottomBeam4RightNumericUpDown.MouseUp
@@ -54,7 +54,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     Private Sub b1SCBottomBeam4RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1SCBottomBeam4RightNumericUpDown.ValueChanged
 
         b1SCBottomBeam4Right = Convert.ToSingle(b1SCBottomBeam4RightNumericUpDown.Value)
-        BankData(196) = b1SCBottomBeam4Right
+        If mkhControl1 = 2 Then BankData(196) = b1SCBottomBeam4Right
         h1SCBottomBeam4RightNumericUpDown.Maximum = b1SCBottomBeam4Right
 
     End Sub
@@ -65,7 +65,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     Private Sub h1SCBottomBeam4RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles h1SCBottomBeam4RightNumericUpDown.ValueChanged
 
         h1SCBottomBeam4Right = Convert.ToSingle(h1SCBottomBeam4RightNumericUpDown.Value)
-        BankData(197) = h1SCBottomBeam4Right
+        If mkhControl1 = 2 Then BankData(197) = h1SCBottomBeam4Right
 
     End Sub
     Private Sub bSCBeam4LeftNumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bSCBeam4LeftNumericUpDown.MouseUp
@@ -117,7 +117,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     End Sub
     Private Sub b1SCBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1SCBeam4LeftNumericUpDown.ValueChanged
         b1SCBeam4Left = b1SCBeam4LeftNumericUpDown.Value
-        BankData(240) = b1SCBeam4Left
+        If mkhControl1 = 2 Then BankData(240) = b1SCBeam4Left
         h1SCBeam4LeftNumericUpDown.Maximum = b1SCBeam4Left
 
     End Sub
@@ -127,7 +127,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     Private Sub b1SCBeam4RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1SCBeam4RightNumericUpDown.ValueChanged
 
         b1SCBeam4Right = b1SCBeam4RightNumericUpDown.Value
-        BankData(241) = b1SCBeam4Right
+        If mkhControl1 = 2 Then BankData(241) = b1SCBeam4Right
         h1SCBeam4RightNumericUpDown.Maximum = b1SCBeam4Right
 
     End Sub
@@ -138,7 +138,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     Private Sub h1SCBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles h1SCBeam4LeftNumericUpDown.ValueChanged
 
         h1SCBeam4Left = h1SCBeam4LeftNumericUpDown.Value
-        BankData(242) = h1SCBeam4Left
+        If mkhControl1 = 2 Then BankData(242) = h1SCBeam4Left
 
     End Sub
 
@@ -148,7 +148,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
     Private Sub h1SCBeam4RightNumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles h1SCBeam4RightNumericUpDown.ValueChanged
 
         h1SCBeam4Right = h1SCBeam4RightNumericUpDown.Value
-        BankData(243) = h1SCBeam4Right
+        If mkhControl1 = 2 Then BankData(243) = h1SCBeam4Right
 
     End Sub
 
