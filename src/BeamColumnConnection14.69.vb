@@ -484,7 +484,7 @@ Partial Public Class BeamColumnConnection14
         ' For example, with b2TopBeam1 = 120, entering 100 sets the control back to 120. That
         ' write raises ValueChanged again, so b1TopBeam1 and BankData(350) first hold 100 and then
         ' end at 120.
-        If b1TopBeam1 < b2TopBeam1 Then b1TopBeam1NumericUpDown.Value = b2TopBeam1
+        If mkhControl1 = 2 And b1TopBeam1 < b2TopBeam1 Then b1TopBeam1NumericUpDown.Value = b2TopBeam1
     End Sub
     Private Sub b1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -497,7 +497,7 @@ Partial Public Class BeamColumnConnection14
         b1TopBeam2 = Convert.ToSingle(b1TopBeam2NumericUpDown.Value)
         BankData(550) = b1TopBeam2
 
-        If b1TopBeam2 < b2TopBeam2 Then b1TopBeam2NumericUpDown.Value = b2TopBeam2
+        If mkhControl1 = 2 And b1TopBeam2 < b2TopBeam2 Then b1TopBeam2NumericUpDown.Value = b2TopBeam2
     End Sub
     Private Sub b1TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam3NumericUpDown.MouseUp
         ChangedAll()
@@ -510,7 +510,7 @@ Partial Public Class BeamColumnConnection14
         b1TopBeam3 = Convert.ToSingle(b1TopBeam3NumericUpDown.Value)
         BankData(650) = b1TopBeam3
 
-        If b1TopBeam3 < b2TopBeam3 Then b1TopBeam3NumericUpDown.Value = b2TopBeam3
+        If mkhControl1 = 2 And b1TopBeam3 < b2TopBeam3 Then b1TopBeam3NumericUpDown.Value = b2TopBeam3
     End Sub
     Private Sub b1TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam4NumericUpDown.MouseUp
         ChangedAll()
@@ -523,7 +523,7 @@ Partial Public Class BeamColumnConnection14
         b1TopBeam4 = Convert.ToSingle(b1TopBeam4NumericUpDown.Value)
         BankData(750) = b1TopBeam4
 
-        If b1TopBeam4 < b2TopBeam4 Then b1TopBeam4NumericUpDown.Value = b2TopBeam4
+        If mkhControl1 = 2 And b1TopBeam4 < b2TopBeam4 Then b1TopBeam4NumericUpDown.Value = b2TopBeam4
     End Sub
     Private Sub b2TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam1NumericUpDown.MouseUp
         ChangedAll()
@@ -537,7 +537,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam1 = Convert.ToSingle(b2TopBeam1NumericUpDown.Value)
         BankData(351) = b2TopBeam1
 
-        If b2TopBeam1 > b1TopBeam1 Then b2TopBeam1NumericUpDown.Value = b1TopBeam1
+        If mkhControl1 = 2 And b2TopBeam1 > b1TopBeam1 Then b2TopBeam1NumericUpDown.Value = b1TopBeam1
     End Sub
     Private Sub b2TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -550,7 +550,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam2 = Convert.ToSingle(b2TopBeam2NumericUpDown.Value)
         BankData(551) = b2TopBeam2
 
-        If b2TopBeam2 > b1TopBeam2 Then b2TopBeam2NumericUpDown.Value = b1TopBeam2
+        If mkhControl1 = 2 And b2TopBeam2 > b1TopBeam2 Then b2TopBeam2NumericUpDown.Value = b1TopBeam2
     End Sub
     Private Sub b2TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam3NumericUpDown.MouseUp
         ChangedAll()
@@ -562,7 +562,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam3 = Convert.ToSingle(b2TopBeam3NumericUpDown.Value)
         BankData(651) = b2TopBeam3
 
-        If b2TopBeam3 > b1TopBeam3 Then b2TopBeam3NumericUpDown.Value = b1TopBeam3
+        If mkhControl1 = 2 And b2TopBeam3 > b1TopBeam3 Then b2TopBeam3NumericUpDown.Value = b1TopBeam3
     End Sub
     Private Sub b2TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam4NumericUpDown.MouseUp
         ChangedAll()
@@ -575,7 +575,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam4 = Convert.ToSingle(b2TopBeam4NumericUpDown.Value)
         BankData(751) = b2TopBeam4
 
-        If b2TopBeam4 > b1TopBeam4 Then b2TopBeam4NumericUpDown.Value = b1TopBeam4
+        If mkhControl1 = 2 And b2TopBeam4 > b1TopBeam4 Then b2TopBeam4NumericUpDown.Value = b1TopBeam4
     End Sub
     Private Sub L1TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam1NumericUpDown.MouseUp
         ChangedAll()

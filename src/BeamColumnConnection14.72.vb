@@ -47,7 +47,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub b1BottomBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1BottomBeam1NumericUpDown.ValueChanged
         b1BottomBeam1 = Convert.ToSingle(b1BottomBeam1NumericUpDown.Value)
         BankData(380) = b1BottomBeam1
-        If b1BottomBeam1 < b2BottomBeam1 Then b1BottomBeam1NumericUpDown.Value = b2BottomBeam1
+        If mkhControl1 = 2 And b1BottomBeam1 < b2BottomBeam1 Then b1BottomBeam1NumericUpDown.Value = b2BottomBeam1
     End Sub
     Private Sub b2BottomBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2BottomBeam1NumericUpDown.MouseUp
         ChangedAll()
@@ -55,7 +55,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub b2BottomBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b2BottomBeam1NumericUpDown.ValueChanged
         b2BottomBeam1 = Convert.ToSingle(b2BottomBeam1NumericUpDown.Value)
         BankData(381) = b2BottomBeam1
-        If b2BottomBeam1 > b1BottomBeam1 Then b2BottomBeam1NumericUpDown.Value = b1BottomBeam1
+        If mkhControl1 = 2 And b2BottomBeam1 > b1BottomBeam1 Then b2BottomBeam1NumericUpDown.Value = b1BottomBeam1
     End Sub
     Private Sub b1BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1BottomBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -63,7 +63,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub b1BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1BottomBeam2NumericUpDown.ValueChanged
         b1BottomBeam2 = Convert.ToSingle(b1BottomBeam2NumericUpDown.Value)
         BankData(580) = b1BottomBeam2
-        If b1BottomBeam2 < b2BottomBeam2 Then b1BottomBeam2NumericUpDown.Value = b2BottomBeam2
+        If mkhControl1 = 2 And b1BottomBeam2 < b2BottomBeam2 Then b1BottomBeam2NumericUpDown.Value = b2BottomBeam2
     End Sub
     Private Sub b2BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2BottomBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -71,7 +71,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub b2BottomBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b2BottomBeam2NumericUpDown.ValueChanged
         b2BottomBeam2 = Convert.ToSingle(b2BottomBeam2NumericUpDown.Value)
         BankData(581) = b2BottomBeam2
-        If b2BottomBeam2 > b1BottomBeam2 Then b2BottomBeam2NumericUpDown.Value = b1BottomBeam2
+        If mkhControl1 = 2 And b2BottomBeam2 > b1BottomBeam2 Then b2BottomBeam2NumericUpDown.Value = b1BottomBeam2
     End Sub
     Private Sub L1BottomBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1BottomBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -117,7 +117,7 @@ Partial Public Class BeamColumnConnection14
         ' b1 is kept no smaller than b2. Setting Value re-enters this handler, which then writes
         ' the corrected value to BankData(680) over the one just stored. For example, with b2 =
         ' 150 and 120 entered here, the slot holds 120 briefly and then 150.
-        If b1BottomBeam3 < b2BottomBeam3 Then b1BottomBeam3NumericUpDown.Value = b2BottomBeam3
+        If mkhControl1 = 2 And b1BottomBeam3 < b2BottomBeam3 Then b1BottomBeam3NumericUpDown.Value = b2BottomBeam3
     End Sub
 
     Private Sub b2BottomBeam3NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2BottomBeam3NumericUpDown.MouseUp
@@ -128,7 +128,7 @@ Partial Public Class BeamColumnConnection14
         BankData(681) = b2BottomBeam3
         ' This is the mirror rule: b2 may not exceed the last stored b1BottomBeam3. Together with
         ' the b1 handler it keeps b2 <= b1 whichever box is edited.
-        If b2BottomBeam3 > b1BottomBeam3 Then b2BottomBeam3NumericUpDown.Value = b1BottomBeam3
+        If mkhControl1 = 2 And b2BottomBeam3 > b1BottomBeam3 Then b2BottomBeam3NumericUpDown.Value = b1BottomBeam3
     End Sub
 
     Private Sub L1BottomBeam3NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1BottomBeam3NumericUpDown.MouseUp
@@ -171,7 +171,7 @@ Partial Public Class BeamColumnConnection14
         b1BottomBeam4 = b1BottomBeam4NumericUpDown.Value
         BankData(780) = b1BottomBeam4
         ' This is the same b1 >= b2 rule for Beam4, with slots 780 and 781.
-        If b1BottomBeam4 < b2BottomBeam4 Then b1BottomBeam4NumericUpDown.Value = b2BottomBeam4
+        If mkhControl1 = 2 And b1BottomBeam4 < b2BottomBeam4 Then b1BottomBeam4NumericUpDown.Value = b2BottomBeam4
     End Sub
     Private Sub b2BottomBeam4NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2BottomBeam4NumericUpDown.MouseUp
         Call ChangedAll()
@@ -179,7 +179,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub b2BottomBeam4NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b2BottomBeam4NumericUpDown.ValueChanged
         b2BottomBeam4 = b2BottomBeam4NumericUpDown.Value
         BankData(781) = b2BottomBeam4
-        If b2BottomBeam4 > b1BottomBeam4 Then b2BottomBeam4NumericUpDown.Value = b1BottomBeam4
+        If mkhControl1 = 2 And b2BottomBeam4 > b1BottomBeam4 Then b2BottomBeam4NumericUpDown.Value = b1BottomBeam4
     End Sub
 
     Private Sub L1BottomBeam4NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1BottomBeam4NumericUpDown.MouseUp
