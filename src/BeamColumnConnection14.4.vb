@@ -185,6 +185,10 @@ Partial Public Class BeamColumnConnection14
         If BankData(113) = 1 Then ColumnTypeI()
         If BankData(114) = 1 Then ColumnTypePlusI()
 
+        bFPlateColumnNumericUpDown.Maximum = 2500
+        bFPlateColumnNumericUpDown.Minimum = 0
+        hWPlateColumnNumericUpDown.Maximum = 2500
+        bFboxIColumnNumericUpDown.Maximum = 2500
         bFPlateColumnNumericUpDown.Value = BankData(117)
         tFPlateColumnNumericUpDown.Value = BankData(118)
         hWPlateColumnNumericUpDown.Value = BankData(119)

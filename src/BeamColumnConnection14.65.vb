@@ -830,13 +830,13 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub DistColumnNumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DistColumnNumericUpDown.ValueChanged
 
-        ' The raw value is stored in BankData(16) before the clamp, except while NewData2 restores
-        ' a design. When the clamp applies, the assignment to Value re-enters this handler, which
-        ' then stores the clamped value. The second pass does not clamp again, because a11 then
-        ' equals bPColumn.
+        ' The raw value is stored in BankData(16) before the clamp. When the clamp applies, the
+        ' assignment to Value re-enters this handler, which then stores the clamped value. The
+        ' second pass does not clamp again, because a11 then equals bPColumn. Neither applies
+        ' while NewData2 restores a design.
         a11 = System.Convert.ToSingle(DistColumnNumericUpDown.Value)
         If mkhControl1 = 2 Then BankData(16) = a11
-        If a11 < bPColumn Then
+        If mkhControl1 = 2 And a11 < bPColumn Then
             a11 = bPColumn
             DistColumnNumericUpDown.Value = System.Convert.ToDecimal(a11)
         End If

@@ -584,7 +584,7 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
         ' but writing the clamped value back into the control raises this handler again, which
         ' then stores bPBeam1. bPBeam1 must lie within the control's Minimum and Maximum, or
         ' setting Value throws.
-        If a01 < bPBeam1 Then
+        If mkhControl1 = 2 And a01 < bPBeam1 Then
             a01 = bPBeam1
             DistBeam1NumericUpDown.Value = a01
         End If

@@ -25,7 +25,7 @@ Partial Public Class BeamColumnConnection14
         ' the plate-width Minimum set below is never smaller than 2 * tPBeam2. When the clamp
         ' fires, the nested ValueChanged sets the same range with the same a02 before this call
         ' goes on.
-        If a02 < bPBeam2 Then a02 = bPBeam2 : DistBeam2NumericUpDown.Value = a02
+        If mkhControl1 = 2 And a02 < bPBeam2 Then a02 = bPBeam2 : DistBeam2NumericUpDown.Value = a02
         ' The plate-width limits only change while this toolstrip button is checked. Otherwise
         ' bFPlateBeam2NumericUpDown keeps whatever range it already had, even after the distance
         ' changes.
@@ -50,7 +50,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub DistBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam3NumericUpDown.ValueChanged
         a03 = Convert.ToSingle(DistBeam3NumericUpDown.Value)
         BankData(79) = a03
-        If a03 < bPBeam3 Then a03 = bPBeam3 : DistBeam3NumericUpDown.Value = a03
+        If mkhControl1 = 2 And a03 < bPBeam3 Then a03 = bPBeam3 : DistBeam3NumericUpDown.Value = a03
         ' The range moves only while the beam 3 toolstrip button is checked. Changing the limits
         ' can also rewrite bFPlateBeam3 and BankData(617) through that control's own ValueChanged.
         If IPE2Beam3ToolStripButton2En.Checked Then
@@ -68,7 +68,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub DistBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam4NumericUpDown.ValueChanged
         a04 = Convert.ToSingle(DistBeam4NumericUpDown.Value)
         BankData(89) = a04
-        If a04 < bPBeam4 Then a04 = bPBeam4 : DistBeam4NumericUpDown.Value = a04
+        If mkhControl1 = 2 And a04 < bPBeam4 Then a04 = bPBeam4 : DistBeam4NumericUpDown.Value = a04
         ' The range moves only while the beam 4 button is checked. Any value it pulls into range
         ' reaches bFPlateBeam4 and BankData(717) without a recalculation.
         If IPE2Beam4ToolStripButton2En.Checked Then
