@@ -17,7 +17,7 @@ Public Class ConnectionDataTests
 
     ''' <summary>
     ''' Answers the next modal dialog (Mono's file dialogs and message boxes are modal forms) as a user
-    ''' would: OK presses its accept button, another answer the button that gives it, Cancel closes it.
+    ''' would: OK presses its accept button, another answer closes it with that result.
     ''' Dispose the timer once the call that shows the dialog is back.
     ''' </summary>
     Private Shared Function AnswerNextDialog(ByVal answer As DialogResult) As Timer
@@ -26,9 +26,7 @@ Public Class ConnectionDataTests
                                For Each d As Form In Application.OpenForms
                                    If d.Modal Then
                                        t.Stop()
-                                       Dim b = If(answer = DialogResult.OK, CType(d.AcceptButton, Button),
-                                                  d.Controls.OfType(Of Button)().FirstOrDefault(Function(x) x.DialogResult = answer))
-                                       If b Is Nothing Then d.Close() Else b.PerformClick()
+                                       If answer = DialogResult.OK Then CType(d.AcceptButton, Button).PerformClick() Else d.DialogResult = answer
                                        Exit For
                                    End If
                                Next
