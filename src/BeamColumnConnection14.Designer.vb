@@ -1157,6 +1157,7 @@ Partial Public Class BeamColumnConnection14
         'MenuStripEn
         '
         Me.MenuStripEn.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileMenu, Me.EditToolStripMenuItem, Me.OptionToolStripMenuItemEn, Me.ToolsMenu, Me.HelpMenu})
+        Me.MenuStripEn.AllowMerge = False
         Me.MenuStripEn.Location = New System.Drawing.Point(0, 0)
         Me.MenuStripEn.Name = "MenuStripEn"
         Me.MenuStripEn.Size = New System.Drawing.Size(1270, 24)
@@ -2987,6 +2988,7 @@ Partial Public Class BeamColumnConnection14
         'MenuStripFa
         '
         Me.MenuStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripMenuItemFa, Me.ويرايشToolStripMenuItem, Me.OptionToolStripMenuItemFa, Me.ToolStripMenuItem44, Me.ToolStripMenuItem36})
+        Me.MenuStripFa.AllowMerge = False
         Me.MenuStripFa.Name = "MenuStripFa"
         Me.MenuStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
         Me.MenuStripFa.Size = New System.Drawing.Size(1270, 24)
@@ -8763,7 +8765,6 @@ Partial Public Class BeamColumnConnection14
         Me.Controls.Add(Me.Draw13)
         Me.Controls.Add(Me.Draw23)
         Me.Controls.Add(Me.ConnectuionPictureBox)
-        Me.MainMenuStrip = Me.MenuStripEn
         Me.Name = "BeamColumnConnection14"
         Me.Text = "BeamColumnConnection14"
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized

@@ -5,16 +5,24 @@ Imports SteelConnections2012.My
 ''' </summary>
 Public Class ConnectionScreenTests
 
-    ''' <summary>
-    ''' A fresh screen opened as MainForm's New connection opens it, with Main shown first. A test closes it
-    ''' again (nothing changed, so no save prompt), which gives Main and MainForm back their own texts.
-    ''' </summary>
+    ''' <summary>A fresh screen opened as MainForm's New connection opens it, with Main shown first.</summary>
     Private Shared Function NewConnectionScreen() As BeamColumnConnection14
         MyProject.Forms.Main.Show()
         MyProject.Forms.BeamColumnConnection14 = Nothing
         MyProject.Forms.MainForm.DesignSteelConnection14()
         Return MyProject.Forms.BeamColumnConnection14
     End Function
+
+    ''' <summary>
+    ''' Closes the screen through its Closing, which gives Main and MainForm back their texts and strips. The
+    ''' design is marked saved first, as after the save prompt, which a test cannot answer.
+    ''' </summary>
+    Private Shared Sub CloseScreen(ByVal f As BeamColumnConnection14)
+        For i As Integer = 1 To Ndata
+            Control(i) = BankData(i)
+        Next
+        f.Close()
+    End Sub
 
     <Fact>
     Public Sub NewConnectionOpensTheScreenWithTheDefaultsInItsControls()
@@ -32,7 +40,7 @@ Public Class ConnectionScreenTests
             Assert.True(f.AISCToolStripMenuItemEn.Checked)
             Assert.Equal("Hartwell's Building", f.Project.Text)
         Finally
-            f.Close()
+            CloseScreen(f)
         End Try
     End Sub
 
@@ -49,7 +57,7 @@ Public Class ConnectionScreenTests
             Assert.True(f.MainToolStripEn.Visible)
             Assert.False(f.MainToolStripFa.Visible)
         Finally
-            f.Close()
+            CloseScreen(f)
         End Try
     End Sub
 End Class
