@@ -1160,7 +1160,7 @@ Partial Public Class BeamColumnConnection14
         Me.MenuStripEn.AllowMerge = False
         Me.MenuStripEn.Location = New System.Drawing.Point(0, 0)
         Me.MenuStripEn.Name = "MenuStripEn"
-        Me.MenuStripEn.Size = New System.Drawing.Size(1270, 24)
+        Me.MenuStripEn.Size = New System.Drawing.Size(1092, 24)
         Me.MenuStripEn.Text = "MenuStrip"
         '
         'FileMenu
@@ -1373,7 +1373,7 @@ Partial Public Class BeamColumnConnection14
         Me.MainToolStripEn.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButtonEn, Me.OpenToolStripButtonEn, Me.SaveToolStripButtonEn, Me.ToolStripSeparator1, Me.PrintDrawingToolStripButtonEn, Me.PrintPreviewToolStripButtonEn1, Me.ToolStripSeparator12, Me.PrintCalculationToolStripButtonEn, Me.PrintPreviewToolStripButtonEn2, Me.CalcToolStripButtonEn, Me.HelpToolStripButtonEn, Me.ToolStripSeparator10, Me.ColumnToolStripSplitButtonEn, Me.RightBeam1ToolStripSplitButtonEn, Me.LeftBeam2ToolStripSplitButtonEn, Me.TopBeam3ToolStripSplitButtonEn, Me.BottomBeam4ToolStripSplitButtonEn})
         Me.MainToolStripEn.Location = New System.Drawing.Point(0, 24)
         Me.MainToolStripEn.Name = "MainToolStripEn"
-        Me.MainToolStripEn.Size = New System.Drawing.Size(1270, 25)
+        Me.MainToolStripEn.Size = New System.Drawing.Size(1092, 25)
         Me.MainToolStripEn.Text = "MainToolStripEn"
         '
         'NewToolStripButtonEn
@@ -1483,23 +1483,23 @@ Partial Public Class BeamColumnConnection14
         Me.ConnectuionPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ConnectuionPictureBox.Location = New System.Drawing.Point(0, 0)
         Me.ConnectuionPictureBox.Name = "ConnectuionPictureBox"
-        Me.ConnectuionPictureBox.Size = New System.Drawing.Size(1270, 850)
+        Me.ConnectuionPictureBox.Size = New System.Drawing.Size(1092, 740)
         '
         'Draw12
         '
         Me.Draw12.BackColor = System.Drawing.Color.AliceBlue
         Me.Draw12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Draw12.Location = New System.Drawing.Point(953, 52)
+        Me.Draw12.Location = New System.Drawing.Point(864, 52)
         Me.Draw12.Name = "Draw12"
-        Me.Draw12.Size = New System.Drawing.Size(315, 395)
+        Me.Draw12.Size = New System.Drawing.Size(225, 340)
         '
         'Draw13
         '
         Me.Draw13.BackColor = System.Drawing.Color.AliceBlue
         Me.Draw13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Draw13.Location = New System.Drawing.Point(635, 450)
+        Me.Draw13.Location = New System.Drawing.Point(635, 396)
         Me.Draw13.Name = "Draw13"
-        Me.Draw13.Size = New System.Drawing.Size(315, 395)
+        Me.Draw13.Size = New System.Drawing.Size(225, 340)
         '
         'Draw23
         '
@@ -1507,7 +1507,7 @@ Partial Public Class BeamColumnConnection14
         Me.Draw23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Draw23.Location = New System.Drawing.Point(635, 52)
         Me.Draw23.Name = "Draw23"
-        Me.Draw23.Size = New System.Drawing.Size(315, 395)
+        Me.Draw23.Size = New System.Drawing.Size(225, 340)
         '
         'InsertConnectionData1
         '
@@ -1523,7 +1523,7 @@ Partial Public Class BeamColumnConnection14
         Me.InsertConnectionData1.Multiline = True
         Me.InsertConnectionData1.Name = "InsertConnectionData1"
         Me.InsertConnectionData1.SelectedIndex = 0
-        Me.InsertConnectionData1.Size = New System.Drawing.Size(312, 455)
+        Me.InsertConnectionData1.Size = New System.Drawing.Size(312, 420)
         '
         'TabPageG1
         '
@@ -1532,7 +1532,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageG1.Controls.Add(Me.Zoom5NumericUpDown)
         Me.TabPageG1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageG1.Name = "TabPageG1"
-        Me.TabPageG1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageG1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageG1.Text = "Loads"
         Me.TabPageG1.UseVisualStyleBackColor = True
         '
@@ -1687,7 +1687,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageA1.Controls.Add(Me.ToolStrip200)
         Me.TabPageA1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageA1.Name = "TabPageA1"
-        Me.TabPageA1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageA1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageA1.Text = "Column"
         Me.TabPageA1.UseVisualStyleBackColor = True
         '
@@ -1904,7 +1904,7 @@ Partial Public Class BeamColumnConnection14
         Me.ColumnSection23.BackColor = System.Drawing.Color.Azure
         Me.ColumnSection23.Location = New System.Drawing.Point(3, 200)
         Me.ColumnSection23.Name = "ColumnSection23"
-        Me.ColumnSection23.Size = New System.Drawing.Size(200, 200)
+        Me.ColumnSection23.Size = New System.Drawing.Size(200, 150)
         '
         'TabPageF1
         '
@@ -1919,7 +1919,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageF1.Controls.Add(Me.Rotate23NumericUpDown180)
         Me.TabPageF1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageF1.Name = "TabPageF1"
-        Me.TabPageF1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageF1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageF1.Text = "Views"
         Me.TabPageF1.UseVisualStyleBackColor = True
         '
@@ -1954,14 +1954,14 @@ Partial Public Class BeamColumnConnection14
         '
         'b1TopBeam1NumericUpDown
         '
-        Me.b1TopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.b1TopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1TopBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1TopBeam1NumericUpDown.Name = "b1TopBeam1NumericUpDown"
         Me.b1TopBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1TopBeam1NumericUpDown
         '
-        Me.L1TopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.L1TopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.L1TopBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1TopBeam1NumericUpDown.Name = "L1TopBeam1NumericUpDown"
         Me.L1TopBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -1971,14 +1971,14 @@ Partial Public Class BeamColumnConnection14
         Me.mStiffenerThickness.Location = New System.Drawing.Point(68, 18)
         Me.mStiffenerThickness.Name = "mStiffenerThickness"
         Me.mStiffenerThickness.Size = New System.Drawing.Size(75, 20)
-        Me.mStiffenerThickness.Text = "b1Top"
+        Me.mStiffenerThickness.Text = "L1Top"
         '
         'mStiffenerHeight
         '
         Me.mStiffenerHeight.Location = New System.Drawing.Point(68, 43)
         Me.mStiffenerHeight.Name = "mStiffenerHeight"
         Me.mStiffenerHeight.Size = New System.Drawing.Size(75, 20)
-        Me.mStiffenerHeight.Text = "L1Top"
+        Me.mStiffenerHeight.Text = "L2Top"
         '
         'mStiffenerWidth
         '
@@ -1992,7 +1992,7 @@ Partial Public Class BeamColumnConnection14
         Me.mChamferHeight.Location = New System.Drawing.Point(68, 93)
         Me.mChamferHeight.Name = "mChamferHeight"
         Me.mChamferHeight.Size = New System.Drawing.Size(75, 20)
-        Me.mChamferHeight.Text = "L2Top"
+        Me.mChamferHeight.Text = "b1Top"
         '
         'mChamferWidth
         '
@@ -2010,7 +2010,7 @@ Partial Public Class BeamColumnConnection14
         '
         'L2TopBeam1NumericUpDown
         '
-        Me.L2TopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.L2TopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.L2TopBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2TopBeam1NumericUpDown.Name = "L2TopBeam1NumericUpDown"
         Me.L2TopBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -2027,7 +2027,7 @@ Partial Public Class BeamColumnConnection14
         Me.RightConnectionTools.BackColor = System.Drawing.Color.Azure
         Me.RightConnectionTools.Location = New System.Drawing.Point(3, 240)
         Me.RightConnectionTools.Name = "RightConnectionTools"
-        Me.RightConnectionTools.Size = New System.Drawing.Size(200, 165)
+        Me.RightConnectionTools.Size = New System.Drawing.Size(200, 120)
         '
         'TabPageH1
         '
@@ -2036,7 +2036,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageH1.Controls.Add(Me.GroupBox29)
         Me.TabPageH1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageH1.Name = "TabPageH1"
-        Me.TabPageH1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageH1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageH1.Text = "مشخصات پروژه"
         Me.TabPageH1.UseVisualStyleBackColor = True
         '
@@ -2132,7 +2132,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam1ToolStripButtonEn
         '
         Me.IPBBeam1ToolStripButtonEn.Name = "IPBBeam1ToolStripButtonEn"
-        Me.IPBBeam1ToolStripButtonEn.Text = "IPB"
+        Me.IPBBeam1ToolStripButtonEn.Text = "Beam Type                    IPB"
         '
         'ToolStripSeparator9
         '
@@ -2141,12 +2141,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam1ToolStripButtonEn
         '
         Me.IPEBeam1ToolStripButtonEn.Name = "IPEBeam1ToolStripButtonEn"
-        Me.IPEBeam1ToolStripButtonEn.Text = "IPE"
+        Me.IPEBeam1ToolStripButtonEn.Text = "Beam Type                    IPE"
         '
         'IPE2Beam1ToolStripButtonEn
         '
         Me.IPE2Beam1ToolStripButtonEn.Name = "IPE2Beam1ToolStripButtonEn"
-        Me.IPE2Beam1ToolStripButtonEn.Text = "2IPE"
+        Me.IPE2Beam1ToolStripButtonEn.Text = "Beam Type                  2IPE"
         '
         'ToolStripSeparator13
         '
@@ -2155,18 +2155,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam1ToolStripButtonEn
         '
         Me.BoxBeam1ToolStripButtonEn.Name = "BoxBeam1ToolStripButtonEn"
-        Me.BoxBeam1ToolStripButtonEn.Text = "Box"
+        Me.BoxBeam1ToolStripButtonEn.Text = "Beam Type                    PlateGirder Box"
         '
         'IBeam1ToolStripButtonEn
         '
         Me.IBeam1ToolStripButtonEn.Name = "IBeam1ToolStripButtonEn"
-        Me.IBeam1ToolStripButtonEn.Text = "I"
-        '
-        'SaveFileDialog
-        '
-        '
-        'OpenFileDialog
-        '
+        Me.IBeam1ToolStripButtonEn.Text = "Beam Type                    PlateGirder I"
         '
         'TabPageC1
         '
@@ -2178,7 +2172,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageC1.Controls.Add(Me.ToolStrip300)
         Me.TabPageC1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageC1.Name = "TabPageC1"
-        Me.TabPageC1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageC1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageC1.Text = "Right beam 1"
         Me.TabPageC1.UseVisualStyleBackColor = True
         '
@@ -2395,7 +2389,7 @@ Partial Public Class BeamColumnConnection14
         Me.Beam1Section23.BackColor = System.Drawing.Color.Azure
         Me.Beam1Section23.Location = New System.Drawing.Point(3, 275)
         Me.Beam1Section23.Name = "Beam1Section23"
-        Me.Beam1Section23.Size = New System.Drawing.Size(200, 130)
+        Me.Beam1Section23.Size = New System.Drawing.Size(200, 95)
         '
         'Zoom2NumericUpDown
         '
@@ -2553,7 +2547,7 @@ Partial Public Class BeamColumnConnection14
         '
         'n1Sbeam1NumericUpDown
         '
-        Me.n1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.n1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.n1Sbeam1NumericUpDown.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
         Me.n1Sbeam1NumericUpDown.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.n1Sbeam1NumericUpDown.Name = "n1Sbeam1NumericUpDown"
@@ -2561,14 +2555,14 @@ Partial Public Class BeamColumnConnection14
         '
         'b1Sbeam1NumericUpDown
         '
-        Me.b1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1Sbeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1Sbeam1NumericUpDown.Name = "b1Sbeam1NumericUpDown"
         Me.b1Sbeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b2Sbeam1NumericUpDown
         '
-        Me.b2Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b2Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.b2Sbeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2Sbeam1NumericUpDown.Name = "b2Sbeam1NumericUpDown"
         Me.b2Sbeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -2578,53 +2572,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label19.Location = New System.Drawing.Point(75, 18)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(205, 20)
-        Me.Label19.Text = "n1S"
+        Me.Label19.Text = "b1S"
         '
         'Label20
         '
         Me.Label20.Location = New System.Drawing.Point(75, 43)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(205, 20)
-        Me.Label20.Text = "b1S"
+        Me.Label20.Text = "b2S"
         '
         'Label21
         '
         Me.Label21.Location = New System.Drawing.Point(75, 68)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(205, 20)
-        Me.Label21.Text = "b2S"
+        Me.Label21.Text = "h1S"
         '
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(75, 93)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(205, 20)
-        Me.Label22.Text = "t1S"
+        Me.Label22.Text = "h2S"
         '
         'Label23
         '
         Me.Label23.Location = New System.Drawing.Point(75, 118)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(205, 20)
-        Me.Label23.Text = "h2S"
+        Me.Label23.Text = "n1S"
         '
         't1Sbeam1NumericUpDown
         '
-        Me.t1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1Sbeam1NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1Sbeam1NumericUpDown.Name = "t1Sbeam1NumericUpDown"
         Me.t1Sbeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h2Sbeam1NumericUpDown
         '
-        Me.h2Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h2Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.h2Sbeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h2Sbeam1NumericUpDown.Name = "h2Sbeam1NumericUpDown"
         Me.h2Sbeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1Sbeam1NumericUpDown
         '
-        Me.h1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.h1Sbeam1NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1Sbeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1Sbeam1NumericUpDown.Name = "h1Sbeam1NumericUpDown"
         Me.h1Sbeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -2649,7 +2643,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label15.Location = New System.Drawing.Point(75, 143)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(205, 20)
-        Me.Label15.Text = "h1S"
+        Me.Label15.Text = "t1S"
         '
         'Plate3Beam1ToolStripButton
         '
@@ -2686,7 +2680,7 @@ Partial Public Class BeamColumnConnection14
         '
         't1pBeam1NumericUpDown
         '
-        Me.t1pBeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1pBeam1NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.t1pBeam1NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1pBeam1NumericUpDown.Name = "t1pBeam1NumericUpDown"
         Me.t1pBeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -2696,18 +2690,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label26.Location = New System.Drawing.Point(75, 43)
         Me.Label26.Name = "Label26"
         Me.Label26.Size = New System.Drawing.Size(205, 20)
-        Me.Label26.Text = "t1p"
+        Me.Label26.Text = "h1p"
         '
         'Label27
         '
         Me.Label27.Location = New System.Drawing.Point(75, 68)
         Me.Label27.Name = "Label27"
         Me.Label27.Size = New System.Drawing.Size(205, 20)
-        Me.Label27.Text = "h1p"
+        Me.Label27.Text = "t1p"
         '
         'h1pBeam1NumericUpDown
         '
-        Me.h1pBeam1NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1pBeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.h1pBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1pBeam1NumericUpDown.Name = "h1pBeam1NumericUpDown"
         Me.h1pBeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -2721,9 +2715,6 @@ Partial Public Class BeamColumnConnection14
         Me.PrintCalculationPreviewDialog.Text = "Print Calculation preview"
         Me.PrintCalculationPreviewDialog.Visible = False
         '
-        'PrintCalculation
-        '
-        '
         'CalculationPageSetupDialog
         '
         Me.CalculationPageSetupDialog.Document = Me.PrintCalculation
@@ -2731,9 +2722,6 @@ Partial Public Class BeamColumnConnection14
         'DrawingPageSetupDialog
         '
         Me.DrawingPageSetupDialog.Document = Me.PrintDraw
-        '
-        'PrintDraw
-        '
         '
         'PrintCalculationDialog
         '
@@ -2991,7 +2979,7 @@ Partial Public Class BeamColumnConnection14
         Me.MenuStripFa.AllowMerge = False
         Me.MenuStripFa.Name = "MenuStripFa"
         Me.MenuStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MenuStripFa.Size = New System.Drawing.Size(1270, 24)
+        Me.MenuStripFa.Size = New System.Drawing.Size(1092, 24)
         Me.MenuStripFa.Text = "MenuStrip1"
         Me.MenuStripFa.Visible = False
         '
@@ -3061,7 +3049,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam2ToolStripButtonFa
         '
         Me.IPBBeam2ToolStripButtonFa.Name = "IPBBeam2ToolStripButtonFa"
-        Me.IPBBeam2ToolStripButtonFa.Text = "IPB"
+        Me.IPBBeam2ToolStripButtonFa.Text = "   IPB           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator26
         '
@@ -3070,12 +3058,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam2ToolStripButtonFa
         '
         Me.IPEBeam2ToolStripButtonFa.Name = "IPEBeam2ToolStripButtonFa"
-        Me.IPEBeam2ToolStripButtonFa.Text = "IPE"
+        Me.IPEBeam2ToolStripButtonFa.Text = "   IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'IPE2Beam2ToolStripButtonFa
         '
         Me.IPE2Beam2ToolStripButtonFa.Name = "IPE2Beam2ToolStripButtonFa"
-        Me.IPE2Beam2ToolStripButtonFa.Text = "2IPE"
+        Me.IPE2Beam2ToolStripButtonFa.Text = " 2IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator27
         '
@@ -3084,12 +3072,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam2ToolStripButtonFa
         '
         Me.BoxBeam2ToolStripButtonFa.Name = "BoxBeam2ToolStripButtonFa"
-        Me.BoxBeam2ToolStripButtonFa.Text = "Box"
+        Me.BoxBeam2ToolStripButtonFa.Text = "   Box                        تیر از نوع تیرورق "
         '
         'IBeam2ToolStripButtonFa
         '
         Me.IBeam2ToolStripButtonFa.Name = "IBeam2ToolStripButtonFa"
-        Me.IBeam2ToolStripButtonFa.Text = "I"
+        Me.IBeam2ToolStripButtonFa.Text = "   I                             تیر از نوع تیرورق "
         '
         'ColumnToolStripSplitButtonFa
         '
@@ -3140,7 +3128,7 @@ Partial Public Class BeamColumnConnection14
         Me.MainToolStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButtonFa, Me.OpenToolStripButtonFa, Me.SaveToolStripButtonFa, Me.ToolStripSeparator21, Me.PrintDrawingToolStripButtonFa, Me.PrintPreviewToolStripButtonFa1, Me.ToolStripSeparator22, Me.PrintCalculationToolStripButtonFa, Me.PrintPreviewToolStripButtonFa2, Me.CalcToolStripButtonFa, Me.HelpToolStripButtonFa, Me.ToolStripSeparator23, Me.ColumnToolStripSplitButtonFa, Me.RightBeam1ToolStripSplitButtonFa, Me.LeftBeam2ToolStripSplitButtonFa, Me.TopBeam3ToolStripSplitButtonFa, Me.BottomBeam4ToolStripSplitButtonFa})
         Me.MainToolStripFa.Name = "MainToolStripFa"
         Me.MainToolStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MainToolStripFa.Size = New System.Drawing.Size(1270, 25)
+        Me.MainToolStripFa.Size = New System.Drawing.Size(1092, 25)
         Me.MainToolStripFa.Text = "MainToolStripFa"
         Me.MainToolStripFa.Visible = False
         '
@@ -3191,7 +3179,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam2ToolStripButtonEn
         '
         Me.IPBBeam2ToolStripButtonEn.Name = "IPBBeam2ToolStripButtonEn"
-        Me.IPBBeam2ToolStripButtonEn.Text = "IPB"
+        Me.IPBBeam2ToolStripButtonEn.Text = "Beam Type                    IPB"
         '
         'ToolStripSeparator32
         '
@@ -3200,12 +3188,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam2ToolStripButtonEn
         '
         Me.IPEBeam2ToolStripButtonEn.Name = "IPEBeam2ToolStripButtonEn"
-        Me.IPEBeam2ToolStripButtonEn.Text = "IPE"
+        Me.IPEBeam2ToolStripButtonEn.Text = "Beam Type                    IPE"
         '
         'IPE2Beam2ToolStripButtonEn
         '
         Me.IPE2Beam2ToolStripButtonEn.Name = "IPE2Beam2ToolStripButtonEn"
-        Me.IPE2Beam2ToolStripButtonEn.Text = "2IPE"
+        Me.IPE2Beam2ToolStripButtonEn.Text = "Beam Type                  2IPE"
         '
         'ToolStripSeparator33
         '
@@ -3214,12 +3202,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam2ToolStripButtonEn
         '
         Me.BoxBeam2ToolStripButtonEn.Name = "BoxBeam2ToolStripButtonEn"
-        Me.BoxBeam2ToolStripButtonEn.Text = "Box"
+        Me.BoxBeam2ToolStripButtonEn.Text = "Beam Type                    PlateGirder Box"
         '
         'IBeam2ToolStripButtonEn
         '
         Me.IBeam2ToolStripButtonEn.Name = "IBeam2ToolStripButtonEn"
-        Me.IBeam2ToolStripButtonEn.Text = "I"
+        Me.IBeam2ToolStripButtonEn.Text = "Beam Type                    PlateGirder I"
         '
         'TabPageB1
         '
@@ -3231,7 +3219,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageB1.Controls.Add(Me.Zoom6NumericUpDown)
         Me.TabPageB1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageB1.Name = "TabPageB1"
-        Me.TabPageB1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageB1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageB1.Text = "Left beam 2"
         Me.TabPageB1.UseVisualStyleBackColor = True
         '
@@ -3245,7 +3233,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageD1.Controls.Add(Me.Zoom7NumericUpDown)
         Me.TabPageD1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageD1.Name = "TabPageD1"
-        Me.TabPageD1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageD1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageD1.Text = "Top beam 3"
         Me.TabPageD1.UseVisualStyleBackColor = True
         '
@@ -3259,7 +3247,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageE1.Controls.Add(Me.Zoom8NumericUpDown)
         Me.TabPageE1.Location = New System.Drawing.Point(4, 40)
         Me.TabPageE1.Name = "TabPageE1"
-        Me.TabPageE1.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageE1.Size = New System.Drawing.Size(304, 376)
         Me.TabPageE1.Text = "Bottom beam 4"
         Me.TabPageE1.UseVisualStyleBackColor = True
         '
@@ -3500,7 +3488,7 @@ Partial Public Class BeamColumnConnection14
         Me.Beam2Section23.BackColor = System.Drawing.Color.Azure
         Me.Beam2Section23.Location = New System.Drawing.Point(3, 275)
         Me.Beam2Section23.Name = "Beam2Section23"
-        Me.Beam2Section23.Size = New System.Drawing.Size(200, 130)
+        Me.Beam2Section23.Size = New System.Drawing.Size(200, 95)
         '
         'ToolStrip320
         '
@@ -3777,7 +3765,7 @@ Partial Public Class BeamColumnConnection14
         Me.Beam3Section23.BackColor = System.Drawing.Color.Azure
         Me.Beam3Section23.Location = New System.Drawing.Point(3, 275)
         Me.Beam3Section23.Name = "Beam3Section23"
-        Me.Beam3Section23.Size = New System.Drawing.Size(200, 130)
+        Me.Beam3Section23.Size = New System.Drawing.Size(200, 95)
         '
         'GroupBox360
         '
@@ -4016,7 +4004,7 @@ Partial Public Class BeamColumnConnection14
         Me.Beam4Section23.BackColor = System.Drawing.Color.Azure
         Me.Beam4Section23.Location = New System.Drawing.Point(3, 275)
         Me.Beam4Section23.Name = "Beam4Section23"
-        Me.Beam4Section23.Size = New System.Drawing.Size(200, 130)
+        Me.Beam4Section23.Size = New System.Drawing.Size(200, 95)
         '
         'ToolStrip340
         '
@@ -4104,7 +4092,7 @@ Partial Public Class BeamColumnConnection14
         Me.InsertConnectionData2.Multiline = True
         Me.InsertConnectionData2.Name = "InsertConnectionData2"
         Me.InsertConnectionData2.SelectedIndex = 0
-        Me.InsertConnectionData2.Size = New System.Drawing.Size(312, 455)
+        Me.InsertConnectionData2.Size = New System.Drawing.Size(312, 420)
         '
         'TabPageB2
         '
@@ -4122,7 +4110,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageB2.Controls.Add(Me.GroupBox409)
         Me.TabPageB2.Location = New System.Drawing.Point(4, 40)
         Me.TabPageB2.Name = "TabPageB2"
-        Me.TabPageB2.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageB2.Size = New System.Drawing.Size(304, 376)
         Me.TabPageB2.Text = "Beam 1 parts"
         Me.TabPageB2.UseVisualStyleBackColor = True
         '
@@ -4142,7 +4130,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageA2.Controls.Add(Me.GroupBox509)
         Me.TabPageA2.Location = New System.Drawing.Point(4, 40)
         Me.TabPageA2.Name = "TabPageA2"
-        Me.TabPageA2.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageA2.Size = New System.Drawing.Size(304, 376)
         Me.TabPageA2.Text = "Beam 2 parts"
         Me.TabPageA2.UseVisualStyleBackColor = True
         '
@@ -4162,7 +4150,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageC2.Controls.Add(Me.GroupBox609)
         Me.TabPageC2.Location = New System.Drawing.Point(4, 40)
         Me.TabPageC2.Name = "TabPageC2"
-        Me.TabPageC2.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageC2.Size = New System.Drawing.Size(304, 376)
         Me.TabPageC2.Text = "Beam 3 parts"
         Me.TabPageC2.UseVisualStyleBackColor = True
         '
@@ -4182,7 +4170,7 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageD2.Controls.Add(Me.GroupBox709)
         Me.TabPageD2.Location = New System.Drawing.Point(4, 40)
         Me.TabPageD2.Name = "TabPageD2"
-        Me.TabPageD2.Size = New System.Drawing.Size(304, 411)
+        Me.TabPageD2.Size = New System.Drawing.Size(304, 376)
         Me.TabPageD2.Text = "Beam 4 parts"
         Me.TabPageD2.UseVisualStyleBackColor = True
         '
@@ -4241,11 +4229,11 @@ Partial Public Class BeamColumnConnection14
         Me.Label63.Location = New System.Drawing.Point(75, 18)
         Me.Label63.Name = "Label63"
         Me.Label63.Size = New System.Drawing.Size(205, 20)
-        Me.Label63.Text = "n1S"
+        Me.Label63.Text = "b1S"
         '
         'n1Sbeam2NumericUpDown
         '
-        Me.n1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.n1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.n1Sbeam2NumericUpDown.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
         Me.n1Sbeam2NumericUpDown.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.n1Sbeam2NumericUpDown.Name = "n1Sbeam2NumericUpDown"
@@ -4253,14 +4241,14 @@ Partial Public Class BeamColumnConnection14
         '
         'b1Sbeam2NumericUpDown
         '
-        Me.b1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1Sbeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1Sbeam2NumericUpDown.Name = "b1Sbeam2NumericUpDown"
         Me.b1Sbeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b2Sbeam2NumericUpDown
         '
-        Me.b2Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b2Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.b2Sbeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2Sbeam2NumericUpDown.Name = "b2Sbeam2NumericUpDown"
         Me.b2Sbeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4270,53 +4258,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label64.Location = New System.Drawing.Point(75, 43)
         Me.Label64.Name = "Label64"
         Me.Label64.Size = New System.Drawing.Size(205, 20)
-        Me.Label64.Text = "b1S"
+        Me.Label64.Text = "b2S"
         '
         'Label65
         '
         Me.Label65.Location = New System.Drawing.Point(75, 68)
         Me.Label65.Name = "Label65"
         Me.Label65.Size = New System.Drawing.Size(205, 20)
-        Me.Label65.Text = "b2S"
+        Me.Label65.Text = "h1S"
         '
         'Label66
         '
         Me.Label66.Location = New System.Drawing.Point(75, 93)
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(205, 20)
-        Me.Label66.Text = "t1S"
+        Me.Label66.Text = "h2S"
         '
         'Label67
         '
         Me.Label67.Location = New System.Drawing.Point(75, 118)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(205, 20)
-        Me.Label67.Text = "h2S"
+        Me.Label67.Text = "n1S"
         '
         'Label68
         '
         Me.Label68.Location = New System.Drawing.Point(75, 143)
         Me.Label68.Name = "Label68"
         Me.Label68.Size = New System.Drawing.Size(205, 20)
-        Me.Label68.Text = "h1S"
+        Me.Label68.Text = "t1S"
         '
         't1Sbeam2NumericUpDown
         '
-        Me.t1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1Sbeam2NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1Sbeam2NumericUpDown.Name = "t1Sbeam2NumericUpDown"
         Me.t1Sbeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h2Sbeam2NumericUpDown
         '
-        Me.h2Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h2Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.h2Sbeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h2Sbeam2NumericUpDown.Name = "h2Sbeam2NumericUpDown"
         Me.h2Sbeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1Sbeam2NumericUpDown
         '
-        Me.h1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.h1Sbeam2NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1Sbeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1Sbeam2NumericUpDown.Name = "h1Sbeam2NumericUpDown"
         Me.h1Sbeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4351,7 +4339,7 @@ Partial Public Class BeamColumnConnection14
         '
         't1pBeam2NumericUpDown
         '
-        Me.t1pBeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1pBeam2NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.t1pBeam2NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1pBeam2NumericUpDown.Name = "t1pBeam2NumericUpDown"
         Me.t1pBeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4361,18 +4349,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label70.Location = New System.Drawing.Point(75, 43)
         Me.Label70.Name = "Label70"
         Me.Label70.Size = New System.Drawing.Size(205, 20)
-        Me.Label70.Text = "t1p"
+        Me.Label70.Text = "h1p"
         '
         'Label71
         '
         Me.Label71.Location = New System.Drawing.Point(75, 68)
         Me.Label71.Name = "Label71"
         Me.Label71.Size = New System.Drawing.Size(205, 20)
-        Me.Label71.Text = "h1p"
+        Me.Label71.Text = "t1p"
         '
         'h1pBeam2NumericUpDown
         '
-        Me.h1pBeam2NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1pBeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.h1pBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1pBeam2NumericUpDown.Name = "h1pBeam2NumericUpDown"
         Me.h1pBeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4408,21 +4396,21 @@ Partial Public Class BeamColumnConnection14
         '
         't1TopBeam2NumericUpDown
         '
-        Me.t1TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1TopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1TopBeam2NumericUpDown.Name = "t1TopBeam2NumericUpDown"
         Me.t1TopBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1TopBeam2NumericUpDown
         '
-        Me.b1TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1TopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1TopBeam2NumericUpDown.Name = "b1TopBeam2NumericUpDown"
         Me.b1TopBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1TopBeam2NumericUpDown
         '
-        Me.L1TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.L1TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.L1TopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1TopBeam2NumericUpDown.Name = "L1TopBeam2NumericUpDown"
         Me.L1TopBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -4432,53 +4420,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label73.Location = New System.Drawing.Point(68, 18)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(75, 20)
-        Me.Label73.Text = "t1Top"
+        Me.Label73.Text = "L1Top"
         '
         'Label74
         '
         Me.Label74.Location = New System.Drawing.Point(68, 43)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(75, 20)
-        Me.Label74.Text = "b1Top"
+        Me.Label74.Text = "L2Top"
         '
         'Label75
         '
         Me.Label75.Location = New System.Drawing.Point(68, 68)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(75, 20)
-        Me.Label75.Text = "L1Top"
+        Me.Label75.Text = "L3Top"
         '
         'Label76
         '
         Me.Label76.Location = New System.Drawing.Point(68, 93)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(75, 20)
-        Me.Label76.Text = "L3Top"
+        Me.Label76.Text = "b1Top"
         '
         'Label77
         '
         Me.Label77.Location = New System.Drawing.Point(68, 118)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(75, 20)
-        Me.Label77.Text = "L2Top"
+        Me.Label77.Text = "b2Top"
         '
         'L3TopBeam2NumericUpDown
         '
-        Me.L3TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.L3TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.L3TopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3TopBeam2NumericUpDown.Name = "L3TopBeam2NumericUpDown"
         Me.L3TopBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2TopBeam2NumericUpDown
         '
-        Me.L2TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.L2TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.L2TopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2TopBeam2NumericUpDown.Name = "L2TopBeam2NumericUpDown"
         Me.L2TopBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2TopBeam2NumericUpDown
         '
-        Me.b2TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b2TopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.b2TopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2TopBeam2NumericUpDown.Name = "b2TopBeam2NumericUpDown"
         Me.b2TopBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -4488,7 +4476,7 @@ Partial Public Class BeamColumnConnection14
         Me.LeftConnectionTools.BackColor = System.Drawing.Color.Azure
         Me.LeftConnectionTools.Location = New System.Drawing.Point(3, 240)
         Me.LeftConnectionTools.Name = "LeftConnectionTools"
-        Me.LeftConnectionTools.Size = New System.Drawing.Size(200, 165)
+        Me.LeftConnectionTools.Size = New System.Drawing.Size(200, 120)
         '
         'TopBeam3ToolStripSplitButtonEn
         '
@@ -4499,7 +4487,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam3ToolStripButtonEn
         '
         Me.IPBBeam3ToolStripButtonEn.Name = "IPBBeam3ToolStripButtonEn"
-        Me.IPBBeam3ToolStripButtonEn.Text = "IPB"
+        Me.IPBBeam3ToolStripButtonEn.Text = "Beam Type                    IPB"
         '
         'ToolStripSeparator40
         '
@@ -4508,12 +4496,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam3ToolStripButtonEn
         '
         Me.IPEBeam3ToolStripButtonEn.Name = "IPEBeam3ToolStripButtonEn"
-        Me.IPEBeam3ToolStripButtonEn.Text = "IPE"
+        Me.IPEBeam3ToolStripButtonEn.Text = "Beam Type                    IPE"
         '
         'IPE2Beam3ToolStripButtonEn
         '
         Me.IPE2Beam3ToolStripButtonEn.Name = "IPE2Beam3ToolStripButtonEn"
-        Me.IPE2Beam3ToolStripButtonEn.Text = "2IPE"
+        Me.IPE2Beam3ToolStripButtonEn.Text = "Beam Type                  2IPE"
         '
         'ToolStripSeparator41
         '
@@ -4522,12 +4510,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam3ToolStripButtonEn
         '
         Me.BoxBeam3ToolStripButtonEn.Name = "BoxBeam3ToolStripButtonEn"
-        Me.BoxBeam3ToolStripButtonEn.Text = "Box"
+        Me.BoxBeam3ToolStripButtonEn.Text = "Beam Type                    PlateGirder Box"
         '
         'IBeam3ToolStripButtonEn
         '
         Me.IBeam3ToolStripButtonEn.Name = "IBeam3ToolStripButtonEn"
-        Me.IBeam3ToolStripButtonEn.Text = "I"
+        Me.IBeam3ToolStripButtonEn.Text = "Beam Type                    PlateGirder I"
         '
         'BottomBeam4ToolStripSplitButtonEn
         '
@@ -4538,7 +4526,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam4ToolStripButtonEn
         '
         Me.IPBBeam4ToolStripButtonEn.Name = "IPBBeam4ToolStripButtonEn"
-        Me.IPBBeam4ToolStripButtonEn.Text = "IPB"
+        Me.IPBBeam4ToolStripButtonEn.Text = "Beam Type                    IPB"
         '
         'ToolStripSeparator42
         '
@@ -4547,12 +4535,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam4ToolStripButtonEn
         '
         Me.IPEBeam4ToolStripButtonEn.Name = "IPEBeam4ToolStripButtonEn"
-        Me.IPEBeam4ToolStripButtonEn.Text = "IPE"
+        Me.IPEBeam4ToolStripButtonEn.Text = "Beam Type                    IPE"
         '
         'IPE2Beam4ToolStripButtonEn
         '
         Me.IPE2Beam4ToolStripButtonEn.Name = "IPE2Beam4ToolStripButtonEn"
-        Me.IPE2Beam4ToolStripButtonEn.Text = "2IPE"
+        Me.IPE2Beam4ToolStripButtonEn.Text = "Beam Type                  2IPE"
         '
         'ToolStripSeparator43
         '
@@ -4561,12 +4549,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam4ToolStripButtonEn
         '
         Me.BoxBeam4ToolStripButtonEn.Name = "BoxBeam4ToolStripButtonEn"
-        Me.BoxBeam4ToolStripButtonEn.Text = "Box"
+        Me.BoxBeam4ToolStripButtonEn.Text = "Beam Type                    PlateGirder Box"
         '
         'IBeam4ToolStripButtonEn
         '
         Me.IBeam4ToolStripButtonEn.Name = "IBeam4ToolStripButtonEn"
-        Me.IBeam4ToolStripButtonEn.Text = "I"
+        Me.IBeam4ToolStripButtonEn.Text = "Beam Type                    PlateGirder I"
         '
         'ToolStrip600
         '
@@ -4623,11 +4611,11 @@ Partial Public Class BeamColumnConnection14
         Me.Label78.Location = New System.Drawing.Point(75, 18)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(205, 20)
-        Me.Label78.Text = "n1S"
+        Me.Label78.Text = "b1S"
         '
         'n1Sbeam3NumericUpDown
         '
-        Me.n1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.n1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.n1Sbeam3NumericUpDown.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
         Me.n1Sbeam3NumericUpDown.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.n1Sbeam3NumericUpDown.Name = "n1Sbeam3NumericUpDown"
@@ -4635,14 +4623,14 @@ Partial Public Class BeamColumnConnection14
         '
         'b1Sbeam3NumericUpDown
         '
-        Me.b1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1Sbeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1Sbeam3NumericUpDown.Name = "b1Sbeam3NumericUpDown"
         Me.b1Sbeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b2Sbeam3NumericUpDown
         '
-        Me.b2Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b2Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.b2Sbeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2Sbeam3NumericUpDown.Name = "b2Sbeam3NumericUpDown"
         Me.b2Sbeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4652,53 +4640,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label79.Location = New System.Drawing.Point(75, 43)
         Me.Label79.Name = "Label79"
         Me.Label79.Size = New System.Drawing.Size(205, 20)
-        Me.Label79.Text = "b1S"
+        Me.Label79.Text = "b2S"
         '
         'Label80
         '
         Me.Label80.Location = New System.Drawing.Point(75, 68)
         Me.Label80.Name = "Label80"
         Me.Label80.Size = New System.Drawing.Size(205, 20)
-        Me.Label80.Text = "b2S"
+        Me.Label80.Text = "h1S"
         '
         'Label81
         '
         Me.Label81.Location = New System.Drawing.Point(75, 93)
         Me.Label81.Name = "Label81"
         Me.Label81.Size = New System.Drawing.Size(205, 20)
-        Me.Label81.Text = "t1S"
+        Me.Label81.Text = "h2S"
         '
         'Label82
         '
         Me.Label82.Location = New System.Drawing.Point(75, 118)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(205, 20)
-        Me.Label82.Text = "h2S"
+        Me.Label82.Text = "n1S"
         '
         'Label83
         '
         Me.Label83.Location = New System.Drawing.Point(75, 143)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(205, 20)
-        Me.Label83.Text = "h1S"
+        Me.Label83.Text = "t1S"
         '
         't1Sbeam3NumericUpDown
         '
-        Me.t1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1Sbeam3NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1Sbeam3NumericUpDown.Name = "t1Sbeam3NumericUpDown"
         Me.t1Sbeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h2Sbeam3NumericUpDown
         '
-        Me.h2Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h2Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.h2Sbeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h2Sbeam3NumericUpDown.Name = "h2Sbeam3NumericUpDown"
         Me.h2Sbeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1Sbeam3NumericUpDown
         '
-        Me.h1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.h1Sbeam3NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1Sbeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1Sbeam3NumericUpDown.Name = "h1Sbeam3NumericUpDown"
         Me.h1Sbeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4733,7 +4721,7 @@ Partial Public Class BeamColumnConnection14
         '
         't1pBeam3NumericUpDown
         '
-        Me.t1pBeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1pBeam3NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.t1pBeam3NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1pBeam3NumericUpDown.Name = "t1pBeam3NumericUpDown"
         Me.t1pBeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4743,18 +4731,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label85.Location = New System.Drawing.Point(75, 43)
         Me.Label85.Name = "Label85"
         Me.Label85.Size = New System.Drawing.Size(205, 20)
-        Me.Label85.Text = "t1p"
+        Me.Label85.Text = "h1p"
         '
         'Label86
         '
         Me.Label86.Location = New System.Drawing.Point(75, 68)
         Me.Label86.Name = "Label86"
         Me.Label86.Size = New System.Drawing.Size(205, 20)
-        Me.Label86.Text = "h1p"
+        Me.Label86.Text = "t1p"
         '
         'h1pBeam3NumericUpDown
         '
-        Me.h1pBeam3NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1pBeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.h1pBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1pBeam3NumericUpDown.Name = "h1pBeam3NumericUpDown"
         Me.h1pBeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4790,21 +4778,21 @@ Partial Public Class BeamColumnConnection14
         '
         't1TopBeam3NumericUpDown
         '
-        Me.t1TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1TopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1TopBeam3NumericUpDown.Name = "t1TopBeam3NumericUpDown"
         Me.t1TopBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1TopBeam3NumericUpDown
         '
-        Me.b1TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1TopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1TopBeam3NumericUpDown.Name = "b1TopBeam3NumericUpDown"
         Me.b1TopBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1TopBeam3NumericUpDown
         '
-        Me.L1TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.L1TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.L1TopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1TopBeam3NumericUpDown.Name = "L1TopBeam3NumericUpDown"
         Me.L1TopBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -4814,53 +4802,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label88.Location = New System.Drawing.Point(68, 18)
         Me.Label88.Name = "Label88"
         Me.Label88.Size = New System.Drawing.Size(75, 20)
-        Me.Label88.Text = "t1Top"
+        Me.Label88.Text = "L1Top"
         '
         'Label89
         '
         Me.Label89.Location = New System.Drawing.Point(68, 43)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(75, 20)
-        Me.Label89.Text = "b1Top"
+        Me.Label89.Text = "L2Top"
         '
         'Label90
         '
         Me.Label90.Location = New System.Drawing.Point(68, 68)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(75, 20)
-        Me.Label90.Text = "L1Top"
+        Me.Label90.Text = "L3Top"
         '
         'Label91
         '
         Me.Label91.Location = New System.Drawing.Point(68, 93)
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(75, 20)
-        Me.Label91.Text = "L3Top"
+        Me.Label91.Text = "b1Top"
         '
         'Label92
         '
         Me.Label92.Location = New System.Drawing.Point(68, 118)
         Me.Label92.Name = "Label92"
         Me.Label92.Size = New System.Drawing.Size(75, 20)
-        Me.Label92.Text = "L2Top"
+        Me.Label92.Text = "b2Top"
         '
         'L3TopBeam3NumericUpDown
         '
-        Me.L3TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.L3TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.L3TopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3TopBeam3NumericUpDown.Name = "L3TopBeam3NumericUpDown"
         Me.L3TopBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2TopBeam3NumericUpDown
         '
-        Me.L2TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.L2TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.L2TopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2TopBeam3NumericUpDown.Name = "L2TopBeam3NumericUpDown"
         Me.L2TopBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2TopBeam3NumericUpDown
         '
-        Me.b2TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b2TopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.b2TopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2TopBeam3NumericUpDown.Name = "b2TopBeam3NumericUpDown"
         Me.b2TopBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -4870,7 +4858,7 @@ Partial Public Class BeamColumnConnection14
         Me.TopConnectionTools.BackColor = System.Drawing.Color.Azure
         Me.TopConnectionTools.Location = New System.Drawing.Point(3, 240)
         Me.TopConnectionTools.Name = "TopConnectionTools"
-        Me.TopConnectionTools.Size = New System.Drawing.Size(200, 165)
+        Me.TopConnectionTools.Size = New System.Drawing.Size(200, 120)
         '
         'ToolStrip700
         '
@@ -4927,11 +4915,11 @@ Partial Public Class BeamColumnConnection14
         Me.Label93.Location = New System.Drawing.Point(75, 18)
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(205, 20)
-        Me.Label93.Text = "n1S"
+        Me.Label93.Text = "b1S"
         '
         'n1Sbeam4NumericUpDown
         '
-        Me.n1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.n1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.n1Sbeam4NumericUpDown.Maximum = New Decimal(New Integer() {3, 0, 0, 0})
         Me.n1Sbeam4NumericUpDown.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
         Me.n1Sbeam4NumericUpDown.Name = "n1Sbeam4NumericUpDown"
@@ -4939,14 +4927,14 @@ Partial Public Class BeamColumnConnection14
         '
         'b1Sbeam4NumericUpDown
         '
-        Me.b1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1Sbeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1Sbeam4NumericUpDown.Name = "b1Sbeam4NumericUpDown"
         Me.b1Sbeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b2Sbeam4NumericUpDown
         '
-        Me.b2Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b2Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.b2Sbeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2Sbeam4NumericUpDown.Name = "b2Sbeam4NumericUpDown"
         Me.b2Sbeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -4956,53 +4944,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label94.Location = New System.Drawing.Point(75, 43)
         Me.Label94.Name = "Label94"
         Me.Label94.Size = New System.Drawing.Size(205, 20)
-        Me.Label94.Text = "b1S"
+        Me.Label94.Text = "b2S"
         '
         'Label95
         '
         Me.Label95.Location = New System.Drawing.Point(75, 68)
         Me.Label95.Name = "Label95"
         Me.Label95.Size = New System.Drawing.Size(205, 20)
-        Me.Label95.Text = "b2S"
+        Me.Label95.Text = "h1S"
         '
         'Label96
         '
         Me.Label96.Location = New System.Drawing.Point(75, 93)
         Me.Label96.Name = "Label96"
         Me.Label96.Size = New System.Drawing.Size(205, 20)
-        Me.Label96.Text = "t1S"
+        Me.Label96.Text = "h2S"
         '
         'Label97
         '
         Me.Label97.Location = New System.Drawing.Point(75, 118)
         Me.Label97.Name = "Label97"
         Me.Label97.Size = New System.Drawing.Size(205, 20)
-        Me.Label97.Text = "h2S"
+        Me.Label97.Text = "n1S"
         '
         'Label98
         '
         Me.Label98.Location = New System.Drawing.Point(75, 143)
         Me.Label98.Name = "Label98"
         Me.Label98.Size = New System.Drawing.Size(205, 20)
-        Me.Label98.Text = "h1S"
+        Me.Label98.Text = "t1S"
         '
         't1Sbeam4NumericUpDown
         '
-        Me.t1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1Sbeam4NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1Sbeam4NumericUpDown.Name = "t1Sbeam4NumericUpDown"
         Me.t1Sbeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h2Sbeam4NumericUpDown
         '
-        Me.h2Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h2Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.h2Sbeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h2Sbeam4NumericUpDown.Name = "h2Sbeam4NumericUpDown"
         Me.h2Sbeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1Sbeam4NumericUpDown
         '
-        Me.h1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.h1Sbeam4NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1Sbeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1Sbeam4NumericUpDown.Name = "h1Sbeam4NumericUpDown"
         Me.h1Sbeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -5037,7 +5025,7 @@ Partial Public Class BeamColumnConnection14
         '
         't1pBeam4NumericUpDown
         '
-        Me.t1pBeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1pBeam4NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.t1pBeam4NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1pBeam4NumericUpDown.Name = "t1pBeam4NumericUpDown"
         Me.t1pBeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -5047,18 +5035,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label100.Location = New System.Drawing.Point(75, 43)
         Me.Label100.Name = "Label100"
         Me.Label100.Size = New System.Drawing.Size(205, 20)
-        Me.Label100.Text = "t1p"
+        Me.Label100.Text = "h1p"
         '
         'Label101
         '
         Me.Label101.Location = New System.Drawing.Point(75, 68)
         Me.Label101.Name = "Label101"
         Me.Label101.Size = New System.Drawing.Size(205, 20)
-        Me.Label101.Text = "h1p"
+        Me.Label101.Text = "t1p"
         '
         'h1pBeam4NumericUpDown
         '
-        Me.h1pBeam4NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1pBeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.h1pBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1pBeam4NumericUpDown.Name = "h1pBeam4NumericUpDown"
         Me.h1pBeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -5098,25 +5086,25 @@ Partial Public Class BeamColumnConnection14
         Me.Label102.Location = New System.Drawing.Point(68, 18)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(75, 20)
-        Me.Label102.Text = "t1Top"
+        Me.Label102.Text = "L1Top"
         '
         't1TopBeam4NumericUpDown
         '
-        Me.t1TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.t1TopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1TopBeam4NumericUpDown.Name = "t1TopBeam4NumericUpDown"
         Me.t1TopBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1TopBeam4NumericUpDown
         '
-        Me.b1TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.b1TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1TopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1TopBeam4NumericUpDown.Name = "b1TopBeam4NumericUpDown"
         Me.b1TopBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1TopBeam4NumericUpDown
         '
-        Me.L1TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.L1TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.L1TopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1TopBeam4NumericUpDown.Name = "L1TopBeam4NumericUpDown"
         Me.L1TopBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5126,53 +5114,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label103.Location = New System.Drawing.Point(68, 43)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(75, 20)
-        Me.Label103.Text = "b1Top"
+        Me.Label103.Text = "L2Top"
         '
         'Label104
         '
         Me.Label104.Location = New System.Drawing.Point(68, 68)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(75, 20)
-        Me.Label104.Text = "L1Top"
+        Me.Label104.Text = "L3Top"
         '
         'Label105
         '
         Me.Label105.Location = New System.Drawing.Point(68, 93)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(75, 20)
-        Me.Label105.Text = "L3Top"
+        Me.Label105.Text = "b1Top"
         '
         'Label106
         '
         Me.Label106.Location = New System.Drawing.Point(68, 118)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(75, 20)
-        Me.Label106.Text = "L2Top"
+        Me.Label106.Text = "b2Top"
         '
         'Label107
         '
         Me.Label107.Location = New System.Drawing.Point(68, 143)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(75, 20)
-        Me.Label107.Text = "b2Top"
+        Me.Label107.Text = "t1Top"
         '
         'L3TopBeam4NumericUpDown
         '
-        Me.L3TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.L3TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.L3TopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3TopBeam4NumericUpDown.Name = "L3TopBeam4NumericUpDown"
         Me.L3TopBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2TopBeam4NumericUpDown
         '
-        Me.L2TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.L2TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.L2TopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2TopBeam4NumericUpDown.Name = "L2TopBeam4NumericUpDown"
         Me.L2TopBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2TopBeam4NumericUpDown
         '
-        Me.b2TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b2TopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.b2TopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2TopBeam4NumericUpDown.Name = "b2TopBeam4NumericUpDown"
         Me.b2TopBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5182,7 +5170,7 @@ Partial Public Class BeamColumnConnection14
         Me.BottomConnectionTools.BackColor = System.Drawing.Color.Azure
         Me.BottomConnectionTools.Location = New System.Drawing.Point(3, 240)
         Me.BottomConnectionTools.Name = "BottomConnectionTools"
-        Me.BottomConnectionTools.Size = New System.Drawing.Size(200, 165)
+        Me.BottomConnectionTools.Size = New System.Drawing.Size(200, 120)
         '
         'Zoom6NumericUpDown
         '
@@ -5218,11 +5206,11 @@ Partial Public Class BeamColumnConnection14
         '
         Me.InsertConnectionData3.Controls.Add(Me.Option1)
         Me.InsertConnectionData3.Controls.Add(Me.Option2)
-        Me.InsertConnectionData3.Location = New System.Drawing.Point(3, 510)
+        Me.InsertConnectionData3.Location = New System.Drawing.Point(3, 476)
         Me.InsertConnectionData3.Multiline = True
         Me.InsertConnectionData3.Name = "InsertConnectionData3"
         Me.InsertConnectionData3.SelectedIndex = 0
-        Me.InsertConnectionData3.Size = New System.Drawing.Size(627, 335)
+        Me.InsertConnectionData3.Size = New System.Drawing.Size(627, 262)
         '
         'Option1
         '
@@ -5230,7 +5218,7 @@ Partial Public Class BeamColumnConnection14
         Me.Option1.Controls.Add(Me.GroupBox3)
         Me.Option1.Location = New System.Drawing.Point(4, 40)
         Me.Option1.Name = "Option1"
-        Me.Option1.Size = New System.Drawing.Size(619, 291)
+        Me.Option1.Size = New System.Drawing.Size(619, 232)
         Me.Option1.Text = "Drawing"
         Me.Option1.UseVisualStyleBackColor = True
         '
@@ -5238,9 +5226,6 @@ Partial Public Class BeamColumnConnection14
         '
         Me.miniToolStrip.Name = "miniToolStrip"
         Me.miniToolStrip.Visible = False
-        '
-        'ToolTip1
-        '
         '
         'Rotate13NumericUpDown180
         '
@@ -5285,14 +5270,14 @@ Partial Public Class BeamColumnConnection14
         '
         't1SCBottomBeam2RightNumericUpDown
         '
-        Me.t1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam2RightNumericUpDown.Name = "t1SCBottomBeam2RightNumericUpDown"
         Me.t1SCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam2LeftNumericUpDown
         '
-        Me.t1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam2LeftNumericUpDown.Name = "t1SCBottomBeam2LeftNumericUpDown"
         Me.t1SCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5302,18 +5287,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label108.Location = New System.Drawing.Point(68, 18)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(75, 20)
-        Me.Label108.Text = "t1SCBottomRight"
+        Me.Label108.Text = "b1SCBottomLeft"
         '
         'bSCBottomBeam2LeftNumericUpDown
         '
-        Me.bSCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam2LeftNumericUpDown.Name = "bSCBottomBeam2LeftNumericUpDown"
         Me.bSCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam2RightNumericUpDown
         '
-        Me.t1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.t1SCTopBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam2RightNumericUpDown.Name = "t1SCTopBeam2RightNumericUpDown"
         Me.t1SCTopBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5327,21 +5312,21 @@ Partial Public Class BeamColumnConnection14
         '
         'h1SCBottomBeam2RightNumericUpDown
         '
-        Me.h1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.h1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam2RightNumericUpDown.Name = "h1SCBottomBeam2RightNumericUpDown"
         Me.h1SCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam2RightNumericUpDown
         '
-        Me.b1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.b1SCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam2RightNumericUpDown.Name = "b1SCBottomBeam2RightNumericUpDown"
         Me.b1SCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'bSCBottomBeam2RightNumericUpDown
         '
-        Me.bSCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.bSCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.bSCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam2RightNumericUpDown.Name = "bSCBottomBeam2RightNumericUpDown"
         Me.bSCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5351,21 +5336,21 @@ Partial Public Class BeamColumnConnection14
         Me.Label1.Location = New System.Drawing.Point(68, 43)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(75, 20)
-        Me.Label1.Text = "t1SCBottomLeft"
+        Me.Label1.Text = "bSCBottomLeft"
         '
         'Label13
         '
         Me.Label13.Location = New System.Drawing.Point(68, 68)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(75, 20)
-        Me.Label13.Text = "bSCBottomLeft"
+        Me.Label13.Text = "h1SCBottomLeft"
         '
         'Label14
         '
         Me.Label14.Location = New System.Drawing.Point(68, 93)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(75, 20)
-        Me.Label14.Text = "t1SCTopRight"
+        Me.Label14.Text = "t1SCBottomLeft"
         '
         'Label16
         '
@@ -5379,25 +5364,25 @@ Partial Public Class BeamColumnConnection14
         Me.Label17.Location = New System.Drawing.Point(213, 18)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(75, 20)
-        Me.Label17.Text = "h1SCBottomRight"
+        Me.Label17.Text = "b1SCBottomRight"
         '
         'Label18
         '
         Me.Label18.Location = New System.Drawing.Point(213, 43)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(75, 20)
-        Me.Label18.Text = "b1SCBottomRight"
+        Me.Label18.Text = "bSCBottomRight"
         '
         'h1SCBottomBeam2LeftNumericUpDown
         '
-        Me.h1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.h1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam2LeftNumericUpDown.Name = "h1SCBottomBeam2LeftNumericUpDown"
         Me.h1SCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam2LeftNumericUpDown
         '
-        Me.b1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.b1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam2LeftNumericUpDown.Name = "b1SCBottomBeam2LeftNumericUpDown"
         Me.b1SCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5448,14 +5433,14 @@ Partial Public Class BeamColumnConnection14
         '
         't1SCBottomBeam1RightNumericUpDown
         '
-        Me.t1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam1RightNumericUpDown.Name = "t1SCBottomBeam1RightNumericUpDown"
         Me.t1SCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam1LeftNumericUpDown
         '
-        Me.t1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam1LeftNumericUpDown.Name = "t1SCBottomBeam1LeftNumericUpDown"
         Me.t1SCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5465,18 +5450,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label109.Location = New System.Drawing.Point(68, 18)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(75, 20)
-        Me.Label109.Text = "t1SCBottomRight"
+        Me.Label109.Text = "b1SCBottomLeft"
         '
         'bSCBottomBeam1LeftNumericUpDown
         '
-        Me.bSCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam1LeftNumericUpDown.Name = "bSCBottomBeam1LeftNumericUpDown"
         Me.bSCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam1RightNumericUpDown
         '
-        Me.t1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.t1SCTopBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam1RightNumericUpDown.Name = "t1SCTopBeam1RightNumericUpDown"
         Me.t1SCTopBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5490,21 +5475,21 @@ Partial Public Class BeamColumnConnection14
         '
         'h1SCBottomBeam1RightNumericUpDown
         '
-        Me.h1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.h1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam1RightNumericUpDown.Name = "h1SCBottomBeam1RightNumericUpDown"
         Me.h1SCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam1RightNumericUpDown
         '
-        Me.b1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.b1SCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam1RightNumericUpDown.Name = "b1SCBottomBeam1RightNumericUpDown"
         Me.b1SCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'bSCBottomBeam1RightNumericUpDown
         '
-        Me.bSCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.bSCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.bSCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam1RightNumericUpDown.Name = "bSCBottomBeam1RightNumericUpDown"
         Me.bSCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5514,21 +5499,21 @@ Partial Public Class BeamColumnConnection14
         Me.Label110.Location = New System.Drawing.Point(68, 43)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(75, 20)
-        Me.Label110.Text = "t1SCBottomLeft"
+        Me.Label110.Text = "bSCBottomLeft"
         '
         'Label111
         '
         Me.Label111.Location = New System.Drawing.Point(68, 68)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(75, 20)
-        Me.Label111.Text = "bSCBottomLeft"
+        Me.Label111.Text = "h1SCBottomLeft"
         '
         'Label113
         '
         Me.Label113.Location = New System.Drawing.Point(68, 93)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(75, 20)
-        Me.Label113.Text = "t1SCTopRight"
+        Me.Label113.Text = "t1SCBottomLeft"
         '
         'Label114
         '
@@ -5542,18 +5527,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label115.Location = New System.Drawing.Point(213, 18)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(75, 20)
-        Me.Label115.Text = "h1SCBottomRight"
+        Me.Label115.Text = "b1SCBottomRight"
         '
         'h1SCBottomBeam1LeftNumericUpDown
         '
-        Me.h1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.h1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam1LeftNumericUpDown.Name = "h1SCBottomBeam1LeftNumericUpDown"
         Me.h1SCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam1LeftNumericUpDown
         '
-        Me.b1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.b1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam1LeftNumericUpDown.Name = "b1SCBottomBeam1LeftNumericUpDown"
         Me.b1SCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5585,14 +5570,14 @@ Partial Public Class BeamColumnConnection14
         '
         't1SCBottomBeam3RightNumericUpDown
         '
-        Me.t1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam3RightNumericUpDown.Name = "t1SCBottomBeam3RightNumericUpDown"
         Me.t1SCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam3LeftNumericUpDown
         '
-        Me.t1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam3LeftNumericUpDown.Name = "t1SCBottomBeam3LeftNumericUpDown"
         Me.t1SCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5602,18 +5587,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label123.Location = New System.Drawing.Point(68, 18)
         Me.Label123.Name = "Label123"
         Me.Label123.Size = New System.Drawing.Size(75, 20)
-        Me.Label123.Text = "t1SCBottomRight"
+        Me.Label123.Text = "b1SCBottomLeft"
         '
         'bSCBottomBeam3LeftNumericUpDown
         '
-        Me.bSCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam3LeftNumericUpDown.Name = "bSCBottomBeam3LeftNumericUpDown"
         Me.bSCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam3RightNumericUpDown
         '
-        Me.t1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.t1SCTopBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam3RightNumericUpDown.Name = "t1SCTopBeam3RightNumericUpDown"
         Me.t1SCTopBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5627,21 +5612,21 @@ Partial Public Class BeamColumnConnection14
         '
         'h1SCBottomBeam3RightNumericUpDown
         '
-        Me.h1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.h1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam3RightNumericUpDown.Name = "h1SCBottomBeam3RightNumericUpDown"
         Me.h1SCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam3RightNumericUpDown
         '
-        Me.b1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.b1SCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam3RightNumericUpDown.Name = "b1SCBottomBeam3RightNumericUpDown"
         Me.b1SCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'bSCBottomBeam3RightNumericUpDown
         '
-        Me.bSCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.bSCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.bSCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam3RightNumericUpDown.Name = "bSCBottomBeam3RightNumericUpDown"
         Me.bSCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5651,21 +5636,21 @@ Partial Public Class BeamColumnConnection14
         Me.Label124.Location = New System.Drawing.Point(68, 43)
         Me.Label124.Name = "Label124"
         Me.Label124.Size = New System.Drawing.Size(75, 20)
-        Me.Label124.Text = "t1SCBottomLeft"
+        Me.Label124.Text = "bSCBottomLeft"
         '
         'Label125
         '
         Me.Label125.Location = New System.Drawing.Point(68, 68)
         Me.Label125.Name = "Label125"
         Me.Label125.Size = New System.Drawing.Size(75, 20)
-        Me.Label125.Text = "bSCBottomLeft"
+        Me.Label125.Text = "h1SCBottomLeft"
         '
         'Label126
         '
         Me.Label126.Location = New System.Drawing.Point(68, 93)
         Me.Label126.Name = "Label126"
         Me.Label126.Size = New System.Drawing.Size(75, 20)
-        Me.Label126.Text = "t1SCTopRight"
+        Me.Label126.Text = "t1SCBottomLeft"
         '
         'Label127
         '
@@ -5679,25 +5664,25 @@ Partial Public Class BeamColumnConnection14
         Me.Label128.Location = New System.Drawing.Point(213, 18)
         Me.Label128.Name = "Label128"
         Me.Label128.Size = New System.Drawing.Size(75, 20)
-        Me.Label128.Text = "h1SCBottomRight"
+        Me.Label128.Text = "b1SCBottomRight"
         '
         'Label129
         '
         Me.Label129.Location = New System.Drawing.Point(213, 43)
         Me.Label129.Name = "Label129"
         Me.Label129.Size = New System.Drawing.Size(75, 20)
-        Me.Label129.Text = "b1SCBottomRight"
+        Me.Label129.Text = "bSCBottomRight"
         '
         'h1SCBottomBeam3LeftNumericUpDown
         '
-        Me.h1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.h1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam3LeftNumericUpDown.Name = "h1SCBottomBeam3LeftNumericUpDown"
         Me.h1SCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam3LeftNumericUpDown
         '
-        Me.b1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.b1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam3LeftNumericUpDown.Name = "b1SCBottomBeam3LeftNumericUpDown"
         Me.b1SCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5729,14 +5714,14 @@ Partial Public Class BeamColumnConnection14
         '
         't1SCBottomBeam4RightNumericUpDown
         '
-        Me.t1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam4RightNumericUpDown.Name = "t1SCBottomBeam4RightNumericUpDown"
         Me.t1SCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam4LeftNumericUpDown
         '
-        Me.t1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam4LeftNumericUpDown.Name = "t1SCBottomBeam4LeftNumericUpDown"
         Me.t1SCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5746,18 +5731,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label116.Location = New System.Drawing.Point(68, 18)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(75, 20)
-        Me.Label116.Text = "t1SCBottomRight"
+        Me.Label116.Text = "b1SCBottomLeft"
         '
         'bSCBottomBeam4LeftNumericUpDown
         '
-        Me.bSCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam4LeftNumericUpDown.Name = "bSCBottomBeam4LeftNumericUpDown"
         Me.bSCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam4RightNumericUpDown
         '
-        Me.t1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.t1SCTopBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam4RightNumericUpDown.Name = "t1SCTopBeam4RightNumericUpDown"
         Me.t1SCTopBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5771,21 +5756,21 @@ Partial Public Class BeamColumnConnection14
         '
         'h1SCBottomBeam4RightNumericUpDown
         '
-        Me.h1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.h1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam4RightNumericUpDown.Name = "h1SCBottomBeam4RightNumericUpDown"
         Me.h1SCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam4RightNumericUpDown
         '
-        Me.b1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.b1SCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam4RightNumericUpDown.Name = "b1SCBottomBeam4RightNumericUpDown"
         Me.b1SCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'bSCBottomBeam4RightNumericUpDown
         '
-        Me.bSCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.bSCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.bSCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam4RightNumericUpDown.Name = "bSCBottomBeam4RightNumericUpDown"
         Me.bSCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5795,21 +5780,21 @@ Partial Public Class BeamColumnConnection14
         Me.Label117.Location = New System.Drawing.Point(68, 43)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(75, 20)
-        Me.Label117.Text = "t1SCBottomLeft"
+        Me.Label117.Text = "bSCBottomLeft"
         '
         'Label118
         '
         Me.Label118.Location = New System.Drawing.Point(68, 68)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(75, 20)
-        Me.Label118.Text = "bSCBottomLeft"
+        Me.Label118.Text = "h1SCBottomLeft"
         '
         'Label119
         '
         Me.Label119.Location = New System.Drawing.Point(68, 93)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(75, 20)
-        Me.Label119.Text = "t1SCTopRight"
+        Me.Label119.Text = "t1SCBottomLeft"
         '
         'Label120
         '
@@ -5823,25 +5808,25 @@ Partial Public Class BeamColumnConnection14
         Me.Label121.Location = New System.Drawing.Point(213, 18)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(75, 20)
-        Me.Label121.Text = "h1SCBottomRight"
+        Me.Label121.Text = "b1SCBottomRight"
         '
         'Label122
         '
         Me.Label122.Location = New System.Drawing.Point(213, 43)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(75, 20)
-        Me.Label122.Text = "b1SCBottomRight"
+        Me.Label122.Text = "bSCBottomRight"
         '
         'h1SCBottomBeam4LeftNumericUpDown
         '
-        Me.h1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.h1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam4LeftNumericUpDown.Name = "h1SCBottomBeam4LeftNumericUpDown"
         Me.h1SCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBottomBeam4LeftNumericUpDown
         '
-        Me.b1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.b1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBottomBeam4LeftNumericUpDown.Name = "b1SCBottomBeam4LeftNumericUpDown"
         Me.b1SCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5865,116 +5850,116 @@ Partial Public Class BeamColumnConnection14
         Me.Label72.Location = New System.Drawing.Point(68, 143)
         Me.Label72.Name = "Label72"
         Me.Label72.Size = New System.Drawing.Size(75, 20)
-        Me.Label72.Text = "b2Top"
+        Me.Label72.Text = "t1Top"
         '
         'Label8
         '
         Me.Label8.Location = New System.Drawing.Point(213, 18)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(75, 20)
-        Me.Label8.Text = "t1Bottom"
+        Me.Label8.Text = "L1Bottom"
         '
         'Label87
         '
         Me.Label87.Location = New System.Drawing.Point(213, 43)
         Me.Label87.Name = "Label87"
         Me.Label87.Size = New System.Drawing.Size(75, 20)
-        Me.Label87.Text = "b1Bottom"
+        Me.Label87.Text = "L2Bottom"
         '
         'Label130
         '
         Me.Label130.Location = New System.Drawing.Point(213, 68)
         Me.Label130.Name = "Label130"
         Me.Label130.Size = New System.Drawing.Size(75, 20)
-        Me.Label130.Text = "L1Bottom"
+        Me.Label130.Text = "L3Bottom"
         '
         'Label131
         '
         Me.Label131.Location = New System.Drawing.Point(213, 93)
         Me.Label131.Name = "Label131"
         Me.Label131.Size = New System.Drawing.Size(75, 20)
-        Me.Label131.Text = "L3Bottom"
+        Me.Label131.Text = "b1Bottom"
         '
         't1BottomBeam2NumericUpDown
         '
-        Me.t1BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.t1BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 141)
         Me.t1BottomBeam2NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1BottomBeam2NumericUpDown.Name = "t1BottomBeam2NumericUpDown"
         Me.t1BottomBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1BottomBeam2NumericUpDown
         '
-        Me.b1BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.b1BottomBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1BottomBeam2NumericUpDown.Name = "b1BottomBeam2NumericUpDown"
         Me.b1BottomBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1BottomBeam2NumericUpDown
         '
-        Me.L1BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.L1BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.L1BottomBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1BottomBeam2NumericUpDown.Name = "L1BottomBeam2NumericUpDown"
         Me.L1BottomBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L3BottomBeam2NumericUpDown
         '
-        Me.L3BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.L3BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.L3BottomBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3BottomBeam2NumericUpDown.Name = "L3BottomBeam2NumericUpDown"
         Me.L3BottomBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2BottomBeam2NumericUpDown
         '
-        Me.L2BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.L2BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.L2BottomBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2BottomBeam2NumericUpDown.Name = "L2BottomBeam2NumericUpDown"
         Me.L2BottomBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2BottomBeam2NumericUpDown
         '
-        Me.b2BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 141)
+        Me.b2BottomBeam2NumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.b2BottomBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2BottomBeam2NumericUpDown.Name = "b2BottomBeam2NumericUpDown"
         Me.b2BottomBeam2NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1BottomBeam1NumericUpDown
         '
-        Me.t1BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.t1BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 141)
         Me.t1BottomBeam1NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1BottomBeam1NumericUpDown.Name = "t1BottomBeam1NumericUpDown"
         Me.t1BottomBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1BottomBeam1NumericUpDown
         '
-        Me.b1BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.b1BottomBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1BottomBeam1NumericUpDown.Name = "b1BottomBeam1NumericUpDown"
         Me.b1BottomBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1BottomBeam1NumericUpDown
         '
-        Me.L1BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.L1BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.L1BottomBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1BottomBeam1NumericUpDown.Name = "L1BottomBeam1NumericUpDown"
         Me.L1BottomBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L3BottomBeam1NumericUpDown
         '
-        Me.L3BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.L3BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.L3BottomBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3BottomBeam1NumericUpDown.Name = "L3BottomBeam1NumericUpDown"
         Me.L3BottomBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2BottomBeam1NumericUpDown
         '
-        Me.L2BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.L2BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.L2BottomBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2BottomBeam1NumericUpDown.Name = "L2BottomBeam1NumericUpDown"
         Me.L2BottomBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2BottomBeam1NumericUpDown
         '
-        Me.b2BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 141)
+        Me.b2BottomBeam1NumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.b2BottomBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2BottomBeam1NumericUpDown.Name = "b2BottomBeam1NumericUpDown"
         Me.b2BottomBeam1NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5991,46 +5976,46 @@ Partial Public Class BeamColumnConnection14
         Me.Label133.Location = New System.Drawing.Point(213, 18)
         Me.Label133.Name = "Label133"
         Me.Label133.Size = New System.Drawing.Size(75, 20)
-        Me.Label133.Text = "t1Bottom"
+        Me.Label133.Text = "L1Bottom"
         '
         't1BottomBeam3NumericUpDown
         '
-        Me.t1BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.t1BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 141)
         Me.t1BottomBeam3NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1BottomBeam3NumericUpDown.Name = "t1BottomBeam3NumericUpDown"
         Me.t1BottomBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1BottomBeam3NumericUpDown
         '
-        Me.b1BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.b1BottomBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1BottomBeam3NumericUpDown.Name = "b1BottomBeam3NumericUpDown"
         Me.b1BottomBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1BottomBeam3NumericUpDown
         '
-        Me.L1BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.L1BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.L1BottomBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1BottomBeam3NumericUpDown.Name = "L1BottomBeam3NumericUpDown"
         Me.L1BottomBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L3BottomBeam3NumericUpDown
         '
-        Me.L3BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.L3BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.L3BottomBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3BottomBeam3NumericUpDown.Name = "L3BottomBeam3NumericUpDown"
         Me.L3BottomBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2BottomBeam3NumericUpDown
         '
-        Me.L2BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.L2BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.L2BottomBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2BottomBeam3NumericUpDown.Name = "L2BottomBeam3NumericUpDown"
         Me.L2BottomBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2BottomBeam3NumericUpDown
         '
-        Me.b2BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 141)
+        Me.b2BottomBeam3NumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.b2BottomBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2BottomBeam3NumericUpDown.Name = "b2BottomBeam3NumericUpDown"
         Me.b2BottomBeam3NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -6040,53 +6025,53 @@ Partial Public Class BeamColumnConnection14
         Me.Label134.Location = New System.Drawing.Point(68, 143)
         Me.Label134.Name = "Label134"
         Me.Label134.Size = New System.Drawing.Size(75, 20)
-        Me.Label134.Text = "b2Top"
+        Me.Label134.Text = "t1Top"
         '
         'Label135
         '
         Me.Label135.Location = New System.Drawing.Point(213, 18)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(75, 20)
-        Me.Label135.Text = "t1Bottom"
+        Me.Label135.Text = "L1Bottom"
         '
         't1BottomBeam4NumericUpDown
         '
-        Me.t1BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 16)
+        Me.t1BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 141)
         Me.t1BottomBeam4NumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1BottomBeam4NumericUpDown.Name = "t1BottomBeam4NumericUpDown"
         Me.t1BottomBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1BottomBeam4NumericUpDown
         '
-        Me.b1BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.b1BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.b1BottomBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1BottomBeam4NumericUpDown.Name = "b1BottomBeam4NumericUpDown"
         Me.b1BottomBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L1BottomBeam4NumericUpDown
         '
-        Me.L1BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.L1BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 16)
         Me.L1BottomBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L1BottomBeam4NumericUpDown.Name = "L1BottomBeam4NumericUpDown"
         Me.L1BottomBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L3BottomBeam4NumericUpDown
         '
-        Me.L3BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.L3BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.L3BottomBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L3BottomBeam4NumericUpDown.Name = "L3BottomBeam4NumericUpDown"
         Me.L3BottomBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'L2BottomBeam4NumericUpDown
         '
-        Me.L2BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.L2BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 41)
         Me.L2BottomBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.L2BottomBeam4NumericUpDown.Name = "L2BottomBeam4NumericUpDown"
         Me.L2BottomBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b2BottomBeam4NumericUpDown
         '
-        Me.b2BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 141)
+        Me.b2BottomBeam4NumericUpDown.Location = New System.Drawing.Point(155, 116)
         Me.b2BottomBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b2BottomBeam4NumericUpDown.Name = "b2BottomBeam4NumericUpDown"
         Me.b2BottomBeam4NumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -6096,77 +6081,77 @@ Partial Public Class BeamColumnConnection14
         Me.Label136.Location = New System.Drawing.Point(213, 18)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(75, 20)
-        Me.Label136.Text = "t1Bottom"
+        Me.Label136.Text = "L1Bottom"
         '
         'Label137
         '
         Me.Label137.Location = New System.Drawing.Point(213, 43)
         Me.Label137.Name = "Label137"
         Me.Label137.Size = New System.Drawing.Size(75, 20)
-        Me.Label137.Text = "b1Bottom"
+        Me.Label137.Text = "L2Bottom"
         '
         'Label142
         '
         Me.Label142.Location = New System.Drawing.Point(213, 43)
         Me.Label142.Name = "Label142"
         Me.Label142.Size = New System.Drawing.Size(75, 20)
-        Me.Label142.Text = "b1Bottom"
+        Me.Label142.Text = "L2Bottom"
         '
         'Label143
         '
         Me.Label143.Location = New System.Drawing.Point(213, 68)
         Me.Label143.Name = "Label143"
         Me.Label143.Size = New System.Drawing.Size(75, 20)
-        Me.Label143.Text = "L1Bottom"
+        Me.Label143.Text = "L3Bottom"
         '
         'Label144
         '
         Me.Label144.Location = New System.Drawing.Point(213, 93)
         Me.Label144.Name = "Label144"
         Me.Label144.Size = New System.Drawing.Size(75, 20)
-        Me.Label144.Text = "L3Bottom"
+        Me.Label144.Text = "b1Bottom"
         '
         'Label145
         '
         Me.Label145.Location = New System.Drawing.Point(213, 43)
         Me.Label145.Name = "Label145"
         Me.Label145.Size = New System.Drawing.Size(75, 20)
-        Me.Label145.Text = "b1Bottom"
+        Me.Label145.Text = "L2Bottom"
         '
         'Label149
         '
         Me.Label149.Location = New System.Drawing.Point(213, 68)
         Me.Label149.Name = "Label149"
         Me.Label149.Size = New System.Drawing.Size(75, 20)
-        Me.Label149.Text = "L1Bottom"
+        Me.Label149.Text = "L3Bottom"
         '
         'Label148
         '
         Me.Label148.Location = New System.Drawing.Point(213, 93)
         Me.Label148.Name = "Label148"
         Me.Label148.Size = New System.Drawing.Size(75, 20)
-        Me.Label148.Text = "L3Bottom"
+        Me.Label148.Text = "b1Bottom"
         '
         'Label147
         '
         Me.Label147.Location = New System.Drawing.Point(213, 68)
         Me.Label147.Name = "Label147"
         Me.Label147.Size = New System.Drawing.Size(75, 20)
-        Me.Label147.Text = "L1Bottom"
+        Me.Label147.Text = "L3Bottom"
         '
         'Label146
         '
         Me.Label146.Location = New System.Drawing.Point(213, 93)
         Me.Label146.Name = "Label146"
         Me.Label146.Size = New System.Drawing.Size(75, 20)
-        Me.Label146.Text = "L3Bottom"
+        Me.Label146.Text = "b1Bottom"
         '
         'Label153
         '
         Me.Label153.Location = New System.Drawing.Point(213, 118)
         Me.Label153.Name = "Label153"
         Me.Label153.Size = New System.Drawing.Size(75, 20)
-        Me.Label153.Text = "L2Bottom"
+        Me.Label153.Text = "b2Bottom"
         '
         'Label154
         '
@@ -6325,7 +6310,7 @@ Partial Public Class BeamColumnConnection14
         'AngleTopBeam1ComboBox
         '
         Me.AngleTopBeam1ComboBox.Items.AddRange(New Object() {"L200x20", "L150x15", "L120x12", "L100x10", "L80x8", "L60x6", "L40x4"})
-        Me.AngleTopBeam1ComboBox.Location = New System.Drawing.Point(10, 16)
+        Me.AngleTopBeam1ComboBox.Location = New System.Drawing.Point(10, 41)
         Me.AngleTopBeam1ComboBox.Name = "AngleTopBeam1ComboBox"
         Me.AngleTopBeam1ComboBox.Size = New System.Drawing.Size(60, 20)
         '
@@ -6334,18 +6319,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label167.Location = New System.Drawing.Point(75, 18)
         Me.Label167.Name = "Label167"
         Me.Label167.Size = New System.Drawing.Size(205, 20)
-        Me.Label167.Text = "AngleTop"
+        Me.Label167.Text = "AngleLengthTop"
         '
         'Label170
         '
         Me.Label170.Location = New System.Drawing.Point(75, 43)
         Me.Label170.Name = "Label170"
         Me.Label170.Size = New System.Drawing.Size(205, 20)
-        Me.Label170.Text = "AngleLengthTop"
+        Me.Label170.Text = "AngleTop"
         '
         'AngleLengthTopBeam1NumericUpDown
         '
-        Me.AngleLengthTopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.AngleLengthTopBeam1NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.AngleLengthTopBeam1NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.AngleLengthTopBeam1NumericUpDown.Name = "AngleLengthTopBeam1NumericUpDown"
         Me.AngleLengthTopBeam1NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6423,12 +6408,12 @@ Partial Public Class BeamColumnConnection14
         Me.Label168.Location = New System.Drawing.Point(75, 18)
         Me.Label168.Name = "Label168"
         Me.Label168.Size = New System.Drawing.Size(205, 20)
-        Me.Label168.Text = "AngleTop"
+        Me.Label168.Text = "AngleLengthTop"
         '
         'AngleTopBeam2ComboBox
         '
         Me.AngleTopBeam2ComboBox.Items.AddRange(New Object() {"L200x20", "L150x15", "L120x12", "L100x10", "L80x8", "L60x6", "L40x4"})
-        Me.AngleTopBeam2ComboBox.Location = New System.Drawing.Point(10, 16)
+        Me.AngleTopBeam2ComboBox.Location = New System.Drawing.Point(10, 41)
         Me.AngleTopBeam2ComboBox.Name = "AngleTopBeam2ComboBox"
         Me.AngleTopBeam2ComboBox.Size = New System.Drawing.Size(60, 20)
         '
@@ -6437,7 +6422,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label169.Location = New System.Drawing.Point(75, 43)
         Me.Label169.Name = "Label169"
         Me.Label169.Size = New System.Drawing.Size(205, 20)
-        Me.Label169.Text = "AngleLengthTop"
+        Me.Label169.Text = "AngleTop"
         '
         'Label172
         '
@@ -6448,7 +6433,7 @@ Partial Public Class BeamColumnConnection14
         '
         'AngleLengthTopBeam2NumericUpDown
         '
-        Me.AngleLengthTopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.AngleLengthTopBeam2NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.AngleLengthTopBeam2NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.AngleLengthTopBeam2NumericUpDown.Name = "AngleLengthTopBeam2NumericUpDown"
         Me.AngleLengthTopBeam2NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6519,12 +6504,12 @@ Partial Public Class BeamColumnConnection14
         Me.Label179.Location = New System.Drawing.Point(75, 18)
         Me.Label179.Name = "Label179"
         Me.Label179.Size = New System.Drawing.Size(205, 20)
-        Me.Label179.Text = "AngleTop"
+        Me.Label179.Text = "AngleLengthTop"
         '
         'AngleTopBeam3ComboBox
         '
         Me.AngleTopBeam3ComboBox.Items.AddRange(New Object() {"L200x20", "L150x15", "L120x12", "L100x10", "L80x8", "L60x6", "L40x4"})
-        Me.AngleTopBeam3ComboBox.Location = New System.Drawing.Point(10, 16)
+        Me.AngleTopBeam3ComboBox.Location = New System.Drawing.Point(10, 41)
         Me.AngleTopBeam3ComboBox.Name = "AngleTopBeam3ComboBox"
         Me.AngleTopBeam3ComboBox.Size = New System.Drawing.Size(60, 20)
         '
@@ -6533,7 +6518,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label180.Location = New System.Drawing.Point(75, 43)
         Me.Label180.Name = "Label180"
         Me.Label180.Size = New System.Drawing.Size(205, 20)
-        Me.Label180.Text = "AngleLengthTop"
+        Me.Label180.Text = "AngleTop"
         '
         'Label181
         '
@@ -6544,7 +6529,7 @@ Partial Public Class BeamColumnConnection14
         '
         'AngleLengthTopBeam3NumericUpDown
         '
-        Me.AngleLengthTopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.AngleLengthTopBeam3NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.AngleLengthTopBeam3NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.AngleLengthTopBeam3NumericUpDown.Name = "AngleLengthTopBeam3NumericUpDown"
         Me.AngleLengthTopBeam3NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6663,12 +6648,12 @@ Partial Public Class BeamColumnConnection14
         Me.Label188.Location = New System.Drawing.Point(75, 18)
         Me.Label188.Name = "Label188"
         Me.Label188.Size = New System.Drawing.Size(205, 20)
-        Me.Label188.Text = "AngleTop"
+        Me.Label188.Text = "AngleLengthTop"
         '
         'AngleTopBeam4ComboBox
         '
         Me.AngleTopBeam4ComboBox.Items.AddRange(New Object() {"L200x20", "L150x15", "L120x12", "L100x10", "L80x8", "L60x6", "L40x4"})
-        Me.AngleTopBeam4ComboBox.Location = New System.Drawing.Point(10, 16)
+        Me.AngleTopBeam4ComboBox.Location = New System.Drawing.Point(10, 41)
         Me.AngleTopBeam4ComboBox.Name = "AngleTopBeam4ComboBox"
         Me.AngleTopBeam4ComboBox.Size = New System.Drawing.Size(60, 20)
         '
@@ -6677,7 +6662,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label189.Location = New System.Drawing.Point(75, 43)
         Me.Label189.Name = "Label189"
         Me.Label189.Size = New System.Drawing.Size(205, 20)
-        Me.Label189.Text = "AngleLengthTop"
+        Me.Label189.Text = "AngleTop"
         '
         'Label190
         '
@@ -6688,7 +6673,7 @@ Partial Public Class BeamColumnConnection14
         '
         'AngleLengthTopBeam4NumericUpDown
         '
-        Me.AngleLengthTopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.AngleLengthTopBeam4NumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.AngleLengthTopBeam4NumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.AngleLengthTopBeam4NumericUpDown.Name = "AngleLengthTopBeam4NumericUpDown"
         Me.AngleLengthTopBeam4NumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6739,32 +6724,32 @@ Partial Public Class BeamColumnConnection14
         Me.Label191.Location = New System.Drawing.Point(75, 18)
         Me.Label191.Name = "Label191"
         Me.Label191.Size = New System.Drawing.Size(205, 20)
-        Me.Label191.Text = "bSCTopLeft"
+        Me.Label191.Text = "b1SCTopLeft"
         '
         'bSCTopBeam1LeftNumericUpDown
         '
-        Me.bSCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.bSCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCTopBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam1LeftNumericUpDown.Name = "bSCTopBeam1LeftNumericUpDown"
         Me.bSCTopBeam1LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1SCTopBeam1RightNumericUpDown
         '
-        Me.h1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.h1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.h1SCTopBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam1RightNumericUpDown.Name = "h1SCTopBeam1RightNumericUpDown"
         Me.h1SCTopBeam1RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam1RightNumericUpDown
         '
-        Me.b1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1SCTopBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam1RightNumericUpDown.Name = "b1SCTopBeam1RightNumericUpDown"
         Me.b1SCTopBeam1RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'bSCTopBeam1RightNumericUpDown
         '
-        Me.bSCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.bSCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.bSCTopBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam1RightNumericUpDown.Name = "bSCTopBeam1RightNumericUpDown"
         Me.bSCTopBeam1RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6774,35 +6759,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label193.Location = New System.Drawing.Point(75, 43)
         Me.Label193.Name = "Label193"
         Me.Label193.Size = New System.Drawing.Size(205, 20)
-        Me.Label193.Text = "h1SCTopRight"
+        Me.Label193.Text = "bSCTopLeft"
         '
         'Label194
         '
         Me.Label194.Location = New System.Drawing.Point(75, 68)
         Me.Label194.Name = "Label194"
         Me.Label194.Size = New System.Drawing.Size(205, 20)
-        Me.Label194.Text = "b1SCTopRight"
+        Me.Label194.Text = "h1SCTopLeft"
         '
         'Label195
         '
         Me.Label195.Location = New System.Drawing.Point(75, 93)
         Me.Label195.Name = "Label195"
         Me.Label195.Size = New System.Drawing.Size(205, 20)
-        Me.Label195.Text = "bSCTopRight"
+        Me.Label195.Text = "b1SCTopRight"
         '
         'Label196
         '
         Me.Label196.Location = New System.Drawing.Point(75, 118)
         Me.Label196.Name = "Label196"
         Me.Label196.Size = New System.Drawing.Size(205, 20)
-        Me.Label196.Text = "h1SCTopLeft"
+        Me.Label196.Text = "bSCTopRight"
         '
         'Label197
         '
         Me.Label197.Location = New System.Drawing.Point(75, 143)
         Me.Label197.Name = "Label197"
         Me.Label197.Size = New System.Drawing.Size(205, 20)
-        Me.Label197.Text = "b1SCTopLeft"
+        Me.Label197.Text = "h1SCTopRight"
         '
         'Label198
         '
@@ -6813,14 +6798,14 @@ Partial Public Class BeamColumnConnection14
         '
         'h1SCTopBeam1LeftNumericUpDown
         '
-        Me.h1SCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h1SCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCTopBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam1LeftNumericUpDown.Name = "h1SCTopBeam1LeftNumericUpDown"
         Me.h1SCTopBeam1LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam1LeftNumericUpDown
         '
-        Me.b1SCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b1SCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCTopBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam1LeftNumericUpDown.Name = "b1SCTopBeam1LeftNumericUpDown"
         Me.b1SCTopBeam1LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6851,39 +6836,39 @@ Partial Public Class BeamColumnConnection14
         Me.Label192.Location = New System.Drawing.Point(75, 18)
         Me.Label192.Name = "Label192"
         Me.Label192.Size = New System.Drawing.Size(205, 20)
-        Me.Label192.Text = "bSCTopLeft"
+        Me.Label192.Text = "b1SCTopLeft"
         '
         'Label112
         '
         Me.Label112.Location = New System.Drawing.Point(75, 43)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(205, 20)
-        Me.Label112.Text = "h1SCTopRight"
+        Me.Label112.Text = "bSCTopLeft"
         '
         'bSCTopBeam2LeftNumericUpDown
         '
-        Me.bSCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.bSCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCTopBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam2LeftNumericUpDown.Name = "bSCTopBeam2LeftNumericUpDown"
         Me.bSCTopBeam2LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1SCTopBeam2RightNumericUpDown
         '
-        Me.h1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.h1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.h1SCTopBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam2RightNumericUpDown.Name = "h1SCTopBeam2RightNumericUpDown"
         Me.h1SCTopBeam2RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam2RightNumericUpDown
         '
-        Me.b1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1SCTopBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam2RightNumericUpDown.Name = "b1SCTopBeam2RightNumericUpDown"
         Me.b1SCTopBeam2RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'bSCTopBeam2RightNumericUpDown
         '
-        Me.bSCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.bSCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.bSCTopBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam2RightNumericUpDown.Name = "bSCTopBeam2RightNumericUpDown"
         Me.bSCTopBeam2RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6893,28 +6878,28 @@ Partial Public Class BeamColumnConnection14
         Me.Label199.Location = New System.Drawing.Point(75, 68)
         Me.Label199.Name = "Label199"
         Me.Label199.Size = New System.Drawing.Size(205, 20)
-        Me.Label199.Text = "b1SCTopRight"
+        Me.Label199.Text = "h1SCTopLeft"
         '
         'Label200
         '
         Me.Label200.Location = New System.Drawing.Point(75, 93)
         Me.Label200.Name = "Label200"
         Me.Label200.Size = New System.Drawing.Size(205, 20)
-        Me.Label200.Text = "bSCTopRight"
+        Me.Label200.Text = "b1SCTopRight"
         '
         'Label202
         '
         Me.Label202.Location = New System.Drawing.Point(75, 118)
         Me.Label202.Name = "Label202"
         Me.Label202.Size = New System.Drawing.Size(205, 20)
-        Me.Label202.Text = "h1SCTopLeft"
+        Me.Label202.Text = "bSCTopRight"
         '
         'Label203
         '
         Me.Label203.Location = New System.Drawing.Point(75, 143)
         Me.Label203.Name = "Label203"
         Me.Label203.Size = New System.Drawing.Size(205, 20)
-        Me.Label203.Text = "b1SCTopLeft"
+        Me.Label203.Text = "h1SCTopRight"
         '
         'Label204
         '
@@ -6925,14 +6910,14 @@ Partial Public Class BeamColumnConnection14
         '
         'h1SCTopBeam2LeftNumericUpDown
         '
-        Me.h1SCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h1SCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCTopBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam2LeftNumericUpDown.Name = "h1SCTopBeam2LeftNumericUpDown"
         Me.h1SCTopBeam2LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam2LeftNumericUpDown
         '
-        Me.b1SCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b1SCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCTopBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam2LeftNumericUpDown.Name = "b1SCTopBeam2LeftNumericUpDown"
         Me.b1SCTopBeam2LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6962,32 +6947,32 @@ Partial Public Class BeamColumnConnection14
         Me.Label201.Location = New System.Drawing.Point(75, 18)
         Me.Label201.Name = "Label201"
         Me.Label201.Size = New System.Drawing.Size(205, 20)
-        Me.Label201.Text = "bSCTopLeft"
+        Me.Label201.Text = "b1SCTopLeft"
         '
         'bSCTopBeam3LeftNumericUpDown
         '
-        Me.bSCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.bSCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCTopBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam3LeftNumericUpDown.Name = "bSCTopBeam3LeftNumericUpDown"
         Me.bSCTopBeam3LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1SCTopBeam3RightNumericUpDown
         '
-        Me.h1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.h1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.h1SCTopBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam3RightNumericUpDown.Name = "h1SCTopBeam3RightNumericUpDown"
         Me.h1SCTopBeam3RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam3RightNumericUpDown
         '
-        Me.b1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1SCTopBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam3RightNumericUpDown.Name = "b1SCTopBeam3RightNumericUpDown"
         Me.b1SCTopBeam3RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'bSCTopBeam3RightNumericUpDown
         '
-        Me.bSCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.bSCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.bSCTopBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam3RightNumericUpDown.Name = "bSCTopBeam3RightNumericUpDown"
         Me.bSCTopBeam3RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -6997,46 +6982,46 @@ Partial Public Class BeamColumnConnection14
         Me.Label206.Location = New System.Drawing.Point(75, 43)
         Me.Label206.Name = "Label206"
         Me.Label206.Size = New System.Drawing.Size(205, 20)
-        Me.Label206.Text = "h1SCTopRight"
+        Me.Label206.Text = "bSCTopLeft"
         '
         'Label207
         '
         Me.Label207.Location = New System.Drawing.Point(75, 68)
         Me.Label207.Name = "Label207"
         Me.Label207.Size = New System.Drawing.Size(205, 20)
-        Me.Label207.Text = "b1SCTopRight"
+        Me.Label207.Text = "h1SCTopLeft"
         '
         'Label209
         '
         Me.Label209.Location = New System.Drawing.Point(75, 93)
         Me.Label209.Name = "Label209"
         Me.Label209.Size = New System.Drawing.Size(205, 20)
-        Me.Label209.Text = "bSCTopRight"
+        Me.Label209.Text = "b1SCTopRight"
         '
         'Label210
         '
         Me.Label210.Location = New System.Drawing.Point(75, 118)
         Me.Label210.Name = "Label210"
         Me.Label210.Size = New System.Drawing.Size(205, 20)
-        Me.Label210.Text = "h1SCTopLeft"
+        Me.Label210.Text = "bSCTopRight"
         '
         'Label211
         '
         Me.Label211.Location = New System.Drawing.Point(75, 143)
         Me.Label211.Name = "Label211"
         Me.Label211.Size = New System.Drawing.Size(205, 20)
-        Me.Label211.Text = "b1SCTopLeft"
+        Me.Label211.Text = "h1SCTopRight"
         '
         'h1SCTopBeam3LeftNumericUpDown
         '
-        Me.h1SCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h1SCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCTopBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam3LeftNumericUpDown.Name = "h1SCTopBeam3LeftNumericUpDown"
         Me.h1SCTopBeam3LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam3LeftNumericUpDown
         '
-        Me.b1SCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b1SCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCTopBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam3LeftNumericUpDown.Name = "b1SCTopBeam3LeftNumericUpDown"
         Me.b1SCTopBeam3LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -7066,32 +7051,32 @@ Partial Public Class BeamColumnConnection14
         Me.Label212.Location = New System.Drawing.Point(75, 18)
         Me.Label212.Name = "Label212"
         Me.Label212.Size = New System.Drawing.Size(205, 20)
-        Me.Label212.Text = "bSCTopLeft"
+        Me.Label212.Text = "b1SCTopLeft"
         '
         'bSCTopBeam4LeftNumericUpDown
         '
-        Me.bSCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.bSCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCTopBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam4LeftNumericUpDown.Name = "bSCTopBeam4LeftNumericUpDown"
         Me.bSCTopBeam4LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'h1SCTopBeam4RightNumericUpDown
         '
-        Me.h1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.h1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 141)
         Me.h1SCTopBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam4RightNumericUpDown.Name = "h1SCTopBeam4RightNumericUpDown"
         Me.h1SCTopBeam4RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam4RightNumericUpDown
         '
-        Me.b1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.b1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.b1SCTopBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam4RightNumericUpDown.Name = "b1SCTopBeam4RightNumericUpDown"
         Me.b1SCTopBeam4RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'bSCTopBeam4RightNumericUpDown
         '
-        Me.bSCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.bSCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 116)
         Me.bSCTopBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCTopBeam4RightNumericUpDown.Name = "bSCTopBeam4RightNumericUpDown"
         Me.bSCTopBeam4RightNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -7101,46 +7086,46 @@ Partial Public Class BeamColumnConnection14
         Me.Label214.Location = New System.Drawing.Point(75, 43)
         Me.Label214.Name = "Label214"
         Me.Label214.Size = New System.Drawing.Size(205, 20)
-        Me.Label214.Text = "h1SCTopRight"
+        Me.Label214.Text = "bSCTopLeft"
         '
         'Label215
         '
         Me.Label215.Location = New System.Drawing.Point(75, 68)
         Me.Label215.Name = "Label215"
         Me.Label215.Size = New System.Drawing.Size(205, 20)
-        Me.Label215.Text = "b1SCTopRight"
+        Me.Label215.Text = "h1SCTopLeft"
         '
         'Label217
         '
         Me.Label217.Location = New System.Drawing.Point(75, 93)
         Me.Label217.Name = "Label217"
         Me.Label217.Size = New System.Drawing.Size(205, 20)
-        Me.Label217.Text = "bSCTopRight"
+        Me.Label217.Text = "b1SCTopRight"
         '
         'Label218
         '
         Me.Label218.Location = New System.Drawing.Point(75, 118)
         Me.Label218.Name = "Label218"
         Me.Label218.Size = New System.Drawing.Size(205, 20)
-        Me.Label218.Text = "h1SCTopLeft"
+        Me.Label218.Text = "bSCTopRight"
         '
         'Label219
         '
         Me.Label219.Location = New System.Drawing.Point(75, 143)
         Me.Label219.Name = "Label219"
         Me.Label219.Size = New System.Drawing.Size(205, 20)
-        Me.Label219.Text = "b1SCTopLeft"
+        Me.Label219.Text = "h1SCTopRight"
         '
         'h1SCTopBeam4LeftNumericUpDown
         '
-        Me.h1SCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.h1SCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCTopBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCTopBeam4LeftNumericUpDown.Name = "h1SCTopBeam4LeftNumericUpDown"
         Me.h1SCTopBeam4LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
         '
         'b1SCTopBeam4LeftNumericUpDown
         '
-        Me.b1SCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 141)
+        Me.b1SCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCTopBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCTopBeam4LeftNumericUpDown.Name = "b1SCTopBeam4LeftNumericUpDown"
         Me.b1SCTopBeam4LeftNumericUpDown.Size = New System.Drawing.Size(60, 20)
@@ -7464,18 +7449,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label234.Location = New System.Drawing.Point(68, 18)
         Me.Label234.Name = "Label234"
         Me.Label234.Size = New System.Drawing.Size(75, 20)
-        Me.Label234.Text = "t1SCRight"
+        Me.Label234.Text = "b1SCLeft"
         '
         't1SCBeam1RightNumericUpDown
         '
-        Me.t1SCBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam1RightNumericUpDown.Name = "t1SCBeam1RightNumericUpDown"
         Me.t1SCBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBeam1LeftNumericUpDown
         '
-        Me.t1SCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam1LeftNumericUpDown.Name = "t1SCBeam1LeftNumericUpDown"
         Me.t1SCBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7485,18 +7470,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label235.Location = New System.Drawing.Point(68, 43)
         Me.Label235.Name = "Label235"
         Me.Label235.Size = New System.Drawing.Size(75, 20)
-        Me.Label235.Text = "t1SCLeft"
+        Me.Label235.Text = "bSCLeft"
         '
         'bSCBeam1LeftNumericUpDown
         '
-        Me.bSCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBeam1LeftNumericUpDown.Name = "bSCBeam1LeftNumericUpDown"
         Me.bSCBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBeam1RightNumericUpDown
         '
-        Me.h1SCBeam1RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.h1SCBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam1RightNumericUpDown.Name = "h1SCBeam1RightNumericUpDown"
         Me.h1SCBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7520,14 +7505,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label236.Location = New System.Drawing.Point(68, 68)
         Me.Label236.Name = "Label236"
         Me.Label236.Size = New System.Drawing.Size(75, 20)
-        Me.Label236.Text = "bSCLeft"
+        Me.Label236.Text = "h1SCLeft"
         '
         'Label237
         '
         Me.Label237.Location = New System.Drawing.Point(68, 93)
         Me.Label237.Name = "Label237"
         Me.Label237.Size = New System.Drawing.Size(75, 20)
-        Me.Label237.Text = "h1SCRight"
+        Me.Label237.Text = "t1SCLeft"
         '
         'Label238
         '
@@ -7548,18 +7533,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label240.Location = New System.Drawing.Point(213, 68)
         Me.Label240.Name = "Label240"
         Me.Label240.Size = New System.Drawing.Size(75, 20)
-        Me.Label240.Text = "h1SCLeft"
+        Me.Label240.Text = "h1SCRight"
         '
         'h1SCBeam1LeftNumericUpDown
         '
-        Me.h1SCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam1LeftNumericUpDown.Name = "h1SCBeam1LeftNumericUpDown"
         Me.h1SCBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBeam1LeftNumericUpDown
         '
-        Me.b1SCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.b1SCBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBeam1LeftNumericUpDown.Name = "b1SCBeam1LeftNumericUpDown"
         Me.b1SCBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7592,18 +7577,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label241.Location = New System.Drawing.Point(68, 18)
         Me.Label241.Name = "Label241"
         Me.Label241.Size = New System.Drawing.Size(75, 20)
-        Me.Label241.Text = "t1SCRight"
+        Me.Label241.Text = "b1SCLeft"
         '
         't1SCBeam2RightNumericUpDown
         '
-        Me.t1SCBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam2RightNumericUpDown.Name = "t1SCBeam2RightNumericUpDown"
         Me.t1SCBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBeam2LeftNumericUpDown
         '
-        Me.t1SCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam2LeftNumericUpDown.Name = "t1SCBeam2LeftNumericUpDown"
         Me.t1SCBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7613,18 +7598,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label242.Location = New System.Drawing.Point(68, 43)
         Me.Label242.Name = "Label242"
         Me.Label242.Size = New System.Drawing.Size(75, 20)
-        Me.Label242.Text = "t1SCLeft"
+        Me.Label242.Text = "bSCLeft"
         '
         'bSCBeam2LeftNumericUpDown
         '
-        Me.bSCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBeam2LeftNumericUpDown.Name = "bSCBeam2LeftNumericUpDown"
         Me.bSCBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBeam2RightNumericUpDown
         '
-        Me.h1SCBeam2RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.h1SCBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam2RightNumericUpDown.Name = "h1SCBeam2RightNumericUpDown"
         Me.h1SCBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7648,14 +7633,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label243.Location = New System.Drawing.Point(68, 68)
         Me.Label243.Name = "Label243"
         Me.Label243.Size = New System.Drawing.Size(75, 20)
-        Me.Label243.Text = "bSCLeft"
+        Me.Label243.Text = "h1SCLeft"
         '
         'Label244
         '
         Me.Label244.Location = New System.Drawing.Point(68, 93)
         Me.Label244.Name = "Label244"
         Me.Label244.Size = New System.Drawing.Size(75, 20)
-        Me.Label244.Text = "h1SCRight"
+        Me.Label244.Text = "t1SCLeft"
         '
         'Label245
         '
@@ -7676,18 +7661,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label247.Location = New System.Drawing.Point(213, 68)
         Me.Label247.Name = "Label247"
         Me.Label247.Size = New System.Drawing.Size(75, 20)
-        Me.Label247.Text = "h1SCLeft"
+        Me.Label247.Text = "h1SCRight"
         '
         'h1SCBeam2LeftNumericUpDown
         '
-        Me.h1SCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam2LeftNumericUpDown.Name = "h1SCBeam2LeftNumericUpDown"
         Me.h1SCBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBeam2LeftNumericUpDown
         '
-        Me.b1SCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.b1SCBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBeam2LeftNumericUpDown.Name = "b1SCBeam2LeftNumericUpDown"
         Me.b1SCBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7735,18 +7720,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label248.Location = New System.Drawing.Point(68, 18)
         Me.Label248.Name = "Label248"
         Me.Label248.Size = New System.Drawing.Size(75, 20)
-        Me.Label248.Text = "t1SCRight"
+        Me.Label248.Text = "b1SCLeft"
         '
         't1SCBeam3RightNumericUpDown
         '
-        Me.t1SCBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam3RightNumericUpDown.Name = "t1SCBeam3RightNumericUpDown"
         Me.t1SCBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBeam3LeftNumericUpDown
         '
-        Me.t1SCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam3LeftNumericUpDown.Name = "t1SCBeam3LeftNumericUpDown"
         Me.t1SCBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7756,18 +7741,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label249.Location = New System.Drawing.Point(68, 43)
         Me.Label249.Name = "Label249"
         Me.Label249.Size = New System.Drawing.Size(75, 20)
-        Me.Label249.Text = "t1SCLeft"
+        Me.Label249.Text = "bSCLeft"
         '
         'bSCBeam3LeftNumericUpDown
         '
-        Me.bSCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBeam3LeftNumericUpDown.Name = "bSCBeam3LeftNumericUpDown"
         Me.bSCBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBeam3RightNumericUpDown
         '
-        Me.h1SCBeam3RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.h1SCBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam3RightNumericUpDown.Name = "h1SCBeam3RightNumericUpDown"
         Me.h1SCBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7791,14 +7776,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label250.Location = New System.Drawing.Point(68, 68)
         Me.Label250.Name = "Label250"
         Me.Label250.Size = New System.Drawing.Size(75, 20)
-        Me.Label250.Text = "bSCLeft"
+        Me.Label250.Text = "h1SCLeft"
         '
         'Label251
         '
         Me.Label251.Location = New System.Drawing.Point(68, 93)
         Me.Label251.Name = "Label251"
         Me.Label251.Size = New System.Drawing.Size(75, 20)
-        Me.Label251.Text = "h1SCRight"
+        Me.Label251.Text = "t1SCLeft"
         '
         'Label252
         '
@@ -7819,18 +7804,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label254.Location = New System.Drawing.Point(213, 68)
         Me.Label254.Name = "Label254"
         Me.Label254.Size = New System.Drawing.Size(75, 20)
-        Me.Label254.Text = "h1SCLeft"
+        Me.Label254.Text = "h1SCRight"
         '
         'h1SCBeam3LeftNumericUpDown
         '
-        Me.h1SCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam3LeftNumericUpDown.Name = "h1SCBeam3LeftNumericUpDown"
         Me.h1SCBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBeam3LeftNumericUpDown
         '
-        Me.b1SCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.b1SCBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBeam3LeftNumericUpDown.Name = "b1SCBeam3LeftNumericUpDown"
         Me.b1SCBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7863,18 +7848,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label255.Location = New System.Drawing.Point(68, 18)
         Me.Label255.Name = "Label255"
         Me.Label255.Size = New System.Drawing.Size(75, 20)
-        Me.Label255.Text = "t1SCRight"
+        Me.Label255.Text = "b1SCLeft"
         '
         't1SCBeam4RightNumericUpDown
         '
-        Me.t1SCBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 16)
+        Me.t1SCBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
         Me.t1SCBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam4RightNumericUpDown.Name = "t1SCBeam4RightNumericUpDown"
         Me.t1SCBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBeam4LeftNumericUpDown
         '
-        Me.t1SCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.t1SCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
         Me.t1SCBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBeam4LeftNumericUpDown.Name = "t1SCBeam4LeftNumericUpDown"
         Me.t1SCBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7884,18 +7869,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label256.Location = New System.Drawing.Point(68, 43)
         Me.Label256.Name = "Label256"
         Me.Label256.Size = New System.Drawing.Size(75, 20)
-        Me.Label256.Text = "t1SCLeft"
+        Me.Label256.Text = "bSCLeft"
         '
         'bSCBeam4LeftNumericUpDown
         '
-        Me.bSCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.bSCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
         Me.bSCBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBeam4LeftNumericUpDown.Name = "bSCBeam4LeftNumericUpDown"
         Me.bSCBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBeam4RightNumericUpDown
         '
-        Me.h1SCBeam4RightNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.h1SCBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
         Me.h1SCBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam4RightNumericUpDown.Name = "h1SCBeam4RightNumericUpDown"
         Me.h1SCBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7919,14 +7904,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label257.Location = New System.Drawing.Point(68, 68)
         Me.Label257.Name = "Label257"
         Me.Label257.Size = New System.Drawing.Size(75, 20)
-        Me.Label257.Text = "bSCLeft"
+        Me.Label257.Text = "h1SCLeft"
         '
         'Label258
         '
         Me.Label258.Location = New System.Drawing.Point(68, 93)
         Me.Label258.Name = "Label258"
         Me.Label258.Size = New System.Drawing.Size(75, 20)
-        Me.Label258.Text = "h1SCRight"
+        Me.Label258.Text = "t1SCLeft"
         '
         'Label259
         '
@@ -7947,18 +7932,18 @@ Partial Public Class BeamColumnConnection14
         Me.Label261.Location = New System.Drawing.Point(213, 68)
         Me.Label261.Name = "Label261"
         Me.Label261.Size = New System.Drawing.Size(75, 20)
-        Me.Label261.Text = "h1SCLeft"
+        Me.Label261.Text = "h1SCRight"
         '
         'h1SCBeam4LeftNumericUpDown
         '
-        Me.h1SCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
         Me.h1SCBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBeam4LeftNumericUpDown.Name = "h1SCBeam4LeftNumericUpDown"
         Me.h1SCBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'b1SCBeam4LeftNumericUpDown
         '
-        Me.b1SCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.b1SCBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 16)
         Me.b1SCBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.b1SCBeam4LeftNumericUpDown.Name = "b1SCBeam4LeftNumericUpDown"
         Me.b1SCBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7971,7 +7956,7 @@ Partial Public Class BeamColumnConnection14
         Me.Option2.Controls.Add(Me.AddButton)
         Me.Option2.Location = New System.Drawing.Point(4, 40)
         Me.Option2.Name = "Option2"
-        Me.Option2.Size = New System.Drawing.Size(619, 291)
+        Me.Option2.Size = New System.Drawing.Size(619, 232)
         Me.Option2.Text = "Parts"
         Me.Option2.UseVisualStyleBackColor = True
         '
@@ -8029,318 +8014,318 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox2.Controls.Add(Me.Plate1Beam1CheckBox)
         Me.GroupBox2.Location = New System.Drawing.Point(354, 3)
         Me.GroupBox2.Name = "GroupBox2"
-        Me.GroupBox2.Size = New System.Drawing.Size(260, 285)
+        Me.GroupBox2.Size = New System.Drawing.Size(260, 226)
         Me.GroupBox2.Text = "Parts of beams 1 2 3 4"
         '
         'Plate6Beam4CheckBox
         '
-        Me.Plate6Beam4CheckBox.Location = New System.Drawing.Point(219, 174)
+        Me.Plate6Beam4CheckBox.Location = New System.Drawing.Point(219, 142)
         Me.Plate6Beam4CheckBox.Name = "Plate6Beam4CheckBox"
-        Me.Plate6Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate6Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate6Beam3CheckBox
         '
-        Me.Plate6Beam3CheckBox.Location = New System.Drawing.Point(186, 174)
+        Me.Plate6Beam3CheckBox.Location = New System.Drawing.Point(186, 142)
         Me.Plate6Beam3CheckBox.Name = "Plate6Beam3CheckBox"
-        Me.Plate6Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate6Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate6Beam2CheckBox
         '
-        Me.Plate6Beam2CheckBox.Location = New System.Drawing.Point(153, 174)
+        Me.Plate6Beam2CheckBox.Location = New System.Drawing.Point(153, 142)
         Me.Plate6Beam2CheckBox.Name = "Plate6Beam2CheckBox"
-        Me.Plate6Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate6Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Label233
         '
-        Me.Label233.Location = New System.Drawing.Point(6, 176)
+        Me.Label233.Location = New System.Drawing.Point(6, 143)
         Me.Label233.Name = "Label233"
-        Me.Label233.Size = New System.Drawing.Size(110, 20)
+        Me.Label233.Size = New System.Drawing.Size(110, 18)
         Me.Label233.Text = "Plate 6"
         '
         'Plate6Beam1CheckBox
         '
-        Me.Plate6Beam1CheckBox.Location = New System.Drawing.Point(120, 174)
+        Me.Plate6Beam1CheckBox.Location = New System.Drawing.Point(120, 142)
         Me.Plate6Beam1CheckBox.Name = "Plate6Beam1CheckBox"
-        Me.Plate6Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate6Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleWebBeam4CheckBox
         '
-        Me.AngleWebBeam4CheckBox.Location = New System.Drawing.Point(219, 252)
+        Me.AngleWebBeam4CheckBox.Location = New System.Drawing.Point(219, 205)
         Me.AngleWebBeam4CheckBox.Name = "AngleWebBeam4CheckBox"
-        Me.AngleWebBeam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleWebBeam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleWebBeam3CheckBox
         '
-        Me.AngleWebBeam3CheckBox.Location = New System.Drawing.Point(186, 252)
+        Me.AngleWebBeam3CheckBox.Location = New System.Drawing.Point(186, 205)
         Me.AngleWebBeam3CheckBox.Name = "AngleWebBeam3CheckBox"
-        Me.AngleWebBeam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleWebBeam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleWebBeam2CheckBox
         '
-        Me.AngleWebBeam2CheckBox.Location = New System.Drawing.Point(153, 252)
+        Me.AngleWebBeam2CheckBox.Location = New System.Drawing.Point(153, 205)
         Me.AngleWebBeam2CheckBox.Name = "AngleWebBeam2CheckBox"
-        Me.AngleWebBeam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleWebBeam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Label220
         '
-        Me.Label220.Location = New System.Drawing.Point(6, 254)
+        Me.Label220.Location = New System.Drawing.Point(6, 206)
         Me.Label220.Name = "Label220"
-        Me.Label220.Size = New System.Drawing.Size(110, 20)
+        Me.Label220.Size = New System.Drawing.Size(110, 18)
         Me.Label220.Text = "Web angle"
         '
         'AngleWebBeam1CheckBox
         '
-        Me.AngleWebBeam1CheckBox.Location = New System.Drawing.Point(120, 252)
+        Me.AngleWebBeam1CheckBox.Location = New System.Drawing.Point(120, 205)
         Me.AngleWebBeam1CheckBox.Name = "AngleWebBeam1CheckBox"
-        Me.AngleWebBeam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleWebBeam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate4Beam4CheckBox
         '
-        Me.Plate4Beam4CheckBox.Location = New System.Drawing.Point(219, 122)
+        Me.Plate4Beam4CheckBox.Location = New System.Drawing.Point(219, 100)
         Me.Plate4Beam4CheckBox.Name = "Plate4Beam4CheckBox"
-        Me.Plate4Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate4Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate4Beam3CheckBox
         '
-        Me.Plate4Beam3CheckBox.Location = New System.Drawing.Point(186, 122)
+        Me.Plate4Beam3CheckBox.Location = New System.Drawing.Point(186, 100)
         Me.Plate4Beam3CheckBox.Name = "Plate4Beam3CheckBox"
-        Me.Plate4Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate4Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate4Beam2CheckBox
         '
-        Me.Plate4Beam2CheckBox.Location = New System.Drawing.Point(153, 122)
+        Me.Plate4Beam2CheckBox.Location = New System.Drawing.Point(153, 100)
         Me.Plate4Beam2CheckBox.Name = "Plate4Beam2CheckBox"
-        Me.Plate4Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate4Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate4Beam1CheckBox
         '
-        Me.Plate4Beam1CheckBox.Location = New System.Drawing.Point(120, 122)
+        Me.Plate4Beam1CheckBox.Location = New System.Drawing.Point(120, 100)
         Me.Plate4Beam1CheckBox.Name = "Plate4Beam1CheckBox"
-        Me.Plate4Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate4Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleTopLeftBeam4CheckBox
         '
-        Me.AngleTopLeftBeam4CheckBox.Location = New System.Drawing.Point(219, 200)
+        Me.AngleTopLeftBeam4CheckBox.Location = New System.Drawing.Point(219, 163)
         Me.AngleTopLeftBeam4CheckBox.Name = "AngleTopLeftBeam4CheckBox"
-        Me.AngleTopLeftBeam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleTopLeftBeam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleBottomLeftBeam4CheckBox
         '
-        Me.AngleBottomLeftBeam4CheckBox.Location = New System.Drawing.Point(219, 226)
+        Me.AngleBottomLeftBeam4CheckBox.Location = New System.Drawing.Point(219, 184)
         Me.AngleBottomLeftBeam4CheckBox.Name = "AngleBottomLeftBeam4CheckBox"
-        Me.AngleBottomLeftBeam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleBottomLeftBeam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate5Beam4CheckBox
         '
-        Me.Plate5Beam4CheckBox.Location = New System.Drawing.Point(219, 148)
+        Me.Plate5Beam4CheckBox.Location = New System.Drawing.Point(219, 121)
         Me.Plate5Beam4CheckBox.Name = "Plate5Beam4CheckBox"
-        Me.Plate5Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate5Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate3Beam4CheckBox
         '
-        Me.Plate3Beam4CheckBox.Location = New System.Drawing.Point(219, 96)
+        Me.Plate3Beam4CheckBox.Location = New System.Drawing.Point(219, 79)
         Me.Plate3Beam4CheckBox.Name = "Plate3Beam4CheckBox"
-        Me.Plate3Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate3Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate2Beam4CheckBox
         '
-        Me.Plate2Beam4CheckBox.Location = New System.Drawing.Point(219, 70)
+        Me.Plate2Beam4CheckBox.Location = New System.Drawing.Point(219, 58)
         Me.Plate2Beam4CheckBox.Name = "Plate2Beam4CheckBox"
-        Me.Plate2Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate2Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate0Beam4CheckBox
         '
-        Me.Plate0Beam4CheckBox.Location = New System.Drawing.Point(219, 18)
+        Me.Plate0Beam4CheckBox.Location = New System.Drawing.Point(219, 16)
         Me.Plate0Beam4CheckBox.Name = "Plate0Beam4CheckBox"
-        Me.Plate0Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate0Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate1Beam4CheckBox
         '
-        Me.Plate1Beam4CheckBox.Location = New System.Drawing.Point(219, 44)
+        Me.Plate1Beam4CheckBox.Location = New System.Drawing.Point(219, 37)
         Me.Plate1Beam4CheckBox.Name = "Plate1Beam4CheckBox"
-        Me.Plate1Beam4CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate1Beam4CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleTopRightBeam3CheckBox
         '
-        Me.AngleTopRightBeam3CheckBox.Location = New System.Drawing.Point(186, 200)
+        Me.AngleTopRightBeam3CheckBox.Location = New System.Drawing.Point(186, 163)
         Me.AngleTopRightBeam3CheckBox.Name = "AngleTopRightBeam3CheckBox"
-        Me.AngleTopRightBeam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleTopRightBeam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleBottomRightBeam3CheckBox
         '
-        Me.AngleBottomRightBeam3CheckBox.Location = New System.Drawing.Point(186, 226)
+        Me.AngleBottomRightBeam3CheckBox.Location = New System.Drawing.Point(186, 184)
         Me.AngleBottomRightBeam3CheckBox.Name = "AngleBottomRightBeam3CheckBox"
-        Me.AngleBottomRightBeam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleBottomRightBeam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate5Beam3CheckBox
         '
-        Me.Plate5Beam3CheckBox.Location = New System.Drawing.Point(186, 148)
+        Me.Plate5Beam3CheckBox.Location = New System.Drawing.Point(186, 121)
         Me.Plate5Beam3CheckBox.Name = "Plate5Beam3CheckBox"
-        Me.Plate5Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate5Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate3Beam3CheckBox
         '
-        Me.Plate3Beam3CheckBox.Location = New System.Drawing.Point(186, 96)
+        Me.Plate3Beam3CheckBox.Location = New System.Drawing.Point(186, 79)
         Me.Plate3Beam3CheckBox.Name = "Plate3Beam3CheckBox"
-        Me.Plate3Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate3Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate2Beam3CheckBox
         '
-        Me.Plate2Beam3CheckBox.Location = New System.Drawing.Point(186, 70)
+        Me.Plate2Beam3CheckBox.Location = New System.Drawing.Point(186, 58)
         Me.Plate2Beam3CheckBox.Name = "Plate2Beam3CheckBox"
-        Me.Plate2Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate2Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate0Beam3CheckBox
         '
-        Me.Plate0Beam3CheckBox.Location = New System.Drawing.Point(186, 18)
+        Me.Plate0Beam3CheckBox.Location = New System.Drawing.Point(186, 16)
         Me.Plate0Beam3CheckBox.Name = "Plate0Beam3CheckBox"
-        Me.Plate0Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate0Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate1Beam3CheckBox
         '
-        Me.Plate1Beam3CheckBox.Location = New System.Drawing.Point(186, 44)
+        Me.Plate1Beam3CheckBox.Location = New System.Drawing.Point(186, 37)
         Me.Plate1Beam3CheckBox.Name = "Plate1Beam3CheckBox"
-        Me.Plate1Beam3CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate1Beam3CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleTopLeftBeam2CheckBox
         '
-        Me.AngleTopLeftBeam2CheckBox.Location = New System.Drawing.Point(153, 200)
+        Me.AngleTopLeftBeam2CheckBox.Location = New System.Drawing.Point(153, 163)
         Me.AngleTopLeftBeam2CheckBox.Name = "AngleTopLeftBeam2CheckBox"
-        Me.AngleTopLeftBeam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleTopLeftBeam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'AngleBottomLeftBeam2CheckBox
         '
-        Me.AngleBottomLeftBeam2CheckBox.Location = New System.Drawing.Point(153, 226)
+        Me.AngleBottomLeftBeam2CheckBox.Location = New System.Drawing.Point(153, 184)
         Me.AngleBottomLeftBeam2CheckBox.Name = "AngleBottomLeftBeam2CheckBox"
-        Me.AngleBottomLeftBeam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleBottomLeftBeam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate5Beam2CheckBox
         '
-        Me.Plate5Beam2CheckBox.Location = New System.Drawing.Point(153, 148)
+        Me.Plate5Beam2CheckBox.Location = New System.Drawing.Point(153, 121)
         Me.Plate5Beam2CheckBox.Name = "Plate5Beam2CheckBox"
-        Me.Plate5Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate5Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate3Beam2CheckBox
         '
-        Me.Plate3Beam2CheckBox.Location = New System.Drawing.Point(153, 96)
+        Me.Plate3Beam2CheckBox.Location = New System.Drawing.Point(153, 79)
         Me.Plate3Beam2CheckBox.Name = "Plate3Beam2CheckBox"
-        Me.Plate3Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate3Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate2Beam2CheckBox
         '
-        Me.Plate2Beam2CheckBox.Location = New System.Drawing.Point(153, 70)
+        Me.Plate2Beam2CheckBox.Location = New System.Drawing.Point(153, 58)
         Me.Plate2Beam2CheckBox.Name = "Plate2Beam2CheckBox"
-        Me.Plate2Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate2Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate0Beam2CheckBox
         '
-        Me.Plate0Beam2CheckBox.Location = New System.Drawing.Point(153, 18)
+        Me.Plate0Beam2CheckBox.Location = New System.Drawing.Point(153, 16)
         Me.Plate0Beam2CheckBox.Name = "Plate0Beam2CheckBox"
-        Me.Plate0Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate0Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate1Beam2CheckBox
         '
-        Me.Plate1Beam2CheckBox.Location = New System.Drawing.Point(153, 44)
+        Me.Plate1Beam2CheckBox.Location = New System.Drawing.Point(153, 37)
         Me.Plate1Beam2CheckBox.Name = "Plate1Beam2CheckBox"
-        Me.Plate1Beam2CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate1Beam2CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Label166
         '
-        Me.Label166.Location = New System.Drawing.Point(6, 202)
+        Me.Label166.Location = New System.Drawing.Point(6, 164)
         Me.Label166.Name = "Label166"
-        Me.Label166.Size = New System.Drawing.Size(110, 20)
+        Me.Label166.Size = New System.Drawing.Size(110, 18)
         Me.Label166.Text = "Top angle"
         '
         'AngleTopRightBeam1CheckBox
         '
-        Me.AngleTopRightBeam1CheckBox.Location = New System.Drawing.Point(120, 200)
+        Me.AngleTopRightBeam1CheckBox.Location = New System.Drawing.Point(120, 163)
         Me.AngleTopRightBeam1CheckBox.Name = "AngleTopRightBeam1CheckBox"
-        Me.AngleTopRightBeam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleTopRightBeam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Label165
         '
-        Me.Label165.Location = New System.Drawing.Point(6, 228)
+        Me.Label165.Location = New System.Drawing.Point(6, 185)
         Me.Label165.Name = "Label165"
-        Me.Label165.Size = New System.Drawing.Size(110, 20)
+        Me.Label165.Size = New System.Drawing.Size(110, 18)
         Me.Label165.Text = "Bottom angle"
         '
         'AngleBottomRightBeam1CheckBox
         '
-        Me.AngleBottomRightBeam1CheckBox.Location = New System.Drawing.Point(120, 226)
+        Me.AngleBottomRightBeam1CheckBox.Location = New System.Drawing.Point(120, 184)
         Me.AngleBottomRightBeam1CheckBox.Name = "AngleBottomRightBeam1CheckBox"
-        Me.AngleBottomRightBeam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.AngleBottomRightBeam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Label164
         '
-        Me.Label164.Location = New System.Drawing.Point(6, 150)
+        Me.Label164.Location = New System.Drawing.Point(6, 122)
         Me.Label164.Name = "Label164"
-        Me.Label164.Size = New System.Drawing.Size(110, 20)
+        Me.Label164.Size = New System.Drawing.Size(110, 18)
         Me.Label164.Text = "Plate 5"
         '
         'Plate5Beam1CheckBox
         '
-        Me.Plate5Beam1CheckBox.Location = New System.Drawing.Point(120, 148)
+        Me.Plate5Beam1CheckBox.Location = New System.Drawing.Point(120, 121)
         Me.Plate5Beam1CheckBox.Name = "Plate5Beam1CheckBox"
-        Me.Plate5Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate5Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Label163
         '
-        Me.Label163.Location = New System.Drawing.Point(6, 124)
+        Me.Label163.Location = New System.Drawing.Point(6, 101)
         Me.Label163.Name = "Label163"
-        Me.Label163.Size = New System.Drawing.Size(110, 20)
+        Me.Label163.Size = New System.Drawing.Size(110, 18)
         Me.Label163.Text = "Plate 4"
         '
         'Label141
         '
-        Me.Label141.Location = New System.Drawing.Point(6, 98)
+        Me.Label141.Location = New System.Drawing.Point(6, 80)
         Me.Label141.Name = "Label141"
-        Me.Label141.Size = New System.Drawing.Size(110, 20)
+        Me.Label141.Size = New System.Drawing.Size(110, 18)
         Me.Label141.Text = "Plate 3"
         '
         'Label140
         '
-        Me.Label140.Location = New System.Drawing.Point(6, 72)
+        Me.Label140.Location = New System.Drawing.Point(6, 59)
         Me.Label140.Name = "Label140"
-        Me.Label140.Size = New System.Drawing.Size(110, 20)
+        Me.Label140.Size = New System.Drawing.Size(110, 18)
         Me.Label140.Text = "Plate 2"
         '
         'Label139
         '
-        Me.Label139.Location = New System.Drawing.Point(6, 20)
+        Me.Label139.Location = New System.Drawing.Point(6, 17)
         Me.Label139.Name = "Label139"
-        Me.Label139.Size = New System.Drawing.Size(110, 20)
+        Me.Label139.Size = New System.Drawing.Size(110, 18)
         Me.Label139.Text = "Plate 0"
         '
         'Label138
         '
-        Me.Label138.Location = New System.Drawing.Point(6, 46)
+        Me.Label138.Location = New System.Drawing.Point(6, 38)
         Me.Label138.Name = "Label138"
-        Me.Label138.Size = New System.Drawing.Size(110, 20)
+        Me.Label138.Size = New System.Drawing.Size(110, 18)
         Me.Label138.Text = "Plate 1"
         '
         'Plate3Beam1CheckBox
         '
-        Me.Plate3Beam1CheckBox.Location = New System.Drawing.Point(120, 96)
+        Me.Plate3Beam1CheckBox.Location = New System.Drawing.Point(120, 79)
         Me.Plate3Beam1CheckBox.Name = "Plate3Beam1CheckBox"
-        Me.Plate3Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate3Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate2Beam1CheckBox
         '
-        Me.Plate2Beam1CheckBox.Location = New System.Drawing.Point(120, 70)
+        Me.Plate2Beam1CheckBox.Location = New System.Drawing.Point(120, 58)
         Me.Plate2Beam1CheckBox.Name = "Plate2Beam1CheckBox"
-        Me.Plate2Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate2Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate0Beam1CheckBox
         '
-        Me.Plate0Beam1CheckBox.Location = New System.Drawing.Point(120, 18)
+        Me.Plate0Beam1CheckBox.Location = New System.Drawing.Point(120, 16)
         Me.Plate0Beam1CheckBox.Name = "Plate0Beam1CheckBox"
-        Me.Plate0Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate0Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'Plate1Beam1CheckBox
         '
-        Me.Plate1Beam1CheckBox.Location = New System.Drawing.Point(120, 44)
+        Me.Plate1Beam1CheckBox.Location = New System.Drawing.Point(120, 37)
         Me.Plate1Beam1CheckBox.Name = "Plate1Beam1CheckBox"
-        Me.Plate1Beam1CheckBox.Size = New System.Drawing.Size(30, 20)
+        Me.Plate1Beam1CheckBox.Size = New System.Drawing.Size(30, 18)
         '
         'GroupBox1
         '
@@ -8365,7 +8350,7 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox1.Controls.Add(Me.Label263)
         Me.GroupBox1.Location = New System.Drawing.Point(3, 3)
         Me.GroupBox1.Name = "GroupBox1"
-        Me.GroupBox1.Size = New System.Drawing.Size(345, 160)
+        Me.GroupBox1.Size = New System.Drawing.Size(345, 145)
         Me.GroupBox1.Text = "Beams"
         '
         'BottomBeam4CheckBox
@@ -8503,14 +8488,14 @@ Partial Public Class BeamColumnConnection14
         '
         'CancelButton1
         '
-        Me.CancelButton1.Location = New System.Drawing.Point(112, 170)
+        Me.CancelButton1.Location = New System.Drawing.Point(112, 152)
         Me.CancelButton1.Name = "CancelButton1"
         Me.CancelButton1.Size = New System.Drawing.Size(100, 25)
         Me.CancelButton1.Text = "Remove parts"
         '
         'AddButton
         '
-        Me.AddButton.Location = New System.Drawing.Point(6, 170)
+        Me.AddButton.Location = New System.Drawing.Point(6, 152)
         Me.AddButton.Name = "AddButton"
         Me.AddButton.Size = New System.Drawing.Size(100, 25)
         Me.AddButton.Text = "Add parts"
@@ -8524,7 +8509,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam4ToolStripButtonFa
         '
         Me.IPBBeam4ToolStripButtonFa.Name = "IPBBeam4ToolStripButtonFa"
-        Me.IPBBeam4ToolStripButtonFa.Text = "IPB"
+        Me.IPBBeam4ToolStripButtonFa.Text = "   IPB           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator47
         '
@@ -8533,12 +8518,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam4ToolStripButtonFa
         '
         Me.IPEBeam4ToolStripButtonFa.Name = "IPEBeam4ToolStripButtonFa"
-        Me.IPEBeam4ToolStripButtonFa.Text = "IPE"
+        Me.IPEBeam4ToolStripButtonFa.Text = "   IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'IPE2Beam4ToolStripButtonFa
         '
         Me.IPE2Beam4ToolStripButtonFa.Name = "IPE2Beam4ToolStripButtonFa"
-        Me.IPE2Beam4ToolStripButtonFa.Text = "2IPE"
+        Me.IPE2Beam4ToolStripButtonFa.Text = " 2IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator48
         '
@@ -8547,12 +8532,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam4ToolStripButtonFa
         '
         Me.BoxBeam4ToolStripButtonFa.Name = "BoxBeam4ToolStripButtonFa"
-        Me.BoxBeam4ToolStripButtonFa.Text = "Box"
+        Me.BoxBeam4ToolStripButtonFa.Text = "   Box                        تیر از نوع تیرورق "
         '
         'IBeam4ToolStripButtonFa
         '
         Me.IBeam4ToolStripButtonFa.Name = "IBeam4ToolStripButtonFa"
-        Me.IBeam4ToolStripButtonFa.Text = "I"
+        Me.IBeam4ToolStripButtonFa.Text = "   I                             تیر از نوع تیرورق "
         '
         'TopBeam3ToolStripSplitButtonFa
         '
@@ -8563,7 +8548,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam3ToolStripButtonFa
         '
         Me.IPBBeam3ToolStripButtonFa.Name = "IPBBeam3ToolStripButtonFa"
-        Me.IPBBeam3ToolStripButtonFa.Text = "IPB"
+        Me.IPBBeam3ToolStripButtonFa.Text = "   IPB           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator45
         '
@@ -8572,12 +8557,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam3ToolStripButtonFa
         '
         Me.IPEBeam3ToolStripButtonFa.Name = "IPEBeam3ToolStripButtonFa"
-        Me.IPEBeam3ToolStripButtonFa.Text = "IPE"
+        Me.IPEBeam3ToolStripButtonFa.Text = "   IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'IPE2Beam3ToolStripButtonFa
         '
         Me.IPE2Beam3ToolStripButtonFa.Name = "IPE2Beam3ToolStripButtonFa"
-        Me.IPE2Beam3ToolStripButtonFa.Text = "2IPE"
+        Me.IPE2Beam3ToolStripButtonFa.Text = " 2IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator46
         '
@@ -8586,12 +8571,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam3ToolStripButtonFa
         '
         Me.BoxBeam3ToolStripButtonFa.Name = "BoxBeam3ToolStripButtonFa"
-        Me.BoxBeam3ToolStripButtonFa.Text = "Box"
+        Me.BoxBeam3ToolStripButtonFa.Text = "   Box                        تیر از نوع تیرورق "
         '
         'IBeam3ToolStripButtonFa
         '
         Me.IBeam3ToolStripButtonFa.Name = "IBeam3ToolStripButtonFa"
-        Me.IBeam3ToolStripButtonFa.Text = "I"
+        Me.IBeam3ToolStripButtonFa.Text = "   I                             تیر از نوع تیرورق "
         '
         'RightBeam1ToolStripSplitButtonFa
         '
@@ -8602,7 +8587,7 @@ Partial Public Class BeamColumnConnection14
         'IPBBeam1ToolStripButtonFa
         '
         Me.IPBBeam1ToolStripButtonFa.Name = "IPBBeam1ToolStripButtonFa"
-        Me.IPBBeam1ToolStripButtonFa.Text = "IPB"
+        Me.IPBBeam1ToolStripButtonFa.Text = "   IPB           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator2
         '
@@ -8611,12 +8596,12 @@ Partial Public Class BeamColumnConnection14
         'IPEBeam1ToolStripButtonFa
         '
         Me.IPEBeam1ToolStripButtonFa.Name = "IPEBeam1ToolStripButtonFa"
-        Me.IPEBeam1ToolStripButtonFa.Text = "IPE"
+        Me.IPEBeam1ToolStripButtonFa.Text = "   IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'IPE2Beam1ToolStripButtonFa
         '
         Me.IPE2Beam1ToolStripButtonFa.Name = "IPE2Beam1ToolStripButtonFa"
-        Me.IPE2Beam1ToolStripButtonFa.Text = "2IPE"
+        Me.IPE2Beam1ToolStripButtonFa.Text = " 2IPE           تیر ازنوع مقاطع نوردشده  "
         '
         'ToolStripSeparator44
         '
@@ -8625,12 +8610,12 @@ Partial Public Class BeamColumnConnection14
         'BoxBeam1ToolStripButtonFa
         '
         Me.BoxBeam1ToolStripButtonFa.Name = "BoxBeam1ToolStripButtonFa"
-        Me.BoxBeam1ToolStripButtonFa.Text = "Box"
+        Me.BoxBeam1ToolStripButtonFa.Text = "   Box                        تیر از نوع تیرورق "
         '
         'IBeam1ToolStripButtonFa
         '
         Me.IBeam1ToolStripButtonFa.Name = "IBeam1ToolStripButtonFa"
-        Me.IBeam1ToolStripButtonFa.Text = "I"
+        Me.IBeam1ToolStripButtonFa.Text = "   I                             تیر از نوع تیرورق "
         '
         'ImageList
         '
@@ -8753,7 +8738,7 @@ Partial Public Class BeamColumnConnection14
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1270, 850)
+        Me.ClientSize = New System.Drawing.Size(1092, 740)
         Me.Controls.Add(Me.MainToolStripFa)
         Me.Controls.Add(Me.MenuStripFa)
         Me.Controls.Add(Me.MainToolStripEn)
