@@ -1971,35 +1971,35 @@ Partial Public Class BeamColumnConnection14
         Me.mStiffenerThickness.Location = New System.Drawing.Point(68, 18)
         Me.mStiffenerThickness.Name = "mStiffenerThickness"
         Me.mStiffenerThickness.Size = New System.Drawing.Size(75, 20)
-        Me.mStiffenerThickness.Text = "L1Top"
+        Me.mStiffenerThickness.Text = "L1 Top"
         '
         'mStiffenerHeight
         '
         Me.mStiffenerHeight.Location = New System.Drawing.Point(68, 43)
         Me.mStiffenerHeight.Name = "mStiffenerHeight"
         Me.mStiffenerHeight.Size = New System.Drawing.Size(75, 20)
-        Me.mStiffenerHeight.Text = "L2Top"
+        Me.mStiffenerHeight.Text = "L2 Top"
         '
         'mStiffenerWidth
         '
         Me.mStiffenerWidth.Location = New System.Drawing.Point(68, 68)
         Me.mStiffenerWidth.Name = "mStiffenerWidth"
         Me.mStiffenerWidth.Size = New System.Drawing.Size(75, 20)
-        Me.mStiffenerWidth.Text = "L3Top"
+        Me.mStiffenerWidth.Text = "L3 Top"
         '
         'mChamferHeight
         '
         Me.mChamferHeight.Location = New System.Drawing.Point(68, 93)
         Me.mChamferHeight.Name = "mChamferHeight"
         Me.mChamferHeight.Size = New System.Drawing.Size(75, 20)
-        Me.mChamferHeight.Text = "b1Top"
+        Me.mChamferHeight.Text = "b1 Top"
         '
         'mChamferWidth
         '
         Me.mChamferWidth.Location = New System.Drawing.Point(68, 118)
         Me.mChamferWidth.Name = "mChamferWidth"
         Me.mChamferWidth.Size = New System.Drawing.Size(75, 20)
-        Me.mChamferWidth.Text = "b2Top"
+        Me.mChamferWidth.Text = "b2 Top"
         '
         'L3TopBeam1NumericUpDown
         '
@@ -2506,7 +2506,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label7.Location = New System.Drawing.Point(75, 18)
         Me.Label7.Name = "Label7"
         Me.Label7.Size = New System.Drawing.Size(205, 20)
-        Me.Label7.Text = "GapX"
+        Me.Label7.Text = "Gap X"
         '
         't1TopBeam1NumericUpDown
         '
@@ -2572,35 +2572,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label19.Location = New System.Drawing.Point(75, 18)
         Me.Label19.Name = "Label19"
         Me.Label19.Size = New System.Drawing.Size(205, 20)
-        Me.Label19.Text = "b1S"
+        Me.Label19.Text = "b1 S"
         '
         'Label20
         '
         Me.Label20.Location = New System.Drawing.Point(75, 43)
         Me.Label20.Name = "Label20"
         Me.Label20.Size = New System.Drawing.Size(205, 20)
-        Me.Label20.Text = "b2S"
+        Me.Label20.Text = "b2 S"
         '
         'Label21
         '
         Me.Label21.Location = New System.Drawing.Point(75, 68)
         Me.Label21.Name = "Label21"
         Me.Label21.Size = New System.Drawing.Size(205, 20)
-        Me.Label21.Text = "h1S"
+        Me.Label21.Text = "h1 S"
         '
         'Label22
         '
         Me.Label22.Location = New System.Drawing.Point(75, 93)
         Me.Label22.Name = "Label22"
         Me.Label22.Size = New System.Drawing.Size(205, 20)
-        Me.Label22.Text = "h2S"
+        Me.Label22.Text = "h2 S"
         '
         'Label23
         '
         Me.Label23.Location = New System.Drawing.Point(75, 118)
         Me.Label23.Name = "Label23"
         Me.Label23.Size = New System.Drawing.Size(205, 20)
-        Me.Label23.Text = "n1S"
+        Me.Label23.Text = "n1 S"
         '
         't1Sbeam1NumericUpDown
         '
@@ -2643,7 +2643,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label15.Location = New System.Drawing.Point(75, 143)
         Me.Label15.Name = "Label15"
         Me.Label15.Size = New System.Drawing.Size(205, 20)
-        Me.Label15.Text = "t1S"
+        Me.Label15.Text = "t1 S"
         '
         'Plate3Beam1ToolStripButton
         '
@@ -3388,7 +3388,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label33.Location = New System.Drawing.Point(75, 18)
         Me.Label33.Name = "Label33"
         Me.Label33.Size = New System.Drawing.Size(205, 20)
-        Me.Label33.Text = "GapX"
+        Me.Label33.Text = "Gap X"
         '
         'GroupBox321
         '
@@ -3665,7 +3665,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label45.Location = New System.Drawing.Point(75, 18)
         Me.Label45.Name = "Label45"
         Me.Label45.Size = New System.Drawing.Size(205, 20)
-        Me.Label45.Text = "GapX"
+        Me.Label45.Text = "Gap X"
         '
         'GroupBox341
         '
@@ -3904,7 +3904,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label57.Location = New System.Drawing.Point(75, 18)
         Me.Label57.Name = "Label57"
         Me.Label57.Size = New System.Drawing.Size(205, 20)
-        Me.Label57.Text = "GapX"
+        Me.Label57.Text = "Gap X"
         '
         'GroupBox361
         '
@@ -4229,7 +4229,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label63.Location = New System.Drawing.Point(75, 18)
         Me.Label63.Name = "Label63"
         Me.Label63.Size = New System.Drawing.Size(205, 20)
-        Me.Label63.Text = "b1S"
+        Me.Label63.Text = "b1 S"
         '
         'n1Sbeam2NumericUpDown
         '
@@ -4258,35 +4258,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label64.Location = New System.Drawing.Point(75, 43)
         Me.Label64.Name = "Label64"
         Me.Label64.Size = New System.Drawing.Size(205, 20)
-        Me.Label64.Text = "b2S"
+        Me.Label64.Text = "b2 S"
         '
         'Label65
         '
         Me.Label65.Location = New System.Drawing.Point(75, 68)
         Me.Label65.Name = "Label65"
         Me.Label65.Size = New System.Drawing.Size(205, 20)
-        Me.Label65.Text = "h1S"
+        Me.Label65.Text = "h1 S"
         '
         'Label66
         '
         Me.Label66.Location = New System.Drawing.Point(75, 93)
         Me.Label66.Name = "Label66"
         Me.Label66.Size = New System.Drawing.Size(205, 20)
-        Me.Label66.Text = "h2S"
+        Me.Label66.Text = "h2 S"
         '
         'Label67
         '
         Me.Label67.Location = New System.Drawing.Point(75, 118)
         Me.Label67.Name = "Label67"
         Me.Label67.Size = New System.Drawing.Size(205, 20)
-        Me.Label67.Text = "n1S"
+        Me.Label67.Text = "n1 S"
         '
         'Label68
         '
         Me.Label68.Location = New System.Drawing.Point(75, 143)
         Me.Label68.Name = "Label68"
         Me.Label68.Size = New System.Drawing.Size(205, 20)
-        Me.Label68.Text = "t1S"
+        Me.Label68.Text = "t1 S"
         '
         't1Sbeam2NumericUpDown
         '
@@ -4420,35 +4420,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label73.Location = New System.Drawing.Point(68, 18)
         Me.Label73.Name = "Label73"
         Me.Label73.Size = New System.Drawing.Size(75, 20)
-        Me.Label73.Text = "L1Top"
+        Me.Label73.Text = "L1 Top"
         '
         'Label74
         '
         Me.Label74.Location = New System.Drawing.Point(68, 43)
         Me.Label74.Name = "Label74"
         Me.Label74.Size = New System.Drawing.Size(75, 20)
-        Me.Label74.Text = "L2Top"
+        Me.Label74.Text = "L2 Top"
         '
         'Label75
         '
         Me.Label75.Location = New System.Drawing.Point(68, 68)
         Me.Label75.Name = "Label75"
         Me.Label75.Size = New System.Drawing.Size(75, 20)
-        Me.Label75.Text = "L3Top"
+        Me.Label75.Text = "L3 Top"
         '
         'Label76
         '
         Me.Label76.Location = New System.Drawing.Point(68, 93)
         Me.Label76.Name = "Label76"
         Me.Label76.Size = New System.Drawing.Size(75, 20)
-        Me.Label76.Text = "b1Top"
+        Me.Label76.Text = "b1 Top"
         '
         'Label77
         '
         Me.Label77.Location = New System.Drawing.Point(68, 118)
         Me.Label77.Name = "Label77"
         Me.Label77.Size = New System.Drawing.Size(75, 20)
-        Me.Label77.Text = "b2Top"
+        Me.Label77.Text = "b2 Top"
         '
         'L3TopBeam2NumericUpDown
         '
@@ -4611,7 +4611,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label78.Location = New System.Drawing.Point(75, 18)
         Me.Label78.Name = "Label78"
         Me.Label78.Size = New System.Drawing.Size(205, 20)
-        Me.Label78.Text = "b1S"
+        Me.Label78.Text = "b1 S"
         '
         'n1Sbeam3NumericUpDown
         '
@@ -4640,35 +4640,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label79.Location = New System.Drawing.Point(75, 43)
         Me.Label79.Name = "Label79"
         Me.Label79.Size = New System.Drawing.Size(205, 20)
-        Me.Label79.Text = "b2S"
+        Me.Label79.Text = "b2 S"
         '
         'Label80
         '
         Me.Label80.Location = New System.Drawing.Point(75, 68)
         Me.Label80.Name = "Label80"
         Me.Label80.Size = New System.Drawing.Size(205, 20)
-        Me.Label80.Text = "h1S"
+        Me.Label80.Text = "h1 S"
         '
         'Label81
         '
         Me.Label81.Location = New System.Drawing.Point(75, 93)
         Me.Label81.Name = "Label81"
         Me.Label81.Size = New System.Drawing.Size(205, 20)
-        Me.Label81.Text = "h2S"
+        Me.Label81.Text = "h2 S"
         '
         'Label82
         '
         Me.Label82.Location = New System.Drawing.Point(75, 118)
         Me.Label82.Name = "Label82"
         Me.Label82.Size = New System.Drawing.Size(205, 20)
-        Me.Label82.Text = "n1S"
+        Me.Label82.Text = "n1 S"
         '
         'Label83
         '
         Me.Label83.Location = New System.Drawing.Point(75, 143)
         Me.Label83.Name = "Label83"
         Me.Label83.Size = New System.Drawing.Size(205, 20)
-        Me.Label83.Text = "t1S"
+        Me.Label83.Text = "t1 S"
         '
         't1Sbeam3NumericUpDown
         '
@@ -4802,35 +4802,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label88.Location = New System.Drawing.Point(68, 18)
         Me.Label88.Name = "Label88"
         Me.Label88.Size = New System.Drawing.Size(75, 20)
-        Me.Label88.Text = "L1Top"
+        Me.Label88.Text = "L1 Top"
         '
         'Label89
         '
         Me.Label89.Location = New System.Drawing.Point(68, 43)
         Me.Label89.Name = "Label89"
         Me.Label89.Size = New System.Drawing.Size(75, 20)
-        Me.Label89.Text = "L2Top"
+        Me.Label89.Text = "L2 Top"
         '
         'Label90
         '
         Me.Label90.Location = New System.Drawing.Point(68, 68)
         Me.Label90.Name = "Label90"
         Me.Label90.Size = New System.Drawing.Size(75, 20)
-        Me.Label90.Text = "L3Top"
+        Me.Label90.Text = "L3 Top"
         '
         'Label91
         '
         Me.Label91.Location = New System.Drawing.Point(68, 93)
         Me.Label91.Name = "Label91"
         Me.Label91.Size = New System.Drawing.Size(75, 20)
-        Me.Label91.Text = "b1Top"
+        Me.Label91.Text = "b1 Top"
         '
         'Label92
         '
         Me.Label92.Location = New System.Drawing.Point(68, 118)
         Me.Label92.Name = "Label92"
         Me.Label92.Size = New System.Drawing.Size(75, 20)
-        Me.Label92.Text = "b2Top"
+        Me.Label92.Text = "b2 Top"
         '
         'L3TopBeam3NumericUpDown
         '
@@ -4915,7 +4915,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label93.Location = New System.Drawing.Point(75, 18)
         Me.Label93.Name = "Label93"
         Me.Label93.Size = New System.Drawing.Size(205, 20)
-        Me.Label93.Text = "b1S"
+        Me.Label93.Text = "b1 S"
         '
         'n1Sbeam4NumericUpDown
         '
@@ -4944,35 +4944,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label94.Location = New System.Drawing.Point(75, 43)
         Me.Label94.Name = "Label94"
         Me.Label94.Size = New System.Drawing.Size(205, 20)
-        Me.Label94.Text = "b2S"
+        Me.Label94.Text = "b2 S"
         '
         'Label95
         '
         Me.Label95.Location = New System.Drawing.Point(75, 68)
         Me.Label95.Name = "Label95"
         Me.Label95.Size = New System.Drawing.Size(205, 20)
-        Me.Label95.Text = "h1S"
+        Me.Label95.Text = "h1 S"
         '
         'Label96
         '
         Me.Label96.Location = New System.Drawing.Point(75, 93)
         Me.Label96.Name = "Label96"
         Me.Label96.Size = New System.Drawing.Size(205, 20)
-        Me.Label96.Text = "h2S"
+        Me.Label96.Text = "h2 S"
         '
         'Label97
         '
         Me.Label97.Location = New System.Drawing.Point(75, 118)
         Me.Label97.Name = "Label97"
         Me.Label97.Size = New System.Drawing.Size(205, 20)
-        Me.Label97.Text = "n1S"
+        Me.Label97.Text = "n1 S"
         '
         'Label98
         '
         Me.Label98.Location = New System.Drawing.Point(75, 143)
         Me.Label98.Name = "Label98"
         Me.Label98.Size = New System.Drawing.Size(205, 20)
-        Me.Label98.Text = "t1S"
+        Me.Label98.Text = "t1 S"
         '
         't1Sbeam4NumericUpDown
         '
@@ -5086,7 +5086,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label102.Location = New System.Drawing.Point(68, 18)
         Me.Label102.Name = "Label102"
         Me.Label102.Size = New System.Drawing.Size(75, 20)
-        Me.Label102.Text = "L1Top"
+        Me.Label102.Text = "L1 Top"
         '
         't1TopBeam4NumericUpDown
         '
@@ -5114,35 +5114,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label103.Location = New System.Drawing.Point(68, 43)
         Me.Label103.Name = "Label103"
         Me.Label103.Size = New System.Drawing.Size(75, 20)
-        Me.Label103.Text = "L2Top"
+        Me.Label103.Text = "L2 Top"
         '
         'Label104
         '
         Me.Label104.Location = New System.Drawing.Point(68, 68)
         Me.Label104.Name = "Label104"
         Me.Label104.Size = New System.Drawing.Size(75, 20)
-        Me.Label104.Text = "L3Top"
+        Me.Label104.Text = "L3 Top"
         '
         'Label105
         '
         Me.Label105.Location = New System.Drawing.Point(68, 93)
         Me.Label105.Name = "Label105"
         Me.Label105.Size = New System.Drawing.Size(75, 20)
-        Me.Label105.Text = "b1Top"
+        Me.Label105.Text = "b1 Top"
         '
         'Label106
         '
         Me.Label106.Location = New System.Drawing.Point(68, 118)
         Me.Label106.Name = "Label106"
         Me.Label106.Size = New System.Drawing.Size(75, 20)
-        Me.Label106.Text = "b2Top"
+        Me.Label106.Text = "b2 Top"
         '
         'Label107
         '
         Me.Label107.Location = New System.Drawing.Point(68, 143)
         Me.Label107.Name = "Label107"
         Me.Label107.Size = New System.Drawing.Size(75, 20)
-        Me.Label107.Text = "t1Top"
+        Me.Label107.Text = "t1 Top"
         '
         'L3TopBeam4NumericUpDown
         '
@@ -5287,7 +5287,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label108.Location = New System.Drawing.Point(68, 18)
         Me.Label108.Name = "Label108"
         Me.Label108.Size = New System.Drawing.Size(75, 20)
-        Me.Label108.Text = "b1SCBottomLeft"
+        Me.Label108.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam2LeftNumericUpDown
         '
@@ -5336,42 +5336,42 @@ Partial Public Class BeamColumnConnection14
         Me.Label1.Location = New System.Drawing.Point(68, 43)
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(75, 20)
-        Me.Label1.Text = "bSCBottomLeft"
+        Me.Label1.Text = "b SC Bottom Left"
         '
         'Label13
         '
         Me.Label13.Location = New System.Drawing.Point(68, 68)
         Me.Label13.Name = "Label13"
         Me.Label13.Size = New System.Drawing.Size(75, 20)
-        Me.Label13.Text = "h1SCBottomLeft"
+        Me.Label13.Text = "h1 SC Bottom Left"
         '
         'Label14
         '
         Me.Label14.Location = New System.Drawing.Point(68, 93)
         Me.Label14.Name = "Label14"
         Me.Label14.Size = New System.Drawing.Size(75, 20)
-        Me.Label14.Text = "t1SCBottomLeft"
+        Me.Label14.Text = "t1 SC Bottom Left"
         '
         'Label16
         '
         Me.Label16.Location = New System.Drawing.Point(68, 118)
         Me.Label16.Name = "Label16"
         Me.Label16.Size = New System.Drawing.Size(75, 20)
-        Me.Label16.Text = "t1SCTopLeft"
+        Me.Label16.Text = "t1 SC Top Left"
         '
         'Label17
         '
         Me.Label17.Location = New System.Drawing.Point(213, 18)
         Me.Label17.Name = "Label17"
         Me.Label17.Size = New System.Drawing.Size(75, 20)
-        Me.Label17.Text = "b1SCBottomRight"
+        Me.Label17.Text = "b1 SC Bottom Right"
         '
         'Label18
         '
         Me.Label18.Location = New System.Drawing.Point(213, 43)
         Me.Label18.Name = "Label18"
         Me.Label18.Size = New System.Drawing.Size(75, 20)
-        Me.Label18.Text = "bSCBottomRight"
+        Me.Label18.Text = "b SC Bottom Right"
         '
         'h1SCBottomBeam2LeftNumericUpDown
         '
@@ -5450,7 +5450,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label109.Location = New System.Drawing.Point(68, 18)
         Me.Label109.Name = "Label109"
         Me.Label109.Size = New System.Drawing.Size(75, 20)
-        Me.Label109.Text = "b1SCBottomLeft"
+        Me.Label109.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam1LeftNumericUpDown
         '
@@ -5499,35 +5499,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label110.Location = New System.Drawing.Point(68, 43)
         Me.Label110.Name = "Label110"
         Me.Label110.Size = New System.Drawing.Size(75, 20)
-        Me.Label110.Text = "bSCBottomLeft"
+        Me.Label110.Text = "b SC Bottom Left"
         '
         'Label111
         '
         Me.Label111.Location = New System.Drawing.Point(68, 68)
         Me.Label111.Name = "Label111"
         Me.Label111.Size = New System.Drawing.Size(75, 20)
-        Me.Label111.Text = "h1SCBottomLeft"
+        Me.Label111.Text = "h1 SC Bottom Left"
         '
         'Label113
         '
         Me.Label113.Location = New System.Drawing.Point(68, 93)
         Me.Label113.Name = "Label113"
         Me.Label113.Size = New System.Drawing.Size(75, 20)
-        Me.Label113.Text = "t1SCBottomLeft"
+        Me.Label113.Text = "t1 SC Bottom Left"
         '
         'Label114
         '
         Me.Label114.Location = New System.Drawing.Point(68, 118)
         Me.Label114.Name = "Label114"
         Me.Label114.Size = New System.Drawing.Size(75, 20)
-        Me.Label114.Text = "t1SCTopLeft"
+        Me.Label114.Text = "t1 SC Top Left"
         '
         'Label115
         '
         Me.Label115.Location = New System.Drawing.Point(213, 18)
         Me.Label115.Name = "Label115"
         Me.Label115.Size = New System.Drawing.Size(75, 20)
-        Me.Label115.Text = "b1SCBottomRight"
+        Me.Label115.Text = "b1 SC Bottom Right"
         '
         'h1SCBottomBeam1LeftNumericUpDown
         '
@@ -5587,7 +5587,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label123.Location = New System.Drawing.Point(68, 18)
         Me.Label123.Name = "Label123"
         Me.Label123.Size = New System.Drawing.Size(75, 20)
-        Me.Label123.Text = "b1SCBottomLeft"
+        Me.Label123.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam3LeftNumericUpDown
         '
@@ -5636,42 +5636,42 @@ Partial Public Class BeamColumnConnection14
         Me.Label124.Location = New System.Drawing.Point(68, 43)
         Me.Label124.Name = "Label124"
         Me.Label124.Size = New System.Drawing.Size(75, 20)
-        Me.Label124.Text = "bSCBottomLeft"
+        Me.Label124.Text = "b SC Bottom Left"
         '
         'Label125
         '
         Me.Label125.Location = New System.Drawing.Point(68, 68)
         Me.Label125.Name = "Label125"
         Me.Label125.Size = New System.Drawing.Size(75, 20)
-        Me.Label125.Text = "h1SCBottomLeft"
+        Me.Label125.Text = "h1 SC Bottom Left"
         '
         'Label126
         '
         Me.Label126.Location = New System.Drawing.Point(68, 93)
         Me.Label126.Name = "Label126"
         Me.Label126.Size = New System.Drawing.Size(75, 20)
-        Me.Label126.Text = "t1SCBottomLeft"
+        Me.Label126.Text = "t1 SC Bottom Left"
         '
         'Label127
         '
         Me.Label127.Location = New System.Drawing.Point(68, 118)
         Me.Label127.Name = "Label127"
         Me.Label127.Size = New System.Drawing.Size(75, 20)
-        Me.Label127.Text = "t1SCTopLeft"
+        Me.Label127.Text = "t1 SC Top Left"
         '
         'Label128
         '
         Me.Label128.Location = New System.Drawing.Point(213, 18)
         Me.Label128.Name = "Label128"
         Me.Label128.Size = New System.Drawing.Size(75, 20)
-        Me.Label128.Text = "b1SCBottomRight"
+        Me.Label128.Text = "b1 SC Bottom Right"
         '
         'Label129
         '
         Me.Label129.Location = New System.Drawing.Point(213, 43)
         Me.Label129.Name = "Label129"
         Me.Label129.Size = New System.Drawing.Size(75, 20)
-        Me.Label129.Text = "bSCBottomRight"
+        Me.Label129.Text = "b SC Bottom Right"
         '
         'h1SCBottomBeam3LeftNumericUpDown
         '
@@ -5731,7 +5731,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label116.Location = New System.Drawing.Point(68, 18)
         Me.Label116.Name = "Label116"
         Me.Label116.Size = New System.Drawing.Size(75, 20)
-        Me.Label116.Text = "b1SCBottomLeft"
+        Me.Label116.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam4LeftNumericUpDown
         '
@@ -5780,42 +5780,42 @@ Partial Public Class BeamColumnConnection14
         Me.Label117.Location = New System.Drawing.Point(68, 43)
         Me.Label117.Name = "Label117"
         Me.Label117.Size = New System.Drawing.Size(75, 20)
-        Me.Label117.Text = "bSCBottomLeft"
+        Me.Label117.Text = "b SC Bottom Left"
         '
         'Label118
         '
         Me.Label118.Location = New System.Drawing.Point(68, 68)
         Me.Label118.Name = "Label118"
         Me.Label118.Size = New System.Drawing.Size(75, 20)
-        Me.Label118.Text = "h1SCBottomLeft"
+        Me.Label118.Text = "h1 SC Bottom Left"
         '
         'Label119
         '
         Me.Label119.Location = New System.Drawing.Point(68, 93)
         Me.Label119.Name = "Label119"
         Me.Label119.Size = New System.Drawing.Size(75, 20)
-        Me.Label119.Text = "t1SCBottomLeft"
+        Me.Label119.Text = "t1 SC Bottom Left"
         '
         'Label120
         '
         Me.Label120.Location = New System.Drawing.Point(68, 118)
         Me.Label120.Name = "Label120"
         Me.Label120.Size = New System.Drawing.Size(75, 20)
-        Me.Label120.Text = "t1SCTopLeft"
+        Me.Label120.Text = "t1 SC Top Left"
         '
         'Label121
         '
         Me.Label121.Location = New System.Drawing.Point(213, 18)
         Me.Label121.Name = "Label121"
         Me.Label121.Size = New System.Drawing.Size(75, 20)
-        Me.Label121.Text = "b1SCBottomRight"
+        Me.Label121.Text = "b1 SC Bottom Right"
         '
         'Label122
         '
         Me.Label122.Location = New System.Drawing.Point(213, 43)
         Me.Label122.Name = "Label122"
         Me.Label122.Size = New System.Drawing.Size(75, 20)
-        Me.Label122.Text = "bSCBottomRight"
+        Me.Label122.Text = "b SC Bottom Right"
         '
         'h1SCBottomBeam4LeftNumericUpDown
         '
@@ -5850,35 +5850,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label72.Location = New System.Drawing.Point(68, 143)
         Me.Label72.Name = "Label72"
         Me.Label72.Size = New System.Drawing.Size(75, 20)
-        Me.Label72.Text = "t1Top"
+        Me.Label72.Text = "t1 Top"
         '
         'Label8
         '
         Me.Label8.Location = New System.Drawing.Point(213, 18)
         Me.Label8.Name = "Label8"
         Me.Label8.Size = New System.Drawing.Size(75, 20)
-        Me.Label8.Text = "L1Bottom"
+        Me.Label8.Text = "L1 Bottom"
         '
         'Label87
         '
         Me.Label87.Location = New System.Drawing.Point(213, 43)
         Me.Label87.Name = "Label87"
         Me.Label87.Size = New System.Drawing.Size(75, 20)
-        Me.Label87.Text = "L2Bottom"
+        Me.Label87.Text = "L2 Bottom"
         '
         'Label130
         '
         Me.Label130.Location = New System.Drawing.Point(213, 68)
         Me.Label130.Name = "Label130"
         Me.Label130.Size = New System.Drawing.Size(75, 20)
-        Me.Label130.Text = "L3Bottom"
+        Me.Label130.Text = "L3 Bottom"
         '
         'Label131
         '
         Me.Label131.Location = New System.Drawing.Point(213, 93)
         Me.Label131.Name = "Label131"
         Me.Label131.Size = New System.Drawing.Size(75, 20)
-        Me.Label131.Text = "b1Bottom"
+        Me.Label131.Text = "b1 Bottom"
         '
         't1BottomBeam2NumericUpDown
         '
@@ -5969,14 +5969,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label132.Location = New System.Drawing.Point(68, 143)
         Me.Label132.Name = "Label132"
         Me.Label132.Size = New System.Drawing.Size(75, 20)
-        Me.Label132.Text = "t1Top"
+        Me.Label132.Text = "t1 Top"
         '
         'Label133
         '
         Me.Label133.Location = New System.Drawing.Point(213, 18)
         Me.Label133.Name = "Label133"
         Me.Label133.Size = New System.Drawing.Size(75, 20)
-        Me.Label133.Text = "L1Bottom"
+        Me.Label133.Text = "L1 Bottom"
         '
         't1BottomBeam3NumericUpDown
         '
@@ -6025,14 +6025,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label134.Location = New System.Drawing.Point(68, 143)
         Me.Label134.Name = "Label134"
         Me.Label134.Size = New System.Drawing.Size(75, 20)
-        Me.Label134.Text = "t1Top"
+        Me.Label134.Text = "t1 Top"
         '
         'Label135
         '
         Me.Label135.Location = New System.Drawing.Point(213, 18)
         Me.Label135.Name = "Label135"
         Me.Label135.Size = New System.Drawing.Size(75, 20)
-        Me.Label135.Text = "L1Bottom"
+        Me.Label135.Text = "L1 Bottom"
         '
         't1BottomBeam4NumericUpDown
         '
@@ -6081,77 +6081,77 @@ Partial Public Class BeamColumnConnection14
         Me.Label136.Location = New System.Drawing.Point(213, 18)
         Me.Label136.Name = "Label136"
         Me.Label136.Size = New System.Drawing.Size(75, 20)
-        Me.Label136.Text = "L1Bottom"
+        Me.Label136.Text = "L1 Bottom"
         '
         'Label137
         '
         Me.Label137.Location = New System.Drawing.Point(213, 43)
         Me.Label137.Name = "Label137"
         Me.Label137.Size = New System.Drawing.Size(75, 20)
-        Me.Label137.Text = "L2Bottom"
+        Me.Label137.Text = "L2 Bottom"
         '
         'Label142
         '
         Me.Label142.Location = New System.Drawing.Point(213, 43)
         Me.Label142.Name = "Label142"
         Me.Label142.Size = New System.Drawing.Size(75, 20)
-        Me.Label142.Text = "L2Bottom"
+        Me.Label142.Text = "L2 Bottom"
         '
         'Label143
         '
         Me.Label143.Location = New System.Drawing.Point(213, 68)
         Me.Label143.Name = "Label143"
         Me.Label143.Size = New System.Drawing.Size(75, 20)
-        Me.Label143.Text = "L3Bottom"
+        Me.Label143.Text = "L3 Bottom"
         '
         'Label144
         '
         Me.Label144.Location = New System.Drawing.Point(213, 93)
         Me.Label144.Name = "Label144"
         Me.Label144.Size = New System.Drawing.Size(75, 20)
-        Me.Label144.Text = "b1Bottom"
+        Me.Label144.Text = "b1 Bottom"
         '
         'Label145
         '
         Me.Label145.Location = New System.Drawing.Point(213, 43)
         Me.Label145.Name = "Label145"
         Me.Label145.Size = New System.Drawing.Size(75, 20)
-        Me.Label145.Text = "L2Bottom"
+        Me.Label145.Text = "L2 Bottom"
         '
         'Label149
         '
         Me.Label149.Location = New System.Drawing.Point(213, 68)
         Me.Label149.Name = "Label149"
         Me.Label149.Size = New System.Drawing.Size(75, 20)
-        Me.Label149.Text = "L3Bottom"
+        Me.Label149.Text = "L3 Bottom"
         '
         'Label148
         '
         Me.Label148.Location = New System.Drawing.Point(213, 93)
         Me.Label148.Name = "Label148"
         Me.Label148.Size = New System.Drawing.Size(75, 20)
-        Me.Label148.Text = "b1Bottom"
+        Me.Label148.Text = "b1 Bottom"
         '
         'Label147
         '
         Me.Label147.Location = New System.Drawing.Point(213, 68)
         Me.Label147.Name = "Label147"
         Me.Label147.Size = New System.Drawing.Size(75, 20)
-        Me.Label147.Text = "L3Bottom"
+        Me.Label147.Text = "L3 Bottom"
         '
         'Label146
         '
         Me.Label146.Location = New System.Drawing.Point(213, 93)
         Me.Label146.Name = "Label146"
         Me.Label146.Size = New System.Drawing.Size(75, 20)
-        Me.Label146.Text = "b1Bottom"
+        Me.Label146.Text = "b1 Bottom"
         '
         'Label153
         '
         Me.Label153.Location = New System.Drawing.Point(213, 118)
         Me.Label153.Name = "Label153"
         Me.Label153.Size = New System.Drawing.Size(75, 20)
-        Me.Label153.Text = "b2Bottom"
+        Me.Label153.Text = "b2 Bottom"
         '
         'Label154
         '
@@ -6207,14 +6207,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label158.Location = New System.Drawing.Point(75, 43)
         Me.Label158.Name = "Label158"
         Me.Label158.Size = New System.Drawing.Size(205, 20)
-        Me.Label158.Text = "LevelY"
+        Me.Label158.Text = "Level Y"
         '
         'Label160
         '
         Me.Label160.Location = New System.Drawing.Point(75, 43)
         Me.Label160.Name = "Label160"
         Me.Label160.Size = New System.Drawing.Size(205, 20)
-        Me.Label160.Text = "LevelY"
+        Me.Label160.Text = "Level Y"
         '
         'LevelYBeam1NumericUpDown
         '
@@ -6229,7 +6229,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label161.Location = New System.Drawing.Point(75, 43)
         Me.Label161.Name = "Label161"
         Me.Label161.Size = New System.Drawing.Size(205, 20)
-        Me.Label161.Text = "LevelY"
+        Me.Label161.Text = "Level Y"
         '
         'LevelYBeam3NumericUpDown
         '
@@ -6244,7 +6244,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label162.Location = New System.Drawing.Point(75, 43)
         Me.Label162.Name = "Label162"
         Me.Label162.Size = New System.Drawing.Size(205, 20)
-        Me.Label162.Text = "LevelY"
+        Me.Label162.Text = "Level Y"
         '
         'LevelYBeam4NumericUpDown
         '
@@ -6319,14 +6319,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label167.Location = New System.Drawing.Point(75, 18)
         Me.Label167.Name = "Label167"
         Me.Label167.Size = New System.Drawing.Size(205, 20)
-        Me.Label167.Text = "AngleLengthTop"
+        Me.Label167.Text = "Angle Length Top"
         '
         'Label170
         '
         Me.Label170.Location = New System.Drawing.Point(75, 43)
         Me.Label170.Name = "Label170"
         Me.Label170.Size = New System.Drawing.Size(205, 20)
-        Me.Label170.Text = "AngleTop"
+        Me.Label170.Text = "Angle Top"
         '
         'AngleLengthTopBeam1NumericUpDown
         '
@@ -6360,7 +6360,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label174.Location = New System.Drawing.Point(75, 18)
         Me.Label174.Name = "Label174"
         Me.Label174.Size = New System.Drawing.Size(205, 20)
-        Me.Label174.Text = "AngleBottom"
+        Me.Label174.Text = "Angle Bottom"
         '
         'AngleBottomBeam1ComboBox
         '
@@ -6374,7 +6374,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label175.Location = New System.Drawing.Point(75, 43)
         Me.Label175.Name = "Label175"
         Me.Label175.Size = New System.Drawing.Size(205, 20)
-        Me.Label175.Text = "AngleLengthBottom"
+        Me.Label175.Text = "Angle Length Bottom"
         '
         'Label178
         '
@@ -6408,7 +6408,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label168.Location = New System.Drawing.Point(75, 18)
         Me.Label168.Name = "Label168"
         Me.Label168.Size = New System.Drawing.Size(205, 20)
-        Me.Label168.Text = "AngleLengthTop"
+        Me.Label168.Text = "Angle Length Top"
         '
         'AngleTopBeam2ComboBox
         '
@@ -6422,7 +6422,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label169.Location = New System.Drawing.Point(75, 43)
         Me.Label169.Name = "Label169"
         Me.Label169.Size = New System.Drawing.Size(205, 20)
-        Me.Label169.Text = "AngleTop"
+        Me.Label169.Text = "Angle Top"
         '
         'Label172
         '
@@ -6456,7 +6456,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label173.Location = New System.Drawing.Point(75, 18)
         Me.Label173.Name = "Label173"
         Me.Label173.Size = New System.Drawing.Size(205, 20)
-        Me.Label173.Text = "AngleBottom"
+        Me.Label173.Text = "Angle Bottom"
         '
         'AngleBottomBeam2ComboBox
         '
@@ -6470,7 +6470,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label176.Location = New System.Drawing.Point(75, 43)
         Me.Label176.Name = "Label176"
         Me.Label176.Size = New System.Drawing.Size(205, 20)
-        Me.Label176.Text = "AngleLengthBottom"
+        Me.Label176.Text = "Angle Length Bottom"
         '
         'Label177
         '
@@ -6504,7 +6504,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label179.Location = New System.Drawing.Point(75, 18)
         Me.Label179.Name = "Label179"
         Me.Label179.Size = New System.Drawing.Size(205, 20)
-        Me.Label179.Text = "AngleLengthTop"
+        Me.Label179.Text = "Angle Length Top"
         '
         'AngleTopBeam3ComboBox
         '
@@ -6518,7 +6518,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label180.Location = New System.Drawing.Point(75, 43)
         Me.Label180.Name = "Label180"
         Me.Label180.Size = New System.Drawing.Size(205, 20)
-        Me.Label180.Text = "AngleTop"
+        Me.Label180.Text = "Angle Top"
         '
         'Label181
         '
@@ -6552,7 +6552,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label182.Location = New System.Drawing.Point(75, 18)
         Me.Label182.Name = "Label182"
         Me.Label182.Size = New System.Drawing.Size(205, 20)
-        Me.Label182.Text = "AngleBottom"
+        Me.Label182.Text = "Angle Bottom"
         '
         'AngleBottomBeam3ComboBox
         '
@@ -6566,7 +6566,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label183.Location = New System.Drawing.Point(75, 43)
         Me.Label183.Name = "Label183"
         Me.Label183.Size = New System.Drawing.Size(205, 20)
-        Me.Label183.Text = "AngleLengthBottom"
+        Me.Label183.Text = "Angle Length Bottom"
         '
         'Label184
         '
@@ -6600,7 +6600,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label185.Location = New System.Drawing.Point(75, 18)
         Me.Label185.Name = "Label185"
         Me.Label185.Size = New System.Drawing.Size(205, 20)
-        Me.Label185.Text = "AngleBottom"
+        Me.Label185.Text = "Angle Bottom"
         '
         'AngleBottomBeam4ComboBox
         '
@@ -6614,7 +6614,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label186.Location = New System.Drawing.Point(75, 43)
         Me.Label186.Name = "Label186"
         Me.Label186.Size = New System.Drawing.Size(205, 20)
-        Me.Label186.Text = "AngleLengthBottom"
+        Me.Label186.Text = "Angle Length Bottom"
         '
         'Label187
         '
@@ -6648,7 +6648,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label188.Location = New System.Drawing.Point(75, 18)
         Me.Label188.Name = "Label188"
         Me.Label188.Size = New System.Drawing.Size(205, 20)
-        Me.Label188.Text = "AngleLengthTop"
+        Me.Label188.Text = "Angle Length Top"
         '
         'AngleTopBeam4ComboBox
         '
@@ -6662,7 +6662,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label189.Location = New System.Drawing.Point(75, 43)
         Me.Label189.Name = "Label189"
         Me.Label189.Size = New System.Drawing.Size(205, 20)
-        Me.Label189.Text = "AngleTop"
+        Me.Label189.Text = "Angle Top"
         '
         'Label190
         '
@@ -6724,7 +6724,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label191.Location = New System.Drawing.Point(75, 18)
         Me.Label191.Name = "Label191"
         Me.Label191.Size = New System.Drawing.Size(205, 20)
-        Me.Label191.Text = "b1SCTopLeft"
+        Me.Label191.Text = "b1 SC Top Left"
         '
         'bSCTopBeam1LeftNumericUpDown
         '
@@ -6759,35 +6759,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label193.Location = New System.Drawing.Point(75, 43)
         Me.Label193.Name = "Label193"
         Me.Label193.Size = New System.Drawing.Size(205, 20)
-        Me.Label193.Text = "bSCTopLeft"
+        Me.Label193.Text = "b SC Top Left"
         '
         'Label194
         '
         Me.Label194.Location = New System.Drawing.Point(75, 68)
         Me.Label194.Name = "Label194"
         Me.Label194.Size = New System.Drawing.Size(205, 20)
-        Me.Label194.Text = "h1SCTopLeft"
+        Me.Label194.Text = "h1 SC Top Left"
         '
         'Label195
         '
         Me.Label195.Location = New System.Drawing.Point(75, 93)
         Me.Label195.Name = "Label195"
         Me.Label195.Size = New System.Drawing.Size(205, 20)
-        Me.Label195.Text = "b1SCTopRight"
+        Me.Label195.Text = "b1 SC Top Right"
         '
         'Label196
         '
         Me.Label196.Location = New System.Drawing.Point(75, 118)
         Me.Label196.Name = "Label196"
         Me.Label196.Size = New System.Drawing.Size(205, 20)
-        Me.Label196.Text = "bSCTopRight"
+        Me.Label196.Text = "b SC Top Right"
         '
         'Label197
         '
         Me.Label197.Location = New System.Drawing.Point(75, 143)
         Me.Label197.Name = "Label197"
         Me.Label197.Size = New System.Drawing.Size(205, 20)
-        Me.Label197.Text = "h1SCTopRight"
+        Me.Label197.Text = "h1 SC Top Right"
         '
         'Label198
         '
@@ -6836,14 +6836,14 @@ Partial Public Class BeamColumnConnection14
         Me.Label192.Location = New System.Drawing.Point(75, 18)
         Me.Label192.Name = "Label192"
         Me.Label192.Size = New System.Drawing.Size(205, 20)
-        Me.Label192.Text = "b1SCTopLeft"
+        Me.Label192.Text = "b1 SC Top Left"
         '
         'Label112
         '
         Me.Label112.Location = New System.Drawing.Point(75, 43)
         Me.Label112.Name = "Label112"
         Me.Label112.Size = New System.Drawing.Size(205, 20)
-        Me.Label112.Text = "bSCTopLeft"
+        Me.Label112.Text = "b SC Top Left"
         '
         'bSCTopBeam2LeftNumericUpDown
         '
@@ -6878,28 +6878,28 @@ Partial Public Class BeamColumnConnection14
         Me.Label199.Location = New System.Drawing.Point(75, 68)
         Me.Label199.Name = "Label199"
         Me.Label199.Size = New System.Drawing.Size(205, 20)
-        Me.Label199.Text = "h1SCTopLeft"
+        Me.Label199.Text = "h1 SC Top Left"
         '
         'Label200
         '
         Me.Label200.Location = New System.Drawing.Point(75, 93)
         Me.Label200.Name = "Label200"
         Me.Label200.Size = New System.Drawing.Size(205, 20)
-        Me.Label200.Text = "b1SCTopRight"
+        Me.Label200.Text = "b1 SC Top Right"
         '
         'Label202
         '
         Me.Label202.Location = New System.Drawing.Point(75, 118)
         Me.Label202.Name = "Label202"
         Me.Label202.Size = New System.Drawing.Size(205, 20)
-        Me.Label202.Text = "bSCTopRight"
+        Me.Label202.Text = "b SC Top Right"
         '
         'Label203
         '
         Me.Label203.Location = New System.Drawing.Point(75, 143)
         Me.Label203.Name = "Label203"
         Me.Label203.Size = New System.Drawing.Size(205, 20)
-        Me.Label203.Text = "h1SCTopRight"
+        Me.Label203.Text = "h1 SC Top Right"
         '
         'Label204
         '
@@ -6947,7 +6947,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label201.Location = New System.Drawing.Point(75, 18)
         Me.Label201.Name = "Label201"
         Me.Label201.Size = New System.Drawing.Size(205, 20)
-        Me.Label201.Text = "b1SCTopLeft"
+        Me.Label201.Text = "b1 SC Top Left"
         '
         'bSCTopBeam3LeftNumericUpDown
         '
@@ -6982,35 +6982,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label206.Location = New System.Drawing.Point(75, 43)
         Me.Label206.Name = "Label206"
         Me.Label206.Size = New System.Drawing.Size(205, 20)
-        Me.Label206.Text = "bSCTopLeft"
+        Me.Label206.Text = "b SC Top Left"
         '
         'Label207
         '
         Me.Label207.Location = New System.Drawing.Point(75, 68)
         Me.Label207.Name = "Label207"
         Me.Label207.Size = New System.Drawing.Size(205, 20)
-        Me.Label207.Text = "h1SCTopLeft"
+        Me.Label207.Text = "h1 SC Top Left"
         '
         'Label209
         '
         Me.Label209.Location = New System.Drawing.Point(75, 93)
         Me.Label209.Name = "Label209"
         Me.Label209.Size = New System.Drawing.Size(205, 20)
-        Me.Label209.Text = "b1SCTopRight"
+        Me.Label209.Text = "b1 SC Top Right"
         '
         'Label210
         '
         Me.Label210.Location = New System.Drawing.Point(75, 118)
         Me.Label210.Name = "Label210"
         Me.Label210.Size = New System.Drawing.Size(205, 20)
-        Me.Label210.Text = "bSCTopRight"
+        Me.Label210.Text = "b SC Top Right"
         '
         'Label211
         '
         Me.Label211.Location = New System.Drawing.Point(75, 143)
         Me.Label211.Name = "Label211"
         Me.Label211.Size = New System.Drawing.Size(205, 20)
-        Me.Label211.Text = "h1SCTopRight"
+        Me.Label211.Text = "h1 SC Top Right"
         '
         'h1SCTopBeam3LeftNumericUpDown
         '
@@ -7051,7 +7051,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label212.Location = New System.Drawing.Point(75, 18)
         Me.Label212.Name = "Label212"
         Me.Label212.Size = New System.Drawing.Size(205, 20)
-        Me.Label212.Text = "b1SCTopLeft"
+        Me.Label212.Text = "b1 SC Top Left"
         '
         'bSCTopBeam4LeftNumericUpDown
         '
@@ -7086,35 +7086,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label214.Location = New System.Drawing.Point(75, 43)
         Me.Label214.Name = "Label214"
         Me.Label214.Size = New System.Drawing.Size(205, 20)
-        Me.Label214.Text = "bSCTopLeft"
+        Me.Label214.Text = "b SC Top Left"
         '
         'Label215
         '
         Me.Label215.Location = New System.Drawing.Point(75, 68)
         Me.Label215.Name = "Label215"
         Me.Label215.Size = New System.Drawing.Size(205, 20)
-        Me.Label215.Text = "h1SCTopLeft"
+        Me.Label215.Text = "h1 SC Top Left"
         '
         'Label217
         '
         Me.Label217.Location = New System.Drawing.Point(75, 93)
         Me.Label217.Name = "Label217"
         Me.Label217.Size = New System.Drawing.Size(205, 20)
-        Me.Label217.Text = "b1SCTopRight"
+        Me.Label217.Text = "b1 SC Top Right"
         '
         'Label218
         '
         Me.Label218.Location = New System.Drawing.Point(75, 118)
         Me.Label218.Name = "Label218"
         Me.Label218.Size = New System.Drawing.Size(205, 20)
-        Me.Label218.Text = "bSCTopRight"
+        Me.Label218.Text = "b SC Top Right"
         '
         'Label219
         '
         Me.Label219.Location = New System.Drawing.Point(75, 143)
         Me.Label219.Name = "Label219"
         Me.Label219.Size = New System.Drawing.Size(205, 20)
-        Me.Label219.Text = "h1SCTopRight"
+        Me.Label219.Text = "h1 SC Top Right"
         '
         'h1SCTopBeam4LeftNumericUpDown
         '
@@ -7242,7 +7242,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label221.Location = New System.Drawing.Point(75, 18)
         Me.Label221.Name = "Label221"
         Me.Label221.Size = New System.Drawing.Size(205, 20)
-        Me.Label221.Text = "AngleWeb"
+        Me.Label221.Text = "Angle Web"
         '
         'AngleWebBeam1ComboBox
         '
@@ -7256,7 +7256,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label222.Location = New System.Drawing.Point(75, 43)
         Me.Label222.Name = "Label222"
         Me.Label222.Size = New System.Drawing.Size(205, 20)
-        Me.Label222.Text = "AngleWebLength"
+        Me.Label222.Text = "Angle Web Length"
         '
         'Label223
         '
@@ -7290,7 +7290,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label224.Location = New System.Drawing.Point(75, 18)
         Me.Label224.Name = "Label224"
         Me.Label224.Size = New System.Drawing.Size(205, 20)
-        Me.Label224.Text = "AngleWeb"
+        Me.Label224.Text = "Angle Web"
         '
         'AngleWebBeam2ComboBox
         '
@@ -7304,7 +7304,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label225.Location = New System.Drawing.Point(75, 43)
         Me.Label225.Name = "Label225"
         Me.Label225.Size = New System.Drawing.Size(205, 20)
-        Me.Label225.Text = "AngleWebLength"
+        Me.Label225.Text = "Angle Web Length"
         '
         'Label226
         '
@@ -7338,7 +7338,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label230.Location = New System.Drawing.Point(75, 18)
         Me.Label230.Name = "Label230"
         Me.Label230.Size = New System.Drawing.Size(205, 20)
-        Me.Label230.Text = "AngleWeb"
+        Me.Label230.Text = "Angle Web"
         '
         'AngleWebBeam3ComboBox
         '
@@ -7352,7 +7352,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label231.Location = New System.Drawing.Point(75, 43)
         Me.Label231.Name = "Label231"
         Me.Label231.Size = New System.Drawing.Size(205, 20)
-        Me.Label231.Text = "AngleWebLength"
+        Me.Label231.Text = "Angle Web Length"
         '
         'Label232
         '
@@ -7386,7 +7386,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label227.Location = New System.Drawing.Point(75, 18)
         Me.Label227.Name = "Label227"
         Me.Label227.Size = New System.Drawing.Size(205, 20)
-        Me.Label227.Text = "AngleWeb"
+        Me.Label227.Text = "Angle Web"
         '
         'AngleWebBeam4ComboBox
         '
@@ -7400,7 +7400,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label228.Location = New System.Drawing.Point(75, 43)
         Me.Label228.Name = "Label228"
         Me.Label228.Size = New System.Drawing.Size(205, 20)
-        Me.Label228.Text = "AngleWebLength"
+        Me.Label228.Text = "Angle Web Length"
         '
         'Label229
         '
@@ -7449,7 +7449,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label234.Location = New System.Drawing.Point(68, 18)
         Me.Label234.Name = "Label234"
         Me.Label234.Size = New System.Drawing.Size(75, 20)
-        Me.Label234.Text = "b1SCLeft"
+        Me.Label234.Text = "b1 SC Left"
         '
         't1SCBeam1RightNumericUpDown
         '
@@ -7470,7 +7470,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label235.Location = New System.Drawing.Point(68, 43)
         Me.Label235.Name = "Label235"
         Me.Label235.Size = New System.Drawing.Size(75, 20)
-        Me.Label235.Text = "bSCLeft"
+        Me.Label235.Text = "b SC Left"
         '
         'bSCBeam1LeftNumericUpDown
         '
@@ -7505,35 +7505,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label236.Location = New System.Drawing.Point(68, 68)
         Me.Label236.Name = "Label236"
         Me.Label236.Size = New System.Drawing.Size(75, 20)
-        Me.Label236.Text = "h1SCLeft"
+        Me.Label236.Text = "h1 SC Left"
         '
         'Label237
         '
         Me.Label237.Location = New System.Drawing.Point(68, 93)
         Me.Label237.Name = "Label237"
         Me.Label237.Size = New System.Drawing.Size(75, 20)
-        Me.Label237.Text = "t1SCLeft"
+        Me.Label237.Text = "t1 SC Left"
         '
         'Label238
         '
         Me.Label238.Location = New System.Drawing.Point(213, 18)
         Me.Label238.Name = "Label238"
         Me.Label238.Size = New System.Drawing.Size(75, 20)
-        Me.Label238.Text = "b1SCRight"
+        Me.Label238.Text = "b1 SC Right"
         '
         'Label239
         '
         Me.Label239.Location = New System.Drawing.Point(213, 43)
         Me.Label239.Name = "Label239"
         Me.Label239.Size = New System.Drawing.Size(75, 20)
-        Me.Label239.Text = "bSCRight"
+        Me.Label239.Text = "b SC Right"
         '
         'Label240
         '
         Me.Label240.Location = New System.Drawing.Point(213, 68)
         Me.Label240.Name = "Label240"
         Me.Label240.Size = New System.Drawing.Size(75, 20)
-        Me.Label240.Text = "h1SCRight"
+        Me.Label240.Text = "h1 SC Right"
         '
         'h1SCBeam1LeftNumericUpDown
         '
@@ -7577,7 +7577,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label241.Location = New System.Drawing.Point(68, 18)
         Me.Label241.Name = "Label241"
         Me.Label241.Size = New System.Drawing.Size(75, 20)
-        Me.Label241.Text = "b1SCLeft"
+        Me.Label241.Text = "b1 SC Left"
         '
         't1SCBeam2RightNumericUpDown
         '
@@ -7598,7 +7598,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label242.Location = New System.Drawing.Point(68, 43)
         Me.Label242.Name = "Label242"
         Me.Label242.Size = New System.Drawing.Size(75, 20)
-        Me.Label242.Text = "bSCLeft"
+        Me.Label242.Text = "b SC Left"
         '
         'bSCBeam2LeftNumericUpDown
         '
@@ -7633,35 +7633,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label243.Location = New System.Drawing.Point(68, 68)
         Me.Label243.Name = "Label243"
         Me.Label243.Size = New System.Drawing.Size(75, 20)
-        Me.Label243.Text = "h1SCLeft"
+        Me.Label243.Text = "h1 SC Left"
         '
         'Label244
         '
         Me.Label244.Location = New System.Drawing.Point(68, 93)
         Me.Label244.Name = "Label244"
         Me.Label244.Size = New System.Drawing.Size(75, 20)
-        Me.Label244.Text = "t1SCLeft"
+        Me.Label244.Text = "t1 SC Left"
         '
         'Label245
         '
         Me.Label245.Location = New System.Drawing.Point(213, 18)
         Me.Label245.Name = "Label245"
         Me.Label245.Size = New System.Drawing.Size(75, 20)
-        Me.Label245.Text = "b1SCRight"
+        Me.Label245.Text = "b1 SC Right"
         '
         'Label246
         '
         Me.Label246.Location = New System.Drawing.Point(213, 43)
         Me.Label246.Name = "Label246"
         Me.Label246.Size = New System.Drawing.Size(75, 20)
-        Me.Label246.Text = "bSCRight"
+        Me.Label246.Text = "b SC Right"
         '
         'Label247
         '
         Me.Label247.Location = New System.Drawing.Point(213, 68)
         Me.Label247.Name = "Label247"
         Me.Label247.Size = New System.Drawing.Size(75, 20)
-        Me.Label247.Text = "h1SCRight"
+        Me.Label247.Text = "h1 SC Right"
         '
         'h1SCBeam2LeftNumericUpDown
         '
@@ -7720,7 +7720,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label248.Location = New System.Drawing.Point(68, 18)
         Me.Label248.Name = "Label248"
         Me.Label248.Size = New System.Drawing.Size(75, 20)
-        Me.Label248.Text = "b1SCLeft"
+        Me.Label248.Text = "b1 SC Left"
         '
         't1SCBeam3RightNumericUpDown
         '
@@ -7741,7 +7741,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label249.Location = New System.Drawing.Point(68, 43)
         Me.Label249.Name = "Label249"
         Me.Label249.Size = New System.Drawing.Size(75, 20)
-        Me.Label249.Text = "bSCLeft"
+        Me.Label249.Text = "b SC Left"
         '
         'bSCBeam3LeftNumericUpDown
         '
@@ -7776,35 +7776,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label250.Location = New System.Drawing.Point(68, 68)
         Me.Label250.Name = "Label250"
         Me.Label250.Size = New System.Drawing.Size(75, 20)
-        Me.Label250.Text = "h1SCLeft"
+        Me.Label250.Text = "h1 SC Left"
         '
         'Label251
         '
         Me.Label251.Location = New System.Drawing.Point(68, 93)
         Me.Label251.Name = "Label251"
         Me.Label251.Size = New System.Drawing.Size(75, 20)
-        Me.Label251.Text = "t1SCLeft"
+        Me.Label251.Text = "t1 SC Left"
         '
         'Label252
         '
         Me.Label252.Location = New System.Drawing.Point(213, 18)
         Me.Label252.Name = "Label252"
         Me.Label252.Size = New System.Drawing.Size(75, 20)
-        Me.Label252.Text = "b1SCRight"
+        Me.Label252.Text = "b1 SC Right"
         '
         'Label253
         '
         Me.Label253.Location = New System.Drawing.Point(213, 43)
         Me.Label253.Name = "Label253"
         Me.Label253.Size = New System.Drawing.Size(75, 20)
-        Me.Label253.Text = "bSCRight"
+        Me.Label253.Text = "b SC Right"
         '
         'Label254
         '
         Me.Label254.Location = New System.Drawing.Point(213, 68)
         Me.Label254.Name = "Label254"
         Me.Label254.Size = New System.Drawing.Size(75, 20)
-        Me.Label254.Text = "h1SCRight"
+        Me.Label254.Text = "h1 SC Right"
         '
         'h1SCBeam3LeftNumericUpDown
         '
@@ -7848,7 +7848,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label255.Location = New System.Drawing.Point(68, 18)
         Me.Label255.Name = "Label255"
         Me.Label255.Size = New System.Drawing.Size(75, 20)
-        Me.Label255.Text = "b1SCLeft"
+        Me.Label255.Text = "b1 SC Left"
         '
         't1SCBeam4RightNumericUpDown
         '
@@ -7869,7 +7869,7 @@ Partial Public Class BeamColumnConnection14
         Me.Label256.Location = New System.Drawing.Point(68, 43)
         Me.Label256.Name = "Label256"
         Me.Label256.Size = New System.Drawing.Size(75, 20)
-        Me.Label256.Text = "bSCLeft"
+        Me.Label256.Text = "b SC Left"
         '
         'bSCBeam4LeftNumericUpDown
         '
@@ -7904,35 +7904,35 @@ Partial Public Class BeamColumnConnection14
         Me.Label257.Location = New System.Drawing.Point(68, 68)
         Me.Label257.Name = "Label257"
         Me.Label257.Size = New System.Drawing.Size(75, 20)
-        Me.Label257.Text = "h1SCLeft"
+        Me.Label257.Text = "h1 SC Left"
         '
         'Label258
         '
         Me.Label258.Location = New System.Drawing.Point(68, 93)
         Me.Label258.Name = "Label258"
         Me.Label258.Size = New System.Drawing.Size(75, 20)
-        Me.Label258.Text = "t1SCLeft"
+        Me.Label258.Text = "t1 SC Left"
         '
         'Label259
         '
         Me.Label259.Location = New System.Drawing.Point(213, 18)
         Me.Label259.Name = "Label259"
         Me.Label259.Size = New System.Drawing.Size(75, 20)
-        Me.Label259.Text = "b1SCRight"
+        Me.Label259.Text = "b1 SC Right"
         '
         'Label260
         '
         Me.Label260.Location = New System.Drawing.Point(213, 43)
         Me.Label260.Name = "Label260"
         Me.Label260.Size = New System.Drawing.Size(75, 20)
-        Me.Label260.Text = "bSCRight"
+        Me.Label260.Text = "b SC Right"
         '
         'Label261
         '
         Me.Label261.Location = New System.Drawing.Point(213, 68)
         Me.Label261.Name = "Label261"
         Me.Label261.Size = New System.Drawing.Size(75, 20)
-        Me.Label261.Text = "h1SCRight"
+        Me.Label261.Text = "h1 SC Right"
         '
         'h1SCBeam4LeftNumericUpDown
         '
