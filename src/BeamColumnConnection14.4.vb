@@ -185,6 +185,10 @@ Partial Public Class BeamColumnConnection14
         If BankData(113) = 1 Then ColumnTypeI()
         If BankData(114) = 1 Then ColumnTypePlusI()
 
+        bFPlateColumnNumericUpDown.Maximum = 2500
+        bFPlateColumnNumericUpDown.Minimum = 0
+        hWPlateColumnNumericUpDown.Maximum = 2500
+        bFboxIColumnNumericUpDown.Maximum = 2500
         bFPlateColumnNumericUpDown.Value = BankData(117)
         tFPlateColumnNumericUpDown.Value = BankData(118)
         hWPlateColumnNumericUpDown.Value = BankData(119)
@@ -344,6 +348,9 @@ Partial Public Class BeamColumnConnection14
         If BankData(311) = 1 Then Beam1Type2IPE()
         If BankData(312) = 1 Then Beam1TypeBox()
         If BankData(313) = 1 Then Beam1TypeI()
+        bFPlateBeam1NumericUpDown.Maximum = 2500
+        bFPlateBeam1NumericUpDown.Minimum = 0
+        hWPlateBeam1NumericUpDown.Maximum = 2500
 
         bFPlateBeam1NumericUpDown.Value = BankData(317)
         tFPlateBeam1NumericUpDown.Value = BankData(318)
@@ -427,12 +434,13 @@ Partial Public Class BeamColumnConnection14
         If BankData(512) = 1 Then Beam2TypeBox()
         If BankData(513) = 1 Then Beam2TypeI()
 
-        ' Only Beam 2 widens this range before its value is set. A NumericUpDown throws
-        ' ArgumentOutOfRangeException when Value falls outside Minimum..Maximum. These lines come
-        ' after the Beam2 type routines, so 0..2500 is the range in force when slot 517 is
-        ' applied.
+        ' Each beam widens its plate ranges, which an earlier section choice may have narrowed,
+        ' before its values are set. A NumericUpDown throws ArgumentOutOfRangeException when
+        ' Value falls outside Minimum..Maximum. These lines come after the type routines, so
+        ' 0..2500 is the range in force when slot 517 is applied.
         bFPlateBeam2NumericUpDown.Maximum = 2500
         bFPlateBeam2NumericUpDown.Minimum = 0
+        hWPlateBeam2NumericUpDown.Maximum = 2500
 
         bFPlateBeam2NumericUpDown.Value = BankData(517)
         tFPlateBeam2NumericUpDown.Value = BankData(518)
@@ -496,6 +504,9 @@ Partial Public Class BeamColumnConnection14
         If BankData(611) = 1 Then Beam3Type2IPE()
         If BankData(612) = 1 Then Beam3TypeBOX()
         If BankData(613) = 1 Then Beam3TypeI()
+        bFPlateBeam3NumericUpDown.Maximum = 2500
+        bFPlateBeam3NumericUpDown.Minimum = 0
+        hWPlateBeam3NumericUpDown.Maximum = 2500
 
         bFPlateBeam3NumericUpDown.Value = BankData(617)
         tFPlateBeam3NumericUpDown.Value = BankData(618)
@@ -560,6 +571,9 @@ Partial Public Class BeamColumnConnection14
         If BankData(711) = 1 Then Beam4Type2IPE()
         If BankData(712) = 1 Then Beam4TypeBOX()
         If BankData(713) = 1 Then Beam4TypeI()
+        bFPlateBeam4NumericUpDown.Maximum = 2500
+        bFPlateBeam4NumericUpDown.Minimum = 0
+        hWPlateBeam4NumericUpDown.Maximum = 2500
 
         bFPlateBeam4NumericUpDown.Value = BankData(717)
         tFPlateBeam4NumericUpDown.Value = BankData(718)
@@ -790,6 +804,7 @@ Partial Public Class BeamColumnConnection14
 
         ' mkhControl1 goes to 2 only after every value is restored, just before the recalculation.
         mkhControl1 = 2
+        solsalioControl1 = 2
 
         ' This is called only after every control, flag and Control slot above has been set.
         Call ChangedAll()

@@ -25,7 +25,7 @@ Partial Public Class BeamColumnConnection14
         ' the plate-width Minimum set below is never smaller than 2 * tPBeam2. When the clamp
         ' fires, the nested ValueChanged sets the same range with the same a02 before this call
         ' goes on.
-        If a02 < bPBeam2 Then a02 = bPBeam2 : DistBeam2NumericUpDown.Value = a02
+        If mkhControl1 = 2 And a02 < bPBeam2 Then a02 = bPBeam2 : DistBeam2NumericUpDown.Value = a02
         ' The plate-width limits only change while this toolstrip button is checked. Otherwise
         ' bFPlateBeam2NumericUpDown keeps whatever range it already had, even after the distance
         ' changes.
@@ -50,7 +50,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub DistBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam3NumericUpDown.ValueChanged
         a03 = Convert.ToSingle(DistBeam3NumericUpDown.Value)
         BankData(79) = a03
-        If a03 < bPBeam3 Then a03 = bPBeam3 : DistBeam3NumericUpDown.Value = a03
+        If mkhControl1 = 2 And a03 < bPBeam3 Then a03 = bPBeam3 : DistBeam3NumericUpDown.Value = a03
         ' The range moves only while the beam 3 toolstrip button is checked. Changing the limits
         ' can also rewrite bFPlateBeam3 and BankData(617) through that control's own ValueChanged.
         If IPE2Beam3ToolStripButton2En.Checked Then
@@ -68,7 +68,7 @@ Partial Public Class BeamColumnConnection14
     Private Sub DistBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam4NumericUpDown.ValueChanged
         a04 = Convert.ToSingle(DistBeam4NumericUpDown.Value)
         BankData(89) = a04
-        If a04 < bPBeam4 Then a04 = bPBeam4 : DistBeam4NumericUpDown.Value = a04
+        If mkhControl1 = 2 And a04 < bPBeam4 Then a04 = bPBeam4 : DistBeam4NumericUpDown.Value = a04
         ' The range moves only while the beam 4 button is checked. Any value it pulls into range
         ' reaches bFPlateBeam4 and BankData(717) without a recalculation.
         If IPE2Beam4ToolStripButton2En.Checked Then
@@ -85,28 +85,28 @@ Partial Public Class BeamColumnConnection14
         ' new per-beam value needs the same offset in all four blocks, or one beam's data will
         ' land in another's slot.
         bFPlateBeam1 = Convert.ToSingle(bFPlateBeam1NumericUpDown.Value)
-        BankData(317) = bFPlateBeam1
+        If mkhControl1 = 2 Then BankData(317) = bFPlateBeam1
     End Sub
     Private Sub bFPlateBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bFPlateBeam2NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub bFPlateBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bFPlateBeam2NumericUpDown.ValueChanged
         bFPlateBeam2 = Convert.ToSingle(bFPlateBeam2NumericUpDown.Value)
-        BankData(517) = bFPlateBeam2
+        If mkhControl1 = 2 Then BankData(517) = bFPlateBeam2
     End Sub
     Private Sub bFPlateBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bFPlateBeam3NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub bFPlateBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bFPlateBeam3NumericUpDown.ValueChanged
         bFPlateBeam3 = Convert.ToSingle(bFPlateBeam3NumericUpDown.Value)
-        BankData(617) = bFPlateBeam3
+        If mkhControl1 = 2 Then BankData(617) = bFPlateBeam3
     End Sub
     Private Sub bFPlateBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles bFPlateBeam4NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub bFPlateBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles bFPlateBeam4NumericUpDown.ValueChanged
         bFPlateBeam4 = Convert.ToSingle(bFPlateBeam4NumericUpDown.Value)
-        BankData(717) = bFPlateBeam4
+        If mkhControl1 = 2 Then BankData(717) = bFPlateBeam4
     End Sub
     Private Sub tFPlateBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tFPlateBeam1NumericUpDown.MouseUp
         ChangedAll()
@@ -143,28 +143,28 @@ Partial Public Class BeamColumnConnection14
     End Sub
     Private Sub hWPlateBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam1NumericUpDown.ValueChanged
         hWPlateBeam1 = Convert.ToSingle(hWPlateBeam1NumericUpDown.Value)
-        BankData(319) = hWPlateBeam1
+        If mkhControl1 = 2 Then BankData(319) = hWPlateBeam1
     End Sub
     Private Sub hWPlateBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles hWPlateBeam2NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub hWPlateBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam2NumericUpDown.ValueChanged
         hWPlateBeam2 = Convert.ToSingle(hWPlateBeam2NumericUpDown.Value)
-        BankData(519) = hWPlateBeam2
+        If mkhControl1 = 2 Then BankData(519) = hWPlateBeam2
     End Sub
     Private Sub hWPlateBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles hWPlateBeam3NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub hWPlateBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam3NumericUpDown.ValueChanged
         hWPlateBeam3 = Convert.ToSingle(hWPlateBeam3NumericUpDown.Value)
-        BankData(619) = hWPlateBeam3
+        If mkhControl1 = 2 Then BankData(619) = hWPlateBeam3
     End Sub
     Private Sub hWPlateBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles hWPlateBeam4NumericUpDown.MouseUp
         ChangedAll()
     End Sub
     Private Sub hWPlateBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles hWPlateBeam4NumericUpDown.ValueChanged
         hWPlateBeam4 = Convert.ToSingle(hWPlateBeam4NumericUpDown.Value)
-        BankData(719) = hWPlateBeam4
+        If mkhControl1 = 2 Then BankData(719) = hWPlateBeam4
     End Sub
     Private Sub tWPlateBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles tWPlateBeam1NumericUpDown.MouseUp
         ChangedAll()
@@ -484,7 +484,7 @@ Partial Public Class BeamColumnConnection14
         ' For example, with b2TopBeam1 = 120, entering 100 sets the control back to 120. That
         ' write raises ValueChanged again, so b1TopBeam1 and BankData(350) first hold 100 and then
         ' end at 120.
-        If b1TopBeam1 < b2TopBeam1 Then b1TopBeam1NumericUpDown.Value = b2TopBeam1
+        If mkhControl1 = 2 And b1TopBeam1 < b2TopBeam1 Then b1TopBeam1NumericUpDown.Value = b2TopBeam1
     End Sub
     Private Sub b1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -497,7 +497,7 @@ Partial Public Class BeamColumnConnection14
         b1TopBeam2 = Convert.ToSingle(b1TopBeam2NumericUpDown.Value)
         BankData(550) = b1TopBeam2
 
-        If b1TopBeam2 < b2TopBeam2 Then b1TopBeam2NumericUpDown.Value = b2TopBeam2
+        If mkhControl1 = 2 And b1TopBeam2 < b2TopBeam2 Then b1TopBeam2NumericUpDown.Value = b2TopBeam2
     End Sub
     Private Sub b1TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam3NumericUpDown.MouseUp
         ChangedAll()
@@ -510,7 +510,7 @@ Partial Public Class BeamColumnConnection14
         b1TopBeam3 = Convert.ToSingle(b1TopBeam3NumericUpDown.Value)
         BankData(650) = b1TopBeam3
 
-        If b1TopBeam3 < b2TopBeam3 Then b1TopBeam3NumericUpDown.Value = b2TopBeam3
+        If mkhControl1 = 2 And b1TopBeam3 < b2TopBeam3 Then b1TopBeam3NumericUpDown.Value = b2TopBeam3
     End Sub
     Private Sub b1TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam4NumericUpDown.MouseUp
         ChangedAll()
@@ -523,7 +523,7 @@ Partial Public Class BeamColumnConnection14
         b1TopBeam4 = Convert.ToSingle(b1TopBeam4NumericUpDown.Value)
         BankData(750) = b1TopBeam4
 
-        If b1TopBeam4 < b2TopBeam4 Then b1TopBeam4NumericUpDown.Value = b2TopBeam4
+        If mkhControl1 = 2 And b1TopBeam4 < b2TopBeam4 Then b1TopBeam4NumericUpDown.Value = b2TopBeam4
     End Sub
     Private Sub b2TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam1NumericUpDown.MouseUp
         ChangedAll()
@@ -537,7 +537,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam1 = Convert.ToSingle(b2TopBeam1NumericUpDown.Value)
         BankData(351) = b2TopBeam1
 
-        If b2TopBeam1 > b1TopBeam1 Then b2TopBeam1NumericUpDown.Value = b1TopBeam1
+        If mkhControl1 = 2 And b2TopBeam1 > b1TopBeam1 Then b2TopBeam1NumericUpDown.Value = b1TopBeam1
     End Sub
     Private Sub b2TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam2NumericUpDown.MouseUp
         ChangedAll()
@@ -550,7 +550,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam2 = Convert.ToSingle(b2TopBeam2NumericUpDown.Value)
         BankData(551) = b2TopBeam2
 
-        If b2TopBeam2 > b1TopBeam2 Then b2TopBeam2NumericUpDown.Value = b1TopBeam2
+        If mkhControl1 = 2 And b2TopBeam2 > b1TopBeam2 Then b2TopBeam2NumericUpDown.Value = b1TopBeam2
     End Sub
     Private Sub b2TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam3NumericUpDown.MouseUp
         ChangedAll()
@@ -562,7 +562,7 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam3 = Convert.ToSingle(b2TopBeam3NumericUpDown.Value)
         BankData(651) = b2TopBeam3
 
-        If b2TopBeam3 > b1TopBeam3 Then b2TopBeam3NumericUpDown.Value = b1TopBeam3
+        If mkhControl1 = 2 And b2TopBeam3 > b1TopBeam3 Then b2TopBeam3NumericUpDown.Value = b1TopBeam3
     End Sub
     Private Sub b2TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b2TopBeam4NumericUpDown.MouseUp
         ChangedAll()
@@ -575,9 +575,130 @@ Partial Public Class BeamColumnConnection14
         b2TopBeam4 = Convert.ToSingle(b2TopBeam4NumericUpDown.Value)
         BankData(751) = b2TopBeam4
 
-        If b2TopBeam4 > b1TopBeam4 Then b2TopBeam4NumericUpDown.Value = b1TopBeam4
+        If mkhControl1 = 2 And b2TopBeam4 > b1TopBeam4 Then b2TopBeam4NumericUpDown.Value = b1TopBeam4
     End Sub
     Private Sub L1TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam1NumericUpDown.MouseUp
         ChangedAll()
+    End Sub
+    Private Sub L1TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam1NumericUpDown.ValueChanged
+        L1TopBeam1 = Convert.ToSingle(L1TopBeam1NumericUpDown.Value)
+        BankData(352) = L1TopBeam1
+        LTopPlate1Beam1 = L1TopBeam1 + L2TopBeam1 + L3TopBeam1
+    End Sub
+    Private Sub L2TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam1NumericUpDown.ValueChanged
+        L2TopBeam1 = Convert.ToSingle(L2TopBeam1NumericUpDown.Value)
+        BankData(353) = L2TopBeam1
+        LTopPlate1Beam1 = L1TopBeam1 + L2TopBeam1 + L3TopBeam1
+    End Sub
+    Private Sub L3TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam1NumericUpDown.ValueChanged
+        L3TopBeam1 = Convert.ToSingle(L3TopBeam1NumericUpDown.Value)
+        BankData(354) = L3TopBeam1
+        LTopPlate1Beam1 = L1TopBeam1 + L2TopBeam1 + L3TopBeam1
+    End Sub
+    Private Sub t1TopBeam1NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam1NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam1NumericUpDown.ValueChanged
+        t1TopBeam1 = Convert.ToSingle(t1TopBeam1NumericUpDown.Value)
+        BankData(355) = t1TopBeam1
+    End Sub
+    Private Sub L1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam2NumericUpDown.ValueChanged
+        L1TopBeam2 = Convert.ToSingle(L1TopBeam2NumericUpDown.Value)
+        BankData(552) = L1TopBeam2
+        LTopPlate1Beam2 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+    End Sub
+    Private Sub L2TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam2NumericUpDown.ValueChanged
+        L2TopBeam2 = Convert.ToSingle(L2TopBeam2NumericUpDown.Value)
+        BankData(553) = L2TopBeam2
+        LTopPlate1Beam2 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+    End Sub
+    Private Sub L3TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam2NumericUpDown.ValueChanged
+        L3TopBeam2 = Convert.ToSingle(L3TopBeam2NumericUpDown.Value)
+        BankData(554) = L3TopBeam2
+        LTopPlate1Beam2 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+    End Sub
+    Private Sub t1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam2NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam2NumericUpDown.ValueChanged
+        t1TopBeam2 = Convert.ToSingle(t1TopBeam2NumericUpDown.Value)
+        BankData(555) = t1TopBeam2
+    End Sub
+    Private Sub L1TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam3NumericUpDown.ValueChanged
+        L1TopBeam3 = Convert.ToSingle(L1TopBeam3NumericUpDown.Value)
+        BankData(652) = L1TopBeam3
+        LTopPlate1Beam3 = L1TopBeam3 + L2TopBeam3 + L3TopBeam3
+    End Sub
+    Private Sub L2TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam3NumericUpDown.ValueChanged
+        L2TopBeam3 = Convert.ToSingle(L2TopBeam3NumericUpDown.Value)
+        BankData(653) = L2TopBeam3
+        LTopPlate1Beam3 = L1TopBeam3 + L2TopBeam3 + L3TopBeam3
+    End Sub
+    Private Sub L3TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam3NumericUpDown.ValueChanged
+        L3TopBeam3 = Convert.ToSingle(L3TopBeam3NumericUpDown.Value)
+        BankData(654) = L3TopBeam3
+        LTopPlate1Beam3 = L1TopBeam3 + L2TopBeam3 + L3TopBeam3
+    End Sub
+    Private Sub t1TopBeam3NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam3NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam3NumericUpDown.ValueChanged
+        t1TopBeam3 = Convert.ToSingle(t1TopBeam3NumericUpDown.Value)
+        BankData(655) = t1TopBeam3
+    End Sub
+    Private Sub L1TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L1TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L1TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L1TopBeam4NumericUpDown.ValueChanged
+        L1TopBeam4 = Convert.ToSingle(L1TopBeam4NumericUpDown.Value)
+        BankData(752) = L1TopBeam4
+        LTopPlate1Beam4 = L1TopBeam4 + L2TopBeam4 + L3TopBeam4
+    End Sub
+    Private Sub L2TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L2TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L2TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L2TopBeam4NumericUpDown.ValueChanged
+        L2TopBeam4 = Convert.ToSingle(L2TopBeam4NumericUpDown.Value)
+        BankData(753) = L2TopBeam4
+        LTopPlate1Beam4 = L1TopBeam4 + L2TopBeam4 + L3TopBeam4
+    End Sub
+    Private Sub L3TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles L3TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub L3TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles L3TopBeam4NumericUpDown.ValueChanged
+        L3TopBeam4 = Convert.ToSingle(L3TopBeam4NumericUpDown.Value)
+        BankData(754) = L3TopBeam4
+        LTopPlate1Beam4 = L1TopBeam4 + L2TopBeam4 + L3TopBeam4
+    End Sub
+    Private Sub t1TopBeam4NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles t1TopBeam4NumericUpDown.MouseUp
+        ChangedAll()
+    End Sub
+    Private Sub t1TopBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t1TopBeam4NumericUpDown.ValueChanged
+        t1TopBeam4 = Convert.ToSingle(t1TopBeam4NumericUpDown.Value)
+        BankData(755) = t1TopBeam4
     End Sub
 End Class
