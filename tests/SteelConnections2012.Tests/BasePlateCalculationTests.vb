@@ -1,0 +1,106 @@
+Imports System.Drawing.Printing
+Imports SteelConnections2012.My
+
+''' <summary>
+''' The base plate design check and its outputs, on the base plate screen as the program shows it.
+''' </summary>
+Public Class BasePlateCalculationTests
+
+    Private Function NewDesign() As BasePlate
+        Dim m = MyProject.Forms.Main
+        m.Show()
+        Dim f = MyProject.Forms.BasePlate
+        f.MdiParent = m
+        f.Show()
+        f.NewBasePlate()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ThinPlateFailsItsThicknessCheckAndPassesOnceThicker()
+        Dim f = NewDesign()
+        For Each MainStiffener As Boolean In {True, False}
+            If f.MainStiffnerToolStripEn.Checked <> MainStiffener Then f.MainStiffner()
+            f.tPlateNumericUpDown.Value = 10
+            f.Calculation()
+            Assert.True(f.tPl > 1.0!)
+            Assert.Same(ModuleBasePlate.BadImage, f.tPlateCheckedPicture.Image)
+
+            f.tPlateNumericUpDown.Value = 80
+            f.Calculation()
+            Assert.True(f.tPlate / 10 >= f.tPl)
+            Assert.Same(ModuleBasePlate.GoodImage, f.tPlateCheckedPicture.Image)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub MomentBeyondTheKernLiftsThePlateAndPullsTheAnchorBolts()
+        Dim f = NewDesign()
+        f.P_NumericUpDown.Value = 60000
+
+        f.M22_NumericUpDown.Value = 0
+        f.Calculation()
+        Assert.Equal(0!, f.T)
+        Assert.Equal(f.fpmax, f.fpmin, 3)
+
+        ' e = 33 mm, inside the kern of a 400 mm plate: a trapezoid, still no tension.
+        f.M22_NumericUpDown.Value = 200000
+        f.Calculation()
+        Assert.Equal(0!, f.T)
+        Assert.True(f.fpmax > f.fpmin And f.fpmin > 0)
+
+        ' e = 250 mm: the plate lifts, bears over xfp and the top anchor row takes T.
+        f.M22_NumericUpDown.Value = 1500000
+        f.Calculation()
+        Assert.True(f.T > 0)
+        Assert.InRange(f.xfp, 1.0!, f.dPlate)
+        Assert.Equal(1.0, (f.fp1 * (f.xfp / 10) * (f.bPlate / 10) / 2) / (f.P + f.T), 2)
+        Assert.True(f.nTor >= 1)
+    End Sub
+
+    <Fact>
+    Public Sub PreviewRendersTheCalculationPagesUnderBothCodes()
+        Dim f = NewDesign()
+        f.M22_NumericUpDown.Value = 1500000
+        ' The paper and orientation that page setup would set (the printer's first size may be 0 by 0).
+        For Each Paper As PaperSize In f.PrintCalculation.PrinterSettings.PaperSizes
+            If Paper.PaperName = "A4" Then f.CalculationPageSetupDialog.PageSettings.PaperSize = Paper
+        Next
+        f.CalculationPageSetupDialog.PageSettings.Landscape = True
+        For Each Code As Action In New Action() {AddressOf f.AISC, AddressOf f.IRAN}
+            Code()
+            Dim Preview As New PreviewPrintController()
+            f.PrintCalculation.PrintController = Preview
+            f.PrintCalculation.Print()
+            Assert.Equal(3, Preview.GetPreviewPageInfo().Length)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub DxfHoldsThePlateOutlineAtItsSize()
+        Dim f = NewDesign()
+        f.bPlateNumericUpDown.Value = 500
+        f.dPlateNumericUpDown.Value = 450
+        f.ExportBasePlateName = Path.Combine(Path.GetTempPath(), "BasePlateCalculationTests.dxf")
+        f.SaveDxf()
+
+        Dim Lines = File.ReadAllLines(f.ExportBasePlateName)
+        Dim n As Integer
+        Dim xMin, yMin As Single
+        Dim xMax, yMax As Single
+        For i As Integer = 0 To Lines.Length - 11
+            If Lines(i) = "LINE" And Lines(i + 2) = "PLATE" Then
+                n += 1
+                xMin = Math.Min(xMin, Math.Min(Val(Lines(i + 4)), Val(Lines(i + 8))))
+                xMax = Math.Max(xMax, Math.Max(Val(Lines(i + 4)), Val(Lines(i + 8))))
+                yMin = Math.Min(yMin, Math.Min(Val(Lines(i + 6)), Val(Lines(i + 10))))
+                yMax = Math.Max(yMax, Math.Max(Val(Lines(i + 6)), Val(Lines(i + 10))))
+            End If
+        Next
+        Assert.Equal(4, n)
+        Assert.Equal(500.0!, xMax - xMin)
+        Assert.Equal(450.0!, yMax - yMin)
+        Assert.Contains("CIRCLE", Lines)
+    End Sub
+
+End Class
