@@ -37,6 +37,7 @@ Partial Public Class BasePlate
 
         NewData1()
         NewData2()
+        Limitation23()
 
     End Sub
 
@@ -297,6 +298,7 @@ Partial Public Class BasePlate
         '-----------------------------------------------
         Call ProgressBar(Ndata, 1)
         NewData2()
+        Limitation23()
     End Sub
 #End Region
 
