@@ -4,15 +4,13 @@ Partial Public Class BasePlate
 
 #Region "View 23"
     ''' <summary>
-    ''' Draws the plate in view 23 at the chosen drawing scale (page units of 1/100 inch per mm times
-    ''' DrawingScale), centred in the picture, over the grid when the grid is on.
+    ''' Draws the grid behind the views and the plate in the three views at the chosen drawing
+    ''' scale (page units of 1/100 inch per mm times DrawingScale): view 23 from above in Draw23,
+    ''' the elevations 12 and 13 in Draw12 and Draw13.
     ''' </summary>
     Private Sub BasePlatePictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles BasePlatePictureBox.Paint
         Const mk As Single = 3.9380953
         Dim i As Single
-        DrawScale23 = mk * DrawingScale
-        StartPointDrawX = (BasePlatePictureBox.Width - DrawScale23 * bPlate) / 2
-        StartPointDrawY = (BasePlatePictureBox.Height - DrawScale23 * dPlate) / 2
         If MenuItemGridLineEn.Checked = True Then
             InCrement = mk * 5
             For i = 0 To BasePlatePictureBox.Width Step InCrement
@@ -22,9 +20,44 @@ Partial Public Class BasePlate
                 e.Graphics.DrawLine(Pen18, 0, i, BasePlatePictureBox.Width, i)
             Next
         End If
-        BasePlatView23(e.Graphics, BasePlatePictureBox, DrawScale23, StartPointDrawX, StartPointDrawY, Brush19, Brush15, Pen03, DoshDotPen04, Pen03, Pen03, Pen04, Pen08, Pen04, Pen08, Pen13, 1, "Yes")
-        e.Graphics.DrawString(ColumnType & "   " & DwgScale, oFont3, Brush05, 10, 10)
+        DrawScale23 = mk * DrawingScale
+        DrawScale12 = DrawScale23
+        DrawScale13 = DrawScale23
+        For Each Grp As Graphics In New Graphics() {DrawGrp23, DrawGrp12, DrawGrp13}
+            If Not Grp Is Nothing Then Grp.Dispose()
+        Next
+        DrawGrp23 = ViewGraphics(Draw23)
+        xBPlate23 = (Draw23.Width - DrawScale23 * bPlate) / 2
+        yBPlate23 = (Draw23.Height - DrawScale23 * dPlate) / 2
+        BasePlatView23(DrawGrp23, Draw23, DrawScale23, xBPlate23, yBPlate23, Brush19, Brush15, Pen03, DoshDotPen04, Pen03, Pen03, Pen04, Pen08, Pen04, Pen08, Pen13, 1, "Yes")
+        DrawGrp23.DrawString(ColumnType & "   " & DwgScale, oFont3, Brush08, 2, 2)
+        ' The elevations: the plate tPlate thick, the column standing on it at its location.
+        Length = Draw12.Height / 2
+        DrawGrp12 = ViewGraphics(Draw12)
+        xBPlate12 = (Draw12.Width - DrawScale12 * bPlate) / 2
+        yBPlate12 = Draw12.Height * 3 / 4
+        DrawGrp12.FillRectangle(Brush15, xBPlate12, yBPlate12, DrawScale12 * bPlate, DrawScale12 * tPlate)
+        DrawGrp12.DrawRectangle(Pen03, xBPlate12, yBPlate12, DrawScale12 * bPlate, DrawScale12 * tPlate)
+        DrawColumn12(DrawGrp12, Draw12, Pen03, Brush19, xBPlate12 + DrawScale12 * xColumn, yBPlate12, DrawScale12, 0)
+        DrawGrp13 = ViewGraphics(Draw13)
+        xBPlate13 = (Draw13.Width - DrawScale13 * dPlate) / 2
+        yBPlate13 = Draw13.Height * 3 / 4
+        DrawGrp13.FillRectangle(Brush15, xBPlate13, yBPlate13, DrawScale13 * dPlate, DrawScale13 * tPlate)
+        DrawGrp13.DrawRectangle(Pen03, xBPlate13, yBPlate13, DrawScale13 * dPlate, DrawScale13 * tPlate)
+        DrawColumn13(DrawGrp13, Draw13, Pen03, Brush19, xBPlate13 + DrawScale13 * yColumn, yBPlate13, DrawScale13, 0)
+        Draw23.Invalidate()
+        Draw12.Invalidate()
+        Draw13.Invalidate()
     End Sub
+
+    ''' <summary>
+    ''' A cleared drawing surface on the picture's own image, which keeps the view on screen.
+    ''' </summary>
+    Function ViewGraphics(ByVal Picture As PictureBox) As Graphics
+        If Picture.Image Is Nothing Then Picture.Image = New Bitmap(Picture.Width, Picture.Height)
+        ViewGraphics = Graphics.FromImage(Picture.Image)
+        ViewGraphics.Clear(Color.AliceBlue)
+    End Function
 
     ''' <summary>
     ''' The plate outline, its axes through the column (guide lines) and, with Code 1, its width and

@@ -29,11 +29,12 @@ Public Class BasePlateTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' View 23 as the screen shows it once its drawing is refreshed.
+    ''' </summary>
     Private Shared Function Drawing(ByVal f As BasePlate) As Bitmap
-        Dim p = f.BasePlatePictureBox
-        Dim b As New Bitmap(p.Width, p.Height)
-        p.DrawToBitmap(b, New Rectangle(0, 0, p.Width, p.Height))
-        Return b
+        f.BasePlatePictureBox.Refresh()
+        Return New Bitmap(f.Draw23.Image)
     End Function
 
     Private Shared Function Same(ByVal a As Bitmap, ByVal b As Bitmap) As Boolean
