@@ -10,6 +10,8 @@ Partial Public Class BasePlate
     Public Sub NewBasePlate()
 
         mkhControl2 = 1
+        ' Lifts the hole limits of the last design, so that the new one loads whole.
+        Limitation23()
 
         ProgramIndex = 1
 
@@ -297,6 +299,8 @@ Partial Public Class BasePlate
         FileClose(2)
         '-----------------------------------------------
         Call ProgressBar(Ndata, 1)
+        mkhControl2 = 1
+        Limitation23()
         NewData2()
         Limitation23()
     End Sub

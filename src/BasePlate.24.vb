@@ -184,6 +184,7 @@ Partial Public Class BasePlate
         SetData()
         If mkhControl2 = 2 Then
             BasePlatePictureBox.Refresh()
+            PreParation_BasePlateHole(HolePictureBox)
         End If
     End Sub
 
