@@ -5,7 +5,8 @@ Partial Public Class BasePlate
 
     ''' <summary>
     ''' A bearing diagram under the plate from x to x + Length: f1 at the start and f2 at the end,
-    ''' drawn downward from y, the larger one 30 units times Scale deep, with both values written.
+    ''' drawn downward from y, the larger one 30 units times Scale deep, filled with Brush, with both
+    ''' values written.
     ''' </summary>
     Public Sub DrawHorizontalStress(ByVal ev, ByVal e, ByVal f1, ByVal f2, ByVal DrawScale, ByVal Pen, ByVal FontScale, ByVal Brush, _
                                     ByVal x, ByVal y, ByVal Length, ByVal Scale, ByVal LR, ByVal Format)
@@ -17,13 +18,13 @@ Partial Public Class BasePlate
         Dim h2 As Single = 30 * Scale * v2 / vm
         Dim fnt As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
         Dim Pt As Point() = {New Point(x, y), New Point(x + Length, y), New Point(x + Length, y + h2), New Point(x, y + h1)}
-        ev.FillPolygon(Brush09, Pt)
+        ev.FillPolygon(Brush, Pt)
         ev.DrawPolygon(Pen, Pt)
         For i As Single = 0 To Length Step 6
             ev.DrawLine(Pen, x + i, y, x + i, y + h1 + (h2 - h1) * i / Length)
         Next
-        If v1 <> 0 Then ev.DrawString(Str(f1) & " Kg/Cm2", fnt, Brush, x, y + h1, Format)
-        If v2 <> 0 Then ev.DrawString(Str(f2) & " Kg/Cm2", fnt, Brush, x + Length, y + h2, Format)
+        If v1 <> 0 Then ev.DrawString(Str(f1) & " Kg/Cm2", fnt, Brush03, x, y + h1, Format)
+        If v2 <> 0 Then ev.DrawString(Str(f2) & " Kg/Cm2", fnt, Brush03, x + Length, y + h2, Format)
     End Sub
 
     ''' <summary>

@@ -8,12 +8,13 @@ Partial Public Class BasePlate
     ''' </summary>
     Public Sub PrintCalculationAISCandIRAN(ByVal grp, ByVal ev, ByVal iX, ByVal oX, ByVal iY, ByVal oY, ByVal Pen, ByVal Drawscale, ByVal FontScale)
         Dim StartX12, StartY12, StartX13, StartY13, StartX23, StartY23 As Single
+        Dim Cell As Single = InCrement
         If nIndex = 0 Then Calculation()
         Length = 3 * InCrement
         HightColumn = Length / Drawscale + tPlate
         StartX12 = iX + 2 * InCrement
         StartX13 = StartX12 + Drawscale * (bPlate + dPlate) + 6 * InCrement
-        grp.DrawString("Base Plate Design  -" & DesignCode & "  -  " & Str(nIndex + 1) & " / 3", oFont4, Brush03, iX + InCrement, iY + InCrement / 4)
+        grp.DrawString("Base Plate Design  -" & DesignCode & "  -  " & Str(nIndex + 1) & " / 3", oFont4, Brush03, iX + 20 * InCrement, iY - 0.95 * InCrement)
 
         If nIndex = 0 Then
             StartY12 = iY + 6 * InCrement
@@ -30,7 +31,8 @@ Partial Public Class BasePlate
         ElseIf nIndex = 1 Then
             StartX23 = iX + 4 * InCrement
             StartY23 = iY + 3 * InCrement
-            BasePlatView23(grp, grp, Drawscale, StartX23, StartY23, Brush19, Brush01, Pen, Pen, Pen, Pen, Pen, Pen08, Pen03, Pen08, Pen08, 1, 1)
+            BasePlatView23(grp, grp, Drawscale, StartX23, StartY23, Brush19, Brush15, Pen, DoshDotPen04, Pen, Pen, Pen04, Pen08, Pen04, Pen08, Pen13, 1, "Yes")
+            InCrement = Cell
             If MainStiffnerToolStripEn.Checked = False Then
                 CalDimension01(grp, StartX23, StartY23, Drawscale, FontScale)
             ElseIf SecondaryStiffnerToolStripEn.Checked = False Then
@@ -77,8 +79,9 @@ Partial Public Class BasePlate
         Dim StartX23 As Single = iX + 4 * InCrement
         Dim StartY23 As Single = iY + 3 * InCrement
         Length = 3 * InCrement
-        BasePlatView23(grp, DrawPlatForm, Drawscale, StartX23, StartY23, Brush19, Brush01, Pen, Pen, Pen, Pen, Pen, Pen08, Pen03, Pen08, Pen08, 1, 1)
-        CalDimension01(grp, StartX23, StartY23, Drawscale, FontScale)
+        Dim Cell As Single = InCrement
+        BasePlatView23(grp, DrawPlatForm, Drawscale, StartX23, StartY23, Brush19, Brush15, Pen, DoshDotPen04, Pen, Pen, Pen04, Pen08, Pen04, Pen08, Pen13, 1, "Yes")
+        InCrement = Cell
         Dim StartX12 As Single = StartX23
         Dim StartY12 As Single = StartY23 + Drawscale * dPlate + 8 * InCrement
         BasePlateElevations(grp, Pen, Drawscale, StartX12, StartY12, StartX12 + Drawscale * (bPlate + dPlate) + 6 * InCrement, StartY12)

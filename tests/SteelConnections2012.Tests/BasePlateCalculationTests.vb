@@ -5,6 +5,17 @@ Imports SteelConnections2012.My
 ''' The base plate design check and its outputs, on the base plate screen as the program shows it.
 ''' </summary>
 Public Class BasePlateCalculationTests
+    Implements IDisposable
+
+    ''' <summary>
+    ''' Closes the screen after marking the design saved, so that no prompt asks.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For i = 1 To Ndata
+            Control(i) = BankData(i)
+        Next
+        MyProject.Forms.BasePlate.Close()
+    End Sub
 
     Private Function NewDesign() As BasePlate
         Dim m = MyProject.Forms.Main
