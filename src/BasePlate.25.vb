@@ -307,9 +307,10 @@ Partial Public Class BasePlate
         Dim Scale As Single
         If b <= 0 Or h <= 0 Then Exit Sub
         Scale = Min(Picture.Width / (1.6 * b), Picture.Height / (1.6 * h))
-        Grp = Picture.CreateGraphics
-        Grp.Clear(Color.AliceBlue)
+        Grp = ViewGraphics(Picture)
         MainPlate(Grp, Pen03, Brush19, Scale, (Picture.Width - Scale * b) / 2, (Picture.Height - Scale * h) / 2, b, h, b1, h1, b2, h2, 0, 0, 0, 0, 0, "Yes", "Yes")
+        Grp.Dispose()
+        Picture.Invalidate()
     End Sub
     Public Sub DataMainStiffner(ByVal Picture As Object)
         DataPlate(Picture, bs2, hs2, b1s2, h1s2, b2s2, h2s2)
@@ -340,13 +341,15 @@ Partial Public Class BasePlate
     Sub DataBasePlate23(ByVal Picture As Object, ByVal Mode As Object)
         Dim Grp As Graphics
         Dim Scale As Single
+        If Mode <> 0 Then Picture.Image = Nothing
         If Mode = 1 Then StressBasePlate12(Picture)
         If Mode = 2 Then StressBasePlate13(Picture)
         If Mode = 0 And bPlate > 0 And dPlate > 0 Then
             Scale = Min(Picture.Width / (1.4 * bPlate), Picture.Height / (1.4 * dPlate))
-            Grp = Picture.CreateGraphics
-            Grp.Clear(Color.AliceBlue)
+            Grp = ViewGraphics(Picture)
             BasePlatView23(Grp, Picture, Scale, (Picture.Width - Scale * bPlate) / 2, (Picture.Height - Scale * dPlate) / 2, Brush19, Brush15, Pen03, DoshDotPen04, Pen03, Pen03, Pen04, Pen08, Pen03, Pen08, Pen08, 0, "Yes")
+            Grp.Dispose()
+            Picture.Invalidate()
         End If
     End Sub
 #End Region
