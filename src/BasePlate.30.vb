@@ -6,7 +6,8 @@ Partial Public Class BasePlate
     ''' <summary>
     ''' The design check: bearing under P, M22 and M33, the anchor bolts, the plate thickness of the
     ''' stiffener layout chosen and the bending of the plate strips, in the units the sheets print
-    ''' (sizes in mm, stresses in Kg/Cm2, thicknesses in Cm). Sets the thickness pass/fail mark.
+    ''' (sizes in mm, stresses in Kg/Cm2, thicknesses in Cm). AISC and the Iranian code (DesignCode)
+    ''' take the same allowable-stress rules, as the sheets print them. Sets the thickness mark.
     ''' </summary>
     Public Sub Calculation()
         GoodImage = ImageList.Images(1)
@@ -233,12 +234,13 @@ Partial Public Class BasePlate
         Else
             BearingStress(e22, dPlate, bPlate, dPlate / 2 - dyB - If(xHoleCheckBox.Checked, dyTB / 2, 0), nb)
         End If
-        DrawStressView(PictureBox, e22, M22, dPlate, dyB, dyT, "V3", V33)
+        DrawStressView(PictureBox, e22, M22, dPlate, dyT, dyB, "V3", V33)
     End Sub
 
     ''' <summary>
     ''' The plate of length L (mm) with its load, shear, bearing and anchor tension, on PictureBox.
-    ''' A positive e bears on the far end and pulls the anchor row at dL from the near end.
+    ''' A positive e bears on the far end and pulls the anchor row at dL from the near end; the 1-3
+    ''' view is mirrored as on the sheets, its near end at the plate's top edge.
     ''' </summary>
     Private Sub DrawStressView(ByVal PictureBox, ByVal e, ByVal Mo, ByVal L, ByVal dL, ByVal dR, ByVal Vname, ByVal V)
         Dim grp As Graphics = PictureBox.CreateGraphics()
