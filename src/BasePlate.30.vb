@@ -19,9 +19,9 @@ Partial Public Class BasePlate
         Fp3 = 0.7 * Fc
         Fp5 = Min(Fp2, Fp3)
         If M33 <> 0 And M22 = 0 Then
-            StressBasePlate12(BasePlate23a)
+            StressBasePlate12(Nothing)
         Else
-            StressBasePlate13(BasePlate23a)
+            StressBasePlate13(Nothing)
         End If
         FyMojaz = 0.75 * FyPlate * StressFactor
 
@@ -206,7 +206,8 @@ Partial Public Class BasePlate
     End Sub
 
     ''' <summary>
-    ''' Bearing under P and M33 (eccentricity e33 along bPlate) drawn in the 1-2 view on PictureBox.
+    ''' Bearing under P and M33 (eccentricity e33 along bPlate), drawn in the 1-2 view on PictureBox
+    ''' unless it is Nothing.
     ''' </summary>
     Public Sub StressBasePlate12(ByVal PictureBox)
         Area1 = bPlate * dPlate / 100
@@ -218,11 +219,12 @@ Partial Public Class BasePlate
         Else
             BearingStress(e33, bPlate, dPlate, bPlate / 2 - dxR - If(yHoleCheckBox.Checked, dxLR / 2, 0), nb)
         End If
-        DrawStressView(PictureBox, e33, M33, bPlate, dxL, dxR, "V2", V22)
+        If PictureBox IsNot Nothing Then DrawStressView(PictureBox, e33, M33, bPlate, dxL, dxR, "V2", V22)
     End Sub
 
     ''' <summary>
-    ''' Bearing under P and M22 (eccentricity e22 along dPlate) drawn in the 1-3 view on PictureBox.
+    ''' Bearing under P and M22 (eccentricity e22 along dPlate), drawn in the 1-3 view on PictureBox
+    ''' unless it is Nothing.
     ''' </summary>
     Public Sub StressBasePlate13(ByVal PictureBox)
         Area1 = bPlate * dPlate / 100
@@ -234,7 +236,7 @@ Partial Public Class BasePlate
         Else
             BearingStress(e22, dPlate, bPlate, dPlate / 2 - dyB - If(xHoleCheckBox.Checked, dyTB / 2, 0), nb)
         End If
-        DrawStressView(PictureBox, e22, M22, dPlate, dyT, dyB, "V3", V33)
+        If PictureBox IsNot Nothing Then DrawStressView(PictureBox, e22, M22, dPlate, dyT, dyB, "V3", V33)
     End Sub
 
     ''' <summary>
@@ -243,8 +245,7 @@ Partial Public Class BasePlate
     ''' view is mirrored as on the sheets, its near end at the plate's top edge.
     ''' </summary>
     Private Sub DrawStressView(ByVal PictureBox, ByVal e, ByVal Mo, ByVal L, ByVal dL, ByVal dR, ByVal Vname, ByVal V)
-        Dim grp As Graphics = PictureBox.CreateGraphics()
-        grp.Clear(Color.AliceBlue)
+        Dim grp As Graphics = ViewGraphics(PictureBox)
         Dim s As Single = 0.6 * PictureBox.Width / L
         Dim x0 As Single = 0.2 * PictureBox.Width
         Dim y0 As Single = 0.45 * PictureBox.Height
@@ -255,17 +256,18 @@ Partial Public Class BasePlate
         Else
             DrawPointLoad123b1(grp, e, P, s, Pen04, 8, Brush07, x0 + s * L / 2, y0 - s * tPlate, -1, FormatH)
         End If
-        If V <> 0 Then DrawShearLoad(grp, grp, Vname, V, 1, Pen04, 8, Brush07, x0 + If(V < 0, s * L, 0), y0, Sign(V), FormatF)
+        If V <> 0 Then DrawShearLoad(grp, grp, Vname, V, 1, Pen04, 8, Brush07, x0 + If(V < 0, s * L, 0), y0, -Sign(V), FormatF)
         If T = 0 Then
-            DrawHorizontalStress(grp, e, Format(fpmin, "#.00"), Format(fpmax, "#.00"), 1, Pen04, 8, Brush07, x0, y0, s * L, 1, "Left", FormatH)
+            DrawHorizontalStress(grp, e, Format(fpmin, "#.00"), Format(fpmax, "#.00"), 1, Pen04, 8, Brush09, x0, y0, s * L, 1, "Left", FormatH)
         ElseIf e > 0 Then
-            DrawHorizontalStress(grp, e, 0, Format(fp1, "#.00"), 1, Pen04, 8, Brush07, x0 + s * (L - xfp), y0, s * xfp, 1, "Left", FormatH)
+            DrawHorizontalStress(grp, e, 0, Format(fp1, "#.00"), 1, Pen04, 8, Brush09, x0 + s * (L - xfp), y0, s * xfp, 1, "Left", FormatH)
             DrawPointLoad123t(grp, e, T, 1, Pen04, 8, Brush07, x0 + s * dL, y0 + 30, -1, 1, FormatH)
         Else
-            DrawHorizontalStress(grp, e, Format(fp1, "#.00"), 0, 1, Pen04, 8, Brush07, x0, y0, s * xfp, 1, "Left", FormatH)
+            DrawHorizontalStress(grp, e, Format(fp1, "#.00"), 0, 1, Pen04, 8, Brush09, x0, y0, s * xfp, 1, "Left", FormatH)
             DrawPointLoad123t(grp, e, T, 1, Pen04, 8, Brush07, x0 + s * (L - dR), y0 + 30, -1, -1, FormatF)
         End If
         grp.Dispose()
+        PictureBox.Invalidate()
     End Sub
 
     ''' <summary>
