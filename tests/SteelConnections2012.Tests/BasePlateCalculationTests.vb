@@ -1,3 +1,4 @@
+Imports System.Drawing
 Imports System.Drawing.Printing
 Imports SteelConnections2012.My
 
@@ -80,12 +81,33 @@ Public Class BasePlateCalculationTests
         f.CalculationPageSetupDialog.PageSettings.Landscape = True
         For Each Code As Action In New Action() {AddressOf f.AISC, AddressOf f.IRAN}
             Code()
-            Dim Preview As New PreviewPrintController()
-            f.PrintCalculation.PrintController = Preview
-            f.PrintCalculation.Print()
-            Assert.Equal(3, Preview.GetPreviewPageInfo().Length)
+            Dim Lifted = PreviewPages(f)
+            Assert.Equal(3, Lifted.Length)
+            f.M22_NumericUpDown.Value = 0
+            Dim Centred = PreviewPages(f)
+            Assert.Equal(3, Centred.Length)
+            Assert.False(SamePicture(Lifted(0).Image, Centred(0).Image))
+            f.M22_NumericUpDown.Value = 1500000
         Next
     End Sub
+
+    Private Function PreviewPages(ByVal f As BasePlate) As PreviewPageInfo()
+        Dim Preview As New PreviewPrintController()
+        f.PrintCalculation.PrintController = Preview
+        f.PrintCalculation.Print()
+        Return Preview.GetPreviewPageInfo()
+    End Function
+
+    Private Function SamePicture(ByVal a As Image, ByVal b As Image) As Boolean
+        Dim x As New Bitmap(a)
+        Dim y As New Bitmap(b)
+        For i = 0 To x.Width - 1 Step 3
+            For j = 0 To x.Height - 1 Step 3
+                If x.GetPixel(i, j) <> y.GetPixel(i, j) Then Return False
+            Next
+        Next
+        Return True
+    End Function
 
     <Fact>
     Public Sub DxfHoldsThePlateOutlineAtItsSize()
