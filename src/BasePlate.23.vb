@@ -140,8 +140,8 @@ Partial Public Class BasePlate
         'Page setups
         BankData(170) = 100 : BankData(171) = 100 : BankData(172) = 100 : BankData(173) = 100
         BankData(180) = 100 : BankData(181) = 100 : BankData(182) = 100 : BankData(183) = 100
-        BankData(177) = PrintDraw.PrinterSettings.PaperSizes(0).RawKind
-        BankData(187) = PrintCalculation.PrinterSettings.PaperSizes(0).RawKind
+        BankData(174) = 3 : BankData(175) = 1 : BankData(176) = "A3" : BankData(177) = 8
+        BankData(184) = 4 : BankData(185) = 1 : BankData(186) = "A4" : BankData(187) = 9
         'AISC
         BankData(210) = 1
         BankData(801) = ""
