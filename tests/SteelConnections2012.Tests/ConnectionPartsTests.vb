@@ -8,6 +8,15 @@ Imports SteelConnections2012.My
 ''' Pages are rendered as the preview renders them (a PreviewPrintController), without a printer dialog.
 ''' </summary>
 Public Class ConnectionPartsTests
+    Implements IDisposable
+
+    ''' <summary>Closes the screen as saved, so Main and MainForm get their texts and strips back.</summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For i As Integer = 1 To Ndata
+            Control(i) = BankData(i)
+        Next
+        MyProject.Forms.BeamColumnConnection14.Close()
+    End Sub
 
     Private Shared Function NewConnectionScreen() As BeamColumnConnection14
         MyProject.Forms.Main.Show()
