@@ -110,44 +110,19 @@ Partial Public Class BasePlate
     End Sub
 
     ''' <summary>
-    ''' Writes ExportBasePlateName as a DXF of the plan in mm, origin at the plate's lower left
-    ''' corner: the plate outline, the column outline and the anchor bolts in their rows.
+    ''' Writes ExportBasePlateName as the entities of a DXF file: the shop drawing as
+    ''' PrintBaseplateDrawerAISC draws it, in mm at full size, after BeamColumnConnection14's
+    ''' ExportDrawing.
     ''' </summary>
     Sub SaveDxf()
         FileOpen(1, ExportBasePlateName, OpenMode.Output)
-        PrintLine(1, "0") : PrintLine(1, "SECTION") : PrintLine(1, "2") : PrintLine(1, "ENTITIES")
-        DxfRectangle(0, 0, bPlate, dPlate, "PLATE")
-        DxfRectangle(xColumn - bColumn / 2, yColumn - hColumn / 2, xColumn + bColumn / 2, yColumn + hColumn / 2, "COLUMN")
-        Dim x, y As Single
-        For i As Integer = 0 To nXhole - 1
-            x = bPlate / 2
-            If nXhole > 1 Then x = dxL + i * (bPlate - dxL - dxR) / (nXhole - 1)
-            DxfCircle(x, dyB, dTor / 2)
-            DxfCircle(x, dPlate - dyT, dTor / 2)
-        Next
-        For j As Integer = 1 To nYhole - 2
-            y = dyB + j * (dPlate - dyB - dyT) / (nYhole - 1)
-            DxfCircle(dxL, y, dTor / 2)
-            DxfCircle(bPlate - dxR, y, dTor / 2)
-        Next
-        PrintLine(1, "0") : PrintLine(1, "ENDSEC") : PrintLine(1, "0") : PrintLine(1, "EOF")
+        PrintLine(1, "0" & vbCrLf & "SECTION" & vbCrLf & "2" & vbCrLf & "ENTITIES")
+        Dim Cell As Single = InCrement
+        InCrement = 50
+        PrintBaseplateDrawerAISC(New DxfGraphics, Nothing, 0, 0, 0, 0, Pen03, 1, 10)
+        InCrement = Cell
+        PrintLine(1, "0" & vbCrLf & "ENDSEC" & vbCrLf & "0" & vbCrLf & "EOF")
         FileClose(1)
-    End Sub
-
-    Private Sub DxfRectangle(ByVal xi, ByVal yi, ByVal xj, ByVal yj, ByVal Layer)
-        Dim Px() As Single = {xi, xj, xj, xi, xi}
-        Dim Py() As Single = {yi, yi, yj, yj, yi}
-        For k As Integer = 0 To 3
-            PrintLine(1, "0") : PrintLine(1, "LINE") : PrintLine(1, "8") : PrintLine(1, Layer)
-            PrintLine(1, "10") : PrintLine(1, Trim(Str(Px(k)))) : PrintLine(1, "20") : PrintLine(1, Trim(Str(Py(k))))
-            PrintLine(1, "11") : PrintLine(1, Trim(Str(Px(k + 1)))) : PrintLine(1, "21") : PrintLine(1, Trim(Str(Py(k + 1))))
-        Next
-    End Sub
-
-    Private Sub DxfCircle(ByVal xc, ByVal yc, ByVal r)
-        PrintLine(1, "0") : PrintLine(1, "CIRCLE") : PrintLine(1, "8") : PrintLine(1, "ANCHOR")
-        PrintLine(1, "10") : PrintLine(1, Trim(Str(xc))) : PrintLine(1, "20") : PrintLine(1, Trim(Str(yc)))
-        PrintLine(1, "40") : PrintLine(1, Trim(Str(r)))
     End Sub
 
 #Region "Print, preview and page setup"

@@ -118,21 +118,17 @@ Public Class BasePlateCalculationTests
         f.SaveDxf()
 
         Dim Lines = File.ReadAllLines(f.ExportBasePlateName)
-        Dim n As Integer
-        Dim xMin, yMin As Single
-        Dim xMax, yMax As Single
-        For i As Integer = 0 To Lines.Length - 11
-            If Lines(i) = "LINE" And Lines(i + 2) = "PLATE" Then
-                n += 1
-                xMin = Math.Min(xMin, Math.Min(Val(Lines(i + 4)), Val(Lines(i + 8))))
-                xMax = Math.Max(xMax, Math.Max(Val(Lines(i + 4)), Val(Lines(i + 8))))
-                yMin = Math.Min(yMin, Math.Min(Val(Lines(i + 6)), Val(Lines(i + 10))))
-                yMax = Math.Max(yMax, Math.Max(Val(Lines(i + 6)), Val(Lines(i + 10))))
+        ' The plan's outline: LINEs (codes 10, 20, 11, 21) 500 long across and 450 long down.
+        Dim Across, Down As Integer
+        For i As Integer = 0 To Lines.Length - 12
+            If Lines(i) = "LINE" Then
+                Dim x1 = Val(Lines(i + 4)), y1 = Val(Lines(i + 6)), x2 = Val(Lines(i + 8)), y2 = Val(Lines(i + 10))
+                If y1 = y2 And Math.Abs(x2 - x1) = 500 Then Across += 1
+                If x1 = x2 And Math.Abs(y2 - y1) = 450 Then Down += 1
             End If
         Next
-        Assert.Equal(4, n)
-        Assert.Equal(500.0!, xMax - xMin)
-        Assert.Equal(450.0!, yMax - yMin)
+        Assert.True(Across >= 2)
+        Assert.Equal(2, Down)
         Assert.Contains("CIRCLE", Lines)
     End Sub
 
