@@ -9,8 +9,8 @@ Partial Public Class BeamColumnConnection14
     ''' <summary>
     ''' Copies a loaded design from BankData into the form. Every slot number here is fixed, and a
     ''' flag slot counts as on only when it equals 1. Any other value, including 0, turns the item
-    ''' off or skips its routine. mkhControl1 stays 1 for the whole restore and becomes 2 only right
-    ''' before ChangedAll.
+    ''' off or skips its routine. mkhControl1 stays 1 for the whole restore and becomes 2 only once
+    ''' every value is in, before the plate limits are set again and ChangedAll runs.
     ''' </summary>
     Sub NewData2()
         'open New data that is stored in array "BankData"
@@ -795,16 +795,30 @@ Partial Public Class BeamColumnConnection14
         K2.Value = BankData(991)
 
 
-        ' This runs after every control assignment, so Control ends equal to BankData over
-        ' 1..Ndata no matter what was written to it earlier. Control needs at least Ndata + 1
+        ' mkhControl1 goes to 2 only after every value is restored.
+        mkhControl1 = 2
+        solsalioControl1 = 2
+
+        ' With the design in, the sections set the plate limits that the 2500 above lifted, and
+        ' the box web caps the box flange again. A stored plate beyond its limit is clamped.
+        If BankData(109) = 1 Then IPBColumn(ColumnIPBComboBox.SelectedIndex)
+        If BankData(110) = 1 Or BankData(111) = 1 Then IPEColumn(ColumnIPEComboBox.SelectedIndex)
+        bFboxIColumnNumericUpDown.Maximum = hWboxIColumnNumericUpDown.Value
+        If BankData(309) = 1 Then IPBBeam1(IPBBeam1ComboBox.SelectedIndex)
+        If BankData(310) = 1 Or BankData(311) = 1 Then IPEBeam1(IPEBeam1ComboBox.SelectedIndex)
+        If BankData(509) = 1 Then IPBBeam2(IPBBeam2ComboBox.SelectedIndex)
+        If BankData(510) = 1 Or BankData(511) = 1 Then IPEBeam2(IPEBeam2ComboBox.SelectedIndex)
+        If BankData(609) = 1 Then IPBBeam3(IPBBeam3ComboBox.SelectedIndex)
+        If BankData(610) = 1 Or BankData(611) = 1 Then IPEBeam3(IPEBeam3ComboBox.SelectedIndex)
+        If BankData(709) = 1 Then IPBBeam4(IPBBeam4ComboBox.SelectedIndex)
+        If BankData(710) = 1 Or BankData(711) = 1 Then IPEBeam4(IPEBeam4ComboBox.SelectedIndex)
+
+        ' This runs after every control assignment and limit, so Control ends equal to BankData
+        ' over 1..Ndata no matter what was written to it earlier. Control needs at least Ndata + 1
         ' slots, and slot 0 is not copied.
         For i As Integer = 1 To Ndata
             Control(i) = BankData(i)
         Next i
-
-        ' mkhControl1 goes to 2 only after every value is restored, just before the recalculation.
-        mkhControl1 = 2
-        solsalioControl1 = 2
 
         ' This is called only after every control, flag and Control slot above has been set.
         Call ChangedAll()

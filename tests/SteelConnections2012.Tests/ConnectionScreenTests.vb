@@ -45,6 +45,19 @@ Public Class ConnectionScreenTests
     End Sub
 
     <Fact>
+    Public Sub NewConnectionKeepsTheSectionsPlateLimits()
+        Dim f = NewConnectionScreen()
+        Try
+            f.hWPlateColumnNumericUpDown.Text = "500"
+            f.hWPlateBeam2NumericUpDown.Text = "400"
+            Assert.Equal(208D, f.hWPlateColumnNumericUpDown.Value)
+            Assert.Equal(248.6D, f.hWPlateBeam2NumericUpDown.Value)
+        Finally
+            CloseScreen(f)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LanguageSwitchShowsTheScreensOtherStrips()
         Dim f = NewConnectionScreen()
         Dim m = MyProject.Forms.Main
