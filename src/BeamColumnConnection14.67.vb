@@ -19,8 +19,9 @@ Partial Public Class BeamColumnConnection14
         If mkhControl1 = 2 Then BankData(156) = b1SCBottomBeam2Right
         ' Lowering Maximum below h1's current value makes NumericUpDown clamp that value down, and
         ' Minimum drops too if it was higher. The clamp raises h1's ValueChanged, which rewrites
-        ' slot 157. Raising Maximum moves nothing. Example: h1 at 150 and b1 set to 120 leaves h1
-        ' at 120.
+        ' slot 157 once the design is in (mkhControl1 = 2); while NewData2 restores a design,
+        ' slot 157 keeps the stored value that h1 is read from. Raising Maximum moves nothing.
+        ' Example: h1 at 150 and b1 set to 120 leaves h1 at 120.
         h1SCBottomBeam2RightNumericUpDown.Maximum = b1SCBottomBeam2Right
     End Sub
 

@@ -579,11 +579,12 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
 
         a01 = Convert.ToSingle(DistBeam1NumericUpDown.Value)
         BankData(59) = a01
-        ' Clamping the spacing up to the flange width keeps the double-IPE minimum below (a01 -
-        ' bPBeam1 + 2 * tPBeam1) at 2 * tPBeam1 or more. BankData(59) above gets the raw value,
-        ' but writing the clamped value back into the control raises this handler again, which
-        ' then stores bPBeam1. bPBeam1 must lie within the control's Minimum and Maximum, or
-        ' setting Value throws.
+        ' Once the design is in (mkhControl1 = 2), clamping the spacing up to the flange width
+        ' keeps the double-IPE minimum below (a01 - bPBeam1 + 2 * tPBeam1) at 2 * tPBeam1 or more;
+        ' while NewData2 restores a design, the stored spacing stands unclamped. BankData(59) above
+        ' gets the raw value, but writing the clamped value back into the control raises this
+        ' handler again, which then stores bPBeam1. bPBeam1 must lie within the control's Minimum
+        ' and Maximum, or setting Value throws.
         If mkhControl1 = 2 And a01 < bPBeam1 Then
             a01 = bPBeam1
             DistBeam1NumericUpDown.Value = a01

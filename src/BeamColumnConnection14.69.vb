@@ -15,16 +15,16 @@ Partial Public Class BeamColumnConnection14
     End Sub
     ''' <summary>
     ''' Distance a02 for beam 2. BankData(69) is written before the clamp below, so for a moment it
-    ''' can hold a value under bPBeam2. The clamp writes Value, which raises ValueChanged again and
-    ''' overwrites slot 69 with the clamped number.
+    ''' can hold a value under bPBeam2. Once the design is in (mkhControl1 = 2), the clamp writes
+    ''' Value, which raises ValueChanged again and overwrites slot 69 with the clamped number.
     ''' </summary>
     Private Sub DistBeam2NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam2NumericUpDown.ValueChanged
         a02 = Convert.ToSingle(DistBeam2NumericUpDown.Value)
         BankData(69) = a02
-        ' The distance is kept at no less than bPBeam2. Because a02 >= bPBeam2 after this line,
-        ' the plate-width Minimum set below is never smaller than 2 * tPBeam2. When the clamp
-        ' fires, the nested ValueChanged sets the same range with the same a02 before this call
-        ' goes on.
+        ' Once the design is in (mkhControl1 = 2), the distance is kept at no less than bPBeam2, so
+        ' the plate-width Minimum set below is never smaller than 2 * tPBeam2; while NewData2
+        ' restores a design, the stored distance stands unclamped. When the clamp fires, the
+        ' nested ValueChanged sets the same range with the same a02 before this call goes on.
         If mkhControl1 = 2 And a02 < bPBeam2 Then a02 = bPBeam2 : DistBeam2NumericUpDown.Value = a02
         ' The plate-width limits only change while this toolstrip button is checked. Otherwise
         ' bFPlateBeam2NumericUpDown keeps whatever range it already had, even after the distance
@@ -474,8 +474,9 @@ Partial Public Class BeamColumnConnection14
         ChangedAll()
     End Sub
     ''' <summary>
-    ''' b1TopBeam1 is kept at no less than b2TopBeam1. The b2 handler enforces the same pair from
-    ''' the other side, so either control can be edited without breaking the order.
+    ''' Once the design is in (mkhControl1 = 2), b1TopBeam1 is kept at no less than b2TopBeam1. The
+    ''' b2 handler enforces the same pair from the other side, so either control can be edited
+    ''' without breaking the order. While NewData2 restores a design, the stored widths stand.
     ''' </summary>
     Private Sub b1TopBeam1NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles b1TopBeam1NumericUpDown.ValueChanged
         b1TopBeam1 = Convert.ToSingle(b1TopBeam1NumericUpDown.Value)
@@ -483,7 +484,7 @@ Partial Public Class BeamColumnConnection14
 
         ' For example, with b2TopBeam1 = 120, entering 100 sets the control back to 120. That
         ' write raises ValueChanged again, so b1TopBeam1 and BankData(350) first hold 100 and then
-        ' end at 120.
+        ' end at 120. No such reset happens while NewData2 restores a design.
         If mkhControl1 = 2 And b1TopBeam1 < b2TopBeam1 Then b1TopBeam1NumericUpDown.Value = b2TopBeam1
     End Sub
     Private Sub b1TopBeam2NumericUpDown_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles b1TopBeam2NumericUpDown.MouseUp

@@ -114,9 +114,10 @@ Partial Public Class BeamColumnConnection14
         ' and t1 sit at 682-685 and 782-785, against 382-385 for Beam1.
         b1BottomBeam3 = b1BottomBeam3NumericUpDown.Value
         BankData(680) = b1BottomBeam3
-        ' b1 is kept no smaller than b2. Setting Value re-enters this handler, which then writes
-        ' the corrected value to BankData(680) over the one just stored. For example, with b2 =
-        ' 150 and 120 entered here, the slot holds 120 briefly and then 150.
+        ' Once the design is in (mkhControl1 = 2), b1 is kept no smaller than b2. Setting Value
+        ' re-enters this handler, which then writes the corrected value to BankData(680) over the
+        ' one just stored. For example, with b2 = 150 and 120 entered here, the slot holds 120
+        ' briefly and then 150. While NewData2 restores a design, the stored b1 stands.
         If mkhControl1 = 2 And b1BottomBeam3 < b2BottomBeam3 Then b1BottomBeam3NumericUpDown.Value = b2BottomBeam3
     End Sub
 
@@ -126,8 +127,8 @@ Partial Public Class BeamColumnConnection14
     Private Sub b2BottomBeam3NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles b2BottomBeam3NumericUpDown.ValueChanged
         b2BottomBeam3 = b2BottomBeam3NumericUpDown.Value
         BankData(681) = b2BottomBeam3
-        ' This is the mirror rule: b2 may not exceed the last stored b1BottomBeam3. Together with
-        ' the b1 handler it keeps b2 <= b1 whichever box is edited.
+        ' This is the mirror rule: once the design is in, b2 may not exceed the last stored
+        ' b1BottomBeam3. Together with the b1 handler it keeps b2 <= b1 whichever box is edited.
         If mkhControl1 = 2 And b2BottomBeam3 > b1BottomBeam3 Then b2BottomBeam3NumericUpDown.Value = b1BottomBeam3
     End Sub
 

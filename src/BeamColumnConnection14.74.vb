@@ -706,9 +706,10 @@ Partial Class BeamColumnConnection14
     End Sub
 
     ''' <summary>
-    ''' OpenMode.Output creates the file or truncates an existing one. File number 1 is fixed, so
-    ''' FileOpen throws if number 1 is already open in this program. Cancelling, or an empty name,
-    ''' leaves ExportConnectionName unchanged.
+    ''' Asks for the .dxf file and hands its name to ExportDrawing, which writes the drawing there:
+    ''' OpenMode.Output creates the file or truncates an existing one, and its file number 1 is
+    ''' fixed, so it throws if number 1 is already open in this program. Cancelling, or an empty
+    ''' name, leaves ExportConnectionName unchanged and writes nothing.
     ''' </summary>
     Sub ExportToAutoCad()
         Dim FSO As New SaveFileDialog
