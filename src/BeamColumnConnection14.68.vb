@@ -13,7 +13,8 @@ Private Sub b1SCBottomBeam4LeftNumericUpDown_ValueChanged(ByVal sender As Object
         b1SCBottomBeam4Left = Convert.ToSingle(b1SCBottomBeam4LeftNumericUpDown.Value)
         If mkhControl1 = 2 Then BankData(192) = b1SCBottomBeam4Left
         ' Lowering this Maximum clamps the h1 value when it is larger, which raises h1's
-        ' ValueChanged and also rewrites BankData(193). This keeps h1 no greater than b1.
+        ' ValueChanged and, once the design is in (mkhControl1 = 2), also rewrites BankData(193).
+        ' This keeps h1 no greater than b1.
         h1SCBottomBeam4LeftNumericUpDown.Maximum = b1SCBottomBeam4Left
     End Sub
 

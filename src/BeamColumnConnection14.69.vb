@@ -44,8 +44,8 @@ Partial Public Class BeamColumnConnection14
     End Sub
     ''' <summary>
     ''' Same rule as beam 2, using a03, bPBeam3 and tPBeam3. The raw value reaches BankData(79)
-    ''' before the clamp, and the re-entered call replaces it. The plate range again spans 2 *
-    ''' bPBeam3 and never drops below 2 * tPBeam3.
+    ''' before the clamp, and once the design is in, the re-entered call replaces it. The plate
+    ''' range again spans 2 * bPBeam3 and, once the design is in, never drops below 2 * tPBeam3.
     ''' </summary>
     Private Sub DistBeam3NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam3NumericUpDown.ValueChanged
         a03 = Convert.ToSingle(DistBeam3NumericUpDown.Value)
@@ -62,8 +62,8 @@ Partial Public Class BeamColumnConnection14
         ChangedAll()
     End Sub
     ''' <summary>
-    ''' Same rule for beam 4: a04 is kept at no less than bPBeam4, and BankData(89) briefly holds
-    ''' the unclamped value.
+    ''' Same rule for beam 4: once the design is in (mkhControl1 = 2), a04 is kept at no less than
+    ''' bPBeam4, and BankData(89) briefly holds the unclamped value.
     ''' </summary>
     Private Sub DistBeam4NumericUpDown_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles DistBeam4NumericUpDown.ValueChanged
         a04 = Convert.ToSingle(DistBeam4NumericUpDown.Value)
