@@ -607,6 +607,7 @@ Partial Public Class BasePlate
         dTor = dTorNumericUpDown.Value
         Call Limitation23()
         BankData(24) = dTor
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
     Private Sub dTorNumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dTorNumericUpDown.MouseUp
         Call PreParation_BasePlateHole(HolePictureBox)
@@ -615,6 +616,7 @@ Partial Public Class BasePlate
     Private Sub ln_NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ln_NumericUpDown.ValueChanged
         ln = ln_NumericUpDown.Value
         BankData(138) = ln
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
     Private Sub ln_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ln_NumericUpDown.MouseUp
         Call PreParation_BasePlateHole(HolePictureBox)
@@ -732,33 +734,46 @@ Partial Public Class BasePlate
     End Sub
 
     ''' <summary>
-    ''' The x buttons show the anchor bolt's form and the x row spacings, the y buttons the bolt
-    ''' layout and the y row spacings; each pair shows one of its two buttons at a time.
+    ''' Shows the anchor tab's group boxes of the mode and hides the others: with AncerMode 2 the
+    ''' bolt's diameter and length, its type and GroupBox28 (moved from beside the hole picture to
+    ''' its left); otherwise the vertical rows (AncerMode1 0) or the horizontal rows (AncerMode1 1).
+    ''' Of each pair of x and y buttons the one that switches to the other mode is shown.
     ''' </summary>
+    Sub AncerGroups()
+        Dim Bolt As Boolean = (AncerMode = 2)
+        AncerBoltGroupBox.Location = New System.Drawing.Point(3, -2)
+        AncerBoltTypeGroupBox.Location = New System.Drawing.Point(3, 62)
+        GroupBox28.Location = New System.Drawing.Point(3, 141)
+        AncerBoltGroupBox.Visible = Bolt
+        AncerBoltTypeGroupBox.Visible = Bolt
+        GroupBox28.Visible = Bolt
+        xHoleGroupBox1.Visible = Not Bolt And AncerMode1 = 0
+        GroupBox32.Visible = Not Bolt And AncerMode1 = 1
+        xAncerBoltHoleButton.Visible = Not Bolt And AncerMode1 = 0
+        yAncerBoltHoleButton.Visible = Not Bolt And AncerMode1 = 1
+        xAncerBoltButton.Visible = Not Bolt
+        yAncerBoltButton.Visible = Bolt
+    End Sub
     Private Sub xAncerBoltButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xAncerBoltButton.Click
         AncerMode = 2
         BankData(144) = AncerMode
-        xAncerBoltButton.Visible = False
-        yAncerBoltButton.Visible = True
+        AncerGroups()
         PreParation_BasePlateHole(HolePictureBox)
     End Sub
     Private Sub yAncerBoltButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yAncerBoltButton.Click
         AncerMode = 1
         BankData(144) = AncerMode
-        yAncerBoltButton.Visible = False
-        xAncerBoltButton.Visible = True
+        AncerGroups()
         PreParation_BasePlateHole(HolePictureBox)
     End Sub
     Private Sub xAncerBoltHoleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles xAncerBoltHoleButton.Click
         AncerMode1 = 1
-        xAncerBoltHoleButton.Visible = False
-        yAncerBoltHoleButton.Visible = True
+        AncerGroups()
         DrawHoleDimension23(HolePictureBox)
     End Sub
     Private Sub yAncerBoltHoleButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles yAncerBoltHoleButton.Click
         AncerMode1 = 0
-        yAncerBoltHoleButton.Visible = False
-        xAncerBoltHoleButton.Visible = True
+        AncerGroups()
         DrawHoleDimension23(HolePictureBox)
     End Sub
 
@@ -770,9 +785,11 @@ Partial Public Class BasePlate
     End Sub
     Private Sub xNholeLabel_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles xNholeLabel.MouseHover
         Call DrawAnchorBoltHole23(HolePictureBoxGrp23, Pen03, Pen08, Pen03, Pen08, HoleStartPointX, HoleStartPointY, 1)
+        HolePictureBox.Invalidate()
     End Sub
     Private Sub xNholeLabel_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles xNholeLabel.MouseLeave
         Call DrawAnchorBoltHole23(HolePictureBoxGrp23, Pen03, Pen08, Pen03, Pen08, HoleStartPointX, HoleStartPointY, 1)
+        HolePictureBox.Invalidate()
     End Sub
 #End Region
 End Class

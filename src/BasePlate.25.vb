@@ -236,15 +236,18 @@ Partial Public Class BasePlate
     End Function
 
     ''' <summary>
-    ''' Sets up the hole picture (scale, start point, graphics) and draws in it the plate with its
-    ''' column and bolts or, in anchor mode 2, the anchor bolt's form after its type.
+    ''' Sets up the hole picture (scale, start point, graphics on its image, which keeps the view)
+    ''' and draws in it the plate with its column and bolts or, in anchor mode 2, the anchor bolt's
+    ''' form after its type.
     ''' </summary>
     Public Sub PreParation_BasePlateHole(ByVal Picture As Object)
         Dim L, x, y As Single
         If bPlate <= 0 Or dPlate <= 0 Then Exit Sub
         HolePictureBoxScale23 = Min(Picture.Width / (1.3 * bPlate), Picture.Height / (1.3 * dPlate))
-        HolePictureBoxGrp23 = Picture.CreateGraphics
-        HolePictureBoxGrp23.Clear(Color.AliceBlue)
+        For Each Grp As Graphics In New Graphics() {HolePictureBoxGrp23, AncerBoltGrp23}
+            If Not Grp Is Nothing Then Grp.Dispose()
+        Next
+        HolePictureBoxGrp23 = ViewGraphics(Picture)
         HolePictureBoxGrp23.ScaleTransform(HolePictureBoxScale23, HolePictureBoxScale23)
         HoleStartPointX = (Picture.Width / HolePictureBoxScale23 - bPlate) / 2
         HoleStartPointY = (Picture.Height / HolePictureBoxScale23 - dPlate) / 2
@@ -253,8 +256,7 @@ Partial Public Class BasePlate
             ' hook, type 3 in a 90 degree bend.
             L = 10 * ln
             AncerBoltScale23 = Min(Picture.Width / (12 * dTor), Picture.Height / (1.2 * L))
-            AncerBoltGrp23 = Picture.CreateGraphics
-            AncerBoltGrp23.Clear(Color.AliceBlue)
+            AncerBoltGrp23 = ViewGraphics(Picture)
             AncerBoltGrp23.ScaleTransform(AncerBoltScale23, AncerBoltScale23)
             AncerBoltPointX = Picture.Width / AncerBoltScale23 / 2
             AncerBoltPointY = 0.1 * L
@@ -268,6 +270,7 @@ Partial Public Class BasePlate
             DrawColumn23(HolePictureBoxGrp23, Brush19, Brush19, Pen03, HoleStartPointX + xColumn, HoleStartPointY + dPlate - yColumn, 1, 0, 0)
             DrawAnchorBoltHole23(HolePictureBoxGrp23, Pen03, Pen08, Pen03, Pen08, HoleStartPointX, HoleStartPointY, 1)
         End If
+        Picture.Invalidate()
     End Sub
 
     ''' <summary>
@@ -294,6 +297,7 @@ Partial Public Class BasePlate
                 DimensionV("", Str(Format(p(i + 1) - p(i), "0")), "", "Left", "Center", Fs, HolePictureBoxGrp23, Inc, 1, x, y + p(i), x, y + p(i + 1), FormatV)
             Next
         End If
+        Picture.Invalidate()
     End Sub
 #End Region
 

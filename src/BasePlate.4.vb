@@ -465,13 +465,12 @@ Partial Public Class BasePlate
         ' Str puts a leading space before a non-negative number, so 2500 shows as " 2500".
         FuLabel2.Text = Str(Fu)
         FcLabel5.Text = Str(Fc)
-        AncerMode = 1
         StiffnerMode = 2
 
         ' Runs only after every control and field above has its loaded value.
         SetData()
 
-        xAncerBoltButton.Visible = True
+        AncerGroups()
         StiffnerLeftButton.Visible = True
 
         ' Puts these group boxes back at fixed positions: (3, -2) and (3, 158).

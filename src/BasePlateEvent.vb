@@ -2,13 +2,15 @@ Partial Public Class BasePlate
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Each input here splits its work. ValueChanged stores the value in the field and in BankData,
-    ''' while the hole preparation and the Changed refresh run only on mouse release. A keyboard
-    ''' edit is therefore stored, but this class does not call Changed for it.
+    ''' Each input here splits its work. ValueChanged stores the value in the field and in BankData
+    ''' and redraws the hole view (the hole counts with their spacings, as their focus does), for
+    ''' Mono's spinner arrows raise no MouseUp; the Changed refresh runs only on mouse release. A
+    ''' keyboard edit is therefore stored, but this class does not call Changed for it.
     ''' </summary>
     Private Sub nXholeNumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles nXholeNumericUpDown.MouseUp
         Call PreParation_BasePlateHole(HolePictureBox)
         Call Changed()
+        Call DrawHoleDimension23(HolePictureBox)
     End Sub
 
     ''' <summary>
@@ -54,14 +56,17 @@ Partial Public Class BasePlate
         ' outer call therefore stores the clamped count too, overwriting nothing stale.
         nXhole = nXholeNumericUpDown.Value
         BankData(29) = nXhole
+        If mkhControl2 = 2 Then DrawHoleDimension23(HolePictureBox)
     End Sub
 
     Private Sub nYholeLabel_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles yNholeLabel.MouseHover
         Call DrawAnchorBoltHole23(HolePictureBoxGrp23, Pen03, Pen08, Pen03, Pen08, HoleStartPointX, HoleStartPointY, 1)
+        HolePictureBox.Invalidate()
     End Sub
 
     Private Sub nYholeLabel_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles yNholeLabel.MouseLeave
         Call DrawAnchorBoltHole23(HolePictureBoxGrp23, Pen03, Pen08, Pen03, Pen08, HoleStartPointX, HoleStartPointY, 1)
+        HolePictureBox.Invalidate()
     End Sub
 
     Private Sub nYholeNumericUpDown_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles nYholeNumericUpDown.GotFocus
@@ -75,6 +80,7 @@ Partial Public Class BasePlate
     Private Sub nYholeNumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles nYholeNumericUpDown.MouseUp
         Call PreParation_BasePlateHole(HolePictureBox)
         Call Changed()
+        Call DrawHoleDimension23(HolePictureBox)
     End Sub
 
     ''' <summary>
@@ -109,6 +115,7 @@ Partial Public Class BasePlate
         End If
         nYhole = nYholeNumericUpDown.Value
         BankData(30) = nYhole
+        If mkhControl2 = 2 Then DrawHoleDimension23(HolePictureBox)
     End Sub
 
     Private Sub dxL_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dxL_NumericUpDown.MouseUp
@@ -119,6 +126,7 @@ Partial Public Class BasePlate
     Private Sub dxL_NumericUpDown13_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dxL_NumericUpDown.ValueChanged
         dxL = dxL_NumericUpDown.Value
         BankData(25) = dxL
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
 
     Private Sub dxR_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dxR_NumericUpDown.MouseUp
@@ -129,6 +137,7 @@ Partial Public Class BasePlate
     Private Sub dxR_NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dxR_NumericUpDown.ValueChanged
         dxR = dxR_NumericUpDown.Value
         BankData(26) = dxR
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
 
     Private Sub dyT_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dyT_NumericUpDown.MouseUp
@@ -139,6 +148,7 @@ Partial Public Class BasePlate
     Private Sub dyT_NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dyT_NumericUpDown.ValueChanged
         dyT = dyT_NumericUpDown.Value
         BankData(27) = dyT
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
 
     Private Sub dyB_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dyB_NumericUpDown.MouseUp
@@ -149,6 +159,7 @@ Partial Public Class BasePlate
     Private Sub dyB_NumericUpDown_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles dyB_NumericUpDown.ValueChanged
         dyB = dyB_NumericUpDown.Value
         BankData(28) = dyB
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
 
     Private Sub dxLR_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dxLR_NumericUpDown.MouseUp
@@ -165,6 +176,7 @@ Partial Public Class BasePlate
         dxLR = dxLR_NumericUpDown.Value
         Call Limitation23()
         BankData(152) = dxLR
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
 
     Private Sub dyTB_NumericUpDown_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles dyTB_NumericUpDown.MouseUp
@@ -176,6 +188,7 @@ Partial Public Class BasePlate
         dyTB = dyTB_NumericUpDown.Value
         Call Limitation23()
         BankData(153) = dyTB
+        If mkhControl2 = 2 Then PreParation_BasePlateHole(HolePictureBox)
     End Sub
 
     ''' <summary>

@@ -143,6 +143,46 @@ Public Class BasePlateTests
     End Sub
 
     <Fact>
+    Public Sub AnchorButtonsShowTheirInputsWhichAreSavedAndReadBack()
+        Dim f = OpenScreen()
+        Dim path = System.IO.Path.GetTempFileName()
+        f.InsertBasePlateData.SelectedTab = f.TabPageE
+        Dim holes = New Bitmap(f.HolePictureBox.Image)
+        Assert.False(f.AncerBoltGroupBox.Visible)
+        f.xAncerBoltButton.PerformClick()
+        Assert.True(f.AncerBoltGroupBox.Visible)
+        Assert.True(f.AncerBoltTypeGroupBox.Visible)
+        Assert.False(f.xHoleGroupBox1.Visible)
+        ' The hole view now shows the bolt's form.
+        Assert.False(Same(holes, New Bitmap(f.HolePictureBox.Image)))
+        f.dTorNumericUpDown.Value = 30
+        f.ln_NumericUpDown.Value = 200
+        f.AncerType2.Checked = True
+        f.yAncerBoltButton.PerformClick()
+        f.xAncerBoltHoleButton.PerformClick()
+        Assert.True(f.GroupBox32.Visible)
+        Assert.False(f.xHoleGroupBox1.Visible)
+        Assert.False(f.AncerBoltGroupBox.Visible)
+        f.nYholeNumericUpDown.Value = 3
+        f.dyT_NumericUpDown.Value = 60
+        f.xAncerBoltButton.PerformClick()
+        BasePlateName = path
+        f.ToolBarSave()
+
+        f.ToolbarNew()
+        Assert.False(f.AncerBoltGroupBox.Visible)
+        BasePlateName = path
+        f.ReadFile()
+        Assert.True(f.AncerBoltTypeGroupBox.Visible)
+        Assert.Equal(30D, f.dTorNumericUpDown.Value)
+        Assert.Equal(200D, f.ln_NumericUpDown.Value)
+        Assert.True(f.AncerType2.Checked)
+        Assert.Equal(3D, f.nYholeNumericUpDown.Value)
+        Assert.Equal(60D, f.dyT_NumericUpDown.Value)
+        System.IO.File.Delete(path)
+    End Sub
+
+    <Fact>
     Public Sub HoleCountBeyondThreeDiametersSpacingIsRefused()
         Dim f = OpenScreen()
         ' 400 wide, 50 from each edge, 24 mm bolts: at most Int(300 / 72) + 1 = 5 holes.
