@@ -67,13 +67,13 @@ Partial Public Class BasePlate
         BankData(5) = 200
         BankData(6) = 200
         'Main stiffener
-        BankData(7) = 580
+        BankData(7) = 400
         BankData(8) = 200
         BankData(9) = 18
-        BankData(10) = 100
-        BankData(11) = 100
-        BankData(12) = 100
-        BankData(13) = 100
+        BankData(10) = 30
+        BankData(11) = 30
+        BankData(12) = 30
+        BankData(13) = 30
         'Secondary stiffeners
         BankData(14) = 140
         BankData(15) = 190
@@ -115,7 +115,7 @@ Partial Public Class BasePlate
         'Column type IPE
         BankData(116) = 1
         BankData(115) = 150
-        BankData(117) = 260
+        BankData(117) = 130
         BankData(118) = 12
         BankData(119) = 185
         BankData(120) = 12

@@ -139,7 +139,8 @@ Partial Public Class BasePlate
     Public tWboxIm As Single
 
     ''' <summary>
-    ''' The column's outer sizes from the checked type, after BeamColumnConnection14's SetData.
+    ''' The column's outer sizes from the checked type, after BeamColumnConnection14's SetData, then
+    ''' the parts' weights.
     ''' </summary>
     Public Sub SetData()
         tWboxIm = tWboxImColumn
@@ -178,6 +179,42 @@ Partial Public Class BasePlate
             bColumn = (2 * tFboxIColumn + hWboxIColumn)
             hColumn = 2 * tFboxIColumn + hWboxIColumn
         End If
+        Weights()
+    End Sub
+
+    ''' <summary>
+    ''' Each part's weight in Kg from its sizes (steel 7850 kg/m3; corner cuts taken off, holes
+    ''' not), counted as view 23 draws the parts: Weight(1) the plate, (2) the main stiffeners with
+    ''' their pieces on the column's axis, (3) the two end stiffeners, (4) and (5) the left and right
+    ''' secondary stiffeners, (6) to (9) the left, right, top and bottom bracings. Labels Weight1 to
+    ''' Weight9 show them and tWeight holds their sum.
+    ''' </summary>
+    Sub Weights()
+        Dim Labels() As Label = {Weight1, Weight2, Weight3, Weight4, Weight5, Weight6, Weight7, Weight8, Weight9}
+        ReDim Weight(9)
+        Weight(1) = bPlate * dPlate * tPlate
+        If MainStiffnerToolStripEn.Checked Then
+            Weight(2) = IIf(LeftAndRigthStiffnerToolStripButtonEn.Checked, 4, 2) * (bs2 * hs2 - (b1s2 * h1s2 + b2s2 * h2s2) / 2)
+            If Not MenuItemBracingTopEn.Checked Then Weight(2) += Int(dPlate - yColumn - (dPlate - bs2) / 2 - hColumn / 2) * hs2 - b1s2 * h1s2 / 2
+            If Not MenuItemBracingBottomEn.Checked Then Weight(2) += Int(yColumn - (dPlate - bs2) / 2 - hColumn / 2) * hs2 - b2s2 * h2s2 / 2
+            Weight(2) *= ts2
+        End If
+        If SecondaryStiffnerToolStripEn.Checked Then
+            If TopAndBottomStiffnerToolStripButtonEn.Checked Then Weight(3) = 2 * (bp1s3b * hp1s3b - (b1s3b * h1s3b + b2s3b * h2s3b) / 2) * tp1s3b
+            Weight(4) = (bp1s3 * hp1s3 - b1s3 * h1s3 / 2) * tp1s3
+            Weight(5) = (bp2s3 * hp2s3 - b2s3 * h2s3 / 2) * tp2s3
+        End If
+        If MenuItemBracingLeftEn.Checked Then Weight(6) = (br1b * br1h - (br1b1 * br1h1 + br1b2 * br1h2) / 2) * br1t
+        If MenuItemBracingRightEn.Checked Then Weight(7) = (br2b * br2h - (br2b1 * br2h1 + br2b2 * br2h2) / 2) * br2t
+        If MenuItemBracingTopEn.Checked Then Weight(8) = (br3b * br3h - (br3b1 * br3h1 + br3b2 * br3h2) / 2) * br3t
+        If MenuItemBracingBottomEn.Checked Then Weight(9) = (br4b * br4h - (br4b1 * br4h1 + br4b2 * br4h2) / 2) * br4t
+        tWeight = 0
+        For i As Integer = 1 To 9
+            ' mm3 to Kg: 7850 kg/m3 is 0.00000785 Kg/mm3.
+            Weight(i) = 0.00000785 * Weight(i)
+            tWeight += Weight(i)
+            Labels(i - 1).Text = Format(Weight(i), "0.00") & " Kg"
+        Next
     End Sub
 
     Sub Changed()

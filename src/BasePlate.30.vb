@@ -176,14 +176,15 @@ Partial Public Class BasePlate
     End Sub
 
     ''' <summary>
-    ''' Bearing for one axis: H is the plate side along the eccentricity e (mm), Bw the other side,
-    ''' g the distance from the plate centre to the anchor row in tension and nBolt its bolt count.
-    ''' Inside the kern fp(max), fp(min); beyond it the cubic for the bearing length xfp and the
-    ''' anchor tension T.
+    ''' Bearing for one axis: H is the plate side along the eccentricity e (mm), Mo = P e (Kg-mm) the
+    ''' moment about the plate centre, Bw the other side, g the distance from the plate centre to the
+    ''' anchor row in tension and nBolt its bolt count. Inside the kern fp(max), fp(min); beyond it
+    ''' the cubic for the bearing length xfp and the anchor tension T, both taken times P so that a
+    ''' moment alone (P = 0, e infinite) gives their limits.
     ''' </summary>
-    Private Sub BearingStress(ByVal e, ByVal H, ByVal Bw, ByVal g, ByVal nBolt)
-        fpmax = P * (1 + 6 * e / H) / Area1
-        fpmin = P * (1 - 6 * e / H) / Area1
+    Private Sub BearingStress(ByVal e, ByVal Mo, ByVal H, ByVal Bw, ByVal g, ByVal nBolt)
+        fpmax = (P + 6 * Mo / H) / Area1
+        fpmin = (P - 6 * Mo / H) / Area1
         If Abs(e) <= H / 6 Then
             fp1 = Max(fpmax, fpmin)
             xfp = H
@@ -198,9 +199,9 @@ Partial Public Class BasePlate
             Dim hi As Single = H
             For i As Integer = 1 To 60
                 xfp = (lo + hi) / 2
-                If xfp ^ 3 + K1 * xfp ^ 2 + K2 * xfp + K3 > 0 Then hi = xfp Else lo = xfp
+                If P * xfp ^ 3 + 3 * (Abs(Mo) - P * H / 2) * xfp ^ 2 + 60 * As1 * (P * g + Abs(Mo)) * (xfp - H / 2 - g) / Bw > 0 Then hi = xfp Else lo = xfp
             Next
-            T = P * (Abs(e) - H / 2 + xfp / 3) / (H / 2 - xfp / 3 + g)
+            T = (Abs(Mo) - P * (H / 2 - xfp / 3)) / (H / 2 - xfp / 3 + g)
             fp1 = 2 * (P + T) / (xfp * Bw / 100)
         End If
     End Sub
@@ -211,13 +212,14 @@ Partial Public Class BasePlate
     ''' </summary>
     Public Sub StressBasePlate12(ByVal PictureBox)
         Area1 = bPlate * dPlate / 100
-        e33 = 10 * M33 / P + (xColumn - bPlate / 2)
+        Dim Mo As Single = 10 * M33 + P * (xColumn - bPlate / 2)
+        e33 = If(Mo = 0, 0, Mo / P)
         e22 = 0
         Dim nb As Single = If(yHoleCheckBox.Checked, 2 * nYhole, nYhole)
         If e33 >= 0 Then
-            BearingStress(e33, bPlate, dPlate, bPlate / 2 - dxL - If(yHoleCheckBox.Checked, dxLR / 2, 0), nb)
+            BearingStress(e33, Mo, bPlate, dPlate, bPlate / 2 - dxL - If(yHoleCheckBox.Checked, dxLR / 2, 0), nb)
         Else
-            BearingStress(e33, bPlate, dPlate, bPlate / 2 - dxR - If(yHoleCheckBox.Checked, dxLR / 2, 0), nb)
+            BearingStress(e33, Mo, bPlate, dPlate, bPlate / 2 - dxR - If(yHoleCheckBox.Checked, dxLR / 2, 0), nb)
         End If
         If PictureBox IsNot Nothing Then DrawStressView(PictureBox, e33, M33, bPlate, dxL, dxR, "V2", V22)
     End Sub
@@ -228,13 +230,14 @@ Partial Public Class BasePlate
     ''' </summary>
     Public Sub StressBasePlate13(ByVal PictureBox)
         Area1 = bPlate * dPlate / 100
-        e22 = 10 * M22 / P + (dPlate / 2 - yColumn)
+        Dim Mo As Single = 10 * M22 + P * (dPlate / 2 - yColumn)
+        e22 = If(Mo = 0, 0, Mo / P)
         e33 = 0
         Dim nb As Single = If(xHoleCheckBox.Checked, 2 * nXhole, nXhole)
         If e22 >= 0 Then
-            BearingStress(e22, dPlate, bPlate, dPlate / 2 - dyT - If(xHoleCheckBox.Checked, dyTB / 2, 0), nb)
+            BearingStress(e22, Mo, dPlate, bPlate, dPlate / 2 - dyT - If(xHoleCheckBox.Checked, dyTB / 2, 0), nb)
         Else
-            BearingStress(e22, dPlate, bPlate, dPlate / 2 - dyB - If(xHoleCheckBox.Checked, dyTB / 2, 0), nb)
+            BearingStress(e22, Mo, dPlate, bPlate, dPlate / 2 - dyB - If(xHoleCheckBox.Checked, dyTB / 2, 0), nb)
         End If
         If PictureBox IsNot Nothing Then DrawStressView(PictureBox, e22, M22, dPlate, dyT, dyB, "V3", V33)
     End Sub

@@ -58,7 +58,7 @@ Partial Public Class BasePlate
                                   ByVal x, ByVal y, ByVal Direction, ByVal Format)
         Dim fnt As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
         DrawArrow(ev, Pen, x, y + Direction * 60, x, y)
-        ev.DrawString("P=" & Str(Strings.Format(P, "#")) & " Kg", fnt, Brush, x, y + Direction * 60, Format)
+        ev.DrawString("P=" & Str(Strings.Format(P, "0")) & " Kg", fnt, Brush, x, y + Direction * 60, Format)
     End Sub
 
     ''' <summary>

@@ -538,8 +538,9 @@ Partial Public Class BasePlate
     Public ad() As Single
 
     ''' <summary>
-    ''' Sums kept in a Single lose small terms once the total is large. For example, adding 0.001 to
-    ''' 100000 leaves 100000, because the spacing between Single values at that size is 0.0078125.
+    ''' The parts' weights in Kg (Weights) and tWeight their sum. Sums kept in a Single lose small
+    ''' terms once the total is large. For example, adding 0.001 to 100000 leaves 100000, because the
+    ''' spacing between Single values at that size is 0.0078125; below 16384 Kg it is under 0.001 Kg.
     ''' </summary>
     Public Weight() As Single
     Public tWeight As Single

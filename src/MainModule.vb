@@ -1426,7 +1426,7 @@ Module MainModule
         If Index = 10 Then
             hIPE = 220.0
             bIPE = 110.0
-            sIPE = 5.6
+            sIPE = 5.9
             tIPE = 9.2
             rIPE = 12.0
         End If
@@ -1435,7 +1435,7 @@ Module MainModule
             hIPE = 240.0
             bIPE = 120.0
             sIPE = 6.2
-            tIPE = 6.8
+            tIPE = 9.8
             rIPE = 15.0
         End If
 

@@ -71,6 +71,24 @@ Public Class BasePlateCalculationTests
     End Sub
 
     <Fact>
+    Public Sub MomentAloneLiftsThePlateAndNoLoadBearsNothing()
+        Dim f = NewDesign()
+        f.P_NumericUpDown.Value = 0
+        f.M33_NumericUpDown.Value = 300000
+        f.Calculation()
+        ' The bolts' tension balances the bearing block and, about it, the moment.
+        Assert.Equal(1.0, (f.fp1 * (f.xfp / 10) * (f.dPlate / 10) / 2) / f.T, 3)
+        Assert.Equal(1.0, f.T * (f.bPlate - f.dxL - f.xfp / 3) / 3000000, 3)
+        Assert.InRange(f.tPl, 0.1!, 10.0!)
+        Assert.Equal(3, PreviewPages(f).Length)
+
+        f.M33_NumericUpDown.Value = 0
+        f.Calculation()
+        Assert.Equal(0!, f.fp1)
+        Assert.Equal(0!, f.T)
+    End Sub
+
+    <Fact>
     Public Sub PreviewRendersTheCalculationPagesUnderBothCodes()
         Dim f = NewDesign()
         f.M22_NumericUpDown.Value = 1500000

@@ -143,6 +143,23 @@ Public Class BasePlateTests
     End Sub
 
     <Fact>
+    Public Sub WeightsFollowThePlateAndStiffenerSizes()
+        Dim f = OpenScreen()
+        ' 400 x 400 x 30 of steel at 7850 kg/m3, before its holes.
+        Assert.Equal("37.68 Kg", f.Weight1.Text)
+        Dim Stiffeners = f.Weight(2)
+        f.tPlateNumericUpDown.Value = 20
+        f.ts2NumericUpDownL.Value = 9
+        f.MainStiffnerToolStripButtonEn.PerformClick()
+        Assert.Equal("25.12 Kg", f.Weight1.Text)
+        Assert.Equal("0.00 Kg", f.Weight2.Text)
+        Assert.Equal(25.12!, f.tWeight, 2)
+        ' Back on at half the thickness: half the weight.
+        f.MainStiffnerToolStripButtonEn.PerformClick()
+        Assert.Equal(Stiffeners / 2, f.Weight(2), 3)
+    End Sub
+
+    <Fact>
     Public Sub HoleCountBeyondThreeDiametersSpacingIsRefused()
         Dim f = OpenScreen()
         ' 400 wide, 50 from each edge, 24 mm bolts: at most Int(300 / 72) + 1 = 5 holes.
