@@ -195,6 +195,8 @@ Partial Public Class BasePlate
             K1 = 3 * (Abs(e) - H / 2)
             K2 = 6 * 10 * As1 * (g + Abs(e)) / Bw
             K3 = -K2 * (H / 2 + g)
+            ' A moment alone (P = 0, e infinite): the cubic divided by e, K1x² + K2x + K3 = 0.
+            If P = 0 Then K1 = 3 : K2 = 6 * 10 * As1 / Bw : K3 = -K2 * (H / 2 + g)
             Dim lo As Single = 0
             Dim hi As Single = H
             For i As Integer = 1 To 60

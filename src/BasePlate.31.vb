@@ -94,7 +94,7 @@ Partial Public Class BasePlate
         Else
             DrawArrow(ev, Pen, x - 11, yc - 10, x - 14, yc - 5)
         End If
-        ev.DrawString("M , e=" & Str(Strings.Format(e, "0")) & " mm", fnt, Brush, x + 18, yc, Format)
+        ev.DrawString(If(P = 0, "M", "M , e=" & Str(Strings.Format(e, "0")) & " mm"), fnt, Brush, x + 18, yc, Format)
     End Sub
 
     ''' <summary>

@@ -76,7 +76,7 @@ Partial Public Class BasePlate
         StartPointDrawX = StartX
         StartPointDrawY = StartY
         ' The "#" formats round P and M22 to whole numbers, with no decimals.
-        txt = "P=" + Format$(P, "##########") + "  Kg  ,  M22=" + Format$(M22, "############") + "  Kg-cm"
+        txt = "P=" + Format$(P, "0") + "  Kg  ,  M22=" + Format$(M22, "############") + "  Kg-cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawX = StartX + (31.15 * InCrement)
         txt = "نیروی محوری ولنگرخمشی واردبرستون"
@@ -230,6 +230,7 @@ Partial Public Class BasePlate
             ' K1, K2, K3 and the root xfp are only printed here. They must already hold the solved
             ' values of this cubic for the neutral-axis depth.
             txt = "e>H/6  then  K1=3(e-H/2)  ,  K2=6nAs(g+e)/B  ,  K3=-K2(H/2+g)  ,  x³+K1x²+K2x+k3=0"
+            If P = 0 Then txt = "P=0  then  K1=3  ,  K2=6nAs/B  ,  K3=-K2(H/2+g)  ,  K1x²+K2x+k3=0"
             grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
             StartPointDrawY = StartY + (2 * InCrement)
             ' xfp is printed with the "#" format, so it shows as a whole number.

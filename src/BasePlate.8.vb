@@ -82,7 +82,7 @@ Partial Public Class BasePlate
 
         ' With a "#" pattern, a zero value formats as an empty string, so P = 0 prints nothing
         ' after "P=". "#.00" also drops the leading zero, so 0.5 prints as ".50".
-        txt = "P=" & Format(P, "##########") & "  Kg  ,  M33=" & Format(M33, "############") & "  Kg-cm"
+        txt = "P=" & Format(P, "0") & "  Kg  ,  M33=" & Format(M33, "############") & "  Kg-cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawX = StartX + 31.15 * InCrement
 
@@ -262,6 +262,7 @@ Partial Public Class BasePlate
             ' The printed formula matches the K1, K2, K3 values shown on the next line. For
             ' example, B = 60 and e = 20 give K1 = 3(20 - 30) = -30.
             txt = "e>B/6  then  K1=3(e-B/2)  ,  K2=6nAs(g+e)/H  ,  K3=-K2(B/2+g)  ,  x³+K1x²+K2x+k3=0"
+            If P = 0 Then txt = "P=0  then  K1=3  ,  K2=6nAs/H  ,  K3=-K2(B/2+g)  ,  K1x²+K2x+k3=0"
             grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
             StartPointDrawY = StartY + 2 * InCrement
 
