@@ -1018,6 +1018,30 @@ Partial Public Class BeamColumnConnection14
         Me.Rotate23NumericUpDown180 = New System.Windows.Forms.NumericUpDown
         Me.ColumnCheckBox = New System.Windows.Forms.CheckBox
         Me.Label263 = New System.Windows.Forms.Label
+        Me.Label266 = New System.Windows.Forms.Label
+        Me.Label267 = New System.Windows.Forms.Label
+        Me.Label268 = New System.Windows.Forms.Label
+        Me.Label269 = New System.Windows.Forms.Label
+        Me.Label270 = New System.Windows.Forms.Label
+        Me.Label271 = New System.Windows.Forms.Label
+        Me.Label272 = New System.Windows.Forms.Label
+        Me.Label273 = New System.Windows.Forms.Label
+        Me.Label274 = New System.Windows.Forms.Label
+        Me.Label275 = New System.Windows.Forms.Label
+        Me.Label276 = New System.Windows.Forms.Label
+        Me.Label277 = New System.Windows.Forms.Label
+        Me.Label278 = New System.Windows.Forms.Label
+        Me.Label279 = New System.Windows.Forms.Label
+        Me.Label280 = New System.Windows.Forms.Label
+        Me.Label281 = New System.Windows.Forms.Label
+        Me.Label282 = New System.Windows.Forms.Label
+        Me.Label283 = New System.Windows.Forms.Label
+        Me.Label284 = New System.Windows.Forms.Label
+        Me.Label285 = New System.Windows.Forms.Label
+        Me.Label286 = New System.Windows.Forms.Label
+        Me.Label287 = New System.Windows.Forms.Label
+        Me.Label288 = New System.Windows.Forms.Label
+        Me.Label289 = New System.Windows.Forms.Label
         Me.CancelButton1 = New System.Windows.Forms.Button
         Me.AddButton = New System.Windows.Forms.Button
         Me.BottomBeam4ToolStripSplitButtonFa = New System.Windows.Forms.ToolStripSplitButton
@@ -1160,7 +1184,7 @@ Partial Public Class BeamColumnConnection14
         Me.MenuStripEn.AllowMerge = False
         Me.MenuStripEn.Location = New System.Drawing.Point(0, 0)
         Me.MenuStripEn.Name = "MenuStripEn"
-        Me.MenuStripEn.Size = New System.Drawing.Size(1092, 24)
+        Me.MenuStripEn.Size = New System.Drawing.Size(1028, 24)
         Me.MenuStripEn.Text = "MenuStrip"
         '
         'FileMenu
@@ -1373,7 +1397,7 @@ Partial Public Class BeamColumnConnection14
         Me.MainToolStripEn.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButtonEn, Me.OpenToolStripButtonEn, Me.SaveToolStripButtonEn, Me.ToolStripSeparator1, Me.PrintDrawingToolStripButtonEn, Me.PrintPreviewToolStripButtonEn1, Me.ToolStripSeparator12, Me.PrintCalculationToolStripButtonEn, Me.PrintPreviewToolStripButtonEn2, Me.CalcToolStripButtonEn, Me.HelpToolStripButtonEn, Me.ToolStripSeparator10, Me.ColumnToolStripSplitButtonEn, Me.RightBeam1ToolStripSplitButtonEn, Me.LeftBeam2ToolStripSplitButtonEn, Me.TopBeam3ToolStripSplitButtonEn, Me.BottomBeam4ToolStripSplitButtonEn})
         Me.MainToolStripEn.Location = New System.Drawing.Point(0, 24)
         Me.MainToolStripEn.Name = "MainToolStripEn"
-        Me.MainToolStripEn.Size = New System.Drawing.Size(1092, 25)
+        Me.MainToolStripEn.Size = New System.Drawing.Size(1028, 25)
         Me.MainToolStripEn.Text = "MainToolStripEn"
         '
         'NewToolStripButtonEn
@@ -1483,31 +1507,31 @@ Partial Public Class BeamColumnConnection14
         Me.ConnectuionPictureBox.Dock = System.Windows.Forms.DockStyle.Fill
         Me.ConnectuionPictureBox.Location = New System.Drawing.Point(0, 0)
         Me.ConnectuionPictureBox.Name = "ConnectuionPictureBox"
-        Me.ConnectuionPictureBox.Size = New System.Drawing.Size(1092, 740)
+        Me.ConnectuionPictureBox.Size = New System.Drawing.Size(1028, 655)
         '
         'Draw12
         '
         Me.Draw12.BackColor = System.Drawing.Color.AliceBlue
         Me.Draw12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Draw12.Location = New System.Drawing.Point(864, 52)
+        Me.Draw12.Location = New System.Drawing.Point(345, 460)
         Me.Draw12.Name = "Draw12"
-        Me.Draw12.Size = New System.Drawing.Size(225, 340)
+        Me.Draw12.Size = New System.Drawing.Size(338, 192)
         '
         'Draw13
         '
         Me.Draw13.BackColor = System.Drawing.Color.AliceBlue
         Me.Draw13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Draw13.Location = New System.Drawing.Point(635, 396)
+        Me.Draw13.Location = New System.Drawing.Point(687, 460)
         Me.Draw13.Name = "Draw13"
-        Me.Draw13.Size = New System.Drawing.Size(225, 340)
+        Me.Draw13.Size = New System.Drawing.Size(338, 192)
         '
         'Draw23
         '
         Me.Draw23.BackColor = System.Drawing.Color.AliceBlue
         Me.Draw23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Draw23.Location = New System.Drawing.Point(635, 52)
+        Me.Draw23.Location = New System.Drawing.Point(3, 460)
         Me.Draw23.Name = "Draw23"
-        Me.Draw23.Size = New System.Drawing.Size(225, 340)
+        Me.Draw23.Size = New System.Drawing.Size(338, 192)
         '
         'InsertConnectionData1
         '
@@ -1519,20 +1543,19 @@ Partial Public Class BeamColumnConnection14
         Me.InsertConnectionData1.Controls.Add(Me.TabPageF1)
         Me.InsertConnectionData1.Controls.Add(Me.TabPageG1)
         Me.InsertConnectionData1.Controls.Add(Me.TabPageH1)
-        Me.InsertConnectionData1.Location = New System.Drawing.Point(3, 52)
-        Me.InsertConnectionData1.Multiline = True
+        Me.InsertConnectionData1.Location = New System.Drawing.Point(3, 53)
         Me.InsertConnectionData1.Name = "InsertConnectionData1"
         Me.InsertConnectionData1.SelectedIndex = 0
-        Me.InsertConnectionData1.Size = New System.Drawing.Size(312, 420)
+        Me.InsertConnectionData1.Size = New System.Drawing.Size(312, 404)
         '
         'TabPageG1
         '
         Me.TabPageG1.Controls.Add(Me.GroupBox500)
         Me.TabPageG1.Controls.Add(Me.Loading)
         Me.TabPageG1.Controls.Add(Me.Zoom5NumericUpDown)
-        Me.TabPageG1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageG1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageG1.Name = "TabPageG1"
-        Me.TabPageG1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageG1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageG1.Text = "Loads"
         Me.TabPageG1.UseVisualStyleBackColor = True
         '
@@ -1685,9 +1708,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageA1.Controls.Add(Me.ColumnSection23)
         Me.TabPageA1.Controls.Add(Me.Zoom2NumericUpDown)
         Me.TabPageA1.Controls.Add(Me.ToolStrip200)
-        Me.TabPageA1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageA1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageA1.Name = "TabPageA1"
-        Me.TabPageA1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageA1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageA1.Text = "Column"
         Me.TabPageA1.UseVisualStyleBackColor = True
         '
@@ -1917,9 +1940,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageF1.Controls.Add(Me.Label155)
         Me.TabPageF1.Controls.Add(Me.Label156)
         Me.TabPageF1.Controls.Add(Me.Rotate23NumericUpDown180)
-        Me.TabPageF1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageF1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageF1.Name = "TabPageF1"
-        Me.TabPageF1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageF1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageF1.Text = "Views"
         Me.TabPageF1.UseVisualStyleBackColor = True
         '
@@ -1947,10 +1970,26 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox401.Controls.Add(Me.Label142)
         Me.GroupBox401.Controls.Add(Me.Label143)
         Me.GroupBox401.Controls.Add(Me.Label144)
+        Me.GroupBox401.Controls.Add(Me.Label266)
+        Me.GroupBox401.Controls.Add(Me.Label267)
         Me.GroupBox401.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox401.Name = "GroupBox401"
         Me.GroupBox401.Size = New System.Drawing.Size(290, 174)
         Me.GroupBox401.Text = "Plate 0 / Plate 1"
+        '
+        'Label266
+        '
+        Me.Label266.Location = New System.Drawing.Point(213, 118)
+        Me.Label266.Name = "Label266"
+        Me.Label266.Size = New System.Drawing.Size(75, 20)
+        Me.Label266.Text = "b2 Bottom"
+        '
+        'Label267
+        '
+        Me.Label267.Location = New System.Drawing.Point(213, 143)
+        Me.Label267.Name = "Label267"
+        Me.Label267.Size = New System.Drawing.Size(75, 20)
+        Me.Label267.Text = "t1 Bottom"
         '
         'b1TopBeam1NumericUpDown
         '
@@ -2034,9 +2073,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageH1.Controls.Add(Me.GroupBox30)
         Me.TabPageH1.Controls.Add(Me.TitelGroupBoxFa)
         Me.TabPageH1.Controls.Add(Me.GroupBox29)
-        Me.TabPageH1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageH1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageH1.Name = "TabPageH1"
-        Me.TabPageH1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageH1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageH1.Text = "مشخصات پروژه"
         Me.TabPageH1.UseVisualStyleBackColor = True
         '
@@ -2170,9 +2209,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageC1.Controls.Add(Me.Zoom3NumericUpDown)
         Me.TabPageC1.Controls.Add(Me.GroupBox302)
         Me.TabPageC1.Controls.Add(Me.ToolStrip300)
-        Me.TabPageC1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageC1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageC1.Name = "TabPageC1"
-        Me.TabPageC1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageC1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageC1.Text = "Right beam 1"
         Me.TabPageC1.UseVisualStyleBackColor = True
         '
@@ -2979,7 +3018,7 @@ Partial Public Class BeamColumnConnection14
         Me.MenuStripFa.AllowMerge = False
         Me.MenuStripFa.Name = "MenuStripFa"
         Me.MenuStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MenuStripFa.Size = New System.Drawing.Size(1092, 24)
+        Me.MenuStripFa.Size = New System.Drawing.Size(1028, 24)
         Me.MenuStripFa.Text = "MenuStrip1"
         Me.MenuStripFa.Visible = False
         '
@@ -3128,7 +3167,7 @@ Partial Public Class BeamColumnConnection14
         Me.MainToolStripFa.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewToolStripButtonFa, Me.OpenToolStripButtonFa, Me.SaveToolStripButtonFa, Me.ToolStripSeparator21, Me.PrintDrawingToolStripButtonFa, Me.PrintPreviewToolStripButtonFa1, Me.ToolStripSeparator22, Me.PrintCalculationToolStripButtonFa, Me.PrintPreviewToolStripButtonFa2, Me.CalcToolStripButtonFa, Me.HelpToolStripButtonFa, Me.ToolStripSeparator23, Me.ColumnToolStripSplitButtonFa, Me.RightBeam1ToolStripSplitButtonFa, Me.LeftBeam2ToolStripSplitButtonFa, Me.TopBeam3ToolStripSplitButtonFa, Me.BottomBeam4ToolStripSplitButtonFa})
         Me.MainToolStripFa.Name = "MainToolStripFa"
         Me.MainToolStripFa.RightToLeft = System.Windows.Forms.RightToLeft.Yes
-        Me.MainToolStripFa.Size = New System.Drawing.Size(1092, 25)
+        Me.MainToolStripFa.Size = New System.Drawing.Size(1028, 25)
         Me.MainToolStripFa.Text = "MainToolStripFa"
         Me.MainToolStripFa.Visible = False
         '
@@ -3217,9 +3256,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageB1.Controls.Add(Me.Beam2Section23)
         Me.TabPageB1.Controls.Add(Me.ToolStrip320)
         Me.TabPageB1.Controls.Add(Me.Zoom6NumericUpDown)
-        Me.TabPageB1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageB1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageB1.Name = "TabPageB1"
-        Me.TabPageB1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageB1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageB1.Text = "Left beam 2"
         Me.TabPageB1.UseVisualStyleBackColor = True
         '
@@ -3231,9 +3270,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageD1.Controls.Add(Me.Beam3Section23)
         Me.TabPageD1.Controls.Add(Me.ToolStrip340)
         Me.TabPageD1.Controls.Add(Me.Zoom7NumericUpDown)
-        Me.TabPageD1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageD1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageD1.Name = "TabPageD1"
-        Me.TabPageD1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageD1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageD1.Text = "Top beam 3"
         Me.TabPageD1.UseVisualStyleBackColor = True
         '
@@ -3245,9 +3284,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageE1.Controls.Add(Me.Beam4Section23)
         Me.TabPageE1.Controls.Add(Me.ToolStrip360)
         Me.TabPageE1.Controls.Add(Me.Zoom8NumericUpDown)
-        Me.TabPageE1.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageE1.Location = New System.Drawing.Point(4, 22)
         Me.TabPageE1.Name = "TabPageE1"
-        Me.TabPageE1.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageE1.Size = New System.Drawing.Size(304, 378)
         Me.TabPageE1.Text = "Bottom beam 4"
         Me.TabPageE1.UseVisualStyleBackColor = True
         '
@@ -4088,11 +4127,11 @@ Partial Public Class BeamColumnConnection14
         Me.InsertConnectionData2.Controls.Add(Me.TabPageB2)
         Me.InsertConnectionData2.Controls.Add(Me.TabPageC2)
         Me.InsertConnectionData2.Controls.Add(Me.TabPageD2)
-        Me.InsertConnectionData2.Location = New System.Drawing.Point(318, 52)
+        Me.InsertConnectionData2.Location = New System.Drawing.Point(318, 53)
         Me.InsertConnectionData2.Multiline = True
         Me.InsertConnectionData2.Name = "InsertConnectionData2"
         Me.InsertConnectionData2.SelectedIndex = 0
-        Me.InsertConnectionData2.Size = New System.Drawing.Size(312, 420)
+        Me.InsertConnectionData2.Size = New System.Drawing.Size(312, 404)
         '
         'TabPageB2
         '
@@ -4108,9 +4147,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageB2.Controls.Add(Me.GroupBox407)
         Me.TabPageB2.Controls.Add(Me.GroupBox408)
         Me.TabPageB2.Controls.Add(Me.GroupBox409)
-        Me.TabPageB2.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageB2.Location = New System.Drawing.Point(4, 22)
         Me.TabPageB2.Name = "TabPageB2"
-        Me.TabPageB2.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageB2.Size = New System.Drawing.Size(304, 378)
         Me.TabPageB2.Text = "Beam 1 parts"
         Me.TabPageB2.UseVisualStyleBackColor = True
         '
@@ -4128,9 +4167,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageA2.Controls.Add(Me.GroupBox507)
         Me.TabPageA2.Controls.Add(Me.GroupBox508)
         Me.TabPageA2.Controls.Add(Me.GroupBox509)
-        Me.TabPageA2.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageA2.Location = New System.Drawing.Point(4, 22)
         Me.TabPageA2.Name = "TabPageA2"
-        Me.TabPageA2.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageA2.Size = New System.Drawing.Size(304, 378)
         Me.TabPageA2.Text = "Beam 2 parts"
         Me.TabPageA2.UseVisualStyleBackColor = True
         '
@@ -4148,9 +4187,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageC2.Controls.Add(Me.GroupBox607)
         Me.TabPageC2.Controls.Add(Me.GroupBox608)
         Me.TabPageC2.Controls.Add(Me.GroupBox609)
-        Me.TabPageC2.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageC2.Location = New System.Drawing.Point(4, 22)
         Me.TabPageC2.Name = "TabPageC2"
-        Me.TabPageC2.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageC2.Size = New System.Drawing.Size(304, 378)
         Me.TabPageC2.Text = "Beam 3 parts"
         Me.TabPageC2.UseVisualStyleBackColor = True
         '
@@ -4168,9 +4207,9 @@ Partial Public Class BeamColumnConnection14
         Me.TabPageD2.Controls.Add(Me.GroupBox707)
         Me.TabPageD2.Controls.Add(Me.GroupBox708)
         Me.TabPageD2.Controls.Add(Me.GroupBox709)
-        Me.TabPageD2.Location = New System.Drawing.Point(4, 40)
+        Me.TabPageD2.Location = New System.Drawing.Point(4, 22)
         Me.TabPageD2.Name = "TabPageD2"
-        Me.TabPageD2.Size = New System.Drawing.Size(304, 376)
+        Me.TabPageD2.Size = New System.Drawing.Size(304, 378)
         Me.TabPageD2.Text = "Beam 4 parts"
         Me.TabPageD2.UseVisualStyleBackColor = True
         '
@@ -4389,10 +4428,26 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox501.Controls.Add(Me.L3BottomBeam2NumericUpDown)
         Me.GroupBox501.Controls.Add(Me.L2BottomBeam2NumericUpDown)
         Me.GroupBox501.Controls.Add(Me.b2BottomBeam2NumericUpDown)
+        Me.GroupBox501.Controls.Add(Me.Label268)
+        Me.GroupBox501.Controls.Add(Me.Label269)
         Me.GroupBox501.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox501.Name = "GroupBox501"
         Me.GroupBox501.Size = New System.Drawing.Size(290, 174)
         Me.GroupBox501.Text = "Plate 0 / Plate 1"
+        '
+        'Label268
+        '
+        Me.Label268.Location = New System.Drawing.Point(213, 118)
+        Me.Label268.Name = "Label268"
+        Me.Label268.Size = New System.Drawing.Size(75, 20)
+        Me.Label268.Text = "b2 Bottom"
+        '
+        'Label269
+        '
+        Me.Label269.Location = New System.Drawing.Point(213, 143)
+        Me.Label269.Name = "Label269"
+        Me.Label269.Size = New System.Drawing.Size(75, 20)
+        Me.Label269.Text = "t1 Bottom"
         '
         't1TopBeam2NumericUpDown
         '
@@ -4771,10 +4826,26 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox601.Controls.Add(Me.Label145)
         Me.GroupBox601.Controls.Add(Me.Label149)
         Me.GroupBox601.Controls.Add(Me.Label148)
+        Me.GroupBox601.Controls.Add(Me.Label270)
+        Me.GroupBox601.Controls.Add(Me.Label271)
         Me.GroupBox601.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox601.Name = "GroupBox601"
         Me.GroupBox601.Size = New System.Drawing.Size(290, 174)
         Me.GroupBox601.Text = "Plate 0 / Plate 1"
+        '
+        'Label270
+        '
+        Me.Label270.Location = New System.Drawing.Point(213, 118)
+        Me.Label270.Name = "Label270"
+        Me.Label270.Size = New System.Drawing.Size(75, 20)
+        Me.Label270.Text = "b2 Bottom"
+        '
+        'Label271
+        '
+        Me.Label271.Location = New System.Drawing.Point(213, 143)
+        Me.Label271.Name = "Label271"
+        Me.Label271.Size = New System.Drawing.Size(75, 20)
+        Me.Label271.Text = "t1 Bottom"
         '
         't1TopBeam3NumericUpDown
         '
@@ -5076,10 +5147,18 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox701.Controls.Add(Me.Label147)
         Me.GroupBox701.Controls.Add(Me.Label146)
         Me.GroupBox701.Controls.Add(Me.Label153)
+        Me.GroupBox701.Controls.Add(Me.Label272)
         Me.GroupBox701.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox701.Name = "GroupBox701"
         Me.GroupBox701.Size = New System.Drawing.Size(290, 174)
         Me.GroupBox701.Text = "Plate 0 / Plate 1"
+        '
+        'Label272
+        '
+        Me.Label272.Location = New System.Drawing.Point(213, 143)
+        Me.Label272.Name = "Label272"
+        Me.Label272.Size = New System.Drawing.Size(75, 20)
+        Me.Label272.Text = "t1 Bottom"
         '
         'Label102
         '
@@ -5206,19 +5285,19 @@ Partial Public Class BeamColumnConnection14
         '
         Me.InsertConnectionData3.Controls.Add(Me.Option1)
         Me.InsertConnectionData3.Controls.Add(Me.Option2)
-        Me.InsertConnectionData3.Location = New System.Drawing.Point(3, 476)
+        Me.InsertConnectionData3.Location = New System.Drawing.Point(633, 53)
         Me.InsertConnectionData3.Multiline = True
         Me.InsertConnectionData3.Name = "InsertConnectionData3"
         Me.InsertConnectionData3.SelectedIndex = 0
-        Me.InsertConnectionData3.Size = New System.Drawing.Size(627, 262)
+        Me.InsertConnectionData3.Size = New System.Drawing.Size(392, 404)
         '
         'Option1
         '
         Me.Option1.Controls.Add(Me.miniToolStrip)
         Me.Option1.Controls.Add(Me.GroupBox3)
-        Me.Option1.Location = New System.Drawing.Point(4, 40)
+        Me.Option1.Location = New System.Drawing.Point(4, 22)
         Me.Option1.Name = "Option1"
-        Me.Option1.Size = New System.Drawing.Size(619, 232)
+        Me.Option1.Size = New System.Drawing.Size(384, 378)
         Me.Option1.Text = "Drawing"
         Me.Option1.UseVisualStyleBackColor = True
         '
@@ -5262,22 +5341,46 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox504.Controls.Add(Me.Label18)
         Me.GroupBox504.Controls.Add(Me.h1SCBottomBeam2LeftNumericUpDown)
         Me.GroupBox504.Controls.Add(Me.b1SCBottomBeam2LeftNumericUpDown)
+        Me.GroupBox504.Controls.Add(Me.Label281)
+        Me.GroupBox504.Controls.Add(Me.Label282)
+        Me.GroupBox504.Controls.Add(Me.Label283)
         Me.GroupBox504.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox504.Name = "GroupBox504"
-        Me.GroupBox504.Size = New System.Drawing.Size(290, 149)
+        Me.GroupBox504.Size = New System.Drawing.Size(290, 162)
         Me.GroupBox504.Text = "Plate 4"
         Me.GroupBox504.Visible = False
         '
+        'Label281
+        '
+        Me.Label281.Location = New System.Drawing.Point(213, 74)
+        Me.Label281.Name = "Label281"
+        Me.Label281.Size = New System.Drawing.Size(75, 28)
+        Me.Label281.Text = "h1 SC Bottom Right"
+        '
+        'Label282
+        '
+        Me.Label282.Location = New System.Drawing.Point(213, 102)
+        Me.Label282.Name = "Label282"
+        Me.Label282.Size = New System.Drawing.Size(75, 28)
+        Me.Label282.Text = "t1 SC Bottom Right"
+        '
+        'Label283
+        '
+        Me.Label283.Location = New System.Drawing.Point(213, 130)
+        Me.Label283.Name = "Label283"
+        Me.Label283.Size = New System.Drawing.Size(75, 28)
+        Me.Label283.Text = "t1 SC Top Right"
+        '
         't1SCBottomBeam2RightNumericUpDown
         '
-        Me.t1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.t1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 100)
         Me.t1SCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam2RightNumericUpDown.Name = "t1SCBottomBeam2RightNumericUpDown"
         Me.t1SCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam2LeftNumericUpDown
         '
-        Me.t1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 100)
         Me.t1SCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam2LeftNumericUpDown.Name = "t1SCBottomBeam2LeftNumericUpDown"
         Me.t1SCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5286,33 +5389,33 @@ Partial Public Class BeamColumnConnection14
         '
         Me.Label108.Location = New System.Drawing.Point(68, 18)
         Me.Label108.Name = "Label108"
-        Me.Label108.Size = New System.Drawing.Size(75, 20)
+        Me.Label108.Size = New System.Drawing.Size(75, 28)
         Me.Label108.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam2LeftNumericUpDown
         '
-        Me.bSCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.bSCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 44)
         Me.bSCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam2LeftNumericUpDown.Name = "bSCBottomBeam2LeftNumericUpDown"
         Me.bSCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam2RightNumericUpDown
         '
-        Me.t1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.t1SCTopBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 128)
         Me.t1SCTopBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam2RightNumericUpDown.Name = "t1SCTopBeam2RightNumericUpDown"
         Me.t1SCTopBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam2LeftNumericUpDown
         '
-        Me.t1SCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.t1SCTopBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 128)
         Me.t1SCTopBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam2LeftNumericUpDown.Name = "t1SCTopBeam2LeftNumericUpDown"
         Me.t1SCTopBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBottomBeam2RightNumericUpDown
         '
-        Me.h1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 72)
         Me.h1SCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam2RightNumericUpDown.Name = "h1SCBottomBeam2RightNumericUpDown"
         Me.h1SCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5326,56 +5429,56 @@ Partial Public Class BeamColumnConnection14
         '
         'bSCBottomBeam2RightNumericUpDown
         '
-        Me.bSCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.bSCBottomBeam2RightNumericUpDown.Location = New System.Drawing.Point(155, 44)
         Me.bSCBottomBeam2RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam2RightNumericUpDown.Name = "bSCBottomBeam2RightNumericUpDown"
         Me.bSCBottomBeam2RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'Label1
         '
-        Me.Label1.Location = New System.Drawing.Point(68, 43)
+        Me.Label1.Location = New System.Drawing.Point(68, 46)
         Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(75, 20)
+        Me.Label1.Size = New System.Drawing.Size(75, 28)
         Me.Label1.Text = "b SC Bottom Left"
         '
         'Label13
         '
-        Me.Label13.Location = New System.Drawing.Point(68, 68)
+        Me.Label13.Location = New System.Drawing.Point(68, 74)
         Me.Label13.Name = "Label13"
-        Me.Label13.Size = New System.Drawing.Size(75, 20)
+        Me.Label13.Size = New System.Drawing.Size(75, 28)
         Me.Label13.Text = "h1 SC Bottom Left"
         '
         'Label14
         '
-        Me.Label14.Location = New System.Drawing.Point(68, 93)
+        Me.Label14.Location = New System.Drawing.Point(68, 102)
         Me.Label14.Name = "Label14"
-        Me.Label14.Size = New System.Drawing.Size(75, 20)
+        Me.Label14.Size = New System.Drawing.Size(75, 28)
         Me.Label14.Text = "t1 SC Bottom Left"
         '
         'Label16
         '
-        Me.Label16.Location = New System.Drawing.Point(68, 118)
+        Me.Label16.Location = New System.Drawing.Point(68, 130)
         Me.Label16.Name = "Label16"
-        Me.Label16.Size = New System.Drawing.Size(75, 20)
+        Me.Label16.Size = New System.Drawing.Size(75, 28)
         Me.Label16.Text = "t1 SC Top Left"
         '
         'Label17
         '
         Me.Label17.Location = New System.Drawing.Point(213, 18)
         Me.Label17.Name = "Label17"
-        Me.Label17.Size = New System.Drawing.Size(75, 20)
+        Me.Label17.Size = New System.Drawing.Size(75, 28)
         Me.Label17.Text = "b1 SC Bottom Right"
         '
         'Label18
         '
-        Me.Label18.Location = New System.Drawing.Point(213, 43)
+        Me.Label18.Location = New System.Drawing.Point(213, 46)
         Me.Label18.Name = "Label18"
-        Me.Label18.Size = New System.Drawing.Size(75, 20)
+        Me.Label18.Size = New System.Drawing.Size(75, 28)
         Me.Label18.Text = "b SC Bottom Right"
         '
         'h1SCBottomBeam2LeftNumericUpDown
         '
-        Me.h1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1SCBottomBeam2LeftNumericUpDown.Location = New System.Drawing.Point(10, 72)
         Me.h1SCBottomBeam2LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam2LeftNumericUpDown.Name = "h1SCBottomBeam2LeftNumericUpDown"
         Me.h1SCBottomBeam2LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5425,22 +5528,54 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox404.Controls.Add(Me.Label115)
         Me.GroupBox404.Controls.Add(Me.h1SCBottomBeam1LeftNumericUpDown)
         Me.GroupBox404.Controls.Add(Me.b1SCBottomBeam1LeftNumericUpDown)
+        Me.GroupBox404.Controls.Add(Me.Label277)
+        Me.GroupBox404.Controls.Add(Me.Label278)
+        Me.GroupBox404.Controls.Add(Me.Label279)
+        Me.GroupBox404.Controls.Add(Me.Label280)
         Me.GroupBox404.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox404.Name = "GroupBox404"
-        Me.GroupBox404.Size = New System.Drawing.Size(290, 149)
+        Me.GroupBox404.Size = New System.Drawing.Size(290, 162)
         Me.GroupBox404.Text = "Plate 4"
         Me.GroupBox404.Visible = False
         '
+        'Label277
+        '
+        Me.Label277.Location = New System.Drawing.Point(213, 46)
+        Me.Label277.Name = "Label277"
+        Me.Label277.Size = New System.Drawing.Size(75, 28)
+        Me.Label277.Text = "b SC Bottom Right"
+        '
+        'Label278
+        '
+        Me.Label278.Location = New System.Drawing.Point(213, 74)
+        Me.Label278.Name = "Label278"
+        Me.Label278.Size = New System.Drawing.Size(75, 28)
+        Me.Label278.Text = "h1 SC Bottom Right"
+        '
+        'Label279
+        '
+        Me.Label279.Location = New System.Drawing.Point(213, 102)
+        Me.Label279.Name = "Label279"
+        Me.Label279.Size = New System.Drawing.Size(75, 28)
+        Me.Label279.Text = "t1 SC Bottom Right"
+        '
+        'Label280
+        '
+        Me.Label280.Location = New System.Drawing.Point(213, 130)
+        Me.Label280.Name = "Label280"
+        Me.Label280.Size = New System.Drawing.Size(75, 28)
+        Me.Label280.Text = "t1 SC Top Right"
+        '
         't1SCBottomBeam1RightNumericUpDown
         '
-        Me.t1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.t1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 100)
         Me.t1SCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam1RightNumericUpDown.Name = "t1SCBottomBeam1RightNumericUpDown"
         Me.t1SCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam1LeftNumericUpDown
         '
-        Me.t1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 100)
         Me.t1SCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam1LeftNumericUpDown.Name = "t1SCBottomBeam1LeftNumericUpDown"
         Me.t1SCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5449,33 +5584,33 @@ Partial Public Class BeamColumnConnection14
         '
         Me.Label109.Location = New System.Drawing.Point(68, 18)
         Me.Label109.Name = "Label109"
-        Me.Label109.Size = New System.Drawing.Size(75, 20)
+        Me.Label109.Size = New System.Drawing.Size(75, 28)
         Me.Label109.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam1LeftNumericUpDown
         '
-        Me.bSCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.bSCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 44)
         Me.bSCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam1LeftNumericUpDown.Name = "bSCBottomBeam1LeftNumericUpDown"
         Me.bSCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam1RightNumericUpDown
         '
-        Me.t1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.t1SCTopBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 128)
         Me.t1SCTopBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam1RightNumericUpDown.Name = "t1SCTopBeam1RightNumericUpDown"
         Me.t1SCTopBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam1LeftNumericUpDown
         '
-        Me.t1SCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.t1SCTopBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 128)
         Me.t1SCTopBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam1LeftNumericUpDown.Name = "t1SCTopBeam1LeftNumericUpDown"
         Me.t1SCTopBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBottomBeam1RightNumericUpDown
         '
-        Me.h1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 72)
         Me.h1SCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam1RightNumericUpDown.Name = "h1SCBottomBeam1RightNumericUpDown"
         Me.h1SCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5489,49 +5624,49 @@ Partial Public Class BeamColumnConnection14
         '
         'bSCBottomBeam1RightNumericUpDown
         '
-        Me.bSCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.bSCBottomBeam1RightNumericUpDown.Location = New System.Drawing.Point(155, 44)
         Me.bSCBottomBeam1RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam1RightNumericUpDown.Name = "bSCBottomBeam1RightNumericUpDown"
         Me.bSCBottomBeam1RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'Label110
         '
-        Me.Label110.Location = New System.Drawing.Point(68, 43)
+        Me.Label110.Location = New System.Drawing.Point(68, 46)
         Me.Label110.Name = "Label110"
-        Me.Label110.Size = New System.Drawing.Size(75, 20)
+        Me.Label110.Size = New System.Drawing.Size(75, 28)
         Me.Label110.Text = "b SC Bottom Left"
         '
         'Label111
         '
-        Me.Label111.Location = New System.Drawing.Point(68, 68)
+        Me.Label111.Location = New System.Drawing.Point(68, 74)
         Me.Label111.Name = "Label111"
-        Me.Label111.Size = New System.Drawing.Size(75, 20)
+        Me.Label111.Size = New System.Drawing.Size(75, 28)
         Me.Label111.Text = "h1 SC Bottom Left"
         '
         'Label113
         '
-        Me.Label113.Location = New System.Drawing.Point(68, 93)
+        Me.Label113.Location = New System.Drawing.Point(68, 102)
         Me.Label113.Name = "Label113"
-        Me.Label113.Size = New System.Drawing.Size(75, 20)
+        Me.Label113.Size = New System.Drawing.Size(75, 28)
         Me.Label113.Text = "t1 SC Bottom Left"
         '
         'Label114
         '
-        Me.Label114.Location = New System.Drawing.Point(68, 118)
+        Me.Label114.Location = New System.Drawing.Point(68, 130)
         Me.Label114.Name = "Label114"
-        Me.Label114.Size = New System.Drawing.Size(75, 20)
+        Me.Label114.Size = New System.Drawing.Size(75, 28)
         Me.Label114.Text = "t1 SC Top Left"
         '
         'Label115
         '
         Me.Label115.Location = New System.Drawing.Point(213, 18)
         Me.Label115.Name = "Label115"
-        Me.Label115.Size = New System.Drawing.Size(75, 20)
+        Me.Label115.Size = New System.Drawing.Size(75, 28)
         Me.Label115.Text = "b1 SC Bottom Right"
         '
         'h1SCBottomBeam1LeftNumericUpDown
         '
-        Me.h1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1SCBottomBeam1LeftNumericUpDown.Location = New System.Drawing.Point(10, 72)
         Me.h1SCBottomBeam1LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam1LeftNumericUpDown.Name = "h1SCBottomBeam1LeftNumericUpDown"
         Me.h1SCBottomBeam1LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5562,22 +5697,46 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox604.Controls.Add(Me.Label129)
         Me.GroupBox604.Controls.Add(Me.h1SCBottomBeam3LeftNumericUpDown)
         Me.GroupBox604.Controls.Add(Me.b1SCBottomBeam3LeftNumericUpDown)
+        Me.GroupBox604.Controls.Add(Me.Label284)
+        Me.GroupBox604.Controls.Add(Me.Label285)
+        Me.GroupBox604.Controls.Add(Me.Label286)
         Me.GroupBox604.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox604.Name = "GroupBox604"
-        Me.GroupBox604.Size = New System.Drawing.Size(290, 149)
+        Me.GroupBox604.Size = New System.Drawing.Size(290, 162)
         Me.GroupBox604.Text = "Plate 4"
         Me.GroupBox604.Visible = False
         '
+        'Label284
+        '
+        Me.Label284.Location = New System.Drawing.Point(213, 74)
+        Me.Label284.Name = "Label284"
+        Me.Label284.Size = New System.Drawing.Size(75, 28)
+        Me.Label284.Text = "h1 SC Bottom Right"
+        '
+        'Label285
+        '
+        Me.Label285.Location = New System.Drawing.Point(213, 102)
+        Me.Label285.Name = "Label285"
+        Me.Label285.Size = New System.Drawing.Size(75, 28)
+        Me.Label285.Text = "t1 SC Bottom Right"
+        '
+        'Label286
+        '
+        Me.Label286.Location = New System.Drawing.Point(213, 130)
+        Me.Label286.Name = "Label286"
+        Me.Label286.Size = New System.Drawing.Size(75, 28)
+        Me.Label286.Text = "t1 SC Top Right"
+        '
         't1SCBottomBeam3RightNumericUpDown
         '
-        Me.t1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.t1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 100)
         Me.t1SCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam3RightNumericUpDown.Name = "t1SCBottomBeam3RightNumericUpDown"
         Me.t1SCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam3LeftNumericUpDown
         '
-        Me.t1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 100)
         Me.t1SCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam3LeftNumericUpDown.Name = "t1SCBottomBeam3LeftNumericUpDown"
         Me.t1SCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5586,33 +5745,33 @@ Partial Public Class BeamColumnConnection14
         '
         Me.Label123.Location = New System.Drawing.Point(68, 18)
         Me.Label123.Name = "Label123"
-        Me.Label123.Size = New System.Drawing.Size(75, 20)
+        Me.Label123.Size = New System.Drawing.Size(75, 28)
         Me.Label123.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam3LeftNumericUpDown
         '
-        Me.bSCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.bSCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 44)
         Me.bSCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam3LeftNumericUpDown.Name = "bSCBottomBeam3LeftNumericUpDown"
         Me.bSCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam3RightNumericUpDown
         '
-        Me.t1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.t1SCTopBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 128)
         Me.t1SCTopBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam3RightNumericUpDown.Name = "t1SCTopBeam3RightNumericUpDown"
         Me.t1SCTopBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam3LeftNumericUpDown
         '
-        Me.t1SCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.t1SCTopBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 128)
         Me.t1SCTopBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam3LeftNumericUpDown.Name = "t1SCTopBeam3LeftNumericUpDown"
         Me.t1SCTopBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBottomBeam3RightNumericUpDown
         '
-        Me.h1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 72)
         Me.h1SCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam3RightNumericUpDown.Name = "h1SCBottomBeam3RightNumericUpDown"
         Me.h1SCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5626,56 +5785,56 @@ Partial Public Class BeamColumnConnection14
         '
         'bSCBottomBeam3RightNumericUpDown
         '
-        Me.bSCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.bSCBottomBeam3RightNumericUpDown.Location = New System.Drawing.Point(155, 44)
         Me.bSCBottomBeam3RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam3RightNumericUpDown.Name = "bSCBottomBeam3RightNumericUpDown"
         Me.bSCBottomBeam3RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'Label124
         '
-        Me.Label124.Location = New System.Drawing.Point(68, 43)
+        Me.Label124.Location = New System.Drawing.Point(68, 46)
         Me.Label124.Name = "Label124"
-        Me.Label124.Size = New System.Drawing.Size(75, 20)
+        Me.Label124.Size = New System.Drawing.Size(75, 28)
         Me.Label124.Text = "b SC Bottom Left"
         '
         'Label125
         '
-        Me.Label125.Location = New System.Drawing.Point(68, 68)
+        Me.Label125.Location = New System.Drawing.Point(68, 74)
         Me.Label125.Name = "Label125"
-        Me.Label125.Size = New System.Drawing.Size(75, 20)
+        Me.Label125.Size = New System.Drawing.Size(75, 28)
         Me.Label125.Text = "h1 SC Bottom Left"
         '
         'Label126
         '
-        Me.Label126.Location = New System.Drawing.Point(68, 93)
+        Me.Label126.Location = New System.Drawing.Point(68, 102)
         Me.Label126.Name = "Label126"
-        Me.Label126.Size = New System.Drawing.Size(75, 20)
+        Me.Label126.Size = New System.Drawing.Size(75, 28)
         Me.Label126.Text = "t1 SC Bottom Left"
         '
         'Label127
         '
-        Me.Label127.Location = New System.Drawing.Point(68, 118)
+        Me.Label127.Location = New System.Drawing.Point(68, 130)
         Me.Label127.Name = "Label127"
-        Me.Label127.Size = New System.Drawing.Size(75, 20)
+        Me.Label127.Size = New System.Drawing.Size(75, 28)
         Me.Label127.Text = "t1 SC Top Left"
         '
         'Label128
         '
         Me.Label128.Location = New System.Drawing.Point(213, 18)
         Me.Label128.Name = "Label128"
-        Me.Label128.Size = New System.Drawing.Size(75, 20)
+        Me.Label128.Size = New System.Drawing.Size(75, 28)
         Me.Label128.Text = "b1 SC Bottom Right"
         '
         'Label129
         '
-        Me.Label129.Location = New System.Drawing.Point(213, 43)
+        Me.Label129.Location = New System.Drawing.Point(213, 46)
         Me.Label129.Name = "Label129"
-        Me.Label129.Size = New System.Drawing.Size(75, 20)
+        Me.Label129.Size = New System.Drawing.Size(75, 28)
         Me.Label129.Text = "b SC Bottom Right"
         '
         'h1SCBottomBeam3LeftNumericUpDown
         '
-        Me.h1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1SCBottomBeam3LeftNumericUpDown.Location = New System.Drawing.Point(10, 72)
         Me.h1SCBottomBeam3LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam3LeftNumericUpDown.Name = "h1SCBottomBeam3LeftNumericUpDown"
         Me.h1SCBottomBeam3LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5706,22 +5865,46 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox704.Controls.Add(Me.Label122)
         Me.GroupBox704.Controls.Add(Me.h1SCBottomBeam4LeftNumericUpDown)
         Me.GroupBox704.Controls.Add(Me.b1SCBottomBeam4LeftNumericUpDown)
+        Me.GroupBox704.Controls.Add(Me.Label287)
+        Me.GroupBox704.Controls.Add(Me.Label288)
+        Me.GroupBox704.Controls.Add(Me.Label289)
         Me.GroupBox704.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox704.Name = "GroupBox704"
-        Me.GroupBox704.Size = New System.Drawing.Size(290, 149)
+        Me.GroupBox704.Size = New System.Drawing.Size(290, 162)
         Me.GroupBox704.Text = "Plate 4"
         Me.GroupBox704.Visible = False
         '
+        'Label287
+        '
+        Me.Label287.Location = New System.Drawing.Point(213, 74)
+        Me.Label287.Name = "Label287"
+        Me.Label287.Size = New System.Drawing.Size(75, 28)
+        Me.Label287.Text = "h1 SC Bottom Right"
+        '
+        'Label288
+        '
+        Me.Label288.Location = New System.Drawing.Point(213, 102)
+        Me.Label288.Name = "Label288"
+        Me.Label288.Size = New System.Drawing.Size(75, 28)
+        Me.Label288.Text = "t1 SC Bottom Right"
+        '
+        'Label289
+        '
+        Me.Label289.Location = New System.Drawing.Point(213, 130)
+        Me.Label289.Name = "Label289"
+        Me.Label289.Size = New System.Drawing.Size(75, 28)
+        Me.Label289.Text = "t1 SC Top Right"
+        '
         't1SCBottomBeam4RightNumericUpDown
         '
-        Me.t1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 91)
+        Me.t1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 100)
         Me.t1SCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam4RightNumericUpDown.Name = "t1SCBottomBeam4RightNumericUpDown"
         Me.t1SCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCBottomBeam4LeftNumericUpDown
         '
-        Me.t1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 91)
+        Me.t1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 100)
         Me.t1SCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCBottomBeam4LeftNumericUpDown.Name = "t1SCBottomBeam4LeftNumericUpDown"
         Me.t1SCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5730,33 +5913,33 @@ Partial Public Class BeamColumnConnection14
         '
         Me.Label116.Location = New System.Drawing.Point(68, 18)
         Me.Label116.Name = "Label116"
-        Me.Label116.Size = New System.Drawing.Size(75, 20)
+        Me.Label116.Size = New System.Drawing.Size(75, 28)
         Me.Label116.Text = "b1 SC Bottom Left"
         '
         'bSCBottomBeam4LeftNumericUpDown
         '
-        Me.bSCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 41)
+        Me.bSCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 44)
         Me.bSCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam4LeftNumericUpDown.Name = "bSCBottomBeam4LeftNumericUpDown"
         Me.bSCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam4RightNumericUpDown
         '
-        Me.t1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 116)
+        Me.t1SCTopBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 128)
         Me.t1SCTopBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam4RightNumericUpDown.Name = "t1SCTopBeam4RightNumericUpDown"
         Me.t1SCTopBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         't1SCTopBeam4LeftNumericUpDown
         '
-        Me.t1SCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 116)
+        Me.t1SCTopBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 128)
         Me.t1SCTopBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {200, 0, 0, 0})
         Me.t1SCTopBeam4LeftNumericUpDown.Name = "t1SCTopBeam4LeftNumericUpDown"
         Me.t1SCTopBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'h1SCBottomBeam4RightNumericUpDown
         '
-        Me.h1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 66)
+        Me.h1SCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 72)
         Me.h1SCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam4RightNumericUpDown.Name = "h1SCBottomBeam4RightNumericUpDown"
         Me.h1SCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -5770,56 +5953,56 @@ Partial Public Class BeamColumnConnection14
         '
         'bSCBottomBeam4RightNumericUpDown
         '
-        Me.bSCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 41)
+        Me.bSCBottomBeam4RightNumericUpDown.Location = New System.Drawing.Point(155, 44)
         Me.bSCBottomBeam4RightNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.bSCBottomBeam4RightNumericUpDown.Name = "bSCBottomBeam4RightNumericUpDown"
         Me.bSCBottomBeam4RightNumericUpDown.Size = New System.Drawing.Size(55, 20)
         '
         'Label117
         '
-        Me.Label117.Location = New System.Drawing.Point(68, 43)
+        Me.Label117.Location = New System.Drawing.Point(68, 46)
         Me.Label117.Name = "Label117"
-        Me.Label117.Size = New System.Drawing.Size(75, 20)
+        Me.Label117.Size = New System.Drawing.Size(75, 28)
         Me.Label117.Text = "b SC Bottom Left"
         '
         'Label118
         '
-        Me.Label118.Location = New System.Drawing.Point(68, 68)
+        Me.Label118.Location = New System.Drawing.Point(68, 74)
         Me.Label118.Name = "Label118"
-        Me.Label118.Size = New System.Drawing.Size(75, 20)
+        Me.Label118.Size = New System.Drawing.Size(75, 28)
         Me.Label118.Text = "h1 SC Bottom Left"
         '
         'Label119
         '
-        Me.Label119.Location = New System.Drawing.Point(68, 93)
+        Me.Label119.Location = New System.Drawing.Point(68, 102)
         Me.Label119.Name = "Label119"
-        Me.Label119.Size = New System.Drawing.Size(75, 20)
+        Me.Label119.Size = New System.Drawing.Size(75, 28)
         Me.Label119.Text = "t1 SC Bottom Left"
         '
         'Label120
         '
-        Me.Label120.Location = New System.Drawing.Point(68, 118)
+        Me.Label120.Location = New System.Drawing.Point(68, 130)
         Me.Label120.Name = "Label120"
-        Me.Label120.Size = New System.Drawing.Size(75, 20)
+        Me.Label120.Size = New System.Drawing.Size(75, 28)
         Me.Label120.Text = "t1 SC Top Left"
         '
         'Label121
         '
         Me.Label121.Location = New System.Drawing.Point(213, 18)
         Me.Label121.Name = "Label121"
-        Me.Label121.Size = New System.Drawing.Size(75, 20)
+        Me.Label121.Size = New System.Drawing.Size(75, 28)
         Me.Label121.Text = "b1 SC Bottom Right"
         '
         'Label122
         '
-        Me.Label122.Location = New System.Drawing.Point(213, 43)
+        Me.Label122.Location = New System.Drawing.Point(213, 46)
         Me.Label122.Name = "Label122"
-        Me.Label122.Size = New System.Drawing.Size(75, 20)
+        Me.Label122.Size = New System.Drawing.Size(75, 28)
         Me.Label122.Text = "b SC Bottom Right"
         '
         'h1SCBottomBeam4LeftNumericUpDown
         '
-        Me.h1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 66)
+        Me.h1SCBottomBeam4LeftNumericUpDown.Location = New System.Drawing.Point(10, 72)
         Me.h1SCBottomBeam4LeftNumericUpDown.Maximum = New Decimal(New Integer() {5000, 0, 0, 0})
         Me.h1SCBottomBeam4LeftNumericUpDown.Name = "h1SCBottomBeam4LeftNumericUpDown"
         Me.h1SCBottomBeam4LeftNumericUpDown.Size = New System.Drawing.Size(55, 20)
@@ -7438,11 +7621,19 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox409.Controls.Add(Me.Label240)
         Me.GroupBox409.Controls.Add(Me.h1SCBeam1LeftNumericUpDown)
         Me.GroupBox409.Controls.Add(Me.b1SCBeam1LeftNumericUpDown)
+        Me.GroupBox409.Controls.Add(Me.Label273)
         Me.GroupBox409.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox409.Name = "GroupBox409"
         Me.GroupBox409.Size = New System.Drawing.Size(290, 124)
         Me.GroupBox409.Text = "Plate 6"
         Me.GroupBox409.Visible = False
+        '
+        'Label273
+        '
+        Me.Label273.Location = New System.Drawing.Point(213, 93)
+        Me.Label273.Name = "Label273"
+        Me.Label273.Size = New System.Drawing.Size(75, 20)
+        Me.Label273.Text = "t1 SC Right"
         '
         'Label234
         '
@@ -7566,11 +7757,19 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox509.Controls.Add(Me.Label247)
         Me.GroupBox509.Controls.Add(Me.h1SCBeam2LeftNumericUpDown)
         Me.GroupBox509.Controls.Add(Me.b1SCBeam2LeftNumericUpDown)
+        Me.GroupBox509.Controls.Add(Me.Label274)
         Me.GroupBox509.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox509.Name = "GroupBox509"
         Me.GroupBox509.Size = New System.Drawing.Size(290, 124)
         Me.GroupBox509.Text = "Plate 6"
         Me.GroupBox509.Visible = False
+        '
+        'Label274
+        '
+        Me.Label274.Location = New System.Drawing.Point(213, 93)
+        Me.Label274.Name = "Label274"
+        Me.Label274.Size = New System.Drawing.Size(75, 20)
+        Me.Label274.Text = "t1 SC Right"
         '
         'Label241
         '
@@ -7709,11 +7908,19 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox609.Controls.Add(Me.Label254)
         Me.GroupBox609.Controls.Add(Me.h1SCBeam3LeftNumericUpDown)
         Me.GroupBox609.Controls.Add(Me.b1SCBeam3LeftNumericUpDown)
+        Me.GroupBox609.Controls.Add(Me.Label275)
         Me.GroupBox609.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox609.Name = "GroupBox609"
         Me.GroupBox609.Size = New System.Drawing.Size(290, 124)
         Me.GroupBox609.Text = "Plate 6"
         Me.GroupBox609.Visible = False
+        '
+        'Label275
+        '
+        Me.Label275.Location = New System.Drawing.Point(213, 93)
+        Me.Label275.Name = "Label275"
+        Me.Label275.Size = New System.Drawing.Size(75, 20)
+        Me.Label275.Text = "t1 SC Right"
         '
         'Label248
         '
@@ -7837,11 +8044,19 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox709.Controls.Add(Me.Label261)
         Me.GroupBox709.Controls.Add(Me.h1SCBeam4LeftNumericUpDown)
         Me.GroupBox709.Controls.Add(Me.b1SCBeam4LeftNumericUpDown)
+        Me.GroupBox709.Controls.Add(Me.Label276)
         Me.GroupBox709.Location = New System.Drawing.Point(3, 33)
         Me.GroupBox709.Name = "GroupBox709"
         Me.GroupBox709.Size = New System.Drawing.Size(290, 124)
         Me.GroupBox709.Text = "Plate 6"
         Me.GroupBox709.Visible = False
+        '
+        'Label276
+        '
+        Me.Label276.Location = New System.Drawing.Point(213, 93)
+        Me.Label276.Name = "Label276"
+        Me.Label276.Size = New System.Drawing.Size(75, 20)
+        Me.Label276.Text = "t1 SC Right"
         '
         'Label255
         '
@@ -7954,9 +8169,9 @@ Partial Public Class BeamColumnConnection14
         Me.Option2.Controls.Add(Me.GroupBox1)
         Me.Option2.Controls.Add(Me.CancelButton1)
         Me.Option2.Controls.Add(Me.AddButton)
-        Me.Option2.Location = New System.Drawing.Point(4, 40)
+        Me.Option2.Location = New System.Drawing.Point(4, 22)
         Me.Option2.Name = "Option2"
-        Me.Option2.Size = New System.Drawing.Size(619, 232)
+        Me.Option2.Size = New System.Drawing.Size(384, 378)
         Me.Option2.Text = "Parts"
         Me.Option2.UseVisualStyleBackColor = True
         '
@@ -8012,7 +8227,7 @@ Partial Public Class BeamColumnConnection14
         Me.GroupBox2.Controls.Add(Me.Plate2Beam1CheckBox)
         Me.GroupBox2.Controls.Add(Me.Plate0Beam1CheckBox)
         Me.GroupBox2.Controls.Add(Me.Plate1Beam1CheckBox)
-        Me.GroupBox2.Location = New System.Drawing.Point(354, 3)
+        Me.GroupBox2.Location = New System.Drawing.Point(3, 151)
         Me.GroupBox2.Name = "GroupBox2"
         Me.GroupBox2.Size = New System.Drawing.Size(260, 226)
         Me.GroupBox2.Text = "Parts of beams 1 2 3 4"
@@ -8488,14 +8703,14 @@ Partial Public Class BeamColumnConnection14
         '
         'CancelButton1
         '
-        Me.CancelButton1.Location = New System.Drawing.Point(112, 152)
+        Me.CancelButton1.Location = New System.Drawing.Point(269, 188)
         Me.CancelButton1.Name = "CancelButton1"
         Me.CancelButton1.Size = New System.Drawing.Size(100, 25)
         Me.CancelButton1.Text = "Remove parts"
         '
         'AddButton
         '
-        Me.AddButton.Location = New System.Drawing.Point(6, 152)
+        Me.AddButton.Location = New System.Drawing.Point(269, 157)
         Me.AddButton.Name = "AddButton"
         Me.AddButton.Size = New System.Drawing.Size(100, 25)
         Me.AddButton.Text = "Add parts"
@@ -8738,7 +8953,7 @@ Partial Public Class BeamColumnConnection14
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(1092, 740)
+        Me.ClientSize = New System.Drawing.Size(1028, 655)
         Me.Controls.Add(Me.MainToolStripFa)
         Me.Controls.Add(Me.MenuStripFa)
         Me.Controls.Add(Me.MainToolStripEn)
@@ -8964,5 +9179,29 @@ Partial Public Class BeamColumnConnection14
     Friend WithEvents OpenToolStripButtonEn As System.Windows.Forms.ToolStripButton
     Friend WithEvents SaveToolStripButtonEn As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Label266 As System.Windows.Forms.Label
+    Friend WithEvents Label267 As System.Windows.Forms.Label
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents Label269 As System.Windows.Forms.Label
+    Friend WithEvents Label270 As System.Windows.Forms.Label
+    Friend WithEvents Label271 As System.Windows.Forms.Label
+    Friend WithEvents Label272 As System.Windows.Forms.Label
+    Friend WithEvents Label273 As System.Windows.Forms.Label
+    Friend WithEvents Label274 As System.Windows.Forms.Label
+    Friend WithEvents Label275 As System.Windows.Forms.Label
+    Friend WithEvents Label276 As System.Windows.Forms.Label
+    Friend WithEvents Label277 As System.Windows.Forms.Label
+    Friend WithEvents Label278 As System.Windows.Forms.Label
+    Friend WithEvents Label279 As System.Windows.Forms.Label
+    Friend WithEvents Label280 As System.Windows.Forms.Label
+    Friend WithEvents Label281 As System.Windows.Forms.Label
+    Friend WithEvents Label282 As System.Windows.Forms.Label
+    Friend WithEvents Label283 As System.Windows.Forms.Label
+    Friend WithEvents Label284 As System.Windows.Forms.Label
+    Friend WithEvents Label285 As System.Windows.Forms.Label
+    Friend WithEvents Label286 As System.Windows.Forms.Label
+    Friend WithEvents Label287 As System.Windows.Forms.Label
+    Friend WithEvents Label288 As System.Windows.Forms.Label
+    Friend WithEvents Label289 As System.Windows.Forms.Label
 
 End Class

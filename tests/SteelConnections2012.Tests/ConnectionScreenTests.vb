@@ -60,4 +60,27 @@ Public Class ConnectionScreenTests
             CloseScreen(f)
         End Try
     End Sub
+
+    ''' <summary>
+    ''' In Main at its designed size every control of the screen, the angle check boxes and Add / Remove parts
+    ''' included, lies within the screen's client area: none is out of reach.
+    ''' </summary>
+    <Fact>
+    Public Sub EveryControlLiesWithinTheScreenInMainAtItsDesignedSize()
+        Dim f = NewConnectionScreen()
+        Dim Outside As New List(Of String)
+        Dim Walk As Action(Of Control) = Nothing
+        Walk = Sub(p)
+                   For Each c As Control In p.Controls
+                       If Not f.ClientRectangle.Contains(f.RectangleToClient(p.RectangleToScreen(c.Bounds))) Then Outside.Add(c.Name)
+                       Walk(c)
+                   Next
+               End Sub
+        Try
+            Walk(f)
+            Assert.Empty(Outside)
+        Finally
+            CloseScreen(f)
+        End Try
+    End Sub
 End Class
