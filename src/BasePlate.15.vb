@@ -148,7 +148,7 @@ Partial Public Class BasePlate
         StartPointDrawY = CSng(StartY23 + 1 * InCrement)
         ' The line shows M = fp·B·m1²/2. With fp = 50, B = 30 Cm and m1 = 10 Cm, that is 75000
         ' Kg-Cm. The printed M is Ma2b and is not recomputed here.
-        txt = "M=[fp(B×m1)m1]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2b, "#")) & " Kg-Cm"
+        txt = "M=[fp(B×m1)m1]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2b, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 2 * InCrement)
         ' Per the formula shown, I2 = 72 Cm4 and t = 3 Cm give S2 = 48 Cm3. The printed S2 is
@@ -200,7 +200,7 @@ Partial Public Class BasePlate
         txt = "m2=" & Str(Format(m2, "#")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 5 * InCrement)
-        txt = "M=[fp(B×m2)m2]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2t, "#")) & " Kg-Cm"
+        txt = "M=[fp(B×m2)m2]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2t, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 6 * InCrement)
         txt = "S2=I2/(t/2) , I2=" & Str(Format(Ixx2t, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S2=" & Str(Format(Sx2t, "#")) & " Cm3"
@@ -243,7 +243,7 @@ Partial Public Class BasePlate
         txt = "n1=" & Str(Format(n1, "#")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 9 * InCrement)
-        txt = "M=[fp(H×n1)n1]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "#")) & " Kg-Cm"
+        txt = "M=[fp(H×n1)n1]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 10 * InCrement)
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3l, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3l, "#")) & " Cm3"
@@ -287,7 +287,7 @@ Partial Public Class BasePlate
         txt = "n2=" & Str(Format(n2, "#")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 13 * InCrement)
-        txt = "M=[fp(H×n2)n2]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "#")) & " Kg-Cm"
+        txt = "M=[fp(H×n2)n2]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 14 * InCrement)
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3r, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3r, "#")) & " Cm3"

@@ -136,7 +136,7 @@ Partial Public Class BasePlate
         StartPointDrawY = StartY23 + 2 * InCrement
         ' The formula text is only a label. The value shown is Ma2, a cantilever strip moment. For
         ' example, fp = 50, B = 30 and a = 10 give 50×30×10×10/2 = 75000 Kg-Cm.
-        txt = "M=[fp(B×a)a]/2" + " , " + "fp=" + Str(Format(fp1, "#")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma2, "#")) + " Kg-Cm"
+        txt = "M=[fp(B×a)a]/2" + " , " + "fp=" + Str(Format(fp1, "0")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma2, "0")) + " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT S2
         'PRINT FIRST LINE
@@ -208,7 +208,7 @@ Partial Public Class BasePlate
         ' describe the same overhang. When c1 equals c2, the right-side values are used.
         If c1 > c2 Then
             'FIRST M3
-            txt = "M=[fp(H×c)c]/2" + " , " + "fp=" + Str(Format(fp1, "#")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma3l, "#")) + " Kg-Cm"
+            txt = "M=[fp(H×c)c]/2" + " , " + "fp=" + Str(Format(fp1, "0")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma3l, "0")) + " Kg-Cm"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'THEN S3
             StartPointDrawY = StartY23 + 9 * InCrement
@@ -249,7 +249,7 @@ Partial Public Class BasePlate
             End If
         Else
             'FIRST M3
-            txt = "M=[fp(H×c)c]/2" + " , " + "fp=" + Str(Format(fp1, "#")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma3r, "#")) + " Kg-Cm"
+            txt = "M=[fp(H×c)c]/2" + " , " + "fp=" + Str(Format(fp1, "0")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma3r, "0")) + " Kg-Cm"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'THEN S3
             StartPointDrawY = StartY23 + 9 * InCrement

@@ -165,7 +165,7 @@ Partial Public Class BasePlate
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 2.0! * InCrement
         ' The formula is text only; the printed M is Ma2 as computed elsewhere, in Kg-Cm.
-        txt = "M=[fp(B×a)a]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2, "#")) & " Kg-Cm"
+        txt = "M=[fp(B×a)a]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 3.0! * InCrement
         txt = "S2=I2/(t/2) , I2=" & Str(Format(Ixx2, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S2=" & Str(Format(Sx2, "#")) & " Cm3"
@@ -219,7 +219,7 @@ Partial Public Class BasePlate
         txt = "c=c1 بنابراین c=" & Str(Format(c1, "#")) & " mm " & "یا" & "  c=" & Str(Format(c1 / 10.0!, "#.0")) & " Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 7.0! * InCrement
-        txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "#")) & " Kg-Cm"
+        txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 8.0! * InCrement
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3l, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3l, "#")) & " Cm3"
@@ -262,7 +262,7 @@ Partial Public Class BasePlate
         txt = "c=c2 بنابراین c=" & Str(Format(c2, "#")) & " mm " & "یا" & "  c=" & Str(Format(c2 / 10.0!, "#.0")) & " Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 12.0! * InCrement
-        txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "#")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "#")) & " Kg-Cm"
+        txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 13.0! * InCrement
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3r, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3r, "#")) & " Cm3"

@@ -96,7 +96,7 @@ Partial Public Class BasePlate
             StartPointDrawY = StartY + (2 * InCrement)
             StartPointDrawX = StartX
 
-            If e22 > 0 Then
+            If e22 >= 0 Then
                 txt = "fp(max)=" + Str(Format$(fpmax, "#.00")) + "  Kg/Cm2  ,  fp(min)=" + Str(Format$(fpmin, "#.00")) + "  Kg/Cm2"
             End If
 

@@ -106,7 +106,7 @@ Partial Public Class BasePlate
             StartPointDrawX = StartX
             ' fpmax and fpmin are defined for positive e. For negative e the two values are
             ' printed in swapped positions.
-            If e33 > 0 Then
+            If e33 >= 0 Then
                 txt = "fp(max)=" & Str(Format(fpmax, "#.00")) & "  Kg/Cm2  ,  fp(min)=" & Str(Format(fpmin, "#.00")) & "  Kg/Cm2"
             End If
             If e33 < 0 Then

@@ -86,6 +86,7 @@ Public Class BasePlateCalculationTests
         f.Calculation()
         Assert.Equal(0!, f.fp1)
         Assert.Equal(0!, f.T)
+        Assert.Equal(3, PreviewPages(f).Length)
     End Sub
 
     <Fact>
