@@ -126,16 +126,21 @@ Partial Public Class BasePlate
     End Sub
 
 #Region "Print, preview and page setup"
+    ' Each print and preview starts from a standard controller: the print dialog and the preview leave theirs on the document.
     Public Sub CalculationPrint()
+        PrintCalculation.PrintController = New Printing.StandardPrintController
         If PrintCalculationDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then PrintCalculation.Print()
     End Sub
     Public Sub DrawingPrint()
+        PrintDraw.PrintController = New Printing.StandardPrintController
         If PrintDrawingDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then PrintDraw.Print()
     End Sub
     Public Sub CalculationPreview()
+        PrintCalculation.PrintController = New Printing.StandardPrintController
         PrintCalculationPreviewDialog.ShowDialog()
     End Sub
     Public Sub DrawingPreview()
+        PrintDraw.PrintController = New Printing.StandardPrintController
         PrintDrawPreviewDialog.ShowDialog()
     End Sub
 

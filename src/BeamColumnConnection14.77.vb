@@ -198,16 +198,21 @@ Partial Public Class BeamColumnConnection14
         Call PrintDrawPreview()
     End Sub
 
+    ' Each print and preview starts from a standard controller: the print dialog and the preview leave theirs on the document.
     Sub PrintCal()
+        PrintCalculation.PrintController = New Printing.StandardPrintController
         If PrintCalculationDialog.ShowDialog = Windows.Forms.DialogResult.OK Then PrintCalculation.Print()
     End Sub
     Sub PrintDrawing()
+        PrintDraw.PrintController = New Printing.StandardPrintController
         If PrintDrawingDialog.ShowDialog = Windows.Forms.DialogResult.OK Then PrintDraw.Print()
     End Sub
     Sub PrintCalPreview()
+        PrintCalculation.PrintController = New Printing.StandardPrintController
         PrintCalculationPreviewDialog.ShowDialog()
     End Sub
     Sub PrintDrawPreview()
+        PrintDraw.PrintController = New Printing.StandardPrintController
         PrintDrawPreviewDialog.ShowDialog()
     End Sub
 

@@ -465,6 +465,7 @@ Partial Public Class Joist
         PrintPreviewDialog1.Width = Me.Width + 5
         PrintPreviewDialog1.StartPosition = FormStartPosition.CenterScreen
         PrintPreviewDialog1.Document = PrintDocument1
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         PrintPreviewDialog1.ShowDialog()
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage

@@ -110,10 +110,12 @@ Partial Public Class Joist
 
     ''' <summary>
     ''' The toolbar button prints straight away without the print dialog. PrintJoist shows the
-    ''' dialog first.
+    ''' dialog first. Each print and preview starts from a standard controller: the print dialog and
+    ''' the preview leave theirs on PrintDocument1.
     ''' </summary>
     Private Sub PrintToolStripButton_Click(ByVal sender As System.Object, _
               ByVal e As System.EventArgs) Handles PrintToolStripButton.Click
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         PrintDocument1.Print()
 
     End Sub
@@ -129,6 +131,7 @@ Partial Public Class Joist
     Public Sub PrintJoist()
 
         '  print
+        PrintDocument1.PrintController = New Printing.StandardPrintController
         If PrintDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Printing happens only when the dialog returns OK.
             PrintDocument1.Print()

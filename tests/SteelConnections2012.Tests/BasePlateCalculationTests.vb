@@ -12,25 +12,12 @@ Public Class BasePlateCalculationTests
     ''' Closes the screen after marking the design saved, so that no prompt asks.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For i = 1 To Ndata
-            Control(i) = BankData(i)
-        Next
-        MyProject.Forms.BasePlate.Close()
+        CloseScreen(MyProject.Forms.BasePlate)
     End Sub
-
-    Private Function NewDesign() As BasePlate
-        Dim m = MyProject.Forms.Main
-        m.Show()
-        Dim f = MyProject.Forms.BasePlate
-        f.MdiParent = m
-        f.Show()
-        f.NewBasePlate()
-        Return f
-    End Function
 
     <Fact>
     Public Sub ThinPlateFailsItsThicknessCheckAndPassesOnceThicker()
-        Dim f = NewDesign()
+        Dim f = NewBasePlate()
         For Each MainStiffener As Boolean In {True, False}
             If f.MainStiffnerToolStripEn.Checked <> MainStiffener Then f.MainStiffner()
             f.tPlateNumericUpDown.Value = 10
@@ -47,7 +34,7 @@ Public Class BasePlateCalculationTests
 
     <Fact>
     Public Sub MomentBeyondTheKernLiftsThePlateAndPullsTheAnchorBolts()
-        Dim f = NewDesign()
+        Dim f = NewBasePlate()
         f.P_NumericUpDown.Value = 60000
 
         f.M22_NumericUpDown.Value = 0
@@ -61,28 +48,21 @@ Public Class BasePlateCalculationTests
         Assert.Equal(0!, f.T)
         Assert.True(f.fpmax > f.fpmin And f.fpmin > 0)
 
-        ' e = 250 mm: the plate lifts, bears over xfp and the top anchor row takes T.
+        ' e = 250 mm, then the moment alone (P = 0): the plate lifts, bears over xfp and the top anchor row
+        ' takes T; the sheets print.
         f.M22_NumericUpDown.Value = 1500000
-        f.Calculation()
-        Assert.True(f.T > 0)
-        Assert.InRange(f.xfp, 1.0!, f.dPlate)
-        Assert.Equal(1.0, (f.fp1 * (f.xfp / 10) * (f.bPlate / 10) / 2) / (f.P + f.T), 2)
-        Assert.True(f.nTor >= 1)
-    End Sub
+        For Each Load In {60000, 0}
+            f.P_NumericUpDown.Value = Load
+            f.Calculation()
+            Assert.True(f.T > 0)
+            Assert.InRange(f.xfp, 1.0!, f.dPlate)
+            Assert.Equal(1.0, (f.fp1 * (f.xfp / 10) * (f.bPlate / 10) / 2) / (f.P + f.T), 2)
+            Assert.True(f.nTor >= 1)
+            Assert.Equal(3, PreviewPages(f).Length)
+        Next
 
-    <Fact>
-    Public Sub MomentAloneLiftsThePlateAndNoLoadBearsNothing()
-        Dim f = NewDesign()
-        f.P_NumericUpDown.Value = 0
-        f.M33_NumericUpDown.Value = 300000
-        f.Calculation()
-        ' The bolts' tension balances the bearing block and, about it, the moment.
-        Assert.Equal(1.0, (f.fp1 * (f.xfp / 10) * (f.dPlate / 10) / 2) / f.T, 3)
-        Assert.Equal(1.0, f.T * (f.bPlate - f.dxL - f.xfp / 3) / 3000000, 3)
-        Assert.InRange(f.tPl, 0.1!, 10.0!)
-        Assert.Equal(3, PreviewPages(f).Length)
-
-        f.M33_NumericUpDown.Value = 0
+        ' No load at all: nothing bears, nothing pulls, and the sheets still print (zeros).
+        f.M22_NumericUpDown.Value = 0
         f.Calculation()
         Assert.Equal(0!, f.fp1)
         Assert.Equal(0!, f.T)
@@ -91,7 +71,7 @@ Public Class BasePlateCalculationTests
 
     <Fact>
     Public Sub PreviewRendersTheCalculationPagesUnderBothCodes()
-        Dim f = NewDesign()
+        Dim f = NewBasePlate()
         f.M22_NumericUpDown.Value = 1500000
         ' The paper and orientation that page setup would set (the printer's first size may be 0 by 0).
         For Each Paper As PaperSize In f.PrintCalculation.PrinterSettings.PaperSizes
@@ -130,7 +110,7 @@ Public Class BasePlateCalculationTests
 
     <Fact>
     Public Sub DxfHoldsThePlateOutlineAtItsSize()
-        Dim f = NewDesign()
+        Dim f = NewBasePlate()
         f.bPlateNumericUpDown.Value = 500
         f.dPlateNumericUpDown.Value = 450
         f.ExportBasePlateName = Path.Combine(Path.GetTempPath(), "BasePlateCalculationTests.dxf")

@@ -12,22 +12,9 @@ Public Class BasePlateTests
     ''' Closes the screen as Exit does, after marking the design saved so that no prompt asks.
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For i = 1 To Ndata
-            Control(i) = BankData(i)
-        Next
-        MyProject.Forms.BasePlate.Close()
+        CloseScreen(MyProject.Forms.BasePlate)
     End Sub
 
-
-    Private Shared Function OpenScreen() As BasePlate
-        Dim m = MyProject.Forms.Main
-        m.Show()
-        Dim f = MyProject.Forms.BasePlate
-        f.MdiParent = m
-        f.Show()
-        f.ToolbarNew()
-        Return f
-    End Function
 
     ''' <summary>
     ''' View 23 as the screen shows it once its drawing is refreshed.
@@ -48,7 +35,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub NewDesignHoldsTheDefaultPlateColumnAndBolts()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         Assert.Equal(2, CInt(f.mkhControl2))
         Assert.Contains("Unknown", f.Text)
         Assert.Equal(400D, f.bPlateNumericUpDown.Value)
@@ -68,7 +55,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub ColumnTypeAndSizeChangeWhatIsDrawnAndStored()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         Dim before = Drawing(f)
         f.IPBToolStripButtonEn.PerformClick()
         Assert.True(f.ColumnTypeIPBToolStripMenuItemFa.Checked)
@@ -91,7 +78,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub ScaleChangesTheDrawnSize()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         Dim tenth = Drawing(f)
         f.MenuItemScale5Fa.PerformClick()
         Assert.True(f.MenuItemScale5En.Checked)
@@ -107,7 +94,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub SaveNewOpenGivesTheDesignBack()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         Dim path = System.IO.Path.GetTempFileName()
         f.ColumnTypeIPBToolStripMenuItemEn.PerformClick()
         f.Column_IPB_ComboBox.SelectedIndex = 14
@@ -127,8 +114,9 @@ Public Class BasePlateTests
         Assert.False(f.TopBracingToolStripButtonEn.Checked)
         Assert.Equal("", f.Project.Text)
 
-        BasePlateName = path
-        f.ReadFile()
+        Using AnswerNextDialog(DialogResult.OK, path)
+            f.OpenToolStripMenuItemEn.PerformClick()
+        End Using
         Assert.Equal(500D, f.bPlateNumericUpDown.Value)
         Assert.Equal(30D, f.dTorNumericUpDown.Value)
         Assert.Equal(3D, f.nXholeNumericUpDown.Value)
@@ -144,7 +132,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub AnchorButtonsShowTheirInputsWhichAreSavedAndReadBack()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         Dim path = System.IO.Path.GetTempFileName()
         f.InsertBasePlateData.SelectedTab = f.TabPageE
         Dim holes = New Bitmap(f.HolePictureBox.Image)
@@ -171,8 +159,9 @@ Public Class BasePlateTests
 
         f.ToolbarNew()
         Assert.False(f.AncerBoltGroupBox.Visible)
-        BasePlateName = path
-        f.ReadFile()
+        Using AnswerNextDialog(DialogResult.OK, path)
+            f.OpenToolStripMenuItemEn.PerformClick()
+        End Using
         Assert.True(f.AncerBoltTypeGroupBox.Visible)
         Assert.Equal(30D, f.dTorNumericUpDown.Value)
         Assert.Equal(200D, f.ln_NumericUpDown.Value)
@@ -184,7 +173,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub WeightsFollowThePlateAndStiffenerSizes()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         ' 400 x 400 x 30 of steel at 7850 kg/m3, before its holes.
         Assert.Equal("37.68 Kg", f.Weight1.Text)
         Dim Stiffeners = f.Weight(2)
@@ -201,7 +190,7 @@ Public Class BasePlateTests
 
     <Fact>
     Public Sub HoleCountBeyondThreeDiametersSpacingIsRefused()
-        Dim f = OpenScreen()
+        Dim f = NewBasePlate()
         ' 400 wide, 50 from each edge, 24 mm bolts: at most Int(300 / 72) + 1 = 5 holes.
         f.nXholeNumericUpDown.Value = 5
         Assert.Equal(5, CInt(BankData(29)))

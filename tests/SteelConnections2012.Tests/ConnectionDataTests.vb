@@ -1,39 +1,10 @@
 Imports SteelConnections2012.My
 
 ''' <summary>
-''' The connection screen's data: a new design's defaults, beams on and off with their sections, the file round trip.
+''' The connection screen's data: beams on and off with their sections, the file round trip.
 ''' </summary>
 Public Class ConnectionDataTests
     Implements IDisposable
-
-    ''' <summary>Opens the screen as MainForm.DesignSteelConnection14 (New connection) does.</summary>
-    Private Shared Function OpenConnectionScreen() As BeamColumnConnection14
-        MyProject.Forms.Main.Show()
-        Dim f = MyProject.Forms.BeamColumnConnection14
-        f.MdiParent = MyProject.Forms.Main
-        f.Show()
-        Return f
-    End Function
-
-    ''' <summary>
-    ''' Answers the next modal dialog (Mono's file dialogs and message boxes are modal forms) as a user
-    ''' would: OK presses its accept button, another answer closes it with that result.
-    ''' Dispose the timer once the call that shows the dialog is back.
-    ''' </summary>
-    Private Shared Function AnswerNextDialog(ByVal answer As DialogResult) As Timer
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms
-                                   If d.Modal Then
-                                       t.Stop()
-                                       If answer = DialogResult.OK Then CType(d.AcceptButton, Button).PerformClick() Else d.DialogResult = answer
-                                       Exit For
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
 
     ''' <summary>Leaves the screen through its Exit, not saving, so that the next test finds the main window.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -47,25 +18,8 @@ Public Class ConnectionDataTests
     End Function
 
     <Fact>
-    Public Sub NewConnectionHoldsItsDefaultsInTheBeamFields()
-        Dim f = OpenConnectionScreen()
-        Assert.True(f.RightBeam1CheckBox1.Checked)
-        Assert.True(f.RightBeam1ToolStripMenuItemEn.Checked)
-        Assert.False(f.LeftBeam2CheckBox1.Checked)
-        Assert.Contains(f.TabPageC1, Pages(f))
-        Assert.DoesNotContain(f.TabPageB1, Pages(f))
-        Assert.True(f.IBeam1ToolStripButtonEn.Checked)
-        Assert.Equal(360.0F, hWboxIBeam1)
-        Assert.Equal(100.0F, L1TopBeam1)
-        Assert.Equal(100.0F + 35.0F + 90.0F, LTopPlate1Beam1)
-        Assert.Equal(20.0F, t1TopBeam1)
-        Assert.Equal(230.0F, b1BottomBeam1)
-        Assert.Equal(12.0F, t1pBeam1)
-    End Sub
-
-    <Fact>
     Public Sub BeamSwitchedOnWithAnIpeSizeGetsThatProfile()
-        Dim f = OpenConnectionScreen()
+        Dim f = NewConnection()
         f.TopBeam3CheckBox.Checked = True
         Assert.Equal(1, CInt(BankData(12)))
         Assert.True(f.TopBeam3CheckBox1.Checked)
@@ -86,7 +40,7 @@ Public Class ConnectionDataTests
 
     <Fact>
     Public Sub SaveNewOpenGivesTheDesignBack()
-        Dim f = OpenConnectionScreen()
+        Dim f = NewConnection()
         f.IPBBeam1ToolStripButtonEn.PerformClick()
         f.IPBBeam1ComboBox.SelectedIndex = 20
         f.hWPlateBeam1NumericUpDown.Value = 80
@@ -110,8 +64,7 @@ Public Class ConnectionDataTests
         Assert.Equal(0D, f.Rotate23NumericUpDown180.Value)
         Assert.Equal(35.0F, L2TopBeam2)
 
-        f.OpenFileDialog.FileName = file
-        Using AnswerNextDialog(DialogResult.OK)
+        Using AnswerNextDialog(DialogResult.OK, file)
             f.ToolbarOpen()
         End Using
         Assert.Equal(file, ConnectionName)
@@ -132,7 +85,7 @@ Public Class ConnectionDataTests
 
     <Fact>
     Public Sub CancelledOpenLeavesTheDesign()
-        Dim f = OpenConnectionScreen()
+        Dim f = NewConnection()
         f.BottomBeam4CheckBox.Checked = True
         f.t1TopBeam4NumericUpDown.Value = 17
         Dim file = Path.Combine(Path.GetTempPath(), "ConnectionDataTests.Cancel.Sco")

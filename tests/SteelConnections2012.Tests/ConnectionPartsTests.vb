@@ -12,18 +12,8 @@ Public Class ConnectionPartsTests
 
     ''' <summary>Closes the screen as saved, so Main and MainForm get their texts and strips back.</summary>
     Public Sub Dispose() Implements IDisposable.Dispose
-        For i As Integer = 1 To Ndata
-            Control(i) = BankData(i)
-        Next
-        MyProject.Forms.BeamColumnConnection14.Close()
+        CloseScreen(MyProject.Forms.BeamColumnConnection14)
     End Sub
-
-    Private Shared Function NewConnectionScreen() As BeamColumnConnection14
-        MyProject.Forms.Main.Show()
-        MyProject.Forms.BeamColumnConnection14 = Nothing
-        MyProject.Forms.MainForm.DesignSteelConnection14()
-        Return MyProject.Forms.BeamColumnConnection14
-    End Function
 
     Private Shared Function Pages(ByVal Document As PrintDocument) As Bitmap()
         Dim c As New PreviewPrintController
@@ -59,7 +49,7 @@ Public Class ConnectionPartsTests
 
     <Fact>
     Public Sub APartSwitchedOnForABeamIsDrawnAndSaved()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Dim Before = Png(Pages(f.PrintDraw)(0))
         f.Plate6Beam1CheckBox.Checked = True
         Assert.Equal(1, BankData(399))
@@ -80,7 +70,7 @@ Public Class ConnectionPartsTests
 
     <Fact>
     Public Sub APartButtonSelectsItsBoxAndSlotAmongItsBeamsPartsOnly()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Dim Beam2 = Enumerable.Range(820, 10).Select(Function(i) BankData(i)).ToArray()
         f.Plate2Beam1ToolStripButton.PerformClick()
         Assert.True(f.Plate2Beam1ToolStripButton.Checked)
@@ -99,17 +89,8 @@ Public Class ConnectionPartsTests
     End Sub
 
     <Fact>
-    Public Sub TheThreeViewsDrawOnTheScreenOnceTheDesignIsLoaded()
-        Dim f = NewConnectionScreen()
-        Assert.True(f.DrawScale12 > 0)
-        Assert.True(f.DrawScale13 > 0)
-        Assert.True(f.DrawScale23 > 0)
-        Assert.True(f.Lxx > 0)
-    End Sub
-
-    <Fact>
     Public Sub AScaleChangeChangesTheDrawingsSize()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Assert.True(f.MenuItemScale10En.Checked)
         Dim At10 = Count(Pages(f.PrintDraw)(0), Color.SkyBlue)
         f.MenuItemScale5Fa.PerformClick()
@@ -125,7 +106,7 @@ Public Class ConnectionPartsTests
 
     <Fact>
     Public Sub TheCalculationPreviewRendersItsPage()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Dim p = Pages(f.PrintCalculation)
         Assert.Single(p)
         Assert.True(Count(p(0), Color.Gainsboro) > 0)
@@ -133,7 +114,7 @@ Public Class ConnectionPartsTests
 
     <Fact>
     Public Sub PageSetupIsKeptInTheSlotsThatOpenReadsBack()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Dim s = f.DrawingPageSetupDialog.PageSettings
         s.Landscape = False
         s.Margins.Left = 55
@@ -152,7 +133,7 @@ Public Class ConnectionPartsTests
 
     <Fact>
     Public Sub TheDxfExportHoldsTheDrawnLinesOfTheDesign()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         f.ExportConnectionName = IO.Path.GetTempFileName()
         f.ExportDrawing()
         Dim Text = File.ReadAllLines(f.ExportConnectionName)

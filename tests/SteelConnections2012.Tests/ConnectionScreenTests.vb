@@ -5,28 +5,9 @@ Imports SteelConnections2012.My
 ''' </summary>
 Public Class ConnectionScreenTests
 
-    ''' <summary>A fresh screen opened as MainForm's New connection opens it, with Main shown first.</summary>
-    Private Shared Function NewConnectionScreen() As BeamColumnConnection14
-        MyProject.Forms.Main.Show()
-        MyProject.Forms.BeamColumnConnection14 = Nothing
-        MyProject.Forms.MainForm.DesignSteelConnection14()
-        Return MyProject.Forms.BeamColumnConnection14
-    End Function
-
-    ''' <summary>
-    ''' Closes the screen through its Closing, which gives Main and MainForm back their texts and strips. The
-    ''' design is marked saved first, as after the save prompt, which a test cannot answer.
-    ''' </summary>
-    Private Shared Sub CloseScreen(ByVal f As BeamColumnConnection14)
-        For i As Integer = 1 To Ndata
-            Control(i) = BankData(i)
-        Next
-        f.Close()
-    End Sub
-
     <Fact>
     Public Sub NewConnectionOpensTheScreenWithTheDefaultsInItsControls()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Try
             Assert.True(f.Visible)
             Assert.Same(MyProject.Forms.Main, f.MdiParent)
@@ -39,6 +20,24 @@ Public Class ConnectionScreenTests
             Assert.Equal(14D, f.K1.Value)
             Assert.True(f.AISCToolStripMenuItemEn.Checked)
             Assert.Equal("Hartwell's Building", f.Project.Text)
+            ' The beam fields and the parts of beam 1, the only beam on.
+            Assert.True(f.RightBeam1CheckBox1.Checked)
+            Assert.True(f.RightBeam1ToolStripMenuItemEn.Checked)
+            Assert.False(f.LeftBeam2CheckBox1.Checked)
+            Assert.Contains(f.TabPageC1, f.InsertConnectionData1.TabPages.Cast(Of TabPage)())
+            Assert.DoesNotContain(f.TabPageB1, f.InsertConnectionData1.TabPages.Cast(Of TabPage)())
+            Assert.True(f.IBeam1ToolStripButtonEn.Checked)
+            Assert.Equal(360.0F, hWboxIBeam1)
+            Assert.Equal(100.0F, L1TopBeam1)
+            Assert.Equal(100.0F + 35.0F + 90.0F, LTopPlate1Beam1)
+            Assert.Equal(20.0F, t1TopBeam1)
+            Assert.Equal(230.0F, b1BottomBeam1)
+            Assert.Equal(12.0F, t1pBeam1)
+            ' The three views are drawn once the design is loaded.
+            Assert.True(f.DrawScale12 > 0)
+            Assert.True(f.DrawScale13 > 0)
+            Assert.True(f.DrawScale23 > 0)
+            Assert.True(f.Lxx > 0)
         Finally
             CloseScreen(f)
         End Try
@@ -46,7 +45,7 @@ Public Class ConnectionScreenTests
 
     <Fact>
     Public Sub NewConnectionKeepsTheSectionsPlateLimits()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Try
             f.hWPlateColumnNumericUpDown.Text = "500"
             f.hWPlateBeam2NumericUpDown.Text = "400"
@@ -59,7 +58,7 @@ Public Class ConnectionScreenTests
 
     <Fact>
     Public Sub LanguageSwitchShowsTheScreensOtherStrips()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Dim m = MyProject.Forms.Main
         Try
             m.FarsiToolStripMenuItem.PerformClick()
@@ -80,7 +79,7 @@ Public Class ConnectionScreenTests
     ''' </summary>
     <Fact>
     Public Sub EveryControlLiesWithinTheScreenInMainAtItsDesignedSize()
-        Dim f = NewConnectionScreen()
+        Dim f = NewConnection()
         Dim Outside As New List(Of String)
         Dim Walk As Action(Of Control) = Nothing
         Walk = Sub(p)

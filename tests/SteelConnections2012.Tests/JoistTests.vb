@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports SteelConnections2012.My
 
 ''' <summary>
@@ -27,61 +26,20 @@ Public Class JoistTests
         MyProject.Forms.Main.Text = Caption
     End Sub
 
-    ' Opens the joist screen as MainForm.JoistBeam1 does after its Yes, then starts a new design
-    ' as Joist's Load does (NewData, SetData), without the unsaved-changes prompt.
-    Private Shared Function OpenJoist() As Joist
-        Dim m = MyProject.Forms.Main
-        m.Show()
-        Dim f = MyProject.Forms.Joist
-        If Not f.Visible Then
-            f.MdiParent = m
-            f.Show()
-        End If
-        f.NewData()
-        f.SetData()
-        Return f
-    End Function
-
-    ' The names of the methods joined to a menu item's or button's Click event.
-    Private Shared Function ClickHandlers(ByVal item As ToolStripItem) As List(Of String)
-        Dim events = CType(GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(item), System.ComponentModel.EventHandlerList)
-        Dim names As New List(Of String)
-        For Each key In GetType(ToolStripItem).GetFields(BindingFlags.NonPublic Or BindingFlags.Static)
-            If key.Name.Contains("Click") AndAlso Not key.Name.Contains("Double") Then
-                Dim d = events(key.GetValue(Nothing))
-                If d IsNot Nothing Then names.AddRange(d.GetInvocationList().Select(Function(x) x.Method.Name))
-            End If
-        Next
-        Return names
-    End Function
-
     <Fact>
-    Public Sub JoistDesignerOpensFromMainFormCommands()
-        MyProject.Forms.Main.Show()
+    Public Sub JoistDesignerOpensFromEveryMainFormJoistCommand()
         Dim mf = MyProject.Forms.MainForm
-        ' Each joist command stands beside its connection twin and is joined to its handler,
-        ' which calls JoistBeam1 (its Yes/No prompt is modal, so it is not clicked here).
-        Dim pairs As ToolStripItem(,) = {
-            {mf.DesignOfConcreteJoistToolStripMenuItemEn0, mf.New1SteelConnectionsToolStripMenuItemEn},
-            {mf.DesignOfConcreteJoistToolStripMenuItemEn1, mf.Open1SteelConnectionsToolStripMenuItemEn},
-            {mf.DesignOfConcreteJoistToolStripMenuItemEn2, mf.New2SteelStructuresToolStripMenuItemEn},
-            {mf.DesignOfConcreteJoistToolStripMenuItemFa0, mf.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa0},
-            {mf.DesignOfConcreteJoistToolStripMenuItemFa1, mf.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa1},
-            {mf.DesignOfConcreteJoistToolStripMenuItemFa2, mf.DesignOfConnectionsForSteelStructuresToolStripMenuItemFa2},
-            {mf.JoistToolStripButtonFa, mf.SteelConnectionToolStripButtonFa},
-            {mf.JoistContextMenuStripEn, mf.NewSteelConnectionsContextMenuStripEn},
-            {mf.JoistContextMenuStripFa, mf.ConnectionsContextMenuStripFa}}
-        For i = 0 To pairs.GetLength(0) - 1
-            Assert.Same(pairs(i, 1).Owner, pairs(i, 0).Owner)
-            Assert.Contains(pairs(i, 0).Name & "_Click", ClickHandlers(pairs(i, 0)))
+        For Each Command As ToolStripItem In {mf.DesignOfConcreteJoistToolStripMenuItemEn0, mf.DesignOfConcreteJoistToolStripMenuItemEn1,
+                mf.DesignOfConcreteJoistToolStripMenuItemEn2, mf.DesignOfConcreteJoistToolStripMenuItemFa0, mf.DesignOfConcreteJoistToolStripMenuItemFa1,
+                mf.DesignOfConcreteJoistToolStripMenuItemFa2, mf.JoistToolStripButtonFa, mf.JoistContextMenuStripEn, mf.JoistContextMenuStripFa}
+            ' After the prompt's Yes, JoistBeam1 makes Joist a child of Main and shows it with a new design.
+            Dim f = OpenJoist(Command)
+            Assert.True(f.Visible, Command.Name)
+            Assert.Same(MyProject.Forms.Main, f.MdiParent)
+            Assert.Equal(400D, f.L.Value)
+            Assert.True(f.Radio4.Checked)
+            Dispose()
         Next
-
-        ' After Yes, JoistBeam1 makes Joist a child of Main and shows it with a new design.
-        Dim f = OpenJoist()
-        Assert.True(f.Visible)
-        Assert.Same(MyProject.Forms.Main, f.MdiParent)
-        Assert.Equal(400D, f.L.Value)
-        Assert.True(f.Radio4.Checked)
     End Sub
 
     <Fact>
@@ -142,14 +100,10 @@ Public Class JoistTests
         Assert.Equal(400D, f.L.Value)
         Assert.True(f.Radio4.Checked)
 
-        ' What OpenFile does once its dialog names the file.
-        JoistFileName = path
-        FileOpen(2, JoistFileName, OpenMode.Input)
-        For i = 1 To Ndata
-            Input(2, BankData(i))
-        Next
-        FileClose(2)
-        f.SetData()
+        ' The Open command, its file dialog given the file's name.
+        Using AnswerNextDialog(DialogResult.OK, path)
+            f.OpenToolStripMenuItem.PerformClick()
+        End Using
         Assert.Equal(520D, f.L.Value)
         Assert.Equal(12D, f.b.Value)
         Assert.Equal(60D, f.d.Value)
@@ -179,6 +133,44 @@ Public Class JoistTests
         Dim first = PrintedPage(f)
         f.L.Value = 520
         Assert.NotEqual(first, PrintedPage(f))
+    End Sub
+
+    ''' <summary>The print queue's jobs, done or not, as lpstat lists them ("PDF-12 root 1024 ...").</summary>
+    Private Shared Function Jobs() As String()
+        Using p = Diagnostics.Process.Start(New Diagnostics.ProcessStartInfo("lpstat", "-W all -o") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            Return p.StandardOutput.ReadToEnd().Split({vbLf}, StringSplitOptions.RemoveEmptyEntries)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The preview and the print dialog share the screen's PrintDocument: a print after a preview still reaches
+    ''' the printer (its PDF lands in ~/PDF), and a preview after a print renders the pages and sends no job.
+    ''' </summary>
+    <Fact>
+    Public Sub PrintAfterAPreviewSendsTheJobAndAPreviewAfterAPrintSendsNone()
+        Dim f = OpenJoist()
+        Dim Before = Jobs().Length
+        Using AnswerNextDialog(DialogResult.Cancel)
+            f.PrintPreviewToolStripMenuItem.PerformClick()
+        End Using
+        Using AnswerNextDialog(DialogResult.OK)
+            f.PrintToolStripMenuItem.PerformClick()
+        End Using
+        Dim Printed = Jobs()
+        Assert.Equal(Before + 1, Printed.Length)
+        Dim Id = Printed.Max(Function(j) CInt(j.Split(" "c)(0).Split("-"c).Last()))
+        Dim Pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim Waited = Diagnostics.Stopwatch.StartNew()
+        Do Until Directory.Exists(Pdf) AndAlso Directory.GetFiles(Pdf, "*job_" & Id & ".pdf").Any() Or Waited.Elapsed.TotalSeconds > 30
+            Threading.Thread.Sleep(500)
+        Loop
+        Assert.NotEmpty(Directory.GetFiles(Pdf, "*job_" & Id & ".pdf"))
+
+        Using AnswerNextDialog(DialogResult.Cancel)
+            f.PrintPreviewToolStripMenuItem.PerformClick()
+        End Using
+        Assert.True(f.PrintDocument1.PrintController.IsPreview)
+        Assert.Equal(Before + 1, Jobs().Length)
     End Sub
 
     <Fact>
