@@ -61,15 +61,15 @@ Partial Public Class BasePlate
             If t13a >= t13b Then
                 If c1 >= a3 Then
                     ' The shorter of the two lengths is the one squared: c1 ≥ a3 gives a3².
-                    txt = "t2=√(6α¹fp×a3^²/(1.33×0.75Fy))"
+                    txt = "t1=√(6α¹fp×a3^²/(1.33×0.75Fy))"
                 Else
-                    txt = "t2=√(6α¹fp×c1^²/(1.33×0.75Fy))"
+                    txt = "t1=√(6α¹fp×c1^²/(1.33×0.75Fy))"
                 End If
             Else
                 If c2 >= a3 Then
-                    txt = "t2=√(6α¹fp×a3^²/(1.33×0.75Fy))"
+                    txt = "t1=√(6α¹fp×a3^²/(1.33×0.75Fy))"
                 Else
-                    txt = "t2=√(6α¹fp×c2^²/(1.33×0.75Fy))"
+                    txt = "t1=√(6α¹fp×c2^²/(1.33×0.75Fy))"
                 End If
             End If
 
@@ -87,15 +87,15 @@ Partial Public Class BasePlate
         If SeismicEffect.Checked = False Then
             If t13a >= t13b Then
                 If c1 >= a3 Then
-                    txt = "t2=√(6α¹fp×a3^²/(0.75Fy))"
+                    txt = "t1=√(6α¹fp×a3^²/(0.75Fy))"
                 Else
-                    txt = "t2=√(6α¹fp×c1^²/(0.75Fy))"
+                    txt = "t1=√(6α¹fp×c1^²/(0.75Fy))"
                 End If
             Else
                 If c2 >= a3 Then
-                    txt = "t2=√(6α¹fp×a3^²/(0.75Fy))"
+                    txt = "t1=√(6α¹fp×a3^²/(0.75Fy))"
                 Else
-                    txt = "t2=√(6α¹fp×c2^²/(0.75Fy))"
+                    txt = "t1=√(6α¹fp×c2^²/(0.75Fy))"
                 End If
             End If
 
