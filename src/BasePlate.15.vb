@@ -133,7 +133,7 @@ Partial Public Class BasePlate
         ' H spans dPlate leftward from StartX13.
         xi = StartX13 - Drawscale * (dPlate)
         xj = StartX13
-        yi = StartY12 + 3 * InCrement
+        yi = StartY13 + 3 * InCrement
         DimensionH("H=", Str(dPlate), "mm", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
         '*********************************************************************************************
         '                     محاسبات تنش عمودی پایین صفحه اتصال بازوی m1
