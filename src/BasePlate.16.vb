@@ -106,7 +106,7 @@ Partial Public Class BasePlate
         'DRAW DIMENSION LINE FOR BASE PLATE
         xi = StartX13 - Drawscale * dPlate
         xj = StartX13
-        yi = StartY12 + 3 * InCrement
+        yi = StartY13 + 3 * InCrement
         DimensionH("H=", Str(dPlate), "mm", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
 
         '********** Start Methodical Printing of formulas **********
