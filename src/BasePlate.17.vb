@@ -139,7 +139,7 @@ Partial Public Class BasePlate
         ' Dimension Top Plate
         xi = StartX13 - Drawscale * (dPlate)
         xj = StartX13
-        yi = StartY12 + 3 * InCrement
+        yi = StartY13 + 3 * InCrement
         DimensionH("H=", Str(dPlate), "mm", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
 
         'write design specification
