@@ -73,6 +73,7 @@ Partial Public Class BasePlate
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawX = StartX22 + (20.15 * InCrement)
         txt = "بنابراین"
+        grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY, FormatF)
         StartPointDrawX = StartX22 + (21 * InCrement)
         txt = "As=" & Str(Format(Ast1, "#.00")) & " Cm2"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
