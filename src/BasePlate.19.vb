@@ -35,9 +35,9 @@ Partial Public Class BasePlate
         b1 = Ylocation + DrawScale * dPlate + 2 * InCrement
 
         DimensionH("", "n1", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a2, b1, FormatH)
-        ' Format with "#" rounds to a whole number, so 37.6 shows as 38, while B and H keep full
+        ' Format with "0" rounds to a whole number, so 37.6 shows as 38, while B and H keep full
         ' precision.
-        DimensionH("", Str(Format(n1, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a2, b1, FormatH)
+        DimensionH("", Str(Format(n1, "0")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a2, b1, FormatH)
 
         ' n1, b and n2 chain end to end, each starting where the last ended, so their order
         ' matters.
@@ -56,7 +56,7 @@ Partial Public Class BasePlate
         a1 = a2
         a2 = a2 + DrawScale * n2
         DimensionH("n2", "", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a2, b1, FormatH)
-        DimensionH("", Str(Format(n2, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a2, b1, FormatH)
+        DimensionH("", Str(Format(n2, "0")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a2, b1, FormatH)
 
         a1 = Xlocation - InCrement
         b1 = Ylocation
@@ -77,7 +77,7 @@ Partial Public Class BasePlate
         a1 = Xlocation + DrawScale * bPlate + 2 * InCrement
         b1 = Ylocation
         b2 = Ylocation + DrawScale * m2
-        DimensionV("", Str(Format(m2, "#")), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a1, b2, FormatV)
+        DimensionV("", Str(Format(m2, "0")), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a1, b2, FormatV)
         DimensionV("m2", "", "", "Right", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a1, b2, FormatV)
 
         b1 = b2
@@ -88,9 +88,10 @@ Partial Public Class BasePlate
 
         b1 = b2
         b2 = Ylocation + DrawScale * (m2 + d + m1)
-        DimensionV("", Str(Format(m1, "#")), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a1, b2, FormatV)
+        DimensionV("", Str(Format(m1, "0")), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a1, b2, FormatV)
         DimensionV("m1", "", "", "Right", "Center", FontScale, ev, InCrement, DrawScale, a1, b1, a1, b2, FormatV)
 
+        fnt.Dispose()
     End Sub
     '====================================================
 End Class
