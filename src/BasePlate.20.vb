@@ -16,27 +16,27 @@ Partial Public Class BasePlate
         ' Each span is drawn twice: the name above the line and the value below it.
         DimensionH("bC", "", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
         ' Format with "#" rounds the value to whole millimetres.
-        DimensionH("", Str(Format(bColumn, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
+        DimensionH("", Str(Val(Format(bColumn, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
         xR1 = Xlocation + DrawScale * (xColumn - d1 - ts2 / 2)
         xR2 = Xlocation + DrawScale * (xColumn - ts2 / 2)
         ' d1, c1 and c2 share one row, two InCrement below the plate's bottom edge.
         yR1 = Ylocation + DrawScale * dPlate + 2 * InCrement
         DimensionH("d1", "", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
-        DimensionH("", Str(Format(d1, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
+        DimensionH("", Str(Val(Format(d1, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
         xR1 = Xlocation + DrawScale * (xColumn + ts2 / 2)
         xR2 = Xlocation + DrawScale * (xColumn + ts2 / 2 + d1)
         DimensionH("d1", "", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
-        DimensionH("", Str(Format(d1, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
+        DimensionH("", Str(Val(Format(d1, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
         xR1 = Xlocation
         xR2 = Xlocation + DrawScale * c1
         DimensionH("", "c1", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
-        DimensionH("", Str(Format(c1, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
+        DimensionH("", Str(Val(Format(c1, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
         ' c2 starts past c1, bColumn and two ts2. For example, c1 = 100, ts2 = 10 and bColumn =
         ' 200 put it 320 mm from the left edge.
         xR1 = Xlocation + DrawScale * (c1 + ts2 + bColumn + ts2)
         xR2 = Xlocation + DrawScale * (c1 + ts2 + bColumn + ts2 + c2)
         DimensionH("c2", "", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
-        DimensionH("", Str(Format(c2, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
+        DimensionH("", Str(Val(Format(c2, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR2, yR1, FormatH)
         ' yColumn is measured up from the plate's bottom edge, so the row sits at dPlate - yColumn
         ' below Ylocation.
         yR1 = Ylocation + DrawScale * (dPlate - yColumn)
@@ -105,6 +105,7 @@ Partial Public Class BasePlate
         yR2 = Ylocation + DrawScale * (a2 + tf1 + a)
         DimensionV("", Str(Str(Format(a, "#"))), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR1, yR2, FormatV)
         DimensionV("a", "", "", "Right", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR1, yR2, FormatV)
+        DimFont.Dispose()
 
     End Sub
 End Class
