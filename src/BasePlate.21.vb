@@ -36,7 +36,7 @@ Partial Public Class BasePlate
         ' Each dimension is drawn twice on the same coordinates, with the symbol on one side and
         ' the number on the other. Format with "#" rounds to a whole number and yields an empty
         ' label for zero.
-        DimensionH("", Str(Format(bColumn, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, _
+        DimensionH("", Str(Val(Format(bColumn, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, _
                    DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
 
         '-------------------------------------------------------------------
@@ -50,7 +50,7 @@ Partial Public Class BasePlate
                     xDimL, yDimU, xDimR, yDimU, FormatH)
         '------------------------------------------------------------------
 
-        Str1 = Str(Format(d1, "#"))
+        Str1 = Str(Val(Format(d1, "#")))
         DimensionH("", Str1, "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, _
                     xDimL, yDimU, xDimR, yDimU, FormatH)
 
@@ -58,7 +58,7 @@ Partial Public Class BasePlate
         xDimR = Xlocation + (DrawScale * (xColumn + ts2 / 2 + d1)) 'xDim
         DimensionH("d1", "", "", "Top", "Center", FontScale, ev, InCrement, DrawScale, _
                     xDimL, yDimU, xDimR, yDimU, FormatH)
-        Str1 = Str(Format(d1, "#"))
+        Str1 = Str(Val(Format(d1, "#")))
         DimensionH("", Str1, "", "Bottom", "Center", FontScale, ev, InCrement, DrawScale, _
                     xDimL, yDimU, xDimR, yDimU, FormatH)
 
@@ -73,27 +73,27 @@ Partial Public Class BasePlate
             DimensionH("", "c1", "", "Top", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
 
-            DimensionH("", Str(Format(c1, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, _
+            DimensionH("", Str(Val(Format(c1, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
             xDimL = Xlocation + (DrawScale * (c1 + bColumn + 4 * ts2))
             xDimR = Xlocation + (DrawScale * (c1 + bColumn + 4 * ts2 + c2)) 'xDim
             DimensionH("c2", "", "", "Top", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
 
-            DimensionH("", Str(Format(c2, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, _
+            DimensionH("", Str(Val(Format(c2, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
         Else
             xDimL = Xlocation 'xDim
             xDimR = Xlocation + (DrawScale * c1) 'xDim
             DimensionH("", "c1", "", "Top", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
-            DimensionH("", Str(Format(c1, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, _
+            DimensionH("", Str(Val(Format(c1, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
             xDimL = Xlocation + (DrawScale * (c1 + ts2 + bColumn + ts2))
             xDimR = Xlocation + (DrawScale * (c1 + ts2 + bColumn + ts2 + c2)) 'xDim
             DimensionH("c2", "", "", "Top", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
-            DimensionH("", Str(Format(c2, "#")), "", "Bottom", "Center", FontScale, ev, InCrement, _
+            DimensionH("", Str(Val(Format(c2, "#"))), "", "Bottom", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimR, yDimU, FormatH)
         End If
 
@@ -295,6 +295,7 @@ Partial Public Class BasePlate
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
         End If
 
+        Font03.Dispose()
 
     End Sub
 
