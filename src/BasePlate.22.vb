@@ -391,8 +391,8 @@ Partial Public Class BasePlate
     End Sub
     Private Sub StiffnerRightButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StiffnerRightButton.Click
 
-        ' Right stiffener: only the 2s3 inputs are editable. BankData(143) is also written by the
-        ' StressStiffner3 buttons, so whichever of these was clicked last decides its value.
+        ' Right stiffener: only the 2s3 inputs are editable. BankData(145) records the side, as
+        ' the left button does.
         StiffnerMode = 2
         GroupBox40.Visible = True
         GroupBox31.Visible = True
@@ -419,7 +419,7 @@ Partial Public Class BasePlate
             StiffnerLeftButton.Visible = True
             StiffnerRightButton.Visible = False
         End If
-        BankData(143) = 1
+        BankData(145) = 2
     End Sub
     Private Sub EndStiffnerButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EndStiffnerButton.Click
         ' The end stiffener swaps group boxes 40 and 31 for 47 and 48. The button cycle moves on
