@@ -22,24 +22,24 @@ Partial Public Class BasePlate
                 PageHor = .PaperSize.Height
                 PageVer = .PaperSize.Width
                 ' Page units are hundredths of an inch, and Int drops the part cell. Letter
-                ' portrait: Int(850 / 19.69) = 43 cells, 846.7 wide, so oX = 746.7 with a 100
-                ' right margin.
-                UsableCellY = Int(PageHor / InCrement)
-                USableCellX = Int(PageVer / InCrement)
+                ' portrait with 100 margins: Int(650 / 19.69) = 33 cells, 649.8 wide, so
+                ' oX = 749.8.
+                UsableCellY = Int((PageHor - .Margins.Left - .Margins.Right) / InCrement)
+                USableCellX = Int((PageVer - .Margins.Top - .Margins.Bottom) / InCrement)
                 iX = .Margins.Left
-                oX = UsableCellY * InCrement - .Margins.Right
+                oX = iX + UsableCellY * InCrement
                 iY = .Margins.Top
-                oY = USableCellX * InCrement - .Margins.Bottom
+                oY = iY + USableCellX * InCrement
             End If
             If .Landscape = Not True Then
                 PageVer = .PaperSize.Height
                 PageHor = .PaperSize.Width
-                USableCellX = Int(PageHor / InCrement)
-                UsableCellY = Int(PageVer / InCrement)
+                USableCellX = Int((PageHor - .Margins.Left - .Margins.Right) / InCrement)
+                UsableCellY = Int((PageVer - .Margins.Top - .Margins.Bottom) / InCrement)
                 iX = .Margins.Left
-                oX = USableCellX * InCrement - .Margins.Right
+                oX = iX + USableCellX * InCrement
                 iY = .Margins.Top
-                oY = UsableCellY * InCrement - .Margins.Bottom
+                oY = iY + UsableCellY * InCrement
             End If
         End With
 
