@@ -62,7 +62,7 @@ Partial Public Class BasePlate
         If M22 > 0 Then DrawPointLoad123d1(grp, grp, e22, P, Drawscale, Pen04, FontScale, Brush07, StartPointDrawX, StartPointDrawY, -1, FormatH)
         If M22 < 0 Then DrawPointLoad123d1(grp, grp, e22, P, Drawscale, Pen04, FontScale, Brush07, StartPointDrawX, StartPointDrawY, -1, FormatF)
 
-        StartPointDrawY = StartY12 + (Drawscale * tPlate)
+        StartPointDrawY = StartY13 + (Drawscale * tPlate)
         If V33 > 0 Then
             StartPointDrawX = StartX13
             DrawShearLoad(grp, grp, "V3", V33, 1, Pen04, FontScale, Brush07, StartPointDrawX, StartPointDrawY, 1, FormatF)
@@ -133,8 +133,8 @@ Partial Public Class BasePlate
                 StartPointDrawX = StartX + (35.15 * InCrement)
                 If x < 70 Then txt = "قابل قبول,ولی تنش بین بتن شالوده وصفحه ستون" + Format(x, "#.00") + "درصد تنش مجاز میباشد."
                 If x < 70 Then grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-                If x > 70 Then txt = "قابل قبول , تنش بین بتن شالوده و صفحه ستون" + Format(x, "#.00") + "درصد تنش مجاز میباشد."
-                If x > 70 Then grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
+                If x >= 70 Then txt = "قابل قبول , تنش بین بتن شالوده و صفحه ستون" + Format(x, "#.00") + "درصد تنش مجاز میباشد."
+                If x >= 70 Then grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
             Else
                 StartPointDrawX = StartX
                 txt = "fp=" + Str(Format$(fp1, "#.00")) + "  Kg/Cm2  > Fp"
@@ -255,8 +255,8 @@ Partial Public Class BasePlate
                 StartPointDrawX = StartX + (35.15 * InCrement)
                 If x < 70 Then txt = "قابل قبول,ولی تنش بین شالوده وصفحه ستون" + Format(x, "#.00") + "درصد تنش مجاز میباشد."
                 If x < 70 Then grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-                If x > 70 Then txt = "قابل قبول,تنش بین شالوده وصفحه ستون" + Format(x, "#.00") + "درصد تنش مجاز میباشد."
-                If x > 70 Then grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
+                If x >= 70 Then txt = "قابل قبول,تنش بین شالوده وصفحه ستون" + Format(x, "#.00") + "درصد تنش مجاز میباشد."
+                If x >= 70 Then grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
             Else
                 StartPointDrawX = StartX
                 txt = "∑Ma=0 , fp(max)=" + Str(Format$(fp1, "#.00")) + " Kg/Cm2"
