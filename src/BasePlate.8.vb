@@ -61,7 +61,7 @@ Partial Public Class BasePlate
         If M33 < 0 Then
             DrawPointLoad123c1(grp, grp, P, Drawscale, Pen04, FontScale, Brush07, StartPointDrawX, StartPointDrawY, -1, FormatF)
         End If
-        StartPointDrawY = StartY12 + Drawscale * tPlate
+        StartPointDrawY = StartY13 + Drawscale * tPlate
         If V33 > 0 Then
             StartPointDrawX = StartX13
             DrawShearLoad(grp, grp, "V3", V33, 1, Pen04, FontScale, Brush07, StartPointDrawX, StartPointDrawY, 1, FormatF)
@@ -137,12 +137,12 @@ Partial Public Class BasePlate
                 grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
                 StartPointDrawX = StartX + 35.15 * InCrement
                 ' Below 70 percent, the caption still accepts the plate but words the result
-                ' differently from the case above 70.
+                ' differently from the case of 70 or above.
                 If x < 70 Then
                     txt = "قابل قبول,ولی تنش بین بتن شالوده وصفحه ستون" & Format(x, "#.00") & "درصد تنش مجاز میباشد."
                     grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
                 End If
-                If x > 70 Then
+                If x >= 70 Then
                     txt = "قابل قبول , تنش بین بتن شالوده و صفحه ستون" & Format(x, "#.00") & "درصد تنش مجاز میباشد."
                     grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
                 End If
@@ -295,7 +295,7 @@ Partial Public Class BasePlate
                     txt = "قابل قبول,ولی تنش بین بتن شالوده وصفحه ستون" & Format(x, "#.00") & "درصد تنش مجاز میباشد."
                     grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
                 End If
-                If x > 70 Then
+                If x >= 70 Then
                     txt = "قابل قبول , تنش بین بتن شالوده و صفحه ستون" & Format(x, "#.00") & "درصد تنش مجاز میباشد."
                     grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
                 End If
