@@ -357,7 +357,7 @@ Partial Class BasePlate
         Me.PrintCalToolStripMenuItemFa.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.PrintCalToolStripMenuItemFa.ImageTransparentColor = System.Drawing.Color.Black
         Me.PrintCalToolStripMenuItemFa.Name = "PrintCalToolStripMenuItemFa"
-        Me.PrintCalToolStripMenuItemFa.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PrintCalToolStripMenuItemFa.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.PrintCalToolStripMenuItemFa.ShowShortcutKeys = False
         Me.PrintCalToolStripMenuItemFa.Size = New System.Drawing.Size(281, 30)
         Me.PrintCalToolStripMenuItemFa.Text = "چاپ محاسبات"
