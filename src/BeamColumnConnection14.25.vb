@@ -195,7 +195,7 @@ Partial Public Class BeamColumnConnection14
     End Sub
     ''' <summary>
     ''' At rotation 0 the second beam lies on the left, opposite the first beam. This routine draws
-    ''' no web plate for it.
+    ''' its web plate as well.
     ''' </summary>
     Public Sub Draw000Beam2Horizontal13(ByVal ev, ByVal Brush1, ByVal Brush2, ByVal Brush3, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, ByVal FontScale, ByVal Weld)
 
@@ -219,6 +219,10 @@ Partial Public Class BeamColumnConnection14
                                 tFPlateBeam2, "No")
                 DrawPlateH(ev, Pen03, DrawScale, Brush2, X, Y + DrawScale * (hPBeam2 / 2), LBeam2, _
                                 tFPlateBeam2, "No")
+
+                'DrawBeam
+                DrawBeam4030(ev, ev, DrawScale, 1, X, Y, Pen03, Brush3, hWPlateBeam2, tWPlateBeam2, LBeam2, _
+                             "Left")
 
             End If
 
