@@ -150,7 +150,7 @@ Partial Public Class BeamColumnConnection14
         '---------------------------------Column Plates-----------------------------------------------------------------
         If ColumnTools = "Yes" Then
             If Plate5Beam1CheckBox.Checked = True Then
-                y1 = Yc - DrawScale * (t1SCTopBeam1Right + hBeam1 / 2)
+                y1 = Yc - DrawScale * (t1SCTopBeam1Left + hBeam1 / 2)
                 If ColumnTypeIPBToolStripMenuItemEn.Checked = True Or ColumnType2IPEToolStripMenuItemEn.Checked = True Or ColumnType3IPEToolStripMenuItemEn.Checked = True Then
                     ' Example: hPColumn = 300 and tPColumn = 20 give a stiffener 260 long.
                     x1 = Xc + DrawScale * (tPColumn + tFPlateColumn)
