@@ -19,7 +19,7 @@ Partial Public Class BeamColumnConnection14
 			If Plate5Beam1CheckBox.Checked = True Then
 				If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
 					' The plate's lower edge meets the top of the beam, hBeam1/2 above Yc.
-					y = Yc - DrawScale * (t1SCTopBeam1Right + hBeam1 / 2)
+					y = Yc - DrawScale * (t1SCTopBeam1Left + hBeam1 / 2)
 					x = Xc - DrawScale * hWboxIColumn / 2
 					DrawPlateH(ev, Pen, DrawScale, Brush4, x, y, hWboxIColumn, t1SCTopBeam1Left, "No")
 				End If
