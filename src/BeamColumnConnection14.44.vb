@@ -23,7 +23,7 @@ Partial Public Class BeamColumnConnection14
         If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
           ' Starts one plate thickness above the top of the beam depth (Yc - hBeam1/2), so the
           ' stiffener ends on that edge, centred across the box-column width.
-          y = Yc - DrawScale * (t1SCTopBeam1Right + hBeam1 / 2)
+          y = Yc - DrawScale * (t1SCTopBeam1Left + hBeam1 / 2)
           x = Xc - DrawScale * hWboxIColumn / 2
           DrawPlateH(ev, Pen, DrawScale, Brush4, x, y, hWboxIColumn, t1SCTopBeam1Left, "No")
         End If
