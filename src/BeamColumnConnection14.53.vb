@@ -20,8 +20,8 @@ Partial Public Class BeamColumnConnection14
         ' hBeamBottom sizes the plate 5 row and bTransom the plate 4 row; scLeft/scRight and
         ' tfTopLeft/tfTopRight are the left and right widths for those rows.
         hBeamTop = hBeam4
-        hBeamBottom = t1SCBottomBeam4Right
-        bTransom = t1SCTopBeam4Right
+        hBeamBottom = t1SCTopBeam4Right
+        bTransom = t1SCBottomBeam4Right
         scLeft = bSCTopBeam4Left
         scRight = bSCTopBeam4Right
         tfTopLeft = bSCBottomBeam4Left
