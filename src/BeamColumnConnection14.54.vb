@@ -39,8 +39,8 @@ Partial Public Class BeamColumnConnection14
         ' with everything else.
         dsST = 4
         ' Screen y grows downward, so this puts the plate's top edge one plate thickness above the
-        ' beam top. With hBeam1 = 300, t1SB = 10 and DrawScale = 1, y = Yc - 160.
-        y = Yc - DrawScale * (t1SB + hBeam1 / 2)
+        ' beam top. With hBeam1 = 300, t1ST = 10 and DrawScale = 1, y = Yc - 160.
+        y = Yc - DrawScale * (t1ST + hBeam1 / 2)
 
         ' The column-type checks are separate Ifs, not ElseIf. If several menu items are checked,
         ' each draws its own pair, and if none is checked nothing is drawn.
@@ -49,75 +49,75 @@ Partial Public Class BeamColumnConnection14
                 ' x is the plate's left edge, so the left plate's own width is subtracted and the
                 ' right plate starts right after the gap.
                 x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
                 x = Xc + DrawScale * (sPColumn / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
 
             If ColumnType2IPEToolStripMenuItemEn.Checked Then
 
                 ' Two built-up profiles move each plate out by half of a11.
                 x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + a11 / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
 
                 x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
 
             If ColumnType3IPEToolStripMenuItemEn.Checked Then
 
                 ' Three profiles move each plate out by the full a11.
                 x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + a11 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
 
                 x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
 
             If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
                 ' A plate girder is measured from half its web thickness only.
                 x = Xc - DrawScale * (tWboxImColumn / 2 + sST + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
                 x = Xc + DrawScale * (tWboxImColumn / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1SB, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
         End If
 
-        ' Steps past the top plate and the beam depth to the bottom plate. With hB = 300 and t1SB
+        ' Steps past the top plate and the beam depth to the bottom plate. With hB = 300 and t1ST
         ' = 10 this moves down 310 * DrawScale.
-        y = y + DrawScale * (hB + t1SB)
+        y = y + DrawScale * (hB + t1ST)
 
         If Plate4Beam4CheckBox.Checked Then
             If ColumnTypeIPBToolStripMenuItemEn.Checked Then
                 x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
                 x = Xc + DrawScale * (sPColumn / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
 
             If ColumnType2IPEToolStripMenuItemEn.Checked Then
 
                 x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
 
                 x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
 
             If ColumnType3IPEToolStripMenuItemEn.Checked Then
 
                 x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
 
                 x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
 
             If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
                 x = Xc - DrawScale * (tWboxImColumn / 2 + sSB + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
                 x = Xc + DrawScale * (tWboxImColumn / 2 + dsST)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1ST, "No")
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
         End If
 
