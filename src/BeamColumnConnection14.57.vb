@@ -78,6 +78,7 @@ Partial Public Class BeamColumnConnection14
         ' The column view draws its axis marker near the bottom-left corner with the arguments 3,
         ' 2, 1.
         LocalCoordinationAxis1(myG, DrawPlatForm, 7, DrawPlatForm.height - 10, 3, 2, 1)
+        myG.Dispose()
     End Sub
 
     ''' <summary>
@@ -109,6 +110,7 @@ Partial Public Class BeamColumnConnection14
         DrawBeam1Vertical23(myG, Brush02, Brush02, Pen03, Col_x, Col_y, myScale, 0, 0)
 
         LocalCoordinationAxis1(myG, DrawPlatForm, 7, DrawPlatForm.Height - 10, 1, 2, 1)
+        myG.Dispose()
     End Sub
     Public Sub Beam2Section_Draw23(ByVal DrawPlatForm, ByVal dX, ByVal dY, ByVal Zoom)
 
@@ -137,6 +139,7 @@ Partial Public Class BeamColumnConnection14
         ' Beams 2 and 4 use LocalCoordinationAxis2 near the bottom-right corner, while beams 1 and
         ' 3 use LocalCoordinationAxis1 near the bottom-left.
         LocalCoordinationAxis2(myG, DrawPlatForm, DrawPlatForm.width - 10, DrawPlatForm.Height - 10, 1, 2, 1)
+        myG.Dispose()
     End Sub
     Public Sub Beam3Section_Draw23(ByVal DrawPlatForm, ByVal dX, ByVal dY, ByVal Zoom)
 
@@ -163,6 +166,7 @@ Partial Public Class BeamColumnConnection14
         DrawBeam3Vertical23(myG, Brush02, Brush02, Pen03, Col_x, Col_y, myScale, 0, 0)
 
         LocalCoordinationAxis1(myG, DrawPlatForm, 7, DrawPlatForm.Height - 10, 1, 3, 1)
+        myG.Dispose()
     End Sub
     Public Sub Beam4Section_Draw23(ByVal DrawPlatForm, ByVal dX, ByVal dY, ByVal Zoom)
 
@@ -189,6 +193,7 @@ Partial Public Class BeamColumnConnection14
         DrawBeam4Vertical23(myG, Brush02, Brush02, Pen03, Col_x, Col_y, myScale, 0, 0)
 
         LocalCoordinationAxis2(myG, DrawPlatForm, DrawPlatForm.width - 10, DrawPlatForm.Height - 10, 1, 3, 1)
+        myG.Dispose()
     End Sub
 #End Region
 
