@@ -139,6 +139,8 @@ Partial Public Class BeamColumnConnection14
             yD = Height2 + R * a1LAngleWebBeam1 / 2
             DrawAngleSectionTopLeft(newGraphics, newGraphics, 1 * R, xD, yD, Pen03, Brush05, a1LAngleWebBeam1, s1LAngleWebBeam1, r1LAngleWebBeam1, r2LAngleWebBeam1, e1LAngleWebBeam1)
         End If
+        myFont.Dispose()
+        newGraphics.Dispose()
 
     End Sub
 
