@@ -131,5 +131,7 @@ Partial Public Class BeamColumnConnection14
             dX0 = MidDX + Scale * a1LAngleWebBeam2 / 2 : dY0 = MidDY + Scale * a1LAngleWebBeam2 / 2
             Call DrawAngleSectionTopLeft(g, g, 1 * Scale, dX0, dY0, Pen03, Brush05, a1LAngleWebBeam2, s1LAngleWebBeam2, r1LAngleWebBeam2, r2LAngleWebBeam2, e1LAngleWebBeam2)
         End If
+        drawFont.Dispose()
+        g.Dispose()
     End Sub
 End Class
