@@ -147,8 +147,8 @@ Partial Public Class BeamColumnConnection14
             DrawAngleSectionTopRight(MyImage, MyImage, 1 * Z, xtitle, ytitle, Pen03, Brush05, a1LAngleTopBeam3, s1LAngleTopBeam3, r1LAngleTopBeam3, r2LAngleTopBeam3, e1LAngleTopBeam3)
         End If
         If AngleBottomRightBeam3Button.Checked Then
-            xtitle = xO - Z * a1LAngleTopBeam3 / 2
-            ytitle = yO - Z * a1LAngleTopBeam3 / 2
+            xtitle = xO - Z * a1LAngleBottomBeam3 / 2
+            ytitle = yO - Z * a1LAngleBottomBeam3 / 2
             DrawAngleSectionBattomRight(MyImage, MyImage, 1 * Z, xtitle, ytitle, Pen03, Brush05, a1LAngleBottomBeam3, s1LAngleBottomBeam3, r1LAngleBottomBeam3, r2LAngleBottomBeam3, e1LAngleBottomBeam3)
         End If
         If AngleWebBeam3Button.Checked Then
@@ -156,6 +156,8 @@ Partial Public Class BeamColumnConnection14
             ytitle = yO + Z * a1LAngleWebBeam3 / 2
             DrawAngleSectionTopLeft(MyImage, MyImage, 1 * Z, xtitle, ytitle, Pen03, Brush05, a1LAngleWebBeam3, s1LAngleWebBeam3, r1LAngleWebBeam3, r2LAngleWebBeam3, e1LAngleWebBeam3)
         End If
+        Myfont.Dispose()
+        MyImage.Dispose()
     End Sub
 
 End Class
