@@ -145,13 +145,15 @@ Partial Public Class BeamColumnConnection14
         If AngleBottomLeftBeam4Button.Checked Then
             Xi = Xc + k * a1LAngleBottomBeam4 / 2
             Yi = Yc - k * a1LAngleBottomBeam4 / 2
-            DrawAngleSectionBattomLeft(FormGraph, FormGraph, k * 1, Xi, Yi, Pen03, Brush05, a1LAngleBottomBeam4, s1LAngleBottomBeam4, r1LAngleBottomBeam4, r2LAngleBottomBeam4, e1LAngleBottomBeam1)
+            DrawAngleSectionBattomLeft(FormGraph, FormGraph, k * 1, Xi, Yi, Pen03, Brush05, a1LAngleBottomBeam4, s1LAngleBottomBeam4, r1LAngleBottomBeam4, r2LAngleBottomBeam4, e1LAngleBottomBeam4)
         End If
         If AngleWebBeam4Button.Checked Then
             Xi = Xc + k * a1LAngleWebBeam4 / 2
             Yi = Yc + k * a1LAngleWebBeam4 / 2
             DrawAngleSectionTopLeft(FormGraph, FormGraph, k * 1, Xi, Yi, Pen03, Brush05, a1LAngleWebBeam4, s1LAngleWebBeam4, r1LAngleWebBeam4, r2LAngleWebBeam4, e1LAngleWebBeam4)
         End If
+        DrawFormat.Dispose()
+        FormGraph.Dispose()
     End Sub
 
     ''' <summary>
@@ -162,6 +164,7 @@ Partial Public Class BeamColumnConnection14
         deltaX = Zoom05 * Loading.Width / dX
         deltaY = Zoom05 * Loading.Height / dY
         LoadingScale = Min(deltaX, deltaY)
+        If LoadingGrp IsNot Nothing Then LoadingGrp.Dispose()
         LoadingGrp = Loading.CreateGraphics()
 
         LoadingGrp.Clear(Color.Azure)
