@@ -52,5 +52,10 @@ Partial Public Class BeamColumnConnection14
 
         ev.DrawString(t1, oFont1, Brush03, x - 5, y - 60)
         ev.DrawString(t2, oFont1, Brush03, x + 45, y - 8)
+        BPen.Dispose()
+        Pen1t.Dispose()
+        If Code = 1 Then
+            ev.Dispose()
+        End If
     End Sub
 End Class
