@@ -29,6 +29,9 @@ Partial Public Class BeamColumnConnection14
         ev.DrawLine(myPen2, x + 3, y - 35, x - 3, y - 35)
         ev.DrawString(t1, oFont1, Brush03, x - 5, y - 60)
         ev.DrawString(t2, oFont1, Brush03, x - 55, y - 8)
+        myPen1.Dispose()
+        myPen2.Dispose()
+        If Code = 1 Then ev.Dispose()
     End Sub
 
     '[19.06.2013] 
@@ -54,6 +57,9 @@ Partial Public Class BeamColumnConnection14
         ' t1 starts at the tip (y + 45), just below it.
         ev.DrawString(t1, oFont1, Brush03, x - 5, y + 45)
         ev.DrawString(t2, oFont1, Brush03, x - 56, y - 8)
+        myPen1.Dispose()
+        myPen2.Dispose()
+        If Code = 1 Then ev.Dispose()
 
     End Sub
 
