@@ -22,6 +22,9 @@ Partial Public Class BeamColumnConnection14
         '-----------------------------------------------
         ev.DrawString(t1, oFont1, Brush03, x - 5, y + 45)
         ev.DrawString(t2, oFont1, Brush03, x + 45, y - 8)
+        BrownPen.Dispose()
+        BlackPen.Dispose()
+        If Code = 1 Then ev.Dispose()
     End Sub
 #End Region
 
@@ -172,8 +175,9 @@ Partial Public Class BeamColumnConnection14
             '----------------------------------------------- 
             If MsgBoxAnswer = MsgBoxResult.Yes Then
                 ' If the save dialog is cancelled, ToolBarSave returns without saving and
-                ' NewConnection011 still runs.
+                ' the new connection is not started.
                 ToolBarSave()
+                If ConnectionName = "Unknown" Then Exit Sub
                 NewConnection011()
             End If
             '----------------------------------------------- 
@@ -213,6 +217,7 @@ Partial Public Class BeamColumnConnection14
             '----------------------------------------------- 
             If MsgBoxAnswer = MsgBoxResult.Yes Then
                 ToolBarSave()
+                If ConnectionName = "Unknown" Then Exit Sub
                 OpenFile()
             End If
             '----------------------------------------------- 
@@ -225,7 +230,7 @@ Partial Public Class BeamColumnConnection14
             OpenFile()
         End If
         ' Runs after OpenFile even when its file dialog is cancelled; only Cancel in the message
-        ' box skips it.
+        ' box, or cancelling the save dialog after Yes, skips it.
         NewTabPage1()
     End Sub
 #End Region
@@ -243,13 +248,20 @@ Partial Public Class BeamColumnConnection14
             If Len(TmpOpenFile.FileName) = 0 Then Exit Sub
             ConnectionName = TmpOpenFile.FileName
             Me.Text = LanguageText(130) & " - [ " & ConnectionName & " ]"
+            Dim Backup As Array = CType(BankData.Clone(), Array)
             FileOpen(2, ConnectionName, OpenMode.Input)
-            For I = 1 To Ndata
-                ' Reads Ndata values in index order; the file must come from SaveFile with the
-                ' same Ndata and order, or values shift or reading runs past the end of the file.
-                Input(2, BankData(I))
-            Next I
-            FileClose(2)
+            Try
+                For I = 1 To Ndata
+                    ' Reads Ndata values in index order; the file must come from SaveFile with the
+                    ' same Ndata and order, or values shift or reading runs past the end of the file.
+                    Input(2, BankData(I))
+                Next I
+            Catch
+                Array.Copy(Backup, BankData, Backup.Length)
+                Throw
+            Finally
+                FileClose(2)
+            End Try
             '-----------------------------------------------09/01/2014
             Call ProgressBar(Ndata, 1)
             NewData2()
@@ -288,14 +300,17 @@ Partial Public Class BeamColumnConnection14
         Dim I As Integer
         '-----------------------------------------------
         FileOpen(1, ConnectionName, OpenMode.Output)
-        For I = 1 To Ndata
-            ' Each value goes on its own line, in the form Input reads back in OpenFile.
-            WriteLine(1, BankData(I))
-            ' Copying into Control marks the item as saved, so the change checks find nothing
-            ' until BankData changes again.
-            Control(I) = BankData(I)
-        Next I
-        FileClose(1)
+        Try
+            For I = 1 To Ndata
+                ' Each value goes on its own line, in the form Input reads back in OpenFile.
+                WriteLine(1, BankData(I))
+                ' Copying into Control marks the item as saved, so the change checks find nothing
+                ' until BankData changes again.
+                Control(I) = BankData(I)
+            Next I
+        Finally
+            FileClose(1)
+        End Try
         '-----------------------------------------------
         Call TextLanguage()
         Call ProgressBar(Ndata, 1)
@@ -359,8 +374,12 @@ Partial Public Class BeamColumnConnection14
             End If
             '-----------------------------------------------
             If MsgBoxAnswer = MsgBoxResult.Yes Then
-                ' After Yes, closing goes on; No closes without saving.
+                ' After Yes, closing goes on once the file is saved; No closes without saving.
                 Call ToolBarSave()
+                If ConnectionName = "Unknown" Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
             '-----------------------------------------------
             If MsgBoxAnswer = MsgBoxResult.Cancel Then
