@@ -112,6 +112,7 @@ Partial Class BeamColumnConnection14
         AngleBottomLeftBeam4Button.Checked = False
         AngleWebBeam4Button.Checked = False
 
+        Plate2Beam4ToolStripButton.Checked = False
         Plate3Beam4ToolStripButton.Checked = False
         Plate4Beam4ToolStripButton.Checked = False
         Plate5Beam4ToolStripButton.Checked = False
