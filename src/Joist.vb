@@ -188,6 +188,7 @@ Partial Public Class Joist
             ' design and file name untouched.
             If MyMsgBox = MsgBoxResult.Yes Then
                 Save()
+                If JoistFileName = "" Then Exit Sub
                 NewData()
                 SetData()
                 OneTowJoist12()
@@ -249,7 +250,10 @@ Partial Public Class Joist
 
             ' On No, execution falls through to the open dialog and the unsaved values are dropped
             ' once the file is read.
-            If MyMsgBox = MsgBoxResult.Yes Then Save()
+            If MyMsgBox = MsgBoxResult.Yes Then
+                Save()
+                If JoistFileName = "" Then Exit Sub
+            End If
 
             If MyMsgBox = MsgBoxResult.Cancel Then
                 Exit Sub
@@ -280,6 +284,7 @@ Partial Public Class Joist
             'Open File
 
             FileOpen(2, JoistFileName, OpenMode.Input)
+            Try
 
             ' Values are read back by position in the same order savefile writes them. Any change
             ' to Ndata or to the field order must be made on both sides.
@@ -287,7 +292,9 @@ Partial Public Class Joist
                 Input(2, BankData(i))
             Next
 
-            FileClose(2)
+            Finally
+                FileClose(2)
+            End Try
 
             Call SetData()
 
@@ -319,7 +326,7 @@ Partial Public Class Joist
                 JoistFileName = dlg.FileName
                 FileName = JoistFileName
 
-                Main.Text = "محاسبه وزن مرده سقف و برآورد مصالح" & " - [ " & FileName & " ]"
+                Main.Text = "طراحي تيرچه بلوک" & " - [ " & FileName & " ]"
                 Refresh()
 
                 savefile()
@@ -349,7 +356,7 @@ Partial Public Class Joist
 
             JoistFileName = dlg.FileName
             FileName = JoistFileName
-            Main.Text = "محاسبه وزن مرده سقف و برآورد مصالح" & " - [ " & FileName & " ]"
+            Main.Text = "طراحي تيرچه بلوک" & " - [ " & FileName & " ]"
             Refresh()
 
             savefile()
@@ -375,6 +382,7 @@ Partial Public Class Joist
 
         ' OpenMode.Output creates the file or truncates an existing one before writing.
         FileOpen(1, JoistFileName, OpenMode.Output)
+        Try
 
         Dim i As Integer
         For i = 1 To Ndata
@@ -384,7 +392,9 @@ Partial Public Class Joist
             Control(i) = BankData(i)
             Main.MainProgressBar.Value = i
         Next
-        FileClose(1)
+        Finally
+            FileClose(1)
+        End Try
 
         Main.MainProgressBar.Value = 0
 
