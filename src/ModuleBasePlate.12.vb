@@ -73,7 +73,7 @@ Module ModuleBasePlate
             ev.FillRectangle(Brush, x2 - DrawScale * tF, y2, DrawScale * h, Length)
         End If
         If FontScale > 0 Then
-            DimensionH("", Str(h), "", "Top", "Center", FontScale, ev, InCrement, DrawScale, x2, y2, (x2) + DrawScale * h, y2, FormatH)
+            DimensionH("", Str(h), "", "Top", "Center", FontScale, ev, InCrement, DrawScale, x2 - DrawScale * tF, y2, (x2 - DrawScale * tF) + DrawScale * h, y2, FormatH)
         End If
         ev.DrawRectangle(pen, x2, y2, DrawScale * hP, Length)
         ' The inner outlines are inset tP, tP+3 and tP+8 from each side.
