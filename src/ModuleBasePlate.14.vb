@@ -116,6 +116,7 @@ Partial Module ModuleBasePlate
         End If
 
         G.DrawString(s, f, Brush07, x, y, Format)
+        f.Dispose()
 
     End Sub
 
