@@ -66,6 +66,7 @@ Partial Module ModuleBasePlate
         If LR = "Left" Then itext = xi - 2 * Increment
         If LR = "Right" Then itext = xi - Increment
         G.DrawString(DimText, Font, Brush07, itext, jtext, Format)
+        Font.Dispose()
     End Sub
 
 
@@ -99,6 +100,7 @@ Partial Module ModuleBasePlate
 
         ' Str puts a leading space before non-negative numbers, which separates the value from st.
         G.DrawString(st + Str(txt), Font, Brush07, itext, jtext, Format)
+        Font.Dispose()
 
     End Sub
 
