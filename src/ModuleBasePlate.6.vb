@@ -104,7 +104,7 @@ Partial Module ModuleBasePlate
             MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sl, h1Sl, _
                       b1Sr, h1Sr, b1Sr, h1Sr, b1Sl, h1Sl, 0, "Yes", "No")
 
-            d = Xc - DrawScale * (a11 / 2 - a11 / 6 - sPColumn / 2)
+            d = Xc + DrawScale * (sPColumn / 2)
             MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sl, h1Sl, _
                       b1Sr, h1Sr, b1Sr, h1Sr, b1Sl, h1Sl, 0, "Yes", Dimension)
 
