@@ -51,8 +51,8 @@ Partial Module ModuleConnections
         x1 = xc : y1 = yc - DrawScale * (hP / 2 - h1)
 
         '------------Contorno--------------------
-        x2 = xc + l1 : y2 = yc - DrawScale * (hP / 2 - h1)
-        x3 = xc + l1 : y3 = yc - DrawScale * hP / 2
+        x2 = xc + DrawScale * l1 : y2 = yc - DrawScale * (hP / 2 - h1)
+        x3 = xc + DrawScale * l1 : y3 = yc - DrawScale * hP / 2
         x4 = xc + DrawScale * (Length - l2) : y4 = yc - DrawScale * hP / 2
 
         x5 = xc + DrawScale * (Length - l2) : y5 = yc - DrawScale * (hP / 2 - h2)
@@ -68,8 +68,8 @@ Partial Module ModuleConnections
         x11 = xc + DrawScale * (Length) : y11 = yc + DrawScale * (hP / 2 - h3)
         x12 = xc + DrawScale * (Length - l3) : y12 = yc + DrawScale * (hP / 2 - h3)
         x13 = xc + DrawScale * (Length - l3) : y13 = yc + DrawScale * hP / 2
-        x14 = xc + l4 : y14 = yc + DrawScale * hP / 2
-        x15 = xc + l4 : y15 = yc + DrawScale * (hP / 2 - h4)
+        x14 = xc + DrawScale * l4 : y14 = yc + DrawScale * hP / 2
+        x15 = xc + DrawScale * l4 : y15 = yc + DrawScale * (hP / 2 - h4)
         x16 = xc : y16 = yc + DrawScale * (hP / 2 - h4)
         x17 = xc : y17 = yc + 2 * DrawScale * ct1
         x18 = xc - DrawScale * ct1 : y18 = yc + DrawScale * ct1
@@ -172,6 +172,7 @@ Partial Module ModuleConnections
             x = xc + DrawScale * Length - 5 / Scale : y = yc - 15 / Scale
             ev.DrawString(BType, Font, Brush07, x, y, FormatF)
         End If
+        Font.Dispose()
 
         '------------Dimensiones-------------------
         If Dimension = "Yes" Then
