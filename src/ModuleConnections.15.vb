@@ -31,8 +31,8 @@ Partial Module ModuleConnections
         If BankData(15) = 1 Then 'z=1 , short part side left
             ' Bolts spread evenly between the edge distances, e.g. aL 100, dXleft1 10, dXright1
             ' 10, three bolts gives stepX 40.
-            stepX = (aL - (dXleft1 + dXright1)) / (nBoltX1 - 1)
-            stepY = (dist - (dYtop1 + dYbottom1)) / (nBoltY1 - 1)
+            If nBoltX1 > 1 Then stepX = (aL - (dXleft1 + dXright1)) / (nBoltX1 - 1) Else stepX = 0
+            If nBoltY1 > 1 Then stepY = (dist - (dYtop1 + dYbottom1)) / (nBoltY1 - 1) Else stepY = 0
 
             Dim xBolt, yBolt As Single
 
