@@ -225,7 +225,7 @@ Partial Module ModuleConnections
 
             If t2 <= Func2 Then
                 X22 = X5
-                X44 = X7 + sP / 2
+                X44 = X7 + t2
             ElseIf t2 >= 2 * Func2 Then
                 X22 = X5
                 X44 = X7
@@ -240,7 +240,7 @@ Partial Module ModuleConnections
 
             If t2 <= Func4 Then
                 X22 = X5
-                X44 = X7 - sP / 2
+                X44 = X7 - t2
             ElseIf t2 >= 2 * Func4 Then
                 X22 = X5
                 X44 = X7
