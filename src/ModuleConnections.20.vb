@@ -29,6 +29,7 @@ Partial Module ModuleConnections
         sP = sP * DrawScale
         bF = bF * DrawScale
         tF = tF * DrawScale
+        tW = tW * DrawScale
         Dim l2x As Single
 
         l2x = DrawScale * Beam2l1
@@ -256,7 +257,7 @@ Partial Module ModuleConnections
             yL = yc - t2
             If t2 <= npl1 Then
                 xL1 = x5
-                xL2 = x7 + sP / 2
+                xL2 = x7 + t2
             ElseIf t2 >= 2 * npl1 Then
                 xL1 = x5
                 xL2 = x7
@@ -268,7 +269,7 @@ Partial Module ModuleConnections
             yL = yc + t2
             If t2 <= npl2 Then
                 xL1 = x5
-                xL2 = x7 - sP / 2
+                xL2 = x7 - t2
             ElseIf t2 >= 2 * npl2 Then
                 xL1 = x5
                 xL2 = x7
