@@ -36,6 +36,7 @@ Partial Module ModuleConnections
         sP = sP * DrawScale
         bF = bF * DrawScale
         tF = tF * DrawScale
+        tW = tW * DrawScale
         j = DrawScale * Beam2l1
         lx = DrawScale * (Beam2XGap + Space1Right)
 
@@ -310,7 +311,7 @@ Partial Module ModuleConnections
             yLine = yc - t2
             If t2 <= tK1 Then
                 xStart = x4
-                xEnd = x6 + sP / 2
+                xEnd = x6 + t2
             ElseIf t2 >= 2 * tK1 Then
                 xStart = x4
                 xEnd = x6
@@ -323,7 +324,7 @@ Partial Module ModuleConnections
             yLine = yc + t2
             If t2 <= bK1 Then
                 xStart = x4
-                xEnd = x6 - sP / 2
+                xEnd = x6 - t2
             ElseIf t2 >= 2 * bK1 Then
                 xStart = x4
                 xEnd = x6
