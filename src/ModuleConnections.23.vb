@@ -191,7 +191,7 @@ Partial Module ModuleConnections
             yLine = yc - t2
             If t2 <= Krad Then
                 xA = x4F
-                xB = x6F + sP / 2
+                xB = x6F + t2
             ElseIf t2 >= 2 * Krad Then
                 xA = x4F
                 xB = x6F
@@ -203,7 +203,7 @@ Partial Module ModuleConnections
             yLine = yc + t2
             If t2 <= Krad1 Then
                 xA = x4F
-                xB = x6F - sP / 2
+                xB = x6F - t2
             ElseIf t2 >= 2 * Krad1 Then
                 xA = x4F
                 xB = x6F
