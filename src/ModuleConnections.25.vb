@@ -256,7 +256,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc - (a44 - p9O / 2)
+		yLine = yc - (a33 - p9O / 2)
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -278,7 +278,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc + (a44 - p9O / 2)
+		yLine = yc + (a33 - p9O / 2)
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -289,7 +289,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc - a44 - sP / 2
+		yLine = yc - a33 - sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -300,7 +300,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc - a44 + sP / 2
+		yLine = yc - a33 + sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -313,7 +313,7 @@ Partial Module ModuleConnections
 		
 		' The web edge lines are skipped when tW is zero or negative.
 		If tW > 0 Then
-			t2 = (a44 + sP / 2) + tW
+			t2 = (a33 + sP / 2) + tW
 			yLine = yc - t2
 			xLine1 = x9
 			xLine2 = x11
@@ -326,7 +326,7 @@ Partial Module ModuleConnections
 			ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		End If
 		
-		yLine = yc + a44 - sP / 2
+		yLine = yc + a33 - sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -337,7 +337,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc + a44 + sP / 2
+		yLine = yc + a33 + sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -349,7 +349,7 @@ Partial Module ModuleConnections
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
 		If tW > 0 Then
-			t2 = (a44 + sP / 2) + tW
+			t2 = (a33 + sP / 2) + tW
 			yLine = yc + t2
 			xLine1 = x9
 			xLine2 = x11
