@@ -19,6 +19,7 @@ Partial Module ModuleConnections
         ' From here on bP and sP are in drawing units, and every later use relies on that.
         bP = bP * DrawScale
         sP = sP * DrawScale
+        tW = tW * DrawScale
         Dim By As Single = DrawScale * Beam3l2
         lx = CSng(DrawScale * (Beam3XGap + Space1Left))
         Dim START As Single = xc + Length
