@@ -56,6 +56,7 @@ Partial Module ModuleConnections
             y_pos = CInt(yi - (1.55 * n))
             G.DrawString(t2, font, Brush07, x_pos, y_pos, Format)
         End If
+        font.Dispose()
     End Sub
 
     Public Sub DimensionAngelV(St, txt, Unit, TB, LCR, G, Increment, DrawScale, xi, yi, d, Start, Format)
@@ -101,6 +102,7 @@ Partial Module ModuleConnections
             y_pos = CInt(yi)
             G.DrawString(t2, font, Brush07, x_pos, y_pos, Format)
         End If
+        font.Dispose()
     End Sub
 
 
