@@ -46,7 +46,7 @@ Partial Module ModuleConnections
 
     Public Sub DrawPlateV(ev, Pen, DrawScale, Brush, Xc, Yc, hP, tP)
 
-        If hP And tP > 0 Then
+        If hP > 0 And tP > 0 Then
 
             ' The fill is drawn before the outline so the outline stays visible on top.
             ev.fillRectangle(Brush, Xc, Yc, DrawScale * tP, DrawScale * hP)
@@ -60,7 +60,7 @@ Partial Module ModuleConnections
 
     Public Sub DrawPlateH(ev, Pen, DrawScale, Brush, Xc, Yc, tP, hP, Dimension)
 
-        If hP And tP > 0 Then
+        If hP > 0 And tP > 0 Then
 
             ev.fillRectangle(Brush, Xc, Yc, DrawScale * tP, DrawScale * hP)
 
