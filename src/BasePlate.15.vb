@@ -60,7 +60,7 @@ Partial Public Class BasePlate
         yi = StartY12 + 2 * InCrement
         DimensionH("n1", "", "", "Top", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
         ' Format with "#" rounds the value to a whole number of mm.
-        DimensionH("", Str(Format(n1, "#")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
+        DimensionH("", Str(Format(n1, "0")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
         xi = StartX12 + Drawscale * (n1)
         xj = StartX12 + Drawscale * (n1 + b)
         ' Only the top label changes with the box column type. The length drawn and the value
@@ -74,7 +74,7 @@ Partial Public Class BasePlate
         xi = StartX12 + Drawscale * (n1 + b)
         xj = StartX12 + Drawscale * (n1 + b + n2)
         DimensionH("n2", "", "", "Top", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
-        DimensionH("", Str(Format(n2, "#")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
+        DimensionH("", Str(Format(n2, "0")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
         xi = StartX12
         ' The overall B line spans bPlate on its own row below the chain. It is not built from n1
         ' + b + n2, so the two rows agree only when those sum to bPlate.
@@ -121,7 +121,7 @@ Partial Public Class BasePlate
         xj = StartX13
         yi = StartY13 + 2 * InCrement
         DimensionH("m1", "", "", "Top", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
-        DimensionH("", Str(Format(m1, "#")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
+        DimensionH("", Str(Format(m1, "0")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
         xi = StartX13 - Drawscale * (m1 + d)
         xj = StartX13 - Drawscale * (m1)
         DimensionH("0.95hC", "", "", "Top", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
@@ -129,7 +129,7 @@ Partial Public Class BasePlate
         xi = StartX13 - Drawscale * (m1 + d + m2)
         xj = StartX13 - Drawscale * (m1 + d)
         DimensionH("m2", "", "", "Top", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
-        DimensionH("", Str(Format(m2, "#")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
+        DimensionH("", Str(Format(m2, "0")), "", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
         ' H spans dPlate leftward from StartX13.
         xi = StartX13 - Drawscale * (dPlate)
         xj = StartX13
@@ -142,7 +142,7 @@ Partial Public Class BasePlate
         ' Each text block takes four rows of InCrement: m1 uses rows 0–3, m2 rows 4–7, n1 rows
         ' 8–11 and n2 rows 12–15. The verdict shares the row of the f line.
         StartPointDrawY = StartY23
-        txt = "m1=" & Str(Format(m1, "#")) & " mm"
+        txt = "m1=" & Str(Format(m1, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawX = StartX23
         StartPointDrawY = CSng(StartY23 + 1 * InCrement)
@@ -197,7 +197,7 @@ Partial Public Class BasePlate
         StartPointDrawX = StartX23
         ' This block repeats the m1 block using the t-suffixed values.
         StartPointDrawY = CSng(StartY23 + 4 * InCrement)
-        txt = "m2=" & Str(Format(m2, "#")) & " mm"
+        txt = "m2=" & Str(Format(m2, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 5 * InCrement)
         txt = "M=[fp(B×m2)m2]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2t, "0")) & " Kg-Cm"
@@ -240,7 +240,7 @@ Partial Public Class BasePlate
         ' n1 reports the l-suffixed values, the same f3l drawn at the left flange edge, and uses H
         ' in the moment.
         StartPointDrawY = CSng(StartY23 + 8 * InCrement)
-        txt = "n1=" & Str(Format(n1, "#")) & " mm"
+        txt = "n1=" & Str(Format(n1, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 9 * InCrement)
         txt = "M=[fp(H×n1)n1]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "0")) & " Kg-Cm"
@@ -284,7 +284,7 @@ Partial Public Class BasePlate
         StartPointDrawX = StartX23
         ' n2 reports the r-suffixed values, matching the f3r diagram at the right flange edge.
         StartPointDrawY = CSng(StartY23 + 12 * InCrement)
-        txt = "n2=" & Str(Format(n2, "#")) & " mm"
+        txt = "n2=" & Str(Format(n2, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = CSng(StartY23 + 13 * InCrement)
         txt = "M=[fp(H×n2)n2]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "0")) & " Kg-Cm"

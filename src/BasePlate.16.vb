@@ -115,20 +115,20 @@ Partial Public Class BasePlate
         StartPointDrawX = StartX23
         StartPointDrawY = StartY23
         ' The "#" format rounds to a whole number, so a1 = 152.6 prints as 153.
-        txt = "a1=" + Str(Format(a1, "#")) + " mm  ,  " + "a2=" + Str(Format(a2, "#")) + " mm"
+        txt = "a1=" + Str(Format(a1, "0")) + " mm  ,  " + "a2=" + Str(Format(a2, "0")) + " mm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW CHECK IF "a" SHALL BE A1 OR A2
         StartPointDrawY = StartY23 + InCrement
         If a1 = a2 Then
             ' For ordinary numbers exactly one of these three tests holds. The larger overhang
             ' becomes "a" and is also shown in Cm: 153 mm gives "15.3".
-            txt = "a1=a2 , a=a1 بنابراین " + "a=" + Str(Format(a1, "#")) + " mm یا  " + "a=" + Str(Format(a1 / 10, "#.0")) + " Cm"
+            txt = "a1=a2 , a=a1 بنابراین " + "a=" + Str(Format(a1, "0")) + " mm یا  " + "a=" + Str(Format(a1 / 10, "#.0")) + " Cm"
         End If
         If a1 > a2 Then
-            txt = "a1>a2 , a=a1 بنابراین " + "a=" + Str(Format(a1, "#")) + " mm یا  " + "a=" + Str(Format(a1 / 10, "#.0")) + " Cm"
+            txt = "a1>a2 , a=a1 بنابراین " + "a=" + Str(Format(a1, "0")) + " mm یا  " + "a=" + Str(Format(a1 / 10, "#.0")) + " Cm"
         End If
         If a2 > a1 Then
-            txt = "a2>a1 , a=a2 بنابراین " + "a=" + Str(Format(a2, "#")) + " mm یا  " + "a=" + Str(Format(a2 / 10, "#.0")) + " Cm"
+            txt = "a2>a1 , a=a2 بنابراین " + "a=" + Str(Format(a2, "0")) + " mm یا  " + "a=" + Str(Format(a2 / 10, "#.0")) + " Cm"
         End If
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT M2
@@ -188,18 +188,18 @@ Partial Public Class BasePlate
         StartPointDrawX = StartX23
         ' Row 5 is left blank to separate the a block from the c block.
         StartPointDrawY = StartY23 + 6 * InCrement
-        txt = "c1=" + Str(Format(c1, "#")) + " mm  ,  " + "c2=" + Str(Format(c2, "#")) + " mm"
+        txt = "c1=" + Str(Format(c1, "0")) + " mm  ,  " + "c2=" + Str(Format(c2, "0")) + " mm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW CHECK IF "c" SHALL BE C1 OR C2
         StartPointDrawY = StartY23 + 7 * InCrement
         If c1 = c2 Then
-            txt = "c1=c2 , c=c1 بنابراین " + "c=" + Str(Format(c1, "#")) + " mm یا  " + "c=" + Str(Format(c1 / 10, "#.0")) + " Cm"
+            txt = "c1=c2 , c=c1 بنابراین " + "c=" + Str(Format(c1, "0")) + " mm یا  " + "c=" + Str(Format(c1 / 10, "#.0")) + " Cm"
         End If
         If c1 > c2 Then
-            txt = "c1>c2 , c=c1 بنابراین " + "c=" + Str(Format(c1, "#")) + " mm یا  " + "c=" + Str(Format(c1 / 10, "#.0")) + " Cm"
+            txt = "c1>c2 , c=c1 بنابراین " + "c=" + Str(Format(c1, "0")) + " mm یا  " + "c=" + Str(Format(c1 / 10, "#.0")) + " Cm"
         End If
         If c2 > c1 Then
-            txt = "c2>c1 , c=c2 بنابراین " + "c=" + Str(Format(c2, "#")) + " mm یا  " + "c=" + Str(Format(c2 / 10, "#.0")) + " Cm"
+            txt = "c2>c1 , c=c2 بنابراین " + "c=" + Str(Format(c2, "0")) + " mm یا  " + "c=" + Str(Format(c2 / 10, "#.0")) + " Cm"
         End If
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT M3, S3 & f3

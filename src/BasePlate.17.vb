@@ -145,7 +145,7 @@ Partial Public Class BasePlate
         'write design specification
         StartPointDrawX = StartX23
         StartPointDrawY = StartY23
-        txt = "a1=" & Str(Format(a1, "#")) & " mm  ,  a2=" & Str(Format(a2, "#")) & " mm"
+        txt = "a1=" & Str(Format(a1, "0")) & " mm  ,  a2=" & Str(Format(a2, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
         StartPointDrawY = StartY23 + InCrement
@@ -154,13 +154,13 @@ Partial Public Class BasePlate
         If a1 = a2 Then
             ' mm becomes Cm by dividing by 10, so 125 prints as 12.5. With the "#.0" format, 5 mm
             ' prints as .5, with no leading zero.
-            txt = "a1=a2 , a=a1 بنابراین a=" & Str(Format(a1, "#")) & " mm " & "یا" & "  a=" & Str(Format(a1 / 10.0!, "#.0")) & " Cm"
+            txt = "a1=a2 , a=a1 بنابراین a=" & Str(Format(a1, "0")) & " mm " & "یا" & "  a=" & Str(Format(a1 / 10.0!, "#.0")) & " Cm"
         End If
         If a1 > a2 Then
-            txt = "a1>a2 , a=a1 بنابراین a=" & Str(Format(a1, "#")) & " mm " & "یا" & "  a=" & Str(Format(a1 / 10.0!, "#.0")) & " Cm"
+            txt = "a1>a2 , a=a1 بنابراین a=" & Str(Format(a1, "0")) & " mm " & "یا" & "  a=" & Str(Format(a1 / 10.0!, "#.0")) & " Cm"
         End If
         If a2 > a1 Then
-            txt = "a2>a1 , a=a2 بنابراین a=" & Str(Format(a2, "#")) & " mm " & "یا" & "  a=" & Str(Format(a2 / 10.0!, "#.0")) & " Cm"
+            txt = "a2>a1 , a=a2 بنابراین a=" & Str(Format(a2, "0")) & " mm " & "یا" & "  a=" & Str(Format(a2 / 10.0!, "#.0")) & " Cm"
         End If
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 2.0! * InCrement
@@ -216,7 +216,7 @@ Partial Public Class BasePlate
         StartPointDrawY = StartY23 + 6.0! * InCrement
         ' Unlike a, c1 and c2 are each checked in full, using the plate width H. These are the
         ' same f3l and f3r values drawn as diagrams at the top.
-        txt = "c=c1 بنابراین c=" & Str(Format(c1, "#")) & " mm " & "یا" & "  c=" & Str(Format(c1 / 10.0!, "#.0")) & " Cm"
+        txt = "c=c1 بنابراین c=" & Str(Format(c1, "0")) & " mm " & "یا" & "  c=" & Str(Format(c1 / 10.0!, "#.0")) & " Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 7.0! * InCrement
         txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "0")) & " Kg-Cm"
@@ -259,7 +259,7 @@ Partial Public Class BasePlate
 
         StartPointDrawX = StartX23
         StartPointDrawY = StartY23 + 11.0! * InCrement
-        txt = "c=c2 بنابراین c=" & Str(Format(c2, "#")) & " mm " & "یا" & "  c=" & Str(Format(c2 / 10.0!, "#.0")) & " Cm"
+        txt = "c=c2 بنابراین c=" & Str(Format(c2, "0")) & " mm " & "یا" & "  c=" & Str(Format(c2 / 10.0!, "#.0")) & " Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         StartPointDrawY = StartY23 + 12.0! * InCrement
         txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "0")) & " Kg-Cm"
