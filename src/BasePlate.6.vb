@@ -30,24 +30,24 @@ Partial Public Class BasePlate
                 ' Paper sizes are read portrait-wise, so landscape swaps width and height.
                 PaperW = .PaperSize.Height
                 PaperH = .PaperSize.Width
-                Ai = Int(PaperW / InCrement)
-                Aj = Int(PaperH / InCrement)
+                Ai = Int((PaperW - .Margins.Left - .Margins.Right) / InCrement)
+                Aj = Int((PaperH - .Margins.Top - .Margins.Bottom) / InCrement)
                 LeftMargin = .Margins.Left
-                ' The right and bottom edges snap to whole grid cells; e.g. width 850 gives
-                ' Int(43.2) = 43 cells, 846.7, minus the margin.
-                RightMargin = Ai * InCrement - .Margins.Right
+                ' The right and bottom edges snap to whole grid cells inside the margins; e.g.
+                ' width 850 less two margins of 100 gives Int(33.01) = 33 cells, 649.8.
+                RightMargin = LeftMargin + Ai * InCrement
                 TopMargin = .Margins.Top
-                BottomMargin = Aj * InCrement - .Margins.Bottom
+                BottomMargin = TopMargin + Aj * InCrement
             End If
             If Not .Landscape Then
                 PaperH = .PaperSize.Height
                 PaperW = .PaperSize.Width
-                Ai = Int(PaperW / InCrement)
-                Aj = Int(PaperH / InCrement)
+                Ai = Int((PaperW - .Margins.Left - .Margins.Right) / InCrement)
+                Aj = Int((PaperH - .Margins.Top - .Margins.Bottom) / InCrement)
                 LeftMargin = .Margins.Left
-                RightMargin = Ai * InCrement - .Margins.Right
+                RightMargin = LeftMargin + Ai * InCrement
                 TopMargin = .Margins.Top
-                BottomMargin = Aj * InCrement - .Margins.Bottom
+                BottomMargin = TopMargin + Aj * InCrement
             End If
         End With
 

@@ -46,19 +46,19 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int(PageHeight / InCrement)
+            GridCountY = Int((PageHeight - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int(PageWidth / InCrement)
+            GridCountX = Int((PageWidth - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
 
-            ' The right and bottom edges are snapped to whole grid steps before the margin is
-            ' taken off. For example, width 850 gives 850 / 19.69 = 43.17, so 43 steps = 846.69,
-            ' and a right margin of 100 leaves 746.69.
-            RightMargin = GridCountY * InCrement - pagesetup.Margins.Right
+            ' The right and bottom edges are snapped to whole grid steps inside the margins. For
+            ' example, width 850 less two margins of 100 gives 650 / 19.69 = 33.01, so 33 steps,
+            ' and the right edge at 100 + 649.8.
+            RightMargin = LeftMargin + GridCountY * InCrement
             TopMargin = pagesetup.Margins.Top
 
-            BottomMargin = GridCountX * InCrement - pagesetup.Margins.Bottom
+            BottomMargin = TopMargin + GridCountX * InCrement
 
         End If
         ' The two Landscape tests cover both cases, so all four edges are always set before
@@ -69,17 +69,17 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int(PageWidth / InCrement)
+            GridCountY = Int((PageWidth - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int(PageHeight / InCrement)
+            GridCountX = Int((PageHeight - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
 
-            RightMargin = GridCountY * InCrement - pagesetup.Margins.Right
+            RightMargin = LeftMargin + GridCountY * InCrement
 
             TopMargin = pagesetup.Margins.Top
 
-            BottomMargin = GridCountX * InCrement - pagesetup.Margins.Bottom
+            BottomMargin = TopMargin + GridCountX * InCrement
 
         End If
         pagesetup = Nothing
@@ -186,15 +186,15 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int(PageHeight / InCrement)
+            GridCountY = Int((PageHeight - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int(PageWidth / InCrement)
+            GridCountX = Int((PageWidth - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
-            RightMargin = GridCountY * InCrement - pagesetup.Margins.Right
+            RightMargin = LeftMargin + GridCountY * InCrement
             TopMargin = pagesetup.Margins.Top
 
-            BottomMargin = GridCountX * InCrement - pagesetup.Margins.Bottom
+            BottomMargin = TopMargin + GridCountX * InCrement
 
         End If
         If pagesetup.Landscape = False Then
@@ -203,14 +203,14 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int(PageWidth / InCrement)
+            GridCountY = Int((PageWidth - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int(PageHeight / InCrement)
+            GridCountX = Int((PageHeight - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
-            RightMargin = GridCountY * InCrement - pagesetup.Margins.Right
+            RightMargin = LeftMargin + GridCountY * InCrement
             TopMargin = pagesetup.Margins.Top
-            BottomMargin = GridCountX * InCrement - pagesetup.Margins.Bottom
+            BottomMargin = TopMargin + GridCountX * InCrement
 
         End If
 
