@@ -242,7 +242,7 @@ Partial Class BasePlate
         Me.PrintCalToolStripMenuItemEn.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.PrintCalToolStripMenuItemEn.ImageTransparentColor = System.Drawing.Color.Black
         Me.PrintCalToolStripMenuItemEn.Name = "PrintCalToolStripMenuItemEn"
-        Me.PrintCalToolStripMenuItemEn.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.P), System.Windows.Forms.Keys)
+        Me.PrintCalToolStripMenuItemEn.ShortcutKeys = System.Windows.Forms.Keys.None
         Me.PrintCalToolStripMenuItemEn.ShowShortcutKeys = False
         Me.PrintCalToolStripMenuItemEn.Size = New System.Drawing.Size(239, 30)
         Me.PrintCalToolStripMenuItemEn.Text = "Calculation Print"
