@@ -12,7 +12,7 @@ Partial Public Class BeamColumnConnection14
 
             If Plate5Beam2CheckBox.Checked = True Then
                 If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
-                    y = Yc - (DrawScale * (t1SCTopBeam2Right + hBeam2 / 2))
+                    y = Yc - (DrawScale * (t1SCTopBeam2Left + hBeam2 / 2))
                     x = Xc - (DrawScale * hWboxIColumn / 2)
                     DrawPlateH(ev, Pen, DrawScale, Brush4, x, y, hWboxIColumn, t1SCTopBeam2Left, "No")
                 End If
