@@ -180,6 +180,10 @@ Partial Public Class BasePlate
             '-----------------------------------------------
             If MsgBoxAnswer = MsgBoxResult.Yes Then
                 Call ToolBarSave()
+                If BasePlateName = "Unknown" Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
             '-----------------------------------------------
             If MsgBoxAnswer = MsgBoxResult.Cancel Then
@@ -218,6 +222,7 @@ Partial Public Class BasePlate
             '-----------------------------------------------
             If MsgBoxAnswer = MsgBoxResult.Yes Then
                 ToolBarSave()
+                If BasePlateName = "Unknown" Then Exit Sub
                 NewBasePlate()
             End If
             '-----------------------------------------------
@@ -255,6 +260,7 @@ Partial Public Class BasePlate
             '-----------------------------------------------
             If MsgBoxAnswer = MsgBoxResult.Yes Then
                 ToolBarSave()
+                If BasePlateName = "Unknown" Then Exit Sub
                 OpenFile()
             End If
             '-----------------------------------------------
@@ -292,11 +298,18 @@ Partial Public Class BasePlate
     Public Sub ReadFile()
         Dim I As Integer
         Me.Text = LanguageText(130) & " - [ " & BasePlateName & " ]"
+        Dim Backup As Array = CType(BankData.Clone(), Array)
         FileOpen(2, BasePlateName, OpenMode.Input)
-        For I = 1 To Ndata
-            Input(2, BankData(I))
-        Next I
-        FileClose(2)
+        Try
+            For I = 1 To Ndata
+                Input(2, BankData(I))
+            Next I
+        Catch
+            Array.Copy(Backup, BankData, Backup.Length)
+            Throw
+        Finally
+            FileClose(2)
+        End Try
         '-----------------------------------------------
         Call ProgressBar(Ndata, 1)
         mkhControl2 = 1
@@ -333,11 +346,14 @@ Partial Public Class BasePlate
         Dim I As Integer
         '-----------------------------------------------
         FileOpen(1, BasePlateName, OpenMode.Output)
-        For I = 1 To Ndata
-            WriteLine(1, BankData(I))
-            Control(I) = BankData(I)
-        Next I
-        FileClose(1)
+        Try
+            For I = 1 To Ndata
+                WriteLine(1, BankData(I))
+                Control(I) = BankData(I)
+            Next I
+        Finally
+            FileClose(1)
+        End Try
         '-----------------------------------------------
         Call TextLanguage()
         Call ProgressBar(Ndata, 1)

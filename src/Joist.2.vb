@@ -146,6 +146,10 @@ Partial Public Class Joist
             ' MsgBoxResult, so these comparisons hold.
             If Resualt = MsgBoxResult.Yes Then
                 Save()
+                If JoistFileName = "" Then
+                    e.Cancel = True
+                    Exit Sub
+                End If
             End If
             If Resualt = MsgBoxResult.No Then
             End If
