@@ -20,7 +20,7 @@ Partial Module ModuleConnections
     Public Sub DrawBeam4030(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal Scale, ByVal xc, ByVal yc, ByVal pen, ByVal Brush, ByVal hP, ByVal tP, ByVal Length, ByVal Mode)
         ' Draws the beam as one 20-point polygon running Length to the right of xc, centred
         ' vertically on yc.
-        If hP And tP > 0 Then
+        If hP > 0 And tP > 0 Then
             Dim p1, p2, p3, p4, p5, p6, p7, p8, p9, p10 As Point
             Dim p11, p12, p13, p14, p15, p16, p17, p18, p19, p20 As Point
             Dim cutLeft, cutRight As Single

@@ -25,6 +25,7 @@ Partial Module ModuleConnections
 		sP = sP * DrawScale
 		bF = bF * DrawScale
 		tF = tF * DrawScale
+		tW = tW * DrawScale
 		Dim L5 As Single = DrawScale * Beam3l2
 
 		lx = DrawScale * (Beam3XGap + Space1Left)
@@ -256,7 +257,7 @@ Partial Module ModuleConnections
 			u = yc - t2
 			If t2 <= krD Then
 				Sa = x3
-				Sb = x5 + sP / 2
+				Sb = x5 + t2
 			ElseIf t2 >= 2 * krD Then
 				Sa = x3
 				Sb = x5
@@ -269,7 +270,7 @@ Partial Module ModuleConnections
 			u = yc + t2
 			If t2 <= krDy Then
 				Sa = x3
-				Sb = x5 - sP / 2
+				Sb = x5 - t2
 			ElseIf t2 >= 2 * krDy Then
 				Sa = x3
 				Sb = x5

@@ -34,6 +34,7 @@ Partial Module ModuleConnections
 		sP = sP * DrawScale
 		bF = bF * DrawScale
 		tF = tF * DrawScale
+		tW = tW * DrawScale
 		
 		Dim BeamX1 As Single
 		BeamX1 = DrawScale * Beam3l2
@@ -368,7 +369,7 @@ Partial Module ModuleConnections
 			yLine = yc - t2
 			If t2 <= Rr Then
 				xLine1 = x9
-				xLine2 = x11 + sP / 2
+				xLine2 = x11 + t2
 			ElseIf t2 >= 2 * Rr Then
 				xLine1 = x9
 				xLine2 = x11
@@ -381,7 +382,7 @@ Partial Module ModuleConnections
 			yLine = yc + t2
 			If t2 <= Rr2 Then
 				xLine1 = x9
-				xLine2 = x11 - sP / 2
+				xLine2 = x11 - t2
 			ElseIf t2 >= 2 * Rr2 Then
 				xLine1 = x9
 				xLine2 = x11
