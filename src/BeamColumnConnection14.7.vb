@@ -94,6 +94,7 @@ Partial Public Class BeamColumnConnection14
 
         ' This draws straight onto the control, so nothing is retained and a repaint of the
         ' PictureBox wipes the drawing.
+        If DrawGrp13 IsNot Nothing Then DrawGrp13.Dispose()
         DrawGrp13 = Draw13.CreateGraphics
         DrawGrp13.Clear(Color.Azure)
         ' After this, all coordinates are in model units, not pixels.
@@ -261,6 +262,7 @@ Partial Public Class BeamColumnConnection14
 
         DrawScale12 = Min(deltaX, deltaY)
 
+        If DrawGrp12 IsNot Nothing Then DrawGrp12.Dispose()
         DrawGrp12 = Draw12.CreateGraphics
         DrawGrp12.Clear(Color.Azure)
         DrawGrp12.ScaleTransform(DrawScale12, DrawScale12)

@@ -404,6 +404,7 @@ Partial Public Class BeamColumnConnection14
 
         'Calculate the DC
 
+        If DrawGrp23 IsNot Nothing Then DrawGrp23.Dispose()
         DrawGrp23 = Draw23.CreateGraphics
         DrawGrp23.Clear(Color.Azure)
 
