@@ -90,6 +90,15 @@ Public Class BasePlateCalculationTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub StiffenerFlushWithThePlateEdgePrintsTheSheets()
+        Dim f = NewBasePlate()
+        f.ColumnLocation2_NumericUpDown.Value = CDec(bColumn / 2 + ts2)
+        f.Calculation()
+        Assert.Equal(0!, f.c1)
+        Assert.Equal(3, PreviewPages(f).Length)
+    End Sub
+
     Private Function PreviewPages(ByVal f As BasePlate) As PreviewPageInfo()
         Dim Preview As New PreviewPrintController()
         f.PrintCalculation.PrintController = Preview

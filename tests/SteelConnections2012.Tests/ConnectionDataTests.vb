@@ -84,7 +84,21 @@ Public Class ConnectionDataTests
     End Sub
 
     <Fact>
-    Public Sub CancelledOpenLeavesTheDesign()
+    Public Sub NewAfterYesWithTheSaveCancelledKeepsTheDesign()
+        Dim f = NewConnection()
+        f.BottomBeam4CheckBox.Checked = True
+        f.t1TopBeam4NumericUpDown.Value = 17
+        Using Yes = AnswerNextDialog(DialogResult.Yes), Cancel = AnswerNextDialog(DialogResult.Cancel)
+            Cancel.Interval = 1500
+            f.ToolbarNew()
+        End Using
+        Assert.Equal("Unknown", ConnectionName)
+        Assert.True(f.BottomBeam4CheckBox.Checked)
+        Assert.Equal(17.0F, t1TopBeam4)
+    End Sub
+
+    <Fact>
+    Public Sub CancelledOrFailedOpenLeavesTheDesign()
         Dim f = NewConnection()
         f.BottomBeam4CheckBox.Checked = True
         f.t1TopBeam4NumericUpDown.Value = 17
@@ -100,5 +114,20 @@ Public Class ConnectionDataTests
         Assert.Contains(f.TabPageE1, Pages(f))
         Assert.Equal(17.0F, t1TopBeam4)
         Assert.Equal(17, CInt(BankData(755)))
+
+        ' A file cut short: the read fails, the design stays, and the file is closed for the next open.
+        Dim Cut = Path.Combine(Path.GetTempPath(), "ConnectionDataTests.Cut.Sco")
+        IO.File.WriteAllLines(Cut, IO.File.ReadAllLines(file).Take(800))
+        f.t1TopBeam4NumericUpDown.Value = 9
+        f.ToolBarSave()
+        Using AnswerNextDialog(DialogResult.OK, Cut)
+            Assert.ThrowsAny(Of Exception)(Sub() f.ToolbarOpen())
+        End Using
+        Assert.Equal(9, CInt(BankData(755)))
+        Using AnswerNextDialog(DialogResult.OK, file)
+            f.ToolbarOpen()
+        End Using
+        Assert.Equal(file, ConnectionName)
+        Assert.Equal(9.0F, t1TopBeam4)
     End Sub
 End Class
