@@ -34,6 +34,7 @@ Partial Module ModuleConnections
 		sP = sP * DrawScale
 		bF = bF * DrawScale
 		tF = tF * DrawScale
+		tW = tW * DrawScale
 		
 		Dim BeamX1 As Single
 		BeamX1 = DrawScale * Beam3l2
@@ -256,7 +257,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc - (a44 - p9O / 2)
+		yLine = yc - (a33 - p9O / 2)
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -278,7 +279,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc + (a44 - p9O / 2)
+		yLine = yc + (a33 - p9O / 2)
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -289,7 +290,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc - a44 - sP / 2
+		yLine = yc - a33 - sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -300,7 +301,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc - a44 + sP / 2
+		yLine = yc - a33 + sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -313,7 +314,7 @@ Partial Module ModuleConnections
 		
 		' The web edge lines are skipped when tW is zero or negative.
 		If tW > 0 Then
-			t2 = (a44 + sP / 2) + tW
+			t2 = (a33 + sP / 2) + tW
 			yLine = yc - t2
 			xLine1 = x9
 			xLine2 = x11
@@ -326,7 +327,7 @@ Partial Module ModuleConnections
 			ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		End If
 		
-		yLine = yc + a44 - sP / 2
+		yLine = yc + a33 - sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -337,7 +338,7 @@ Partial Module ModuleConnections
 		xLine2 = x9
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
-		yLine = yc + a44 + sP / 2
+		yLine = yc + a33 + sP / 2
 		xLine1 = x9
 		xLine2 = x11
 		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
@@ -349,7 +350,7 @@ Partial Module ModuleConnections
 		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
 		
 		If tW > 0 Then
-			t2 = (a44 + sP / 2) + tW
+			t2 = (a33 + sP / 2) + tW
 			yLine = yc + t2
 			xLine1 = x9
 			xLine2 = x11
@@ -368,7 +369,7 @@ Partial Module ModuleConnections
 			yLine = yc - t2
 			If t2 <= Rr Then
 				xLine1 = x9
-				xLine2 = x11 + sP / 2
+				xLine2 = x11 + t2
 			ElseIf t2 >= 2 * Rr Then
 				xLine1 = x9
 				xLine2 = x11
@@ -381,7 +382,7 @@ Partial Module ModuleConnections
 			yLine = yc + t2
 			If t2 <= Rr2 Then
 				xLine1 = x9
-				xLine2 = x11 - sP / 2
+				xLine2 = x11 - t2
 			ElseIf t2 >= 2 * Rr2 Then
 				xLine1 = x9
 				xLine2 = x11
