@@ -25,10 +25,8 @@ Partial Module ModuleConnections
 		' 0.5 give p9O = 50 and a new bP of 60.
 		p9O = bP * DrawScale
 		
-		' BUG 3265
 		bP = (2 * a44 + bP) * DrawScale
 		
-		' BUG 3265 2 times fillet
 		a33 = a44 * DrawScale
 		
 		sP = sP * DrawScale
@@ -153,7 +151,6 @@ Partial Module ModuleConnections
 		x20 = x6
 		y20 = Y4
 		
-		' BUG 3112
 		If x9 > x6 Then
 			' This keeps x9 from lying right of x6. When it is clamped, the solid x6 to x9 pieces
 			' below shrink to zero length. x15 and x16 were set before this and keep the unclamped
@@ -163,7 +160,6 @@ Partial Module ModuleConnections
 			x5 = x6
 			x4 = x6
 		End If
-		' BUG 3112
 		
 		Point1 = New Point(XcLength, Y)
 		' With Option Strict Off each Single is converted to an Integer pixel by rounding, with
