@@ -103,7 +103,7 @@ Partial Public Class BasePlate
         xR1 = Xlocation + DrawScale * bPlate + 2 * InCrement
         yR1 = Ylocation + DrawScale * (a2 + tf1)
         yR2 = Ylocation + DrawScale * (a2 + tf1 + a)
-        DimensionV("", Str(Str(Format(a, "#"))), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR1, yR2, FormatV)
+        DimensionV("", Str(Format(a, "#")), "", "Left", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR1, yR2, FormatV)
         DimensionV("a", "", "", "Right", "Center", FontScale, ev, InCrement, DrawScale, xR1, yR1, xR1, yR2, FormatV)
         DimFont.Dispose()
 

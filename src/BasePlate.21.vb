@@ -192,7 +192,7 @@ Partial Public Class BasePlate
             yDimU = Ylocation + (DrawScale * (2 * tp1s3b + a2 + tf1))
             yDimD = Ylocation + (DrawScale * (2 * tp1s3b + a2 + tf1 + a3))
 
-            DimensionV("", Str(Str(Format(a3, "#"))), "", "Left", "Center", FontScale, ev, InCrement, _
+            DimensionV("", Str(Format(a3, "#")), "", "Left", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
             DimensionV("a3", "", "", "Right", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
@@ -200,7 +200,7 @@ Partial Public Class BasePlate
             yDimU = Ylocation + (DrawScale * (2 * tp1s3b + a2 + tf1 + a3 + tp2s3))
             yDimD = Ylocation + (DrawScale * (2 * tp1s3b + a2 + tf1 + a3 + tp2s3 + a3))
 
-            DimensionV("", Str(Str(Format(a3, "#"))), "", "Left", "Center", FontScale, ev, InCrement, _
+            DimensionV("", Str(Format(a3, "#")), "", "Left", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
             DimensionV("a3", "", "", "Right", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
@@ -223,7 +223,7 @@ Partial Public Class BasePlate
             yDimU = Ylocation + (DrawScale * (a2 + tf1))
             yDimD = Ylocation + (DrawScale * (a2 + tf1 + a3))
 
-            DimensionV("", Str(Str(Format(a3, "#"))), "", "Left", "Center", FontScale, ev, InCrement, _
+            DimensionV("", Str(Format(a3, "#")), "", "Left", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
             DimensionV("a3", "", "", "Right", "Center", FontScale, ev, InCrement, _
                      DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
@@ -231,7 +231,7 @@ Partial Public Class BasePlate
             yDimU = Ylocation + (DrawScale * (a2 + tf1 + a3 + tp2s3))
             yDimD = Ylocation + (DrawScale * (a2 + tf1 + a3 + tp2s3 + a3))
 
-            DimensionV("", Str(Str(Format(a3, "#"))), "", "Left", "Center", FontScale, ev, InCrement, _
+            DimensionV("", Str(Format(a3, "#")), "", "Left", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
             DimensionV("a3", "", "", "Right", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
@@ -284,14 +284,14 @@ Partial Public Class BasePlate
             yDimD = Ylocation + (DrawScale * (2 * tp1s3b + a2 + tf1 + a))
             DimensionV("a", "", "", "Right", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
-            DimensionV("", Str(Str(Format(a, "#"))), "", "Left", "Center", FontScale, ev, InCrement, _
+            DimensionV("", Str(Format(a, "#")), "", "Left", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
         Else
             yDimU = Ylocation + (DrawScale * (a2 + tf1))
             yDimD = Ylocation + (DrawScale * (a2 + tf1 + a))
             DimensionV("a", "", "", "Right", "Center", FontScale, ev, InCrement, _
                         DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
-            DimensionV("", Str(Str(Format(a, "#"))), "", "Left", "Center", FontScale, ev, InCrement, _
+            DimensionV("", Str(Format(a, "#")), "", "Left", "Center", FontScale, ev, InCrement, _
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
         End If
 
