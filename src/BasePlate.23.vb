@@ -298,7 +298,7 @@ Partial Public Class BasePlate
     Public Sub ReadFile()
         Dim I As Integer
         Me.Text = LanguageText(130) & " - [ " & BasePlateName & " ]"
-        Dim Backup As Array = CType(BankData.Clone(), Array)
+        Dim Backup As Array = BankData.Clone()
         FileOpen(2, BasePlateName, OpenMode.Input)
         Try
             For I = 1 To Ndata

@@ -248,7 +248,7 @@ Partial Public Class BeamColumnConnection14
             If Len(TmpOpenFile.FileName) = 0 Then Exit Sub
             ConnectionName = TmpOpenFile.FileName
             Me.Text = LanguageText(130) & " - [ " & ConnectionName & " ]"
-            Dim Backup As Array = CType(BankData.Clone(), Array)
+            Dim Backup As Array = BankData.Clone()
             FileOpen(2, ConnectionName, OpenMode.Input)
             Try
                 For I = 1 To Ndata
