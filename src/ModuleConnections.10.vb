@@ -6,28 +6,28 @@ Partial Module ModuleConnections
     ''' All sizes are scaled by DrawScale.
     ''' </summary>
     Sub DrawIPB12h(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal DrawScale As Object, ByVal Scale As Object, ByVal xc As Object, ByVal yc As Object, ByVal pen As Object, ByVal Brush As Object, ByVal hP As Object, ByVal tP As Object, ByVal Length As Object, ByVal Mode As Object)
-        ' v90 is the break size at the left end and a90 at the right. A Mode matching none of the
+        ' cutLeft is the break size at the left end and cutRight at the right. A Mode matching none of the
         ' cases leaves both at 0, so both ends are square.
-        Dim v90, a90 As Single
+        Dim cutLeft, cutRight As Single
 
         If Mode = "Right" Then
-            v90 = 0
-            a90 = Cut
+            cutLeft = 0
+            cutRight = Cut
         End If
 
         If Mode = "Left" Then
-            v90 = Cut
-            a90 = 0
+            cutLeft = Cut
+            cutRight = 0
         End If
 
         If Mode = "LeftRight" Then
-            v90 = Cut
-            a90 = Cut
+            cutLeft = Cut
+            cutRight = Cut
         End If
 
         If Mode = "None" Then
-            v90 = Cut
-            a90 = Cut
+            cutLeft = Cut
+            cutRight = Cut
 
         End If
 
@@ -62,27 +62,27 @@ Partial Module ModuleConnections
 
         Dim p5 As New Point(x6, y6)
 
-        ' Right break zigzag. With a90 = 10 and DrawScale = 1, the points relative to (xc +
-        ' Length, yc) are (0,-20), (10,-10), (-10,10), (0,20). With a90 = 0 they collapse onto the
+        ' Right break zigzag. With cutRight = 10 and DrawScale = 1, the points relative to (xc +
+        ' Length, yc) are (0,-20), (10,-10), (-10,10), (0,20). With cutRight = 0 they collapse onto the
         ' centreline, giving a straight end.
         x7 = xc + DrawScale * (Length)
-        y7 = yc - 2 * DrawScale * a90
+        y7 = yc - 2 * DrawScale * cutRight
 
         Dim p6 As New Point(x7, y7)
 
-        x8 = xc + DrawScale * (Length + a90)
-        y8 = yc - DrawScale * (a90)
+        x8 = xc + DrawScale * (Length + cutRight)
+        y8 = yc - DrawScale * (cutRight)
 
         Dim p7 As New Point(x8, y8)
 
-        x9 = xc + DrawScale * (Length - a90)
-        y9 = yc + DrawScale * (a90)
+        x9 = xc + DrawScale * (Length - cutRight)
+        y9 = yc + DrawScale * (cutRight)
 
         Dim p8 As New Point(x9, y9)
 
 
         x10 = xc + DrawScale * (Length)
-        y10 = yc + 2 * DrawScale * a90
+        y10 = yc + 2 * DrawScale * cutRight
 
         Dim p9 As New Point(x10, y10)
 
@@ -116,27 +116,27 @@ Partial Module ModuleConnections
 
         Dim p15 As New Point(x16, y16)
 
-        ' This mirrors the right end using v90, so the zigzag runs the other way.
+        ' This mirrors the right end using cutLeft, so the zigzag runs the other way.
         x17 = xc
-        y17 = yc + 2 * DrawScale * v90
+        y17 = yc + 2 * DrawScale * cutLeft
 
         Dim p16 As New Point(x17, y17)
 
-        x18 = xc - DrawScale * v90
-        y18 = yc + DrawScale * v90
+        x18 = xc - DrawScale * cutLeft
+        y18 = yc + DrawScale * cutLeft
 
 
         Dim p17 As New Point(x18, y18)
 
 
-        x19 = xc + DrawScale * v90
-        y19 = yc - DrawScale * v90
+        x19 = xc + DrawScale * cutLeft
+        y19 = yc - DrawScale * cutLeft
 
 
         Dim p18 As New Point(x19, y19)
 
         x20 = xc
-        y20 = yc - 2 * DrawScale * v90
+        y20 = yc - 2 * DrawScale * cutLeft
 
 
         Dim p19 As New Point(x20, y20)

@@ -10,7 +10,7 @@ Partial Module ModuleConnections
     ''' </summary>
     Public Sub DrawBox12h(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal DrawScale As Object, ByVal Scale As Object, ByVal xc As Object, ByVal yc As Object, ByVal pen As Object, ByVal Brush As Object, ByVal hP As Object, ByVal tP As Object, ByVal Length As Object, ByVal Mode As Object, ByVal BType As Object, ByVal Dimension As Object)
         ' ----- Variables Dimensiones y coordenadas
-        Dim l1, h1, l2, h2, l3, h3, l4, h4, ct1, ct2 As Single
+        Dim l1, h1, l2, h2, l3, h3, l4, h4, cutLeft, cutRight As Single
 
         ' Right mode takes the Beam2 notches at the start end and puts the break symbol at the far
         ' end.
@@ -19,7 +19,7 @@ Partial Module ModuleConnections
             l2 = 0 : h2 = 0
             l3 = 0 : h3 = 0
             l4 = Beam2l4 : h4 = Beam2h4
-            ct1 = 0 : ct2 = Cut
+            cutLeft = 0 : cutRight = Cut
         End If
 
         ' Left mode is the mirror: Beam3 notches at the far end and the break symbol at the start
@@ -29,7 +29,7 @@ Partial Module ModuleConnections
             l2 = Beam3l2 : h2 = Beam3h2
             l3 = Beam3l3 : h3 = Beam3h3
             l4 = 0 : h4 = 0
-            ct1 = Cut : ct2 = 0
+            cutLeft = Cut : cutRight = 0
         End If
 
         If Mode = "LeftRight" Then
@@ -37,7 +37,7 @@ Partial Module ModuleConnections
             l2 = Beam3l2 : h2 = Beam3h2
             l3 = Beam3l3 : h3 = Beam3h3
             l4 = Beam2l4 : h4 = Beam2h4
-            ct1 = Cut : ct2 = Cut
+            cutLeft = Cut : cutRight = Cut
         End If
 
         If Mode = "None" Then
@@ -45,7 +45,7 @@ Partial Module ModuleConnections
             l2 = 0 : h2 = 0
             l3 = 0 : h3 = 0
             l4 = 0 : h4 = 0
-            ct1 = Cut : ct2 = Cut
+            cutLeft = Cut : cutRight = Cut
         End If
 
         x1 = xc : y1 = yc - DrawScale * (hP / 2 - h1)
@@ -60,10 +60,10 @@ Partial Module ModuleConnections
         ' This is the far-end break zigzag. With Cut = 10 and DrawScale = 1, its points sit at y
         ' offsets -20, -10, +10, +20 and x offsets 0, +10, -10, 0 from the end. A zero cut
         ' collapses them onto the centreline and leaves a straight end.
-        x7 = xc + DrawScale * (Length) : y7 = yc - 2 * DrawScale * ct2
-        x8 = xc + DrawScale * (Length + ct2) : y8 = yc - DrawScale * ct2
-        x9 = xc + DrawScale * (Length - ct2) : y9 = yc + DrawScale * ct2
-        x10 = xc + DrawScale * (Length) : y10 = yc + 2 * DrawScale * ct2
+        x7 = xc + DrawScale * (Length) : y7 = yc - 2 * DrawScale * cutRight
+        x8 = xc + DrawScale * (Length + cutRight) : y8 = yc - DrawScale * cutRight
+        x9 = xc + DrawScale * (Length - cutRight) : y9 = yc + DrawScale * cutRight
+        x10 = xc + DrawScale * (Length) : y10 = yc + 2 * DrawScale * cutRight
 
         x11 = xc + DrawScale * (Length) : y11 = yc + DrawScale * (hP / 2 - h3)
         x12 = xc + DrawScale * (Length - l3) : y12 = yc + DrawScale * (hP / 2 - h3)
@@ -71,11 +71,11 @@ Partial Module ModuleConnections
         x14 = xc + DrawScale * l4 : y14 = yc + DrawScale * hP / 2
         x15 = xc + DrawScale * l4 : y15 = yc + DrawScale * (hP / 2 - h4)
         x16 = xc : y16 = yc + DrawScale * (hP / 2 - h4)
-        x17 = xc : y17 = yc + 2 * DrawScale * ct1
-        x18 = xc - DrawScale * ct1 : y18 = yc + DrawScale * ct1
+        x17 = xc : y17 = yc + 2 * DrawScale * cutLeft
+        x18 = xc - DrawScale * cutLeft : y18 = yc + DrawScale * cutLeft
 
-        x19 = xc + DrawScale * ct1 : y19 = yc - DrawScale * ct1
-        x20 = xc : y20 = yc - 2 * DrawScale * ct1
+        x19 = xc + DrawScale * cutLeft : y19 = yc - DrawScale * cutLeft
+        x20 = xc : y20 = yc - 2 * DrawScale * cutLeft
 
         ' The point order walks the outline in one direction: top edge, far-end break, bottom edge
         ' back, then start-end break. Reordering would make the polygon cross itself. New Point

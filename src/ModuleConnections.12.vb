@@ -120,7 +120,7 @@ Partial Module ModuleConnections
 
     End Sub
     Public Sub DrawAngleSectionTopRight(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal r1, ByVal r2, ByVal e1)
-        Dim rbottom, rtop As Single
+        Dim Dia1, Dia2 As Single
         ' Every dimension is scaled up front, so all later arithmetic is in drawing units.
         aL = DrawScale * aL
         sL = DrawScale * sL
@@ -129,8 +129,8 @@ Partial Module ModuleConnections
         e1 = DrawScale * e1
 
 
-        rbottom = 2 * r1
-        rtop = 2 * r2
+        Dia1 = 2 * r1
+        Dia2 = 2 * r2
         Dim x1, x2, x3, x4, x5, x6, x7, x8, x9, x10, x11, x12, x13 As Single
         Dim y1, y2, y3, y4, y5, y6, y7, y8, y9, y10, y11, y12, y13 As Single
         ' Screen y grows downward, so the legs run right and up from the heel at (xC, yC), and sL
@@ -144,10 +144,10 @@ Partial Module ModuleConnections
         ' Points 6, 5, 4 and 3 round the horizontal toe about (xC+aL-r2, yC-sL+r2) at 30, 60 and
         ' 90 degrees. For example, aL 100, sL 10 and r2 5 at scale 1 with xC = yC = 0 put p5 near
         ' (99.3, -7.5).
-        x5 = xC + aL - rtop + r2 * (1 + Cos(30 * PI / 180)) : y5 = yC - sL + r2 * (1 - Sin(30 * PI / 180))
+        x5 = xC + aL - Dia2 + r2 * (1 + Cos(30 * PI / 180)) : y5 = yC - sL + r2 * (1 - Sin(30 * PI / 180))
         Dim p5 As Point = New Point(x5, y5)
 
-        x4 = xC + aL - rtop + r2 * (1 + Cos(60 * PI / 180)) : y4 = yC - sL + r2 * (1 - Sin(60 * PI / 180))
+        x4 = xC + aL - Dia2 + r2 * (1 + Cos(60 * PI / 180)) : y4 = yC - sL + r2 * (1 - Sin(60 * PI / 180))
         Dim p4 As Point = New Point(x4, y4)
 
         x3 = xC + aL - r2 : y3 = yC - sL
@@ -158,10 +158,10 @@ Partial Module ModuleConnections
 
         ' Points 2, 7, 8 and 9 trace the root fillet about (xC+sL+r1, yC-sL-r1) at 270, 240, 210
         ' and 180 degrees.
-        x7 = xC + sL + r1 * (1 + Cos(240 * PI / 180)) : y7 = yC - sL - rbottom + r1 * (1 - Sin(240 * PI / 180))
+        x7 = xC + sL + r1 * (1 + Cos(240 * PI / 180)) : y7 = yC - sL - Dia1 + r1 * (1 - Sin(240 * PI / 180))
         Dim p7 As Point = New Point(x7, y7)
 
-        x8 = xC + sL + r1 * (1 + Cos(210 * PI / 180)) : y8 = yC - sL - rbottom + r1 * (1 - Sin(210 * PI / 180))
+        x8 = xC + sL + r1 * (1 + Cos(210 * PI / 180)) : y8 = yC - sL - Dia1 + r1 * (1 - Sin(210 * PI / 180))
         Dim p8 As Point = New Point(x8, y8)
 
         x9 = xC + sL : y9 = yC - sL - r1
@@ -172,10 +172,10 @@ Partial Module ModuleConnections
 
         ' The vertical toe uses the centre (xC+sL-r2, yC-aL+r2) at 0, 30 and 60 degrees, then
         ' jumps to the outer corner at p13.
-        x11 = xC + sL - rtop + r2 * (1 + Cos(30 * PI / 180)) : y11 = yC - aL + r2 * (1 - Sin(30 * PI / 180))
+        x11 = xC + sL - Dia2 + r2 * (1 + Cos(30 * PI / 180)) : y11 = yC - aL + r2 * (1 - Sin(30 * PI / 180))
         Dim p11 As Point = New Point(x11, y11)
 
-        x12 = xC + sL - rtop + r2 * (1 + Cos(60 * PI / 180)) : y12 = yC - aL + r2 * (1 - Sin(60 * PI / 180))
+        x12 = xC + sL - Dia2 + r2 * (1 + Cos(60 * PI / 180)) : y12 = yC - aL + r2 * (1 - Sin(60 * PI / 180))
         Dim p12 As Point = New Point(x12, y12)
 
         x13 = xC : y13 = yC - aL

@@ -30,8 +30,8 @@ Partial Module ModuleConnections
         Dim pt13 As Point
         Dim Points() As Point
 
-        Dim r2x2 As Single = 2 * r1
-        Dim r3x3 As Single = 2 * r2
+        Dim Dia1 As Single = 2 * r1
+        Dim Dia2 As Single = 2 * r2
 
 
         ' Point takes integers, so each coordinate is rounded to whole device units.
@@ -39,8 +39,8 @@ Partial Module ModuleConnections
         pt2 = New System.Drawing.Point(CSng(xC + aL), CSng(yC))
         ' Toe rounding on a circle of radius r2 centred r2 in from the toe. The 330° and 300°
         ' points go down to pt5 at 270°. Y grows downward, hence 1 - Sin.
-        pt3 = New System.Drawing.Point(CSng(xC + aL - r3x3 + r2 * (Math.Cos(5.7595865315812871) + 1)), CSng(yC + sL - r3x3 + r2 * (1 - Math.Sin(5.7595865315812871))))
-        pt4 = New System.Drawing.Point(CSng(xC + aL - r3x3 + r2 * (Math.Cos(5.2359877559829888) + 1)), CSng(yC + sL - r3x3 + r2 * (1 - Math.Sin(5.2359877559829888))))
+        pt3 = New System.Drawing.Point(CSng(xC + aL - Dia2 + r2 * (Math.Cos(5.7595865315812871) + 1)), CSng(yC + sL - Dia2 + r2 * (1 - Math.Sin(5.7595865315812871))))
+        pt4 = New System.Drawing.Point(CSng(xC + aL - Dia2 + r2 * (Math.Cos(5.2359877559829888) + 1)), CSng(yC + sL - Dia2 + r2 * (1 - Math.Sin(5.2359877559829888))))
         pt5 = New System.Drawing.Point(CSng(xC + aL - r2), CSng(yC + sL))
 
         pt6 = New System.Drawing.Point(CSng(xC + sL + r1), CSng(yC + sL))
@@ -52,8 +52,8 @@ Partial Module ModuleConnections
 
 
         pt10 = New System.Drawing.Point(CSng(xC + sL), CSng(yC + aL - r2))
-        pt11 = New System.Drawing.Point(CSng(xC + sL - r3x3 + r2 * (Math.Cos(5.7595865315812871) + 1)), CSng(yC + aL - r3x3 + r2 * (1 - Math.Sin(5.7595865315812871))))
-        pt12 = New System.Drawing.Point(CSng(xC + sL - r3x3 + r2 * (Math.Cos(5.2359877559829888) + 1)), CSng(yC + aL - r3x3 + r2 * (1 - Math.Sin(5.2359877559829888))))
+        pt11 = New System.Drawing.Point(CSng(xC + sL - Dia2 + r2 * (Math.Cos(5.7595865315812871) + 1)), CSng(yC + aL - Dia2 + r2 * (1 - Math.Sin(5.7595865315812871))))
+        pt12 = New System.Drawing.Point(CSng(xC + sL - Dia2 + r2 * (Math.Cos(5.2359877559829888) + 1)), CSng(yC + aL - Dia2 + r2 * (1 - Math.Sin(5.2359877559829888))))
         pt13 = New System.Drawing.Point(CSng(xC), CSng(yC + aL))
 
 
@@ -93,8 +93,8 @@ Partial Module ModuleConnections
         Dim pt13 As Point
 
         Dim Points() As Point
-        Dim r2x2 As Single = 2 * r1
-        Dim r3x3 As Single = 2 * r2
+        Dim Dia1 As Single = 2 * r1
+        Dim Dia2 As Single = 2 * r2
 
 
         pt1 = New System.Drawing.Point(CSng(xC), CSng(yC))
@@ -107,8 +107,8 @@ Partial Module ModuleConnections
 
 
         pt6 = New System.Drawing.Point(CSng(xC - sL - r1), CSng(yC - sL))
-        pt7 = New System.Drawing.Point(CSng(xC - sL - r2x2 + r1 * (1 + Cos(5.2359877559829888))), CSng(yC - sL - r2x2 + r1 * (1 - Sin(5.2359877559829888))))
-        pt8 = New System.Drawing.Point(CSng(xC - sL - r2x2 + r1 * (1 + Cos(5.7595865315812871))), CSng(yC - sL - r2x2 + r1 * (1 - Sin(5.7595865315812871))))
+        pt7 = New System.Drawing.Point(CSng(xC - sL - Dia1 + r1 * (1 + Cos(5.2359877559829888))), CSng(yC - sL - Dia1 + r1 * (1 - Sin(5.2359877559829888))))
+        pt8 = New System.Drawing.Point(CSng(xC - sL - Dia1 + r1 * (1 + Cos(5.7595865315812871))), CSng(yC - sL - Dia1 + r1 * (1 - Sin(5.7595865315812871))))
         pt9 = New System.Drawing.Point(CSng(xC - sL), CSng(yC - sL - r1))
 
 

@@ -40,41 +40,41 @@ Partial Module ModuleConnections
         ev.DrawPolygon(Pen, PolyPoints)
     End Sub
     'All Angles
-    Public Sub DrawAngleViewTop(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal Thickness)
+    Public Sub DrawAngleViewTop(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal ShowThickness)
         aL = DrawScale * aL : sL = DrawScale * sL : Length = DrawScale * Length
         ' Centres the plate horizontally on xC.
         y = yC - aL : x = xC - Length / 2
         DrawPlateV(ev, Pen, 1, Brush1, x, y, aL, Length)
-        ' The second leg is drawn only when Thickness equals "Yes".
-        If Thickness = "Yes" Then
+        ' The second leg is drawn only when ShowThickness equals "Yes".
+        If ShowThickness = "Yes" Then
             y = yC - sL : DrawPlateV(ev, Pen, 1, Brush1, x, y, sL, Length)
         End If
     End Sub
     'All Angles
-    Public Sub DrawAngleViewBottom(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal Thickness)
+    Public Sub DrawAngleViewBottom(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal ShowThickness)
         aL = DrawScale * aL : sL = DrawScale * sL : Length = DrawScale * Length
         y = yC : x = xC - Length / 2
         DrawPlateV(ev, Pen, 1, Brush1, x, y, aL, Length)
-        If Thickness = "Yes" Then DrawPlateV(ev, Pen, 1, Brush1, x, y, sL, Length)
+        If ShowThickness = "Yes" Then DrawPlateV(ev, Pen, 1, Brush1, x, y, sL, Length)
     End Sub
     'All Angles
-    Public Sub DrawAngleViewLeft(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal Thickness)
+    Public Sub DrawAngleViewLeft(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal ShowThickness)
         aL = DrawScale * aL : sL = DrawScale * sL : Length = DrawScale * Length
         y = yC - Length / 2 : x = xC
         ' Length is passed before the leg size here, the reverse of the top and bottom views.
         DrawPlateV(ev, Pen, 1, Brush1, x, y, Length, aL)
-        If Thickness = "Yes" Then
+        If ShowThickness = "Yes" Then
             ' The second plate is offset by aL - sL from xC, whereas the right view starts both
             ' plates at xC.
             x = xC + aL - sL : DrawPlateV(ev, Pen, 1, Brush1, x, y, Length, sL)
         End If
     End Sub
     'All Angles
-    Public Sub DrawAngleViewRight(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal Thickness)
+    Public Sub DrawAngleViewRight(ByVal ev, ByVal DrawPlatForm, ByVal DrawScale, ByVal xC, ByVal yC, ByVal Pen, ByVal Brush1, ByVal aL, ByVal sL, ByVal Length, ByVal ShowThickness)
         aL = DrawScale * aL : sL = DrawScale * sL : Length = DrawScale * Length
         y = yC - Length / 2 : x = xC
         DrawPlateV(ev, Pen, 1, Brush1, x, y, Length, aL)
-        If Thickness = "Yes" Then DrawPlateV(ev, Pen, 1, Brush1, x, y, Length, sL)
+        If ShowThickness = "Yes" Then DrawPlateV(ev, Pen, 1, Brush1, x, y, Length, sL)
     End Sub
 
 End Module

@@ -2,11 +2,11 @@ Partial Module ModuleConnections
 
     Public Sub DrawBeamIPBIPE23HR(ev, DrawPlatForm, Pen, Brush, xc, yc, bP, sP, tF, bF, tW, Length, K, Alpha, DrawScale)
         'Fillet radius of Hot Rolled IPE Beams
-        Dim Func2 As Single, Func4 As Single
+        Dim Krad As Single, Krad1 As Single
 
         ' Both fillet values are equal. With K = 18 and DrawScale = 2, each is 36.
-        Func2 = K * DrawScale
-        Func4 = K * DrawScale
+        Krad = K * DrawScale
+        Krad1 = K * DrawScale
         bP = bP * DrawScale
         sP = sP * DrawScale
         bF = bF * DrawScale
@@ -17,7 +17,7 @@ Partial Module ModuleConnections
         Dim p1, p2, p3, p4, p5, p6, p7, p8, p9, p10, p11, p12, p13, p14, p15, p16, p17, p18, p19, p20 As Drawing.Point
 
         Dim X1 As Single = xc
-        Dim X2, X3, X4, X5, X6, X7, X8, X9, X10, X11, X12, X13, X14, X22, X44 As Single
+        Dim X2, X3, X4, X5, X6, X7, X8, X9, X10, X11, X12, X13, X14, xStart, xEnd As Single
 
         Dim Y1 As Single = yc - sP / 2
         X2 = xc + bBeam1 / 2 - lx
@@ -38,13 +38,13 @@ Partial Module ModuleConnections
         ' p8 to p11 cut the plate end from yc - 2R to yc + 2R, where R = K * DrawScale. With R =
         ' 36 the notch runs from yc - 72 to yc + 72, with p9 at (X7 + 36, yc - 36) and p10 at (X7
         ' - 36, yc + 36).
-        Dim Y8 As Single = yc - 2 * Func2
-        X9 = X8 + Func2
-        Dim Y9 As Single = yc - Func2
-        X10 = X8 - Func2
-        Y10 = yc + Func2
+        Dim Y8 As Single = yc - 2 * Krad
+        X9 = X8 + Krad
+        Dim Y9 As Single = yc - Krad
+        X10 = X8 - Krad
+        Y10 = yc + Krad
         X11 = X8
-        Y11 = yc + 2 * Func2
+        Y11 = yc + 2 * Krad
         X12 = X8
         Y12 = yc + bP / 2
         X13 = X6
@@ -65,7 +65,7 @@ Partial Module ModuleConnections
         x20 = X3
         y20 = Y13
 
-        Dim Y44 As Single
+        Dim yLine As Single
 
         ' Points p5, p6, p13 and p14 are built after this clamp, but x15 to x20 were set from the
         ' unclamped xc + l1.
@@ -126,142 +126,142 @@ Partial Module ModuleConnections
         ev.DrawPolygon(Pen, v2)
 
         t2 = sP / 2
-        Y44 = yc - t2
+        yLine = yc - t2
 
         ' The three cases follow where this line meets the end notch. Within R it stops past X7,
-        ' beyond 2R it stops at X7, and in between it is shortened. With R = 36 and t2 = 50, X44 =
+        ' beyond 2R it stops at X7, and in between it is shortened. With R = 36 and t2 = 50, xEnd =
         ' X7 + 22.
-        If t2 <= Func2 Then
-            X22 = X5
-            X44 = X7 + sP / 2
-        ElseIf t2 >= 2 * Func2 Then
-            X22 = X5
-            X44 = X7
+        If t2 <= Krad Then
+            xStart = X5
+            xEnd = X7 + sP / 2
+        ElseIf t2 >= 2 * Krad Then
+            xStart = X5
+            xEnd = X7
         Else
-            X22 = X5
-            X44 = X7 + (2 * Func2 - t2)
+            xStart = X5
+            xEnd = X7 + (2 * Krad - t2)
         End If
 
-        ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-        Y44 = yc + t2
+        yLine = yc + t2
 
-        If t2 <= Func4 Then
-            X22 = X5
-            X44 = X7 - sP / 2
-        ElseIf t2 >= 2 * Func4 Then
-            X22 = X5
-            X44 = X7
+        If t2 <= Krad1 Then
+            xStart = X5
+            xEnd = X7 - sP / 2
+        ElseIf t2 >= 2 * Krad1 Then
+            xStart = X5
+            xEnd = X7
         Else
-            X22 = X5
-            X44 = X7 - (2 * Func2 - t2)
+            xStart = X5
+            xEnd = X7 - (2 * Krad - t2)
         End If
 
-        ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
         ' The sign of tW picks the side. Positive tW puts the line at yc + sP/2 + tW, and negative
         ' tW puts it at yc - sP/2 + tW. When tW is zero, no web line is drawn. tW is not
         ' multiplied by DrawScale.
         If tW > 0 Then
             t2 = sP / 2 + tW
-            Y44 = yc + t2
-            If t2 <= Func4 Then
-                X22 = X5
-                X44 = X7 - t2
-            ElseIf t2 >= 2 * Func4 Then
-                X22 = X5
-                X44 = X7
+            yLine = yc + t2
+            If t2 <= Krad1 Then
+                xStart = X5
+                xEnd = X7 - t2
+            ElseIf t2 >= 2 * Krad1 Then
+                xStart = X5
+                xEnd = X7
             Else
-                X22 = X5
-                X44 = X7 - (2 * Func2 - t2)
+                xStart = X5
+                xEnd = X7 - (2 * Krad - t2)
             End If
 
-            ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            X22 = X4
-            X44 = X3
+            xStart = X4
+            xEnd = X3
 
-            ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            X22 = X2
-            X44 = X5
+            xStart = X2
+            xEnd = X5
 
-            ev.DrawLine(Pen, X22, Y44, X44, Y44)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
         End If
 
         If tW < 0 Then
             t2 = -sP / 2 + tW
-            Y44 = yc + t2
-            If Math.Abs(t2) <= Func4 Then
-                X22 = X5
-                X44 = X7 - t2
-            ElseIf Math.Abs(t2) >= 2 * Func4 Then
-                X22 = X5
-                X44 = X7
+            yLine = yc + t2
+            If Math.Abs(t2) <= Krad1 Then
+                xStart = X5
+                xEnd = X7 - t2
+            ElseIf Math.Abs(t2) >= 2 * Krad1 Then
+                xStart = X5
+                xEnd = X7
             Else
-                X22 = X5
-                X44 = X7 + (2 * Func2 + t2)
+                xStart = X5
+                xEnd = X7 + (2 * Krad + t2)
             End If
 
-            ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            X22 = X4
-            X44 = X3
+            xStart = X4
+            xEnd = X3
 
-            ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            X22 = X2
-            X44 = X5
+            xStart = X2
+            xEnd = X5
 
-            ev.DrawLine(Pen, X22, Y44, X44, Y44)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
         End If
 
         ' Flange lines are drawn only when both tF and bF are positive.
         If tF > 0 And bF > 0 Then
             t2 = bF / 2
-            Y44 = yc - t2
+            yLine = yc - t2
 
-            If t2 <= Func2 Then
-                X22 = X5
-                X44 = X7 + t2
-            ElseIf t2 >= 2 * Func2 Then
-                X22 = X5
-                X44 = X7
+            If t2 <= Krad Then
+                xStart = X5
+                xEnd = X7 + t2
+            ElseIf t2 >= 2 * Krad Then
+                xStart = X5
+                xEnd = X7
             Else
-                X22 = X5
-                X44 = X7 + (2 * Func2 - t2)
+                xStart = X5
+                xEnd = X7 + (2 * Krad - t2)
             End If
 
-            ev.DrawLine(Pen, X22, Y44, X44, Y44)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-            Y44 = yc + t2
+            yLine = yc + t2
 
-            If t2 <= Func4 Then
-                X22 = X5
-                X44 = X7 - t2
-            ElseIf t2 >= 2 * Func4 Then
-                X22 = X5
-                X44 = X7
+            If t2 <= Krad1 Then
+                xStart = X5
+                xEnd = X7 - t2
+            ElseIf t2 >= 2 * Krad1 Then
+                xStart = X5
+                xEnd = X7
             Else
-                X22 = X5
-                X44 = X7 - (2 * Func2 - t2)
+                xStart = X5
+                xEnd = X7 - (2 * Krad - t2)
             End If
 
-            ev.DrawLine(Pen, X22, Y44, X44, Y44)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-            Y44 = yc - t2
-            X22 = x15
-            X44 = X6
+            yLine = yc - t2
+            xStart = x15
+            xEnd = X6
 
-            ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            Y44 = yc + t2
-            X22 = x16
-            X44 = X13
+            yLine = yc + t2
+            xStart = x16
+            xEnd = X13
 
-            ev.DrawLine(DoshPen18, X22, Y44, X44, Y44)
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
         End If
 

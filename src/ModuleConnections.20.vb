@@ -8,20 +8,20 @@ Partial Module ModuleConnections
     ByVal Brush As Object, ByVal xc As Object, ByVal yc As Object, ByVal bP As Object,
     ByVal sP As Object, ByVal tF As Object, ByVal bF As Object, ByVal tW As Object,
     ByVal Length As Object, ByVal K As Object, ByVal Alpha As Object, ByVal DrawScale As Object)
-        Dim npl1 As Single, npl2 As Single
+        Dim Krad As Single, Krad1 As Single
         Dim adzPoints1() As System.Drawing.Point
         Dim adzPoints2() As System.Drawing.Point
         Dim adzPoints3() As System.Drawing.Point
 
-        ' npl1 sets the break-mark step. The zigzag at the beam end spans yc - 2*npl1 to yc +
-        ' 2*npl1.
-        npl1 = K * DrawScale
+        ' Krad sets the break-mark step. The zigzag at the beam end spans yc - 2*Krad to yc +
+        ' 2*Krad.
+        Krad = K * DrawScale
 
-        npl2 = K * DrawScale
+        Krad1 = K * DrawScale
 
 
-        Dim tpf As Single
-        tpf = bP * DrawScale
+        Dim bP1 As Single
+        bP1 = bP * DrawScale
         ' This must run before a33 is scaled on the next line, because it adds the raw a33 to the
         ' raw bP. a33 is scaled in place, so everything below reads it in drawing units.
         bP = (a33 + bP) * DrawScale
@@ -30,9 +30,9 @@ Partial Module ModuleConnections
         bF = bF * DrawScale
         tF = tF * DrawScale
         tW = tW * DrawScale
-        Dim l2x As Single
+        Dim l1 As Single
 
-        l2x = DrawScale * Beam2l1
+        l1 = DrawScale * Beam2l1
 
 
         lx = DrawScale * (Beam2XGap + Space1Right)
@@ -41,7 +41,7 @@ Partial Module ModuleConnections
         Dim point11, point12, point13, point14, point15, point16, point17, point18, point19, point20 As System.Drawing.Point
         Dim x1, x2, x3, x4, x5, x6, x7, x8, x9, x10, x11, x12, x13, x14 As Single
         Dim y1, y2, y3, y4, y5, y6, y7, y8, y9, y10, y11, y12, y13, y14 As Single
-        Dim xL1, xL2, yL As Single
+        Dim xStart, xEnd, yLine As Single
         x1 = xc
         y1 = yc - sP / 2
         x2 = xc + bBeam1 / 2 - lx
@@ -50,29 +50,29 @@ Partial Module ModuleConnections
         y3 = yc + sP / 2
         x4 = x1
         y4 = y3
-        x5 = xc + l2x
+        x5 = xc + l1
         y5 = y2
         x6 = x5
         y6 = yc - bP / 2
         x7 = xc + Length
         y7 = y6
         x8 = x7
-        ' Zigzag vertices: x8 at -2*npl1, x8 + npl1 at -npl1, x8 - npl1 at +npl1, then x8 again at
-        ' +2*npl1.
-        y8 = yc - (2 * npl1)
-        x9 = x8 + npl1
-        y9 = yc - npl1
-        x10 = x8 - npl1
-        y10 = yc + npl1
+        ' Zigzag vertices: x8 at -2*Krad, x8 + Krad at -Krad, x8 - Krad at +Krad, then x8 again at
+        ' +2*Krad.
+        y8 = yc - (2 * Krad)
+        x9 = x8 + Krad
+        y9 = yc - Krad
+        x10 = x8 - Krad
+        y10 = yc + Krad
         x11 = x8
-        y11 = yc + (2 * npl1)
+        y11 = yc + (2 * Krad)
         x12 = x8
         y12 = yc + bP / 2
         x13 = x6
         y13 = y12
         x14 = x6
         y14 = yc + sP / 2
-        x15 = xc + l2x
+        x15 = xc + l1
         y15 = y6
         x16 = x15
         y16 = y13
@@ -134,160 +134,160 @@ Partial Module ModuleConnections
         ev.FillPolygon(Brush, adzPoints3)
         ev.DrawPolygon(Pen, adzPoints3)
 
-        ' The x end is chosen so the line stops on the zigzag. For example, with npl1 = 10 and t2
+        ' The x end is chosen so the line stops on the zigzag. For example, with Krad = 10 and t2
         ' = 15 it ends at x7 + 5; with t2 = 5 it ends at x7 + 5; with t2 = 25 it ends at x7.
-        t2 = (a33 - tpf) / 2
-        yL = yc - t2
-        If t2 <= npl1 Then
-            xL1 = x5
-            xL2 = x7 + t2
-        ElseIf t2 >= 2 * npl1 Then
-            xL1 = x5
-            xL2 = x7
+        t2 = (a33 - bP1) / 2
+        yLine = yc - t2
+        If t2 <= Krad Then
+            xStart = x5
+            xEnd = x7 + t2
+        ElseIf t2 >= 2 * Krad Then
+            xStart = x5
+            xEnd = x7
         Else
-            xL1 = x5
-            xL2 = x7 + (2 * npl1 - t2)
+            xStart = x5
+            xEnd = x7 + (2 * Krad - t2)
         End If
         ' Each edge line is drawn in three parts: x5 to the end with DoshPen18, xc to x2 with
         ' DoshPen18, and x2 to x5 with Pen.
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x4
-        xL2 = x3
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x2
-        xL2 = x5
-        ev.DrawLine(Pen, xL1, yL, xL2, yL)
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x4
+        xEnd = x3
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x2
+        xEnd = x5
+        ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yL = yc + t2
+        yLine = yc + t2
         ' Below yc the zigzag mirrors, so the offsets are subtracted from x7.
-        If t2 <= npl2 Then
-            xL1 = x5
-            xL2 = x7 - t2
+        If t2 <= Krad1 Then
+            xStart = x5
+            xEnd = x7 - t2
 
-        ElseIf t2 >= 2 * npl2 Then
-            xL1 = x5
-            xL2 = x7
+        ElseIf t2 >= 2 * Krad1 Then
+            xStart = x5
+            xEnd = x7
         Else
-            xL1 = x5
-            xL2 = x7 - (2 * npl1 - t2)
+            xStart = x5
+            xEnd = x7 - (2 * Krad - t2)
         End If
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x4
-        xL2 = x3
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x2
-        xL2 = x5
-        ev.DrawLine(Pen, xL1, yL, xL2, yL)
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x4
+        xEnd = x3
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x2
+        xEnd = x5
+        ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yL = yc - a33 / 2 - sP / 2
-        xL1 = x5
-        xL2 = x7
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x4
-        xL2 = x3
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x2
-        xL2 = x5
-        ev.DrawLine(Pen, xL1, yL, xL2, yL)
+        yLine = yc - a33 / 2 - sP / 2
+        xStart = x5
+        xEnd = x7
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x4
+        xEnd = x3
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x2
+        xEnd = x5
+        ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yL = yc - a33 / 2 + sP / 2
-        xL1 = x5
-        xL2 = x7
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x4
-        xL2 = x3
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x2
-        xL2 = x5
-        ev.DrawLine(Pen, xL1, yL, xL2, yL)
+        yLine = yc - a33 / 2 + sP / 2
+        xStart = x5
+        xEnd = x7
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x4
+        xEnd = x3
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x2
+        xEnd = x5
+        ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         ' A zero or negative tW draws no weld line.
         If tW > 0 Then
             t2 = a33 / 2 + sP / 2 + tW
-            yL = yc - t2
-            xL1 = x5
-            xL2 = x7
-            ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-            xL1 = x4
-            xL2 = x3
-            ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-            xL1 = x2
-            xL2 = x5
-            ev.DrawLine(Pen, xL1, yL, xL2, yL)
+            yLine = yc - t2
+            xStart = x5
+            xEnd = x7
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+            xStart = x4
+            xEnd = x3
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+            xStart = x2
+            xEnd = x5
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         End If
 
-        yL = yc + a33 / 2 - sP / 2
-        xL1 = x5
-        xL2 = x7
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
+        yLine = yc + a33 / 2 - sP / 2
+        xStart = x5
+        xEnd = x7
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-        xL1 = x4
-        xL2 = x3
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
+        xStart = x4
+        xEnd = x3
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-        xL1 = x2
-        xL2 = x5
-        ev.DrawLine(Pen, xL1, yL, xL2, yL)
+        xStart = x2
+        xEnd = x5
+        ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yL = yc + a33 / 2 + sP / 2
-        xL1 = x5
-        xL2 = x7
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x4
-        xL2 = x3
-        ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-        xL1 = x2
-        xL2 = x5
-        ev.DrawLine(Pen, xL1, yL, xL2, yL)
+        yLine = yc + a33 / 2 + sP / 2
+        xStart = x5
+        xEnd = x7
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x4
+        xEnd = x3
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+        xStart = x2
+        xEnd = x5
+        ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         If tW > 0 Then
             t2 = a33 / 2 + sP / 2 + tW
-            yL = yc + t2
-            xL1 = x5
-            xL2 = x7
-            ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-            xL1 = x4
-            xL2 = x3
-            ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
-            xL1 = x2
-            xL2 = x5
-            ev.DrawLine(Pen, xL1, yL, xL2, yL)
+            yLine = yc + t2
+            xStart = x5
+            xEnd = x7
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+            xStart = x4
+            xEnd = x3
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+            xStart = x2
+            xEnd = x5
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         End If
         ' Both tF and bF must be positive for the flange edges at yc ± bF/2 to be drawn.
         If tF > 0 And bF > 0 Then
             t2 = bF / 2
-            yL = yc - t2
-            If t2 <= npl1 Then
-                xL1 = x5
-                xL2 = x7 + t2
-            ElseIf t2 >= 2 * npl1 Then
-                xL1 = x5
-                xL2 = x7
+            yLine = yc - t2
+            If t2 <= Krad Then
+                xStart = x5
+                xEnd = x7 + t2
+            ElseIf t2 >= 2 * Krad Then
+                xStart = x5
+                xEnd = x7
             Else
-                xL1 = x5
-                xL2 = x7 + (2 * npl1 - t2)
+                xStart = x5
+                xEnd = x7 + (2 * Krad - t2)
             End If
-            ev.DrawLine(Pen, xL1, yL, xL2, yL)
-            yL = yc + t2
-            If t2 <= npl2 Then
-                xL1 = x5
-                xL2 = x7 - t2
-            ElseIf t2 >= 2 * npl2 Then
-                xL1 = x5
-                xL2 = x7
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
+            yLine = yc + t2
+            If t2 <= Krad1 Then
+                xStart = x5
+                xEnd = x7 - t2
+            ElseIf t2 >= 2 * Krad1 Then
+                xStart = x5
+                xEnd = x7
             Else
-                xL1 = x5
-                xL2 = x7 - (2 * npl1 - t2)
+                xStart = x5
+                xEnd = x7 - (2 * Krad - t2)
             End If
-            ev.DrawLine(Pen, xL1, yL, xL2, yL)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-            yL = yc - t2
-            xL1 = x15
-            xL2 = x6
-            ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
+            yLine = yc - t2
+            xStart = x15
+            xEnd = x6
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            yL = yc + t2
-            xL1 = x16
-            xL2 = x13
-            ev.DrawLine(DoshPen18, xL1, yL, xL2, yL)
+            yLine = yc + t2
+            xStart = x16
+            xEnd = x13
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
         End If
     End Sub

@@ -10,24 +10,24 @@ Partial Module ModuleConnections
     ''' drawing units after the call.
     ''' </summary>
     Public Sub DrawBeam3IPE23HR(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal Pen As Object, ByVal Brush As Object, ByVal xc As Object, ByVal yc As Object, ByVal bP As Object, ByVal sP As Object, ByVal tF As Object, ByVal bF As Object, ByVal tW As Object, ByVal Length As Object, ByVal K As Object, ByVal Alpha As Object, ByVal DrawScale As Object)
-        Dim tK1 As Single
-        Dim a As Single
-        Dim bK1 As Single
+        Dim Krad As Single
+        Dim bP1 As Single
+        Dim Krad1 As Single
         Dim xStart As Single
         Dim xEnd As Single
         Dim yLine As Single
-        Dim j As Single
+        Dim l1 As Single
         Dim PolygonP1(3) As System.Drawing.Point
         Dim PolygonP11(7) As System.Drawing.Point
         Dim PolygonP2(3) As System.Drawing.Point
         Dim PolygonP21(3) As System.Drawing.Point
         Dim PolygonP22(3) As System.Drawing.Point
 
-        ' tK1 and bK1 are always equal. The lower-edge branches below mix the two names without
+        ' Krad and Krad1 are always equal. The lower-edge branches below mix the two names without
         ' changing the result.
-        tK1 = K * DrawScale
-        bK1 = K * DrawScale
-        a = bP * DrawScale
+        Krad = K * DrawScale
+        Krad1 = K * DrawScale
+        bP1 = bP * DrawScale
         ' This must run before a33 is scaled, because it reads both inputs unscaled. For example,
         ' a33 = 40, bP = 100 and DrawScale = 0.5 give bP = 90 and a = 50. From here on, a is the
         ' scaled input width and bP is the full width with a33 added on both sides.
@@ -37,7 +37,7 @@ Partial Module ModuleConnections
         bF = bF * DrawScale
         tF = tF * DrawScale
         tW = tW * DrawScale
-        j = DrawScale * Beam2l1
+        l1 = DrawScale * Beam2l1
         lx = DrawScale * (Beam2XGap + Space1Right)
 
         Dim x0, x1, x2, x3, x4, x5, x6, x7, x8, x9, x10, x11, x12, x13 As Single
@@ -53,27 +53,27 @@ Partial Module ModuleConnections
         y2 = yc + (sP / 2)
         x3 = x0
         y3 = y2
-        x4 = xc + j
+        x4 = xc + l1
         y4 = y1
         x5 = x4
         y5 = yc - bP / 2
         x6 = xc + Length
         y6 = y5
         x7 = x6
-        y7 = yc - 2 * tK1
-        x8 = x7 + tK1
-        y8 = yc - tK1
-        x9 = x7 - tK1
-        y9 = yc + tK1
+        y7 = yc - 2 * Krad
+        x8 = x7 + Krad
+        y8 = yc - Krad
+        x9 = x7 - Krad
+        y9 = yc + Krad
         x10 = x7
-        y10 = yc + 2 * tK1
+        y10 = yc + 2 * Krad
         x11 = x7
         y11 = yc + (bP / 2)
         x12 = x5
         y12 = y11
         x13 = x5
         y13 = yc + (sP / 2)
-        x15 = xc + j
+        x15 = xc + l1
         y15 = y5
         x16 = x15
         y16 = y12
@@ -132,7 +132,7 @@ Partial Module ModuleConnections
         PolygonP11(5) = p10
         PolygonP11(6) = p11
         PolygonP11(7) = p12
-        ' Points p7 to p10 form a zigzag break at x6, each step tK1 wide. Filling first and then
+        ' Points p7 to p10 form a zigzag break at x6, each step Krad wide. Filling first and then
         ' outlining keeps the outline visible on top of the fill.
         ev.FillPolygon(Brush, PolygonP11)
         ev.DrawPolygon(Pen, PolygonP11)
@@ -155,40 +155,40 @@ Partial Module ModuleConnections
         PolygonP22(3) = p2
         ev.DrawPolygon(Pen, PolygonP22)
 
-        ' Lines end where they meet the zigzag. Between tK1 and 2 * tK1 the upper end is x6 + (2 *
-        ' tK1 - t2); below tK1 it is x6 + t2. For example, tK1 = 10 and t2 = 15 give x6 + 5 on the
+        ' Lines end where they meet the zigzag. Between Krad and 2 * Krad the upper end is x6 + (2 *
+        ' Krad - t2); below Krad it is x6 + t2. For example, Krad = 10 and t2 = 15 give x6 + 5 on the
         ' upper line and x6 - 5 on the lower one.
         t2 = sP / 2
         yLine = yc - t2
-        If t2 <= tK1 Then
+        If t2 <= Krad Then
             xStart = x4
             xEnd = x6 + sP / 2
-        ElseIf t2 >= 2 * tK1 Then
+        ElseIf t2 >= 2 * Krad Then
             xStart = x4
             xEnd = x6
         Else
             xStart = x4
-            xEnd = x6 + (2 * tK1 - t2)
+            xEnd = x6 + (2 * Krad - t2)
         End If
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
         yLine = yc + t2
 
         ' The lower zigzag slopes the other way, so the same offsets are subtracted.
-        If t2 <= bK1 Then
+        If t2 <= Krad1 Then
             xStart = x4
             xEnd = x6 - sP / 2
-        ElseIf t2 >= 2 * bK1 Then
+        ElseIf t2 >= 2 * Krad1 Then
             xStart = x4
             xEnd = x6
         Else
             xStart = x4
-            xEnd = x6 - (2 * tK1 - t2)
+            xEnd = x6 - (2 * Krad - t2)
         End If
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
         ' Each line is drawn in three pieces, xc to x1, x4 to x6 and x1 to x4, and only the last
         ' uses Pen.
-        yLine = yc - (a / 2)
+        yLine = yc - (bP1 / 2)
         xStart = x4
         xEnd = x6
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
@@ -199,7 +199,7 @@ Partial Module ModuleConnections
         xEnd = x4
         ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yLine = yc - (a33 - a / 2)
+        yLine = yc - (a33 - bP1 / 2)
         xStart = x4
         xEnd = x6
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
@@ -210,7 +210,7 @@ Partial Module ModuleConnections
         xEnd = x4
         ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yLine = yc + (a / 2)
+        yLine = yc + (bP1 / 2)
         xStart = x4
         xEnd = x6
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
@@ -221,7 +221,7 @@ Partial Module ModuleConnections
         xEnd = x4
         ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-        yLine = yc + (a33 - a / 2)
+        yLine = yc + (a33 - bP1 / 2)
         xStart = x4
         xEnd = x6
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
@@ -309,28 +309,28 @@ Partial Module ModuleConnections
         If tF > 0 And bF > 0 Then
             t2 = bF / 2
             yLine = yc - t2
-            If t2 <= tK1 Then
+            If t2 <= Krad Then
                 xStart = x4
                 xEnd = x6 + t2
-            ElseIf t2 >= 2 * tK1 Then
+            ElseIf t2 >= 2 * Krad Then
                 xStart = x4
                 xEnd = x6
             Else
                 xStart = x4
-                xEnd = x6 + (2 * tK1 - t2)
+                xEnd = x6 + (2 * Krad - t2)
             End If
             ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
             yLine = yc + t2
-            If t2 <= bK1 Then
+            If t2 <= Krad1 Then
                 xStart = x4
                 xEnd = x6 - t2
-            ElseIf t2 >= 2 * bK1 Then
+            ElseIf t2 >= 2 * Krad1 Then
                 xStart = x4
                 xEnd = x6
             Else
                 xStart = x4
-                xEnd = x6 - (2 * tK1 - t2)
+                xEnd = x6 - (2 * Krad - t2)
             End If
             ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 

@@ -3,13 +3,13 @@ Partial Module ModuleConnections
     Public Sub DrawBeamIBox23HR(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal Pen As Object, ByVal Brush As Object, ByVal xc As Object, ByVal yc As Object, ByVal bP As Object, ByVal sP As Object, ByVal tW As Object, ByVal Length As Object, ByVal K As Object, ByVal Alpha As Object, ByVal DrawScale As Object)
         ' K is scaled once here; the break zigzag and the flange-line stops below both depend on G
         ' and H.
-        Dim G As Single = K * DrawScale, H As Single = K * DrawScale
+        Dim Krad As Single = K * DrawScale, Krad1 As Single = K * DrawScale
 
         bP = bP * DrawScale
         sP = sP * DrawScale
         tW = tW * DrawScale
 
-        Dim J As Single = DrawScale * Beam2l1
+        Dim l1 As Single = DrawScale * Beam2l1
         ' -------------------------------------------------------------------------------
         lx = DrawScale * (Beam2XGap + Space1Right)
         ' -------------------------------------------------------------------------------
@@ -61,7 +61,7 @@ Partial Module ModuleConnections
         x4 = x1
         y4 = y3
 
-        x5 = xc + J
+        x5 = xc + l1
         y5 = y2
 
         x6 = x5
@@ -73,16 +73,16 @@ Partial Module ModuleConnections
         x8 = x7
         ' P8 to P11 form the break zigzag that ends the beam at x7. Each step is G high and G
         ' wide.
-        y8 = yc - 2 * G
+        y8 = yc - 2 * Krad
 
-        x9 = x8 + G
-        y9 = yc - G
+        x9 = x8 + Krad
+        y9 = yc - Krad
 
-        x10 = x8 - G
-        y10 = yc + G
+        x10 = x8 - Krad
+        y10 = yc + Krad
 
         x11 = x8
-        y11 = yc + 2 * G
+        y11 = yc + 2 * Krad
 
         x12 = x8
         y12 = yc + bP / 2
@@ -92,7 +92,7 @@ Partial Module ModuleConnections
         x14 = x6
         y14 = yc + sP / 2
 
-        x15 = xc + J
+        x15 = xc + l1
         y15 = y6
         x16 = x15
         y16 = y13
@@ -159,24 +159,24 @@ Partial Module ModuleConnections
         ' = 10 and t2 = 15 it hits the segment P8–P9, so it ends at x7 + 5.
         t2 = sP / 2
         yLine = yc - t2
-        If t2 <= G Then
+        If t2 <= Krad Then
             xStart = x5 : xEnd = x7 + sP / 2
-        ElseIf t2 >= 2 * G Then
+        ElseIf t2 >= 2 * Krad Then
             xStart = x5 : xEnd = x7
         Else
-            xStart = x5 : xEnd = x7 + (2 * G - t2)
+            xStart = x5 : xEnd = x7 + (2 * Krad - t2)
         End If
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
         yLine = yc + t2
         ' H equals G, so this mirrors the upper line on the lower zigzag segments, ending left of
         ' x7 instead of right.
-        If t2 <= H Then
+        If t2 <= Krad1 Then
             xStart = x5 : xEnd = x7 - sP / 2
-        ElseIf t2 >= 2 * H Then
+        ElseIf t2 >= 2 * Krad1 Then
             xStart = x5 : xEnd = x7
         Else
-            xStart = x5 : xEnd = x7 - (2 * G - t2)
+            xStart = x5 : xEnd = x7 - (2 * Krad - t2)
         End If
         ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 

@@ -13,20 +13,20 @@ Partial Module ModuleConnections
         sP = sP * DrawScale
         bF = bF * DrawScale
         tF = tF * DrawScale
-        Dim Lxc As Single = DrawScale * Beam3l2
+        Dim l2 As Single = DrawScale * Beam3l2
         lx = DrawScale * (Beam3XGap + Space1Left)
         Dim P1, P2, P3, P4, P5, P6, P7, P8, P9, P10, P11, P12, P13, P14, P15, P16, P17, P18, P19, P20 As System.Drawing.Point
-        Dim x12 As Single = xc + Length
-        Dim x9F, x10F, x11F, x12F, x13F, x1F, x2F, x3F, x4F, x5F, x6F, x7F, x8F, xA, xB As Single
+        Dim XcLength As Single = xc + Length
+        Dim x9F, x10F, x11F, x12F, x13F, x1F, x2F, x3F, x4F, x5F, x6F, x7F, x8F, xStart, xEnd As Single
         Dim y1 As Single = yc - sP / 2
-        x1F = x12 - bBeam1 / 2 + lx
+        x1F = XcLength - bBeam1 / 2 + lx
         Dim y9F, y10F, y11F, y12F, y13F As Single
         Dim y1F As Single = y1
         x2F = x1F
         Dim y2F As Single = yc + sP / 2
-        x3F = x12
+        x3F = XcLength
         Dim y3F As Single = y2F
-        x4F = x12 - Lxc
+        x4F = XcLength - l2
         Dim y4F As Single = y1F
         x5F = x4F
         Dim y5F As Single = yc - bP / 2
@@ -46,13 +46,13 @@ Partial Module ModuleConnections
         y12F = y11F
         x13F = x4F
         y13F = yc + sP / 2
-        x15 = x12 - Lxc
+        x15 = XcLength - l2
         y15 = y5F
         x16 = x15
         y16 = y12F
-        x17 = x12
+        x17 = XcLength
         y17 = y5F
-        x18 = x12
+        x18 = XcLength
         y18 = y12F
         x19 = x1F
         y19 = y5F
@@ -70,7 +70,7 @@ Partial Module ModuleConnections
         End If
         ' System.Drawing.Point takes integers, so each Single coordinate is rounded to the nearest
         ' whole pixel here.
-        P1 = New System.Drawing.Point(x12, y1)
+        P1 = New System.Drawing.Point(XcLength, y1)
         P2 = New System.Drawing.Point(x1F, y1F)
         P3 = New System.Drawing.Point(x2F, y2F)
         P4 = New System.Drawing.Point(x3F, y3F)
@@ -113,28 +113,28 @@ Partial Module ModuleConnections
         ' stops at sP/2 past x6F. From 2*Krad on it reaches x6F. In between it stops at 2*Krad -
         ' t2, e.g. Krad 10 and t2 15 give x6F + 5.
         If t2 <= Krad Then
-            xA = x4F
-            xB = x6F + sP / 2
+            xStart = x4F
+            xEnd = x6F + sP / 2
         ElseIf t2 >= 2 * Krad Then
-            xA = x4F
-            xB = x6F
+            xStart = x4F
+            xEnd = x6F
         Else
-            xA = x4F
-            xB = x6F + (2 * Krad - t2)
+            xStart = x4F
+            xEnd = x6F + (2 * Krad - t2)
         End If
-        ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+        ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
         yLine = yc + t2
         If t2 <= Krad1 Then
-            xA = x4F
-            xB = x6F - sP / 2
+            xStart = x4F
+            xEnd = x6F - sP / 2
         ElseIf t2 >= 2 * Krad1 Then
-            xA = x4F
-            xB = x6F
+            xStart = x4F
+            xEnd = x6F
         Else
-            xA = x4F
-            xB = x6F - (2 * Krad - t2)
+            xStart = x4F
+            xEnd = x6F - (2 * Krad - t2)
         End If
-        ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+        ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
 
         ' The sign of tW picks the side of the extra line. Positive puts it at yc + sP/2 + tW,
         ' negative at yc - sP/2 + tW.
@@ -142,84 +142,84 @@ Partial Module ModuleConnections
             t2 = sP / 2 + tW
             yLine = yc + t2
             If t2 <= Krad1 Then
-                xA = x4F
-                xB = x6F - t2
+                xStart = x4F
+                xEnd = x6F - t2
             ElseIf t2 >= 2 * Krad1 Then
-                xA = x4F
-                xB = x6F
+                xStart = x4F
+                xEnd = x6F
             Else
-                xA = x4F
-                xB = x6F - (2 * Krad - t2)
+                xStart = x4F
+                xEnd = x6F - (2 * Krad - t2)
             End If
-            ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+            ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
 
             ' The same yLine is reused: dashed from x3F to x2F, then solid from x1F to x4F.
-            xA = x3F
-            xB = x2F
-            ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+            xStart = x3F
+            xEnd = x2F
+            ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
 
-            xA = x1F
-            xB = x4F
-            ev.DrawLine(Pen, xA, yLine, xB, yLine)
+            xStart = x1F
+            xEnd = x4F
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         End If
         If tW < 0 Then
             t2 = -sP / 2 + tW
             yLine = yc + t2
             If Math.Abs(t2) <= Krad1 Then
-                xA = x4F
-                xB = x6F - t2
+                xStart = x4F
+                xEnd = x6F - t2
             ElseIf Math.Abs(t2) >= 2 * Krad1 Then
-                xA = x4F
-                xB = x6F
+                xStart = x4F
+                xEnd = x6F
             Else
-                xA = x4F
-                xB = x6F + (2 * Krad + t2)
+                xStart = x4F
+                xEnd = x6F + (2 * Krad + t2)
             End If
-            ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+            ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
 
-            xA = x3F
-            xB = x2F
-            ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+            xStart = x3F
+            xEnd = x2F
+            ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
 
-            xA = x1F
-            xB = x4F
-            ev.DrawLine(Pen, xA, yLine, xB, yLine)
+            xStart = x1F
+            xEnd = x4F
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         End If
         'FLANGE TOP
         If tF > 0 And bF > 0 Then
             t2 = bF / 2
             yLine = yc - t2
             If t2 <= Krad Then
-                xA = x4F
-                xB = x6F + t2
+                xStart = x4F
+                xEnd = x6F + t2
             ElseIf t2 >= 2 * Krad Then
-                xA = x4F
-                xB = x6F
+                xStart = x4F
+                xEnd = x6F
             Else
-                xA = x4F
-                xB = x6F + (2 * Krad - t2)
+                xStart = x4F
+                xEnd = x6F + (2 * Krad - t2)
             End If
-            ev.DrawLine(Pen, xA, yLine, xB, yLine)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
             yLine = yc + t2
             If t2 <= Krad1 Then
-                xA = x4F
-                xB = x6F - t2
+                xStart = x4F
+                xEnd = x6F - t2
             ElseIf t2 >= 2 * Krad1 Then
-                xA = x4F
-                xB = x6F
+                xStart = x4F
+                xEnd = x6F
             Else
-                xA = x4F
-                xB = x6F - (2 * Krad - t2)
+                xStart = x4F
+                xEnd = x6F - (2 * Krad - t2)
             End If
-            ev.DrawLine(Pen, xA, yLine, xB, yLine)
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
             yLine = yc - t2
-            xA = x15
-            xB = x5F
-            ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+            xStart = x15
+            xEnd = x5F
+            ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
             yLine = yc + t2
-            xA = x16
-            xB = x12F
-            ev.DrawLine(MainModule.DoshPen18, xA, yLine, xB, yLine)
+            xStart = x16
+            xEnd = x12F
+            ev.DrawLine(MainModule.DoshPen18, xStart, yLine, xEnd, yLine)
         End If
     End Sub
 #End Region

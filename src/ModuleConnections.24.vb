@@ -8,25 +8,25 @@ Partial Module ModuleConnections
 	''' unscaled; bP, sP, bF, tF and K are multiplied by DrawScale below.
 	''' </summary>
 	Public Sub DrawBeam2IPE23HL(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal Pen As Object, ByVal Brush As Object, ByVal xc As Object, ByVal yc As Object, ByVal bP As Object, ByVal sP As Object, ByVal tF As Object, ByVal bF As Object, ByVal tW As Object, ByVal Length As Object, ByVal K As Object, ByVal Alpha As Object, ByVal DrawScale As Object)
-		Dim S9 As Single
+		Dim bP1 As Single
 		Dim Points() As Point
 		Dim PointsA() As Point
 		Dim PointsB() As Point
-		Dim Sa As Single
-		Dim Sb As Single
-		Dim krD As Single = K * DrawScale
-		Dim krDy As Single = K * DrawScale
+		Dim xStart As Single
+		Dim xEnd As Single
+		Dim Krad As Single = K * DrawScale
+		Dim Krad1 As Single = K * DrawScale
 
 		' Keep this order. S9 must take bP before it is replaced, and bP must add a44 before a44
 		' is scaled in place.
-		S9 = bP * DrawScale
+		bP1 = bP * DrawScale
 		bP = (a44 + bP) * DrawScale
 		a44 = a44 * DrawScale
 		sP = sP * DrawScale
 		bF = bF * DrawScale
 		tF = tF * DrawScale
 		tW = tW * DrawScale
-		Dim L5 As Single = DrawScale * Beam3l2
+		Dim l2 As Single = DrawScale * Beam3l2
 
 		lx = DrawScale * (Beam3XGap + Space1Left)
 
@@ -39,20 +39,20 @@ Partial Module ModuleConnections
 		Dim y1 As Single = yc + sP / 2
 		Dim x2 As Single = xB
 		Dim y2 As Single = y1
-		Dim x3 As Single = xB - L5
+		Dim x3 As Single = xB - l2
 		Dim y3 As Single = y0
 		Dim x4 As Single = x3
 		Dim y4 As Single = yc - bP / 2
 		Dim x5 As Single = xc
 		Dim y5 As Single = y4
 		Dim x6 As Single = xc
-		Dim y6 As Single = yc - 2 * krD
-		Dim x7 As Single = xc + krD
-		Dim y7 As Single = yc - krD
-		Dim x8 As Single = xc - krD
-		Dim y8 As Single = yc + krD
+		Dim y6 As Single = yc - 2 * Krad
+		Dim x7 As Single = xc + Krad
+		Dim y7 As Single = yc - Krad
+		Dim x8 As Single = xc - Krad
+		Dim y8 As Single = yc + Krad
 		Dim x9 As Single = xc
-		Dim y9 As Single = yc + 2 * krD
+		Dim y9 As Single = yc + 2 * Krad
 		Dim x10 As Single = xc
 		Dim y10 As Single = yc + bP / 2
 		Dim x11 As Single = x4
@@ -60,7 +60,7 @@ Partial Module ModuleConnections
 		Dim x12 As Single = x3
 		Dim y12 As Single = yc + sP / 2
 
-		x15 = xB - L5
+		x15 = xB - l2
 		y15 = y4
 		x16 = x15
 		y16 = y11
@@ -118,177 +118,177 @@ Partial Module ModuleConnections
 		ev.FillPolygon(Brush, PointsB)
 		ev.DrawPolygon(Pen, PointsB)
 
-		t2 = (a44 - S9) / 2
+		t2 = (a44 - bP1) / 2
 
-		Dim u As Single = yc - t2
-		' The line ends on the zigzag break p6-p7-p8-p9 at xc. For example, with krD = 10 and t2 =
+		Dim yLine As Single = yc - t2
+		' The line ends on the zigzag break p6-p7-p8-p9 at xc. For example, with Krad = 10 and t2 =
 		' 15, the end is x5 + 5 on the p6-p7 leg.
-		If t2 <= krD Then
-			Sa = x3
-			Sb = x5 + t2
-		ElseIf t2 >= 2 * krD Then
-			Sa = x3
-			Sb = x5
+		If t2 <= Krad Then
+			xStart = x3
+			xEnd = x5 + t2
+		ElseIf t2 >= 2 * Krad Then
+			xStart = x3
+			xEnd = x5
 		Else
-			Sa = x3
-			Sb = x5 + (2 * krD - t2)
+			xStart = x3
+			xEnd = x5 + (2 * Krad - t2)
 		End If
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
 		' Each level is drawn in three pieces: xB to x0, then x0 to x3 with Pen, then x3 to the
 		' break.
-		Sa = x2
-		Sb = x1
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		xStart = x2
+		xEnd = x1
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x0
-		Sb = x3
-		ev.DrawLine(Pen, Sa, u, Sb, u)
+		xStart = x0
+		xEnd = x3
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-		u = yc + t2
-		' This mirrors the upper case on the p8-p9 leg. krDy and krD hold the same value.
-		If t2 <= krDy Then
-			Sa = x3
-			Sb = x5 - t2
-		ElseIf t2 >= 2 * krDy Then
-			Sa = x3
-			Sb = x5
+		yLine = yc + t2
+		' This mirrors the upper case on the p8-p9 leg. Krad1 and Krad hold the same value.
+		If t2 <= Krad1 Then
+			xStart = x3
+			xEnd = x5 - t2
+		ElseIf t2 >= 2 * Krad1 Then
+			xStart = x3
+			xEnd = x5
 		Else
-			Sa = x3
-			Sb = x5 - (2 * krD - t2)
+			xStart = x3
+			xEnd = x5 - (2 * Krad - t2)
 		End If
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x2
-		Sb = x1
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		xStart = x2
+		xEnd = x1
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x0
-		Sb = x3
-		ev.DrawLine(Pen, Sa, u, Sb, u)
+		xStart = x0
+		xEnd = x3
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-		u = yc - a44 / 2 - sP / 2
-		Sa = x3
-		Sb = x5
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		yLine = yc - a44 / 2 - sP / 2
+		xStart = x3
+		xEnd = x5
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x2
-		Sb = x1
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		xStart = x2
+		xEnd = x1
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x0
-		Sb = x3
-		ev.DrawLine(Pen, Sa, u, Sb, u)
+		xStart = x0
+		xEnd = x3
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-		u = yc - a44 / 2 + sP / 2
-		Sa = x3
-		Sb = x5
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		yLine = yc - a44 / 2 + sP / 2
+		xStart = x3
+		xEnd = x5
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x2
-		Sb = x1
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		xStart = x2
+		xEnd = x1
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x0
-		Sb = x3
-		ev.DrawLine(Pen, Sa, u, Sb, u)
+		xStart = x0
+		xEnd = x3
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
 		' The web-thickness lines are drawn only when tW is positive.
 		If tW > 0 Then
 			t2 = a44 / 2 + sP / 2 + tW
-			u = yc - t2
-			Sa = x3
-			Sb = x5
-			ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+			yLine = yc - t2
+			xStart = x3
+			xEnd = x5
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-			Sa = x2
-			Sb = x1
-			ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+			xStart = x2
+			xEnd = x1
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-			Sa = x0
-			Sb = x3
-			ev.DrawLine(Pen, Sa, u, Sb, u)
+			xStart = x0
+			xEnd = x3
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		End If
 
-		u = yc + a44 / 2 - sP / 2
-		Sa = x3
-		Sb = x5
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		yLine = yc + a44 / 2 - sP / 2
+		xStart = x3
+		xEnd = x5
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x2
-		Sb = x1
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		xStart = x2
+		xEnd = x1
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x0
-		Sb = x3
-		ev.DrawLine(Pen, Sa, u, Sb, u)
+		xStart = x0
+		xEnd = x3
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-		u = yc + a44 / 2 + sP / 2
-		Sa = x3
-		Sb = x5
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		yLine = yc + a44 / 2 + sP / 2
+		xStart = x3
+		xEnd = x5
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x2
-		Sb = x1
-		ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+		xStart = x2
+		xEnd = x1
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-		Sa = x0
-		Sb = x3
-		ev.DrawLine(Pen, Sa, u, Sb, u)
+		xStart = x0
+		xEnd = x3
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
 		If tW > 0 Then
 			t2 = a44 / 2 + sP / 2 + tW
-			u = yc + t2
-			Sa = x3
-			Sb = x5
-			ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+			yLine = yc + t2
+			xStart = x3
+			xEnd = x5
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-			Sa = x2
-			Sb = x1
-			ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+			xStart = x2
+			xEnd = x1
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-			Sa = x0
-			Sb = x3
-			ev.DrawLine(Pen, Sa, u, Sb, u)
+			xStart = x0
+			xEnd = x3
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		End If
 
 		If tF > 0 And bF > 0 Then
 			t2 = bF / 2
-			u = yc - t2
-			If t2 <= krD Then
-				Sa = x3
-				Sb = x5 + t2
-			ElseIf t2 >= 2 * krD Then
-				Sa = x3
-				Sb = x5
+			yLine = yc - t2
+			If t2 <= Krad Then
+				xStart = x3
+				xEnd = x5 + t2
+			ElseIf t2 >= 2 * Krad Then
+				xStart = x3
+				xEnd = x5
 			Else
-				Sa = x3
-				Sb = x5 + (2 * krD - t2)
+				xStart = x3
+				xEnd = x5 + (2 * Krad - t2)
 			End If
-			ev.DrawLine(Pen, Sa, u, Sb, u)
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-			u = yc + t2
-			If t2 <= krDy Then
-				Sa = x3
-				Sb = x5 - t2
-			ElseIf t2 >= 2 * krDy Then
-				Sa = x3
-				Sb = x5
+			yLine = yc + t2
+			If t2 <= Krad1 Then
+				xStart = x3
+				xEnd = x5 - t2
+			ElseIf t2 >= 2 * Krad1 Then
+				xStart = x3
+				xEnd = x5
 			Else
-				Sa = x3
-				Sb = x5 - (2 * krD - t2)
+				xStart = x3
+				xEnd = x5 - (2 * Krad - t2)
 			End If
-			ev.DrawLine(Pen, Sa, u, Sb, u)
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
-			u = yc - t2
-			Sa = x15
-			Sb = x4
-			ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+			yLine = yc - t2
+			xStart = x15
+			xEnd = x4
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-			u = yc + t2
-			Sa = x16
-			Sb = x11
-			ev.DrawLine(DoshPen18, Sa, u, Sb, u)
+			yLine = yc + t2
+			xStart = x16
+			xEnd = x11
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 		End If
 	End Sub
 End Module

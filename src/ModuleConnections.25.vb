@@ -7,23 +7,23 @@ Partial Module ModuleConnections
 	' DrawBeam3IPE_23HL
 	Public Sub DrawBeam3IPE23HL(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal Pen As Object, ByVal Brush As Object, ByVal xc As Object, ByVal yc As Object, ByVal bP As Object, ByVal sP As Object, ByVal tF As Object, ByVal bF As Object, ByVal tW As Object, ByVal Length As Object, ByVal K As Object, ByVal Alpha As Object, ByVal DrawScale As Object)
 		
-		Dim p9O As Single
+		Dim bP1 As Single
 		Dim Points() As Point
 		Dim Points2() As Point
 		Dim Points3() As Point
 		Dim Points9() As Point
 		Dim Points18() As Point
-		Dim Rr As Single
-		Dim Rr2 As Single
+		Dim Krad As Single
+		Dim Krad1 As Single
 		
-		' Rr and Rr2 get the same value, so the notch is symmetric about yc.
-		Rr = K * DrawScale
-		Rr2 = K * DrawScale
+		' Rr and Krad1 get the same value, so the notch is symmetric about yc.
+		Krad = K * DrawScale
+		Krad1 = K * DrawScale
 		
-		' p9O keeps the scaled plate width before bP is widened by 2 * a44 below, and the p9O / 2
+		' bP1 keeps the scaled plate width before bP is widened by 2 * a44 below, and the bP1 / 2
 		' lines further down depend on that order. For example, bP = 100, a44 = 10 and DrawScale =
-		' 0.5 give p9O = 50 and a new bP of 60.
-		p9O = bP * DrawScale
+		' 0.5 give bP1 = 50 and a new bP of 60.
+		bP1 = bP * DrawScale
 		
 		bP = (2 * a44 + bP) * DrawScale
 		
@@ -34,8 +34,8 @@ Partial Module ModuleConnections
 		tF = tF * DrawScale
 		tW = tW * DrawScale
 		
-		Dim BeamX1 As Single
-		BeamX1 = DrawScale * Beam3l2
+		Dim l2 As Single
+		l2 = DrawScale * Beam3l2
 		
 		lx = DrawScale * (Beam3XGap + Space1Left)
 		
@@ -103,8 +103,8 @@ Partial Module ModuleConnections
 		Dim x13 As Single
 		Dim Y13 As Single
 		
-		Dim xLine1 As Single
-		Dim xLine2 As Single
+		Dim xStart As Single
+		Dim xEnd As Single
 		Dim yLine As Single
 		
 		XcLength = xc + Length
@@ -117,20 +117,20 @@ Partial Module ModuleConnections
 		x8 = XcLength
 		Y8 = Y7
 		
-		x9 = XcLength - BeamX1
+		x9 = XcLength - l2
 		Y9 = Y6
 		x10 = x9
 		Y10 = yc - (bP / 2)
 		x11 = xc
 		Y11 = Y10
 		x12 = xc
-		Y12 = yc - 2 * Rr
-		x13 = xc + Rr
-		Y13 = yc - Rr
-		X1 = xc - Rr
-		Y1 = yc + Rr
+		Y12 = yc - 2 * Krad
+		x13 = xc + Krad
+		Y13 = yc - Krad
+		X1 = xc - Krad
+		Y1 = yc + Krad
 		X2 = xc
-		Y2 = yc + 2 * Rr
+		Y2 = yc + 2 * Krad
 		X3 = xc
 		Y3 = yc + (bP / 2)
 		x4 = x10
@@ -138,7 +138,7 @@ Partial Module ModuleConnections
 		x5 = x9
 		Y5 = yc + (sP / 2)
 		
-		x15 = XcLength - BeamX1
+		x15 = XcLength - l2
 		y15 = Y10
 		x16 = x15
 		y16 = Y4
@@ -213,190 +213,190 @@ Partial Module ModuleConnections
 		' The line ends on the notch edge of the Points2 outline. Within Rr of yc that edge is the
 		' diagonal x = xc + t2, and beyond Rr it is x = xc + (2 * Rr - t2). For example, Rr = 10
 		' and t2 = 15 end the line at xc + 5, while t2 >= 20 ends it at xc.
-		If t2 <= Rr Then
-			xLine1 = x9
-			xLine2 = x11 + sP / 2
-		ElseIf t2 >= 2 * Rr Then
-			xLine1 = x9
-			xLine2 = x11
+		If t2 <= Krad Then
+			xStart = x9
+			xEnd = x11 + sP / 2
+		ElseIf t2 >= 2 * Krad Then
+			xStart = x9
+			xEnd = x11
 		Else
-			xLine1 = x9
-			xLine2 = x11 + (2 * Rr - t2)
+			xStart = x9
+			xEnd = x11 + (2 * Krad - t2)
 		End If
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 		
 		yLine = yc + t2
-		' Rr2 always equals Rr here, so mixing Rr2 in the test with Rr in the formula gives the
+		' Krad1 always equals Rr here, so mixing Krad1 in the test with Rr in the formula gives the
 		' same result as the upper side, mirrored.
-		If t2 <= Rr2 Then
-			xLine1 = x9
-			xLine2 = x11 - sP / 2
-		ElseIf t2 >= 2 * Rr2 Then
-			xLine1 = x9
-			xLine2 = x11
+		If t2 <= Krad1 Then
+			xStart = x9
+			xEnd = x11 - sP / 2
+		ElseIf t2 >= 2 * Krad1 Then
+			xStart = x9
+			xEnd = x11
 		Else
-			xLine1 = x9
-			xLine2 = x11 - (2 * Rr - t2)
+			xStart = x9
+			xEnd = x11 - (2 * Krad - t2)
 		End If
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 		
-		yLine = yc - p9O / 2
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
+		yLine = yc - bP1 / 2
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 		' Each level below has dashed pieces from x9 to x11 and from x8 to x7, and a solid piece
 		' between x6 and x9.
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
-		yLine = yc - (a33 - p9O / 2)
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		yLine = yc - (a33 - bP1 / 2)
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
-		yLine = yc + p9O / 2
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		yLine = yc + bP1 / 2
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
-		yLine = yc + (a33 - p9O / 2)
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		yLine = yc + (a33 - bP1 / 2)
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
 		yLine = yc - a33 - sP / 2
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
 		yLine = yc - a33 + sP / 2
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
 		' The web edge lines are skipped when tW is zero or negative.
 		If tW > 0 Then
 			t2 = (a33 + sP / 2) + tW
 			yLine = yc - t2
-			xLine1 = x9
-			xLine2 = x11
-			ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-			xLine1 = x8
-			xLine2 = x7
-			ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-			xLine1 = x6
-			xLine2 = x9
-			ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+			xStart = x9
+			xEnd = x11
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+			xStart = x8
+			xEnd = x7
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+			xStart = x6
+			xEnd = x9
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		End If
 		
 		yLine = yc + a33 - sP / 2
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
 		yLine = yc + a33 + sP / 2
-		xLine1 = x9
-		xLine2 = x11
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x8
-		xLine2 = x7
-		ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-		xLine1 = x6
-		xLine2 = x9
-		ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+		xStart = x9
+		xEnd = x11
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x8
+		xEnd = x7
+		ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+		xStart = x6
+		xEnd = x9
+		ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		
 		If tW > 0 Then
 			t2 = (a33 + sP / 2) + tW
 			yLine = yc + t2
-			xLine1 = x9
-			xLine2 = x11
-			ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-			xLine1 = x8
-			xLine2 = x7
-			ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
-			xLine1 = x6
-			xLine2 = x9
-			ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+			xStart = x9
+			xEnd = x11
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+			xStart = x8
+			xEnd = x7
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
+			xStart = x6
+			xEnd = x9
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 		End If
 		
 		' And evaluates both sides, and the flange lines need both values positive.
 		If tF > 0 And bF > 0 Then
 			t2 = bF / 2
 			yLine = yc - t2
-			If t2 <= Rr Then
-				xLine1 = x9
-				xLine2 = x11 + t2
-			ElseIf t2 >= 2 * Rr Then
-				xLine1 = x9
-				xLine2 = x11
+			If t2 <= Krad Then
+				xStart = x9
+				xEnd = x11 + t2
+			ElseIf t2 >= 2 * Krad Then
+				xStart = x9
+				xEnd = x11
 			Else
-				xLine1 = x9
-				xLine2 = x11 + (2 * Rr - t2)
+				xStart = x9
+				xEnd = x11 + (2 * Krad - t2)
 			End If
-			ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 			
 			yLine = yc + t2
-			If t2 <= Rr2 Then
-				xLine1 = x9
-				xLine2 = x11 - t2
-			ElseIf t2 >= 2 * Rr2 Then
-				xLine1 = x9
-				xLine2 = x11
+			If t2 <= Krad1 Then
+				xStart = x9
+				xEnd = x11 - t2
+			ElseIf t2 >= 2 * Krad1 Then
+				xStart = x9
+				xEnd = x11
 			Else
-				xLine1 = x9
-				xLine2 = x11 - (2 * Rr - t2)
+				xStart = x9
+				xEnd = x11 - (2 * Krad - t2)
 			End If
-			ev.DrawLine(Pen, xLine1, yLine, xLine2, yLine)
+			ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 			
 			yLine = yc - t2
-			xLine1 = x15
-			xLine2 = x10
-			ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
+			xStart = x15
+			xEnd = x10
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 			
 			yLine = yc + t2
-			xLine1 = x16
-			xLine2 = x4
-			ev.DrawLine(DoshPen18, xLine1, yLine, xLine2, yLine)
+			xStart = x16
+			xEnd = x4
+			ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 		End If
 	End Sub
 End Module

@@ -9,18 +9,18 @@ Partial Module ModuleConnections
     Public Sub DrawBeamIBox23HL(ByVal ev, ByVal DrawPlatForm, ByVal Pen, ByVal Brush, ByVal xc, ByVal yc, ByVal bP, ByVal sP, ByVal tW, ByVal Length, ByVal K, ByVal Alpha, ByVal DrawScale)
 
 
-        Dim Rx2 As Single
-        Dim StemMW2 As Single
+        Dim Krad1 As Single
+        Dim Krad As Single
 
         ' Both hold K in drawing units, so the top and bottom break tests below use the same
         ' thresholds.
-        StemMW2 = CSng(K * DrawScale)
-        Rx2 = CSng(K * DrawScale)
+        Krad = CSng(K * DrawScale)
+        Krad1 = CSng(K * DrawScale)
         ' From here on bP and sP are in drawing units, and every later use relies on that.
         bP = bP * DrawScale
         sP = sP * DrawScale
         tW = tW * DrawScale
-        Dim By As Single = DrawScale * Beam3l2
+        Dim l2 As Single = DrawScale * Beam3l2
         lx = CSng(DrawScale * (Beam3XGap + Space1Left))
         Dim START As Single = xc + Length
 
@@ -42,7 +42,7 @@ Partial Module ModuleConnections
 
         'Notch line - works horizontal from top 
         Dim x1Ntop, y1Ntop As Single
-        x1Ntop = START - By
+        x1Ntop = START - l2
         y1Ntop = y1Top
 
         Dim StartNewtop2 As Single = x1Ntop
@@ -56,15 +56,15 @@ Partial Module ModuleConnections
         xcTL = xc
         ' The break symbol corners sit K and 2K from yc, stepping right on the top half and
         ' left on the bottom half.
-        ycTL = yc - (2 * StemMW2)
-        xcBL = xc + StemMW2
-        ycBL = yc - StemMW2
+        ycTL = yc - (2 * Krad)
+        xcBL = xc + Krad
+        ycBL = yc - Krad
 
         Dim xcTR, xcBR, ycTR, ycBR As Single
-        xcTR = xc - StemMW2
-        ycTR = yc + StemMW2
+        xcTR = xc - Krad
+        ycTR = yc + Krad
         xcBR = xc
-        ycBR = yc + 2 * StemMW2
+        ycBR = yc + 2 * Krad
 
         Dim xcLB, ycB, xcRB, ycRB, xcRT, ycRT As Single
 
@@ -79,7 +79,7 @@ Partial Module ModuleConnections
 
         ' x15 to x20 are set before the clamp below, so they keep the unclamped notch
         ' position.
-        x15 = START - By
+        x15 = START - l2
         y15 = ycT
         x16 = x15
         y16 = ycRB
@@ -185,72 +185,72 @@ Partial Module ModuleConnections
         '
         '  Draw beam
         '
-        Dim Y5, XT, XT2 As Single
+        Dim yLine, xStart, xEnd As Single
 
         t2 = sP / 2
 
-        Y5 = yc - t2
+        yLine = yc - t2
         ' Ends the line where it meets the break edge at y = yc - t2. With K = 10 and t2 = 15,
-        ' XT2 = xc + 5. With t2 = 5 it is also xc + 5, and with t2 = 25 it is xc.
-        If t2 <= StemMW2 Then
-            XT = x1Ntop
-            XT2 = xcLT + (sP / 2)
-        ElseIf t2 >= 2 * StemMW2 Then
-            XT = x1Ntop
-            XT2 = xcLT
+        ' xEnd = xc + 5. With t2 = 5 it is also xc + 5, and with t2 = 25 it is xc.
+        If t2 <= Krad Then
+            xStart = x1Ntop
+            xEnd = xcLT + (sP / 2)
+        ElseIf t2 >= 2 * Krad Then
+            xStart = x1Ntop
+            xEnd = xcLT
         Else
-            XT = x1Ntop
-            XT2 = xcLT + (2 * StemMW2 - t2)
+            xStart = x1Ntop
+            xEnd = xcLT + (2 * Krad - t2)
 
 
         End If
 
-        ev.DrawLine(DoshPen18, XT, Y5, XT2, Y5)
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-        Y5 = yc + t2
+        yLine = yc + t2
         ' Mirrors the top case, ending left of xc.
-        If t2 <= Rx2 Then
-            XT = x1Ntop
-            XT2 = xcLT - (sP / 2)
-        ElseIf t2 >= 2 * Rx2 Then
-            XT = x1Ntop
-            XT2 = xcLT
+        If t2 <= Krad1 Then
+            xStart = x1Ntop
+            xEnd = xcLT - (sP / 2)
+        ElseIf t2 >= 2 * Krad1 Then
+            xStart = x1Ntop
+            xEnd = xcLT
         Else
-            XT = x1Ntop
-            XT2 = xcLT - (2 * StemMW2 - t2)
+            xStart = x1Ntop
+            xEnd = xcLT - (2 * Krad - t2)
         End If
 
-        ev.DrawLine(DoshPen18, XT, Y5, XT2, Y5)
+        ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
         ' A zero or negative tW draws no extra flange lines. Each flange gets three segments:
         ' the beam, START to x1Top, and the notch strip drawn with the main Pen.
         If tW > 0 Then        'tW= Extra thickness below bottom of beam flange
-            Y5 = yc - bP / 2 + tW
-            XT = x1Ntop
-            XT2 = xcLT
-            ev.DrawLine(DoshPen18, XT, Y5, XT2, Y5)
+            yLine = yc - bP / 2 + tW
+            xStart = x1Ntop
+            xEnd = xcLT
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            XT = StartNewBotT
-            XT2 = StartNewTop
-            ev.DrawLine(DoshPen18, XT, Y5, XT2, Y5)
+            xStart = StartNewBotT
+            xEnd = StartNewTop
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            XT = x1Top
-            XT2 = x1Ntop
-            ev.DrawLine(Pen, XT, Y5, XT2, Y5)
+            xStart = x1Top
+            xEnd = x1Ntop
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
 
             '   Bottom flange shape
-            Y5 = yc + bP / 2 - tW
-            XT = x1Ntop
-            XT2 = xcLT
-            ev.DrawLine(DoshPen18, XT, Y5, XT2, Y5)
+            yLine = yc + bP / 2 - tW
+            xStart = x1Ntop
+            xEnd = xcLT
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            XT = StartNewBotT
-            XT2 = StartNewTop
-            ev.DrawLine(DoshPen18, XT, Y5, XT2, Y5)
+            xStart = StartNewBotT
+            xEnd = StartNewTop
+            ev.DrawLine(DoshPen18, xStart, yLine, xEnd, yLine)
 
-            XT = x1Top
-            XT2 = x1Ntop
-            ev.DrawLine(Pen, XT, Y5, XT2, Y5)
+            xStart = x1Top
+            xEnd = x1Ntop
+            ev.DrawLine(Pen, xStart, yLine, xEnd, yLine)
         End If
 
     End Sub

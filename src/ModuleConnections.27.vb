@@ -20,14 +20,14 @@ Partial Module ModuleConnections
 
         ' The near end is cut horizontally at yc − Length, so its half-width needs the 1/cos
         ' factor.
-        Dim x1Bottom As Single = xc - bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
-        Dim y1Bottom As Single = yc - Length
+        Dim xt As Single = xc - bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
+        Dim yt As Single = yc - Length
         ' Point takes whole pixels, so polygon corners may sit up to half a pixel off the Single
         ' outline.
-        Dim P1 As New Point(x1Bottom, y1Bottom)
-        Dim x2Bottom As Single = xc + bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
-        Dim y2Bottom As Single = yc - Length
-        Dim p2 As New Point(x2Bottom, y2Bottom)
+        Dim P1 As New Point(xt, yt)
+        Dim xt1 As Single = xc + bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
+        Dim yt1 As Single = yc - Length
+        Dim p2 As New Point(xt1, yt1)
         ' The far end lies Length along the axis direction (sin, cos) and is cut square, so its
         ' half-width is plain bP/2.
         Dim x6 As Single = xc + Length * Math.Sin(Alpha) + bP / 2 * Math.Cos(Alpha)
@@ -42,20 +42,20 @@ Partial Module ModuleConnections
         Pnts(3) = p7
         ' Fill before outlining so the border is not painted over.
         ev.FillPolygon(Brush, Pnts)
-        ev.drawline(Pen, x1Bottom, y1Bottom, x2Bottom, y2Bottom)
-        ev.drawline(Pen, x2Bottom, y2Bottom, x6, y6)
+        ev.drawline(Pen, xt, yt, xt1, yt1)
+        ev.drawline(Pen, xt1, yt1, x6, y6)
         ev.drawline(Pen, x6, y6, x7, y7)
-        ev.drawline(Pen, x7, y7, x1Bottom, y1Bottom)
+        ev.drawline(Pen, x7, y7, xt, yt)
         ' Moves a full dist/cos to the second beam. The later half step back returns xc to the
         ' midpoint for the plate and axis.
         xc = xc + dist * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
 
-        x1Bottom = xc - bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
-        y1Bottom = yc - Length
-        p1 = New Point(x1Bottom, y1Bottom)
-        x2Bottom = xc + bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
-        y2Bottom = yc - Length
-        p2 = New Point(x2Bottom, y2Bottom)
+        xt = xc - bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
+        yt = yc - Length
+        p1 = New Point(xt, yt)
+        xt1 = xc + bP / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
+        yt1 = yc - Length
+        p2 = New Point(xt1, yt1)
         x6 = xc + Length * Math.Sin(Alpha) + bP / 2 * Math.Cos(Alpha)
         y6 = yc + Length * (Math.Cos(Alpha) - 1) - bP / 2 * Math.Sin(Alpha)
         p6 = New Point(x6, y6)
@@ -67,10 +67,10 @@ Partial Module ModuleConnections
         Pnts1(2) = p6
         Pnts1(3) = p7
         ev.FillPolygon(Brush, Pnts1)
-        ev.drawline(Pen, x1Bottom, y1Bottom, x2Bottom, y2Bottom)
-        ev.drawline(Pen, x2Bottom, y2Bottom, x6, y6)
+        ev.drawline(Pen, xt, yt, xt1, yt1)
+        ev.drawline(Pen, xt1, yt1, x6, y6)
         ev.drawline(Pen, x6, y6, x7, y7)
-        ev.drawline(Pen, x7, y7, x1Bottom, y1Bottom)
+        ev.drawline(Pen, x7, y7, xt, yt)
 
         xc = xc - dist / 2 * (Math.Cos(Alpha) + Math.Sin(Alpha) * Math.Tan(Alpha))
         ' The plate is skipped unless both dimensions are positive. It is drawn last so it covers
@@ -99,12 +99,12 @@ Partial Module ModuleConnections
             ev.drawline(Pen, x9, y9, x1Bottom1, y1Bottom1)
         End If
         If Alpha <> 0 Then 'Axis
-            x1Bottom = xc
-            y1Bottom = yc - Length
-            x2Bottom = xc + Length * Math.Sin(Alpha)
-            y2Bottom = yc + Length * (Math.Cos(Alpha) - 1)
-            ev.drawline(DoshDotPen04, x1Bottom, y1Bottom, x2Bottom, y2Bottom)
-            DimensionAngelV("", Str(Math.Abs(BeamAlpha1)), "°", "Top", "Center", ev, ModuleBasePlate.InCrement, DrawScale, x1Bottom, y1Bottom, 100, 90, ModuleBasePlate.FormatV)
+            xt = xc
+            yt = yc - Length
+            xt1 = xc + Length * Math.Sin(Alpha)
+            yt1 = yc + Length * (Math.Cos(Alpha) - 1)
+            ev.drawline(DoshDotPen04, xt, yt, xt1, yt1)
+            DimensionAngelV("", Str(Math.Abs(BeamAlpha1)), "°", "Top", "Center", ev, ModuleBasePlate.InCrement, DrawScale, xt, yt, 100, 90, ModuleBasePlate.FormatV)
         End If
     End Sub
 

@@ -6,13 +6,13 @@ Partial Module ModuleConnections
         ''' </summary>
         Public Sub DrawBeam3IPE23V(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal Pen As Object, ByVal Brush As Object, ByVal xc As Object, ByVal yc As Object, ByVal bP As Object, ByVal sP As Object, ByVal tF As Object, ByVal tw As Object, ByVal bF As Object, ByVal Length As Object, ByVal K As Object, ByVal Alpha As Object, ByVal DrawScale As Object, ByVal cPlate As Object)
 
-        Dim t1 As Single
+        Dim Krad As Single
         Dim Points() As Point
         Dim bP1 As Single
 
         ' t1 sizes the top break mark and d the bottom one. Both equal K * DrawScale.
-        t1 = K * DrawScale
-        Dim d As Single = K * DrawScale
+        Krad = K * DrawScale
+        Dim Krad1 As Single = K * DrawScale
         bP1 = bP * DrawScale
         ' bP becomes the full outer width. Example: a22 = 100, bP = 110 and DrawScale = 0.5 give
         ' (200 + 110) * 0.5 = 155. bP1 must keep the middle width first, and a22 is scaled only
@@ -31,19 +31,19 @@ Partial Module ModuleConnections
         Y1 = CSng(yc - Length / 2)
         p1 = New Point(X1, Y1)
 
-        X2 = xc - (2 * t1)
+        X2 = xc - (2 * Krad)
         Y2 = CSng(yc - Length / 2)
         p2 = New Point(X2, Y2)
 
-        X3 = xc - t1
-        Y3 = CSng(yc - Length / 2 - t1)
+        X3 = xc - Krad
+        Y3 = CSng(yc - Length / 2 - Krad)
         p3 = New Point(X3, Y3)
 
-        X4 = xc + t1
-        Y4 = CSng(yc - Length / 2 + t1)
+        X4 = xc + Krad
+        Y4 = CSng(yc - Length / 2 + Krad)
         p4 = New Point(X4, Y4)
 
-        X5 = xc + 2 * t1
+        X5 = xc + 2 * Krad
         Y5 = CSng(yc - Length / 2)
         p5 = New Point(X5, Y5)
 
@@ -55,19 +55,19 @@ Partial Module ModuleConnections
         Y7 = CSng(yc + Length / 2)
         p7 = New Point(X7, Y7)
 
-        X8 = xc + 2 * d
+        X8 = xc + 2 * Krad1
         Y8 = CSng(yc + Length / 2)
         p8 = New Point(X8, Y8)
 
-        X9 = xc + d
-        Y9 = CSng(yc + Length / 2 + d)
+        X9 = xc + Krad1
+        Y9 = CSng(yc + Length / 2 + Krad1)
         p9 = New Point(X9, Y9)
 
-        X10 = xc - d
-        Y10 = CSng(yc + Length / 2 - d)
+        X10 = xc - Krad1
+        Y10 = CSng(yc + Length / 2 - Krad1)
         p10 = New Point(X10, Y10)
 
-        X11 = xc - 2 * d
+        X11 = xc - 2 * Krad1
         Y11 = CSng(yc + Length / 2)
         p11 = New Point(X11, Y11)
 
@@ -84,30 +84,30 @@ Partial Module ModuleConnections
         '-----------this code is for drawing beam web---------------------------------------------------------------------------------------------------------
         t2 = sP / 2
         X1 = xc - t2
-        If t2 <= t1 Then
+        If t2 <= Krad Then
             Y1 = CSng(yc - Length / 2 - t2)
             Y2 = CSng(yc + Length / 2 - t2)
-        ElseIf t2 >= 2 * t1 Then
+        ElseIf t2 >= 2 * Krad Then
             Y1 = CSng(yc - Length / 2)
             Y2 = CSng(yc + Length / 2)
 
         Else
-            Y1 = CSng(yc - Length / 2 - (2 * t1 - t2))
-            Y2 = CSng(yc + Length / 2 - (2 * t1 - t2))
+            Y1 = CSng(yc - Length / 2 - (2 * Krad - t2))
+            Y2 = CSng(yc + Length / 2 - (2 * Krad - t2))
         End If
         ev.DrawLine(DoshPen18, X1, Y1, X1, Y2)
 
         X1 = xc + t2
         ' This mirrors the left case, using d.
-        If t2 <= d Then
+        If t2 <= Krad1 Then
             Y1 = CSng(yc - Length / 2 + t2)
             Y2 = CSng(yc + Length / 2 + t2)
-        ElseIf t2 >= 2 * d Then
+        ElseIf t2 >= 2 * Krad1 Then
             Y1 = CSng(yc - Length / 2)
             Y2 = CSng(yc + Length / 2)
         Else
-            Y1 = CSng(yc - Length / 2 + (2 * d - t2))
-            Y2 = CSng(yc + Length / 2 + (2 * d - t2))
+            Y1 = CSng(yc - Length / 2 + (2 * Krad1 - t2))
+            Y2 = CSng(yc + Length / 2 + (2 * Krad1 - t2))
         End If
         ev.DrawLine(DoshPen18, X1, Y1, X1, Y2)
 

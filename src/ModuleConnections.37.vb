@@ -11,9 +11,9 @@ Partial Module ModuleConnections
         Dim font As System.Drawing.Font
         Dim myPen As Drawing.Pen
         Dim n As Integer
-        Dim angel As Integer
+        Dim sweepAngle As Integer
         Dim x_pos, y_pos As Integer
-        Dim t2 As String
+        Dim labelText As String
         ' Text shrinks as the scale grows, so scale 2 gives 5-point text.
         FontSize = 10 / DrawScale
         font = New System.Drawing.Font("Microsoft Sans Seri", FontSize, Drawing.FontStyle.Bold)
@@ -30,22 +30,22 @@ Partial Module ModuleConnections
         ' arc's direction; a zero slope draws neither arc nor text.
         If BeamAlpha1 > 0 Then
             ' Assigning to an Integer rounds to whole degrees, half to even, so 12.5 sweeps 12.
-            angel = -BeamAlpha1
-            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, angel)
+            sweepAngle = -BeamAlpha1
+            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, sweepAngle)
         End If
 
         If BeamAlpha1 < 0 Then
-            angel = -BeamAlpha1
-            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, angel)
+            sweepAngle = -BeamAlpha1
+            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, sweepAngle)
         End If
 
-        t2 = St + txt + Unit
+        labelText = St + txt + Unit
         n = font.Size
 
         If BeamAlpha1 > 0 Then
             x_pos = CInt(xi)
             y_pos = CInt(yi)
-            G.DrawString(t2, font, Brush07, x_pos, y_pos, Format)
+            G.DrawString(labelText, font, Brush07, x_pos, y_pos, Format)
         End If
 
 
@@ -54,7 +54,7 @@ Partial Module ModuleConnections
             ' A negative slope lifts the text 1.55 font sizes above yi; n = 10 raises it 15.5
             ' before rounding.
             y_pos = CInt(yi - (1.55 * n))
-            G.DrawString(t2, font, Brush07, x_pos, y_pos, Format)
+            G.DrawString(labelText, font, Brush07, x_pos, y_pos, Format)
         End If
         font.Dispose()
     End Sub
@@ -64,9 +64,9 @@ Partial Module ModuleConnections
         Dim font As System.Drawing.Font
         Dim myPen As Drawing.Pen
         Dim n As Integer
-        Dim angel As Integer
+        Dim sweepAngle As Integer
         Dim x_pos, y_pos As Integer
-        Dim t2 As String
+        Dim labelText As String
         FontSize = 10 / DrawScale
         font = New System.Drawing.Font("Microsoft Sans Seri", FontSize, Drawing.FontStyle.Bold)
 
@@ -76,16 +76,16 @@ Partial Module ModuleConnections
 
 
         If BeamAlpha1 > 0 Then
-            angel = -BeamAlpha1
-            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, angel)
+            sweepAngle = -BeamAlpha1
+            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, sweepAngle)
         End If
 
         If BeamAlpha1 < 0 Then
-            angel = -BeamAlpha1
-            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, angel)
+            sweepAngle = -BeamAlpha1
+            G.DrawArc(Pen08, x_pos, y_pos, d, d, Start, sweepAngle)
         End If
 
-        t2 = St + txt + Unit
+        labelText = St + txt + Unit
         n = font.Size
 
         If BeamAlpha1 > 0 Then
@@ -93,14 +93,14 @@ Partial Module ModuleConnections
             ' 0.25.
             x_pos = CInt(xi - (1.75 * n))
             y_pos = CInt(yi)
-            G.DrawString(t2, font, Brush07, x_pos, y_pos, Format)
+            G.DrawString(labelText, font, Brush07, x_pos, y_pos, Format)
         End If
 
 
         If BeamAlpha1 < 0 Then
             x_pos = CInt(xi - (0.25 * n))
             y_pos = CInt(yi)
-            G.DrawString(t2, font, Brush07, x_pos, y_pos, Format)
+            G.DrawString(labelText, font, Brush07, x_pos, y_pos, Format)
         End If
         font.Dispose()
     End Sub

@@ -24,7 +24,7 @@ Partial Module ModuleConnections
 		Dim x(13), y(13) As Single
 		Dim xb(3), yb(3) As Single
 		Dim xh(1), yh(9) As Single
-		Dim pt(5), LBoltPt(3), RBoltPt(3), TopBoltPt(5) As Point
+		Dim pt(5), cylinder(3), threadPoly(3), nutPoly(5) As Point
 		'
 
 '
@@ -119,12 +119,12 @@ Partial Module ModuleConnections
 			yb(2) = yb(1) + Lbolt
 			xb(3) = xb(0)
 			yb(3) = yb(0) + Lbolt
-			LBoltPt(0) = New Point(xb(0), yb(0))
-			LBoltPt(1) = New Point(xb(1), yb(1))
-			LBoltPt(2) = New Point(xb(2), yb(2))
-			LBoltPt(3) = New Point(xb(3), yb(3))
-			ev.FillPolygon(Brush, LBoltPt)
-			ev.DrawPolygon(Pen, LBoltPt)
+			cylinder(0) = New Point(xb(0), yb(0))
+			cylinder(1) = New Point(xb(1), yb(1))
+			cylinder(2) = New Point(xb(2), yb(2))
+			cylinder(3) = New Point(xb(3), yb(3))
+			ev.FillPolygon(Brush, cylinder)
+			ev.DrawPolygon(Pen, cylinder)
 
 		End If
 
@@ -138,12 +138,12 @@ Partial Module ModuleConnections
 		yb(2) = yb(1) + 0.3 * BoltSize
 		xb(3) = xb(0)
 		yb(3) = yb(0) + 0.3 * BoltSize
-		RBoltPt(0) = New Point(xb(0), yb(0))
-		RBoltPt(1) = New Point(xb(1), yb(1))
-		RBoltPt(2) = New Point(xb(2), yb(2))
-		RBoltPt(3) = New Point(xb(3), yb(3))
-		ev.FillPolygon(Brush, RBoltPt)
-		ev.DrawPolygon(Pen, RBoltPt)
+		threadPoly(0) = New Point(xb(0), yb(0))
+		threadPoly(1) = New Point(xb(1), yb(1))
+		threadPoly(2) = New Point(xb(2), yb(2))
+		threadPoly(3) = New Point(xb(3), yb(3))
+		ev.FillPolygon(Brush, threadPoly)
+		ev.DrawPolygon(Pen, threadPoly)
 
 
 		' Five hatch lines each rise 0.06 BoltSize, together matching the 0.3 tip height; each
@@ -223,15 +223,15 @@ Partial Module ModuleConnections
 		p(12) = New Point(x(12), y(12))
 		p(13) = New Point(x(13), y(13))
 
-		TopBoltPt(0) = p(0)
-		TopBoltPt(1) = p(10)
-		TopBoltPt(2) = p(11)
-		TopBoltPt(3) = p(12)
-		TopBoltPt(4) = p(4)
-		TopBoltPt(5) = p(5)
+		nutPoly(0) = p(0)
+		nutPoly(1) = p(10)
+		nutPoly(2) = p(11)
+		nutPoly(3) = p(12)
+		nutPoly(4) = p(4)
+		nutPoly(5) = p(5)
 
-		ev.FillPolygon(Brush, TopBoltPt)
-		ev.DrawPolygon(Pen, TopBoltPt)
+		ev.FillPolygon(Brush, nutPoly)
+		ev.DrawPolygon(Pen, nutPoly)
 
 		ev.DrawLine(Pen, x(1), y(1), x(2), y(2))
 		ev.DrawLine(Pen, x(2), y(2), x(3), y(3))

@@ -7,7 +7,7 @@ Partial Module ModuleConnections
         'vertical shapes
 
         BoltSize = 2.25 * BoltDiameter
-        Dim P(), P1(), P2(), P3() As Point
+        Dim P(), nutPoly(), threadPoly(), cylinder() As Point
         Dim Pa0, Pa1, Pa2, Pa3, Pa4, Pa5, Pa6, Pa7, Pa8, Pa9, Pa10, Pa11, Pa12, Pa13,
             Pb0, Pb1, Pb2, Pb3, Pb4, Pb5, Pb6, Pb7, Pb8, Pb9, Pb10, Pb11, Pb12, Pb13,
             Ph1, Ph2, Ph3, Ph4, Pn1, Pn2, Pn3, Pn4 As Point
@@ -103,10 +103,10 @@ Partial Module ModuleConnections
             Ph3 = New Point(Ha3x, Ha3y)
             Ph4 = New Point(Ha4x, Ha4y)
 
-            P3 = New Point() {Ph1, Ph2, Ph3, Ph4}
+            cylinder = New Point() {Ph1, Ph2, Ph3, Ph4}
 
-            ev.FillPolygon(Brush, P3)
-            ev.DrawPolygon(Pen, P3)
+            ev.FillPolygon(Brush, cylinder)
+            ev.DrawPolygon(Pen, cylinder)
         End If
 
 
@@ -127,10 +127,10 @@ Partial Module ModuleConnections
         Pn3 = New Point(Ha3x, Ha3y)
         Pn4 = New Point(Ha4x, Ha4y)
 
-        P2 = New Point() {Pn1, Pn2, Pn3, Pn4}
+        threadPoly = New Point() {Pn1, Pn2, Pn3, Pn4}
 
-        ev.FillPolygon(Brush, P2)
-        ev.DrawPolygon(Pen, P2)
+        ev.FillPolygon(Brush, threadPoly)
+        ev.DrawPolygon(Pen, threadPoly)
 
 
         Hbx = Ha3x
@@ -208,10 +208,10 @@ Partial Module ModuleConnections
         Pb12 = New Point(C12x, C12y)
         Pb13 = New Point(C13x, C13y)
 
-        P1 = New Point() {Pb0, Pb10, Pb11, Pb12, Pb4, Pb5}  ' tail total 6 pts
+        nutPoly = New Point() {Pb0, Pb10, Pb11, Pb12, Pb4, Pb5}  ' tail total 6 pts
 
-        ev.FillPolygon(Brush, P1)
-        ev.DrawPolygon(Pen, P1)
+        ev.FillPolygon(Brush, nutPoly)
+        ev.DrawPolygon(Pen, nutPoly)
 
         'end pin
         ev.DrawLine(Pen, C1x, C1y, C2x, C2y)   ' start arrowhead

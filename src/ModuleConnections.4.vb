@@ -10,7 +10,7 @@ Partial Module ModuleConnections
     ''' </summary>
     Public Sub PointMark23(ev, DrawScale, Xc, Yc, l1, l2, l3, l4)
 
-        Dim p As Single
+        Dim L As Single
 
         Dim X1, X3, Y1, Y3 As Single
 
@@ -28,15 +28,15 @@ Partial Module ModuleConnections
 
         '--- Spot Face 
 
-        p = 12 * DrawScale
+        L = 12 * DrawScale
 
-        X1 = Xc - p
+        X1 = Xc - L
 
-        X3 = Xc + p
+        X3 = Xc + L
 
-        Y1 = Yc - p
+        Y1 = Yc - L
 
-        Y3 = Yc + p
+        Y3 = Yc + L
 
         ev.DrawLine(Pen08, X1, Yc, X3, Yc)
 

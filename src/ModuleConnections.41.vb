@@ -2,7 +2,7 @@ Partial Module ModuleConnections
 
     ''' <summary>
     ''' Draws the bolt lying along yc. The right head sits at xc and extends right, the shank runs
-    ''' left for Lbolt, and a second head and then a nut follow past xc - Lbolt. Diameter and length
+    ''' left for Lbolt, and a second head and then a threadPoly follow past xc - Lbolt. Diameter and length
     ''' are scaled here, so callers pass model units.
     ''' </summary>
     Public Sub DrawPinBoltHRight(ev, DrawPlatForm, DrawScale, xc, yc, Pen, Brush, BoltDiameter, Lbolt, Body)
@@ -83,12 +83,12 @@ Partial Module ModuleConnections
 
 
         '' Start the polygon after determining the required points.
-        Dim PinUpperRight() As Point = {p1r, p11r, p12r, p13r, p5r, p6r}
+        Dim Head() As Point = {p1r, p11r, p12r, p13r, p5r, p6r}
         ' The outline is 0.3 * BoltSize wide, with its outer corners chamfered 0.05 * BoltSize
         ' across by 0.1 * BoltSize down. Points convert to whole pixels here, while the lines
         ' below keep fractional coordinates.
-        ev.FillPolygon(Brush, PinUpperRight)
-        ev.DrawPolygon(Pen, PinUpperRight)
+        ev.FillPolygon(Brush, Head)
+        ev.DrawPolygon(Pen, Head)
 
         ' These lines mark the head at one quarter and three quarters of its height, with short
         ' slants toward the outer face.
@@ -122,16 +122,16 @@ Partial Module ModuleConnections
             pB = New Point(xx3, yy3)
             pC = New Point(xx4, yy4)
 
-            Dim Z() As Point = {pZ, pA, pB, pC}
+            Dim cylinder() As Point = {pZ, pA, pB, pC}
 
 
-            ev.FillPolygon(Brush, Z)
-            ev.DrawPolygon(Pen, Z)
+            ev.FillPolygon(Brush, cylinder)
+            ev.DrawPolygon(Pen, cylinder)
 
 
         End If
 
-        ' The nut starts 0.3 * BoltSize past xc - Lbolt, beyond the left head, and is another 0.3
+        ' The threadPoly starts 0.3 * BoltSize past xc - Lbolt, beyond the left head, and is another 0.3
         ' * BoltSize wide.
         xx1 = xcn - Lbolt - 0.3 * BoltSize ' xc - Lbolt =  centerline of bolt, 0.3 * BoltSize 
         yy1 = ycn + (BoltSize + BoltDiameter) / 2
@@ -149,14 +149,14 @@ Partial Module ModuleConnections
         p3 = New Point(xx3, yy3)
         p4 = New Point(xx4, yy4)
 
-        Dim Nut() As Point = {p1, p2, p3, p4}
-        ev.FillPolygon(Brush, Nut)
-        ev.DrawPolygon(Pen, Nut)
+        Dim threadPoly() As Point = {p1, p2, p3, p4}
+        ev.FillPolygon(Brush, threadPoly)
+        ev.DrawPolygon(Pen, threadPoly)
 
         Dim y4, y5, x5, x6, x7, x8, x9, x5a, x6a, x7a, x8a As Single
 
         y4 = yy3
-        ' Five steps of 0.06 make 0.3, so the last hatch line ends exactly at the nut's right
+        ' Five steps of 0.06 make 0.3, so the last hatch line ends exactly at the threadPoly's right
         ' edge.
         x5 = xx3 + 0.06 * BoltSize
         x6 = x5 + 0.06 * BoltSize
@@ -241,9 +241,9 @@ Partial Module ModuleConnections
         p13L = New Point(x3pt3, y3pt3)
         p14L = New Point(x2c, y2c)
         '' Start the polygon after determining the required points.
-        Dim PinUpperLeft() As Point = {p1L, p11L, p12L, p13L, p5L, p6L}
-        ev.FillPolygon(Brush, PinUpperLeft)
-        ev.DrawPolygon(Pen, PinUpperLeft)
+        Dim nutPoly() As Point = {p1L, p11L, p12L, p13L, p5L, p6L}
+        ev.FillPolygon(Brush, nutPoly)
+        ev.DrawPolygon(Pen, nutPoly)
 
         ev.DrawLine(Pen, x1, y1, x2, y2)
         ev.DrawLine(Pen, x2, y2, x3, y3)

@@ -22,35 +22,35 @@ Partial Module ModuleConnections
     ''' </summary>
     Sub DrawHidnLineV(ByVal Grp, ByVal X, ByVal Y, ByVal Pen, ByVal DrawScale,
                       ByVal L1, ByVal tPlate, ByVal Cut, ByVal LeftRight)
-        Dim AA1, BB1, CC1, DD1 As Single
+        Dim xLeft, xRight, yStart, yEnd As Single
         If LeftRight = ("Left") Then
             ' The start offset reflects about Cut. Example: Cut=10, tPlate=30 gives 2*10-15=5
             ' units. It is zero once tPlate/2 exceeds 2*Cut.
             If tPlate / 2 <= Cut Then
-                CC1 = Y + DrawScale * tPlate / 2
+                yStart = Y + DrawScale * tPlate / 2
             ElseIf tPlate / 2 <= 2 * Cut Then
-                CC1 = Y + DrawScale * (2 * Cut - tPlate / 2)
+                yStart = Y + DrawScale * (2 * Cut - tPlate / 2)
             Else
-                CC1 = Y
+                yStart = Y
             End If
-            ' The line always runs L1 units downward from CC1, on both sides.
-            DD1 = CC1 + DrawScale * L1
-            AA1 = X - DrawScale * tPlate / 2
-            Grp.DrawLine(Pen, AA1, CC1, AA1, DD1)
+            ' The line always runs L1 units downward from yStart, on both sides.
+            yEnd = yStart + DrawScale * L1
+            xLeft = X - DrawScale * tPlate / 2
+            Grp.DrawLine(Pen, xLeft, yStart, xLeft, yEnd)
             '----------------------------------
         End If
 
         If LeftRight = ("Right") Then
             If tPlate / 2 <= Cut Then
-                CC1 = Y - DrawScale * tPlate / 2
+                yStart = Y - DrawScale * tPlate / 2
             ElseIf tPlate / 2 <= 2 * Cut Then
-                CC1 = Y - DrawScale * (2 * Cut - tPlate / 2)
+                yStart = Y - DrawScale * (2 * Cut - tPlate / 2)
             Else
-                CC1 = Y
+                yStart = Y
             End If
-            DD1 = CC1 + DrawScale * L1
-            BB1 = X + DrawScale * tPlate / 2
-            Grp.DrawLine(Pen, BB1, CC1, BB1, DD1)
+            yEnd = yStart + DrawScale * L1
+            xRight = X + DrawScale * tPlate / 2
+            Grp.DrawLine(Pen, xRight, yStart, xRight, yEnd)
         End If
     End Sub
 

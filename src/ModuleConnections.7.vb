@@ -32,16 +32,16 @@ Partial Module ModuleConnections
 #Region "Box 13 Vertical Connections"
     Public Sub DrawBox13Vertival(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal DrawScale As Object, ByVal Scale As Object, ByVal xc As Object, ByVal yc As Object, ByVal pen As Object, ByVal Brush As Object, ByVal hP As Object, ByVal tP As Object, ByVal Length As Object, ByVal Mode As Object, ByVal BType As Object, ByVal Dimension As Object)
 
-        Dim Cutxp As Single
-        Dim Cutxm As Single
+        Dim TfitT As Single
+        Dim TfitB As Single
 
         Dim p1, Pt2, Pt3, Pt4, Pt5, Pt6, Pt7, Pt8, Pt9, Pt10, Pt11, Pt12, Pt13, Pt14, Pt15, Pt16, Pt17, Pt18, Pt19, Pt20 As Point
         ' Mode chooses which end gets the notch: Right cuts only the bottom end (yc + Length),
         ' Left only the top end (yc). Any unrecognised Mode leaves both cuts at zero.
-        If Mode = "Right" Then Cutxp = 0 : Cutxm = Cut
-        If Mode = "Left" Then Cutxp = Cut : Cutxm = 0
-        If Mode = "LeftRight" Then Cutxp = Cut : Cutxm = Cut
-        If Mode = "None" Then Cutxp = Cut : Cutxm = Cut
+        If Mode = "Right" Then TfitT = 0 : TfitB = Cut
+        If Mode = "Left" Then TfitT = Cut : TfitB = 0
+        If Mode = "LeftRight" Then TfitT = Cut : TfitB = Cut
+        If Mode = "None" Then TfitT = Cut : TfitB = Cut
 
         y1 = yc
         x1 = xc - DrawScale * (hP / 2)
@@ -69,21 +69,21 @@ Partial Module ModuleConnections
         Pt6 = New Point(x6, y6)
 
         y7 = yc + DrawScale * (Length)
-        ' Example with DrawScale 1 and Cutxm 10: points 7 to 10 run (xc-20, L), (xc-10, L+10),
+        ' Example with DrawScale 1 and TfitB 10: points 7 to 10 run (xc-20, L), (xc-10, L+10),
         ' (xc+10, L-10), (xc+20, L), where L is the bottom edge.
-        x7 = xc - 2 * DrawScale * (Cutxm)
+        x7 = xc - 2 * DrawScale * (TfitB)
         Pt7 = New Point(x7, y7)
 
-        y8 = yc + DrawScale * (Length + Cutxm)
-        x8 = xc - DrawScale * (Cutxm)
+        y8 = yc + DrawScale * (Length + TfitB)
+        x8 = xc - DrawScale * (TfitB)
         Pt8 = New Point(x8, y8)
 
-        y9 = yc + DrawScale * (Length - Cutxm)
-        x9 = xc + DrawScale * (Cutxm)
+        y9 = yc + DrawScale * (Length - TfitB)
+        x9 = xc + DrawScale * (TfitB)
         Pt9 = New Point(x9, y9)
 
         y10 = yc + DrawScale * (Length)
-        x10 = xc + 2 * DrawScale * (Cutxm)
+        x10 = xc + 2 * DrawScale * (TfitB)
         Pt10 = New Point(x10, y10)
 
         y11 = yc + DrawScale * (Length)
@@ -111,19 +111,19 @@ Partial Module ModuleConnections
         Pt16 = New Point(x16, y16)
 
         y17 = yc
-        x17 = xc + 2 * DrawScale * (Cutxp)
+        x17 = xc + 2 * DrawScale * (TfitT)
         Pt17 = New Point(x17, y17)
 
-        y18 = yc - DrawScale * (Cutxp)
-        x18 = xc + DrawScale * (Cutxp)
+        y18 = yc - DrawScale * (TfitT)
+        x18 = xc + DrawScale * (TfitT)
         Pt18 = New Point(x18, y18)
 
-        y19 = yc + DrawScale * (Cutxp)
-        x19 = xc - DrawScale * (Cutxp)
+        y19 = yc + DrawScale * (TfitT)
+        x19 = xc - DrawScale * (TfitT)
         Pt19 = New Point(x19, y19)
 
         y20 = yc
-        x20 = xc - 2 * DrawScale * (Cutxp)
+        x20 = xc - 2 * DrawScale * (TfitT)
         Pt20 = New Point(x20, y20)
 
         Dim Points1() As Point

@@ -7,28 +7,28 @@ Partial Module ModuleConnections
     ''' </summary>
     Public Sub DrawIPBIPE13Vertical(ByVal ev As Object, ByVal DrawPlatForm As Object, ByVal DrawScale As Object, ByVal Scale As Object, ByVal xc As Object, ByVal yc As Object, ByVal pen As Object, ByVal Brush As Object, ByVal hP As Object, ByVal tP As Object, ByVal Length As Object, ByVal Mode As Object)
         Dim myPoints(19) As Point
-        Dim cutx1 As Single
-        Dim cutx2 As Single
-        ' cutx1 sets the notch at the yc end and cutx2 the notch at the yc + Length end. Any other
+        Dim TfitT As Single
+        Dim TfitB As Single
+        ' TfitT sets the notch at the yc end and TfitB the notch at the yc + Length end. Any other
         ' Mode leaves both at 0, which gives straight ends.
         If Mode = "Right" Then
-            cutx1 = 0
-            cutx2 = Cut
+            TfitT = 0
+            TfitB = Cut
         End If
 
         If Mode = "Left" Then
-            cutx1 = Cut
-            cutx2 = 0
+            TfitT = Cut
+            TfitB = 0
         End If
 
         If Mode = "LeftRight" Then
-            cutx1 = Cut
-            cutx2 = Cut
+            TfitT = Cut
+            TfitB = Cut
         End If
 
         If Mode = "None" Then
-            cutx1 = Cut
-            cutx2 = Cut
+            TfitT = Cut
+            TfitB = Cut
         End If
 
         ' Several corners share one position so the polygon always has exactly 20 points, whatever
@@ -66,22 +66,22 @@ Partial Module ModuleConnections
         ' The points from here to p10 zigzag across the end. With DrawScale 1 and Cut 10 they run
         ' from xc-20 to xc+20, with tips at Length+10 and Length-10.
         y7 = yc + DrawScale * Length
-        x7 = xc - 2 * DrawScale * cutx2
+        x7 = xc - 2 * DrawScale * TfitB
         Dim p7 As Point
         p7 = New Point(X7, Y7)
 
-        y8 = yc + DrawScale * (Length + cutx2)
-        x8 = xc - DrawScale * cutx2
+        y8 = yc + DrawScale * (Length + TfitB)
+        x8 = xc - DrawScale * TfitB
         Dim p8 As Point
         p8 = New Point(X8, Y8)
 
-        y9 = yc + DrawScale * (Length - cutx2)
-        x9 = xc + DrawScale * cutx2
+        y9 = yc + DrawScale * (Length - TfitB)
+        x9 = xc + DrawScale * TfitB
         Dim p9 As Point
         p9 = New Point(X9, Y9)
 
         y10 = yc + DrawScale * Length
-        x10 = xc + 2 * DrawScale * cutx2
+        x10 = xc + 2 * DrawScale * TfitB
         Dim p10 As Point
         p10 = New Point(X10, Y10)
 
@@ -116,22 +116,22 @@ Partial Module ModuleConnections
         p16 = New Point(X16, Y16)
 
         y17 = yc
-        x17 = xc + 2 * DrawScale * cutx1
+        x17 = xc + 2 * DrawScale * TfitT
         Dim p17 As Point
         p17 = New Point(X17, Y17)
 
-        y18 = yc - DrawScale * cutx1
-        x18 = xc + DrawScale * cutx1
+        y18 = yc - DrawScale * TfitT
+        x18 = xc + DrawScale * TfitT
         Dim p18 As Point
         p18 = New Point(X18, Y18)
 
-        y19 = yc + DrawScale * cutx1
-        x19 = xc - DrawScale * cutx1
+        y19 = yc + DrawScale * TfitT
+        x19 = xc - DrawScale * TfitT
         Dim p19 As Point
         p19 = New Point(X19, Y19)
 
         y20 = yc
-        x20 = xc - 2 * DrawScale * cutx1
+        x20 = xc - 2 * DrawScale * TfitT
         Dim p20 As Point
         p20 = New Point(X20, Y20)
 
