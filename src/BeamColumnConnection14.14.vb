@@ -55,34 +55,34 @@ Partial Public Class BeamColumnConnection14
 
             ' The start point lies (LBeam2 + GapXBeam2) * DrawScale left of Xc. For example,
             ' LBeam2 = 500, GapXBeam2 = 20 and DrawScale = 0.5 give 260 units.
-            Dim Xcc As Single = Xc - DrawScale * (LBeam2 + GapXBeam2)
-            Dim Ycc As Single = Yc
+            Dim BeamStartX As Single = Xc - DrawScale * (LBeam2 + GapXBeam2)
+            Dim BeamStartY As Single = Yc
 
             If IPBBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
                 ' The start moves 15 units right and the length drops by 15, so the plate's start
                 ' plus length equals the beam's.
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc + 15 * DrawScale, Ycc, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Left")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX + 15 * DrawScale, BeamStartY, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Left")
             End If
             If IPEBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc + 15 * DrawScale, Ycc, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Left")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX + 15 * DrawScale, BeamStartY, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Left")
             End If
             If IPE2Beam2ToolStripButtonEn.Checked = True Then
-                Ycc = Yc - DrawScale * a02 / 2
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
-                Ycc = Yc + DrawScale * a02 / 2
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
+                BeamStartY = Yc - DrawScale * a02 / 2
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
+                BeamStartY = Yc + DrawScale * a02 / 2
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Left")
 
-                Ycc = Yc
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc + 15 * DrawScale, Ycc, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Left")
+                BeamStartY = Yc
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX + 15 * DrawScale, BeamStartY, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Left")
             End If
 
             If BoxBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bBeam2, 10, LBeam2, "Left")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bBeam2, 10, LBeam2, "Left")
             End If
             If IBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bBeam2, 10, LBeam2, "Left")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bBeam2, 10, LBeam2, "Left")
             End If
 
         End If
@@ -93,33 +93,33 @@ Partial Public Class BeamColumnConnection14
         If Beam2CheckBox.Checked = True Then
             ' The right elevation starts GapXBeam2 * DrawScale right of Xc. The plate here keeps
             ' the beam's start and is only shortened by 15.
-            Dim Xcc As Single = Xc + DrawScale * GapXBeam2
-            Dim Ycc As Single = Yc
+            Dim BeamStartX As Single = Xc + DrawScale * GapXBeam2
+            Dim BeamStartY As Single = Yc
 
             If IPBBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Right")
             End If
             If IPEBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Right")
             End If
             If IPE2Beam2ToolStripButtonEn.Checked = True Then
-                Ycc = Yc - DrawScale * a02 / 2
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
-                Ycc = Yc + DrawScale * a02 / 2
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
+                BeamStartY = Yc - DrawScale * a02 / 2
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
+                BeamStartY = Yc + DrawScale * a02 / 2
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam2, 10, LBeam2, "Right")
 
-                Ycc = Yc
+                BeamStartY = Yc
                 ' The flange plate is drawn once, on the centre line between the pair.
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam2, tFPlateBeam2, LBeam2 - 15, "Right")
             End If
 
             If BoxBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bBeam2, 10, LBeam2, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bBeam2, 10, LBeam2, "Right")
             End If
             If IBeam2ToolStripButtonEn.Checked = True Then
-                DrawBeam4030(ev, ev, DrawScale, 1, Xcc, Ycc, Pen03, Brush09, bBeam2, 10, LBeam2, "Right")
+                DrawBeam4030(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bBeam2, 10, LBeam2, "Right")
             End If
 
 

@@ -52,33 +52,33 @@ Partial Public Class BeamColumnConnection14
     Sub Draw000Beam3Horizontal23(ByVal ev, Brush1, ByVal Brush2, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, ByVal FontScale,
        ByVal Weld)
         If (Beam3CheckBox.Checked) Then
-            Dim a As Single = Xc
+            Dim BeamStartX As Single = Xc
             ' The 0 degree plan view starts LBeam3 + GapXBeam3 above Yc, scaled; e.g. LBeam3 =
             ' 300, GapXBeam3 = 20, DrawScale = 1 gives b = Yc - 320.
-            Dim b As Single = Yc - DrawScale * (LBeam3 + GapXBeam3)
+            Dim BeamStartY As Single = Yc - DrawScale * (LBeam3 + GapXBeam3)
             If (IPBBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
                 ' The flange plate starts 15 further down and is 15 shorter than the beam.
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b + DrawScale * 15, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Left")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY + DrawScale * 15, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Left")
             End If
             If (IPEBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b + DrawScale * 15, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Left")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY + DrawScale * 15, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Left")
             End If
             If (IPE2Beam3ToolStripButtonEn.Checked) Then
-                a = Xc - DrawScale * a03 / 2
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
-                a = Xc + DrawScale * a03 / 2
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
+                BeamStartX = Xc - DrawScale * a03 / 2
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
+                BeamStartX = Xc + DrawScale * a03 / 2
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Left")
                 ' a must go back to Xc here so the flange plate and any later branch are centred.
-                a = Xc
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b + DrawScale * 15, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Left")
+                BeamStartX = Xc
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY + DrawScale * 15, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Left")
             End If
             If (BoxBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Left")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Left")
             End If
             If (IBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Left")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Left")
             End If
         End If
     End Sub
@@ -86,33 +86,33 @@ Partial Public Class BeamColumnConnection14
     Sub Draw180Beam3Horizontal23(ByVal ev, Brush1, ByVal Brush2, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, ByVal FontScale,
         ByVal Weld)
         If (Beam3CheckBox.Checked) Then
-            Dim a As Single = Xc
+            Dim BeamStartX As Single = Xc
             ' The 180 degree plan view starts GapXBeam3 below Yc.
-            Dim b As Single = Yc + DrawScale * (GapXBeam3)
+            Dim BeamStartY As Single = Yc + DrawScale * (GapXBeam3)
 
             If (IPBBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
                 ' Here the flange plate keeps the beam's start point but is still 15 shorter.
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Right")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Right")
             End If
             If (IPEBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Right")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Right")
             End If
             If (IPE2Beam3ToolStripButtonEn.Checked) Then
-                a = Xc - DrawScale * a03 / 2
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
-                a = Xc + DrawScale * a03 / 2
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
+                BeamStartX = Xc - DrawScale * a03 / 2
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
+                BeamStartX = Xc + DrawScale * a03 / 2
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam3, 10, LBeam3, "Right")
                 ' Reset a to Xc so the flange plate and later branches are centred.
-                a = Xc
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Right")
+                BeamStartX = Xc
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam3, tFPlateBeam3, LBeam3 - 15, "Right")
             End If
             If (BoxBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Right")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Right")
             End If
             If (IBeam3ToolStripButtonEn.Checked) Then
-                DrawI13Vertical(ev, ev, DrawScale, 1, a, b, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Right")
+                DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam3, 10, LBeam3, "Right")
             End If
 
         End If

@@ -66,34 +66,34 @@ Partial Public Class BeamColumnConnection14
     ''' </summary>
     Public Sub Draw000Beam4Horizontal23(ByVal ev, Brush1, ByVal Brush2, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, ByVal FontScale, ByVal Weld)
         If Beam4CheckBox.Checked Then
-            Dim XH As Single = Xc
-            Dim YH As Single = Yc + DrawScale * GapXBeam4
+            Dim BeamStartX As Single = Xc
+            Dim BeamStartY As Single = Yc + DrawScale * GapXBeam4
             If IPBBeam4ToolStripButtonEn.Checked Then
 
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
                 ' The flange plate starts at the same point as the beam and is 15 units shorter.
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Right")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Right")
             End If
 
             If IPEBeam4ToolStripButtonEn.Checked Then
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Right")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Right")
             End If
 
             If IPE2Beam4ToolStripButtonEn.Checked Then
-                XH = Xc - DrawScale * a04 / 2
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
+                BeamStartX = Xc - DrawScale * a04 / 2
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
 
-                XH = Xc + DrawScale * a04 / 2
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
+                BeamStartX = Xc + DrawScale * a04 / 2
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Right")
 
-                XH = Xc
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Right")
+                BeamStartX = Xc
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Right")
             End If
 
             ' By this point XH always equals Xc, because the paired branch resets it.
-            If BoxBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Right")
-            If IBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Right")
+            If BoxBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Right")
+            If IBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Right")
 
         End If
 
@@ -101,36 +101,36 @@ Partial Public Class BeamColumnConnection14
 
     Public Sub Draw180Beam4Horizontal23(ByVal ev, Brush1, ByVal Brush2, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, ByVal FontScale, ByVal Weld)
         If Beam4CheckBox.Checked Then
-            Dim XH As Single = Xc
+            Dim BeamStartX As Single = Xc
             ' This start point makes the beam end GapXBeam4 short of Yc. For example, LBeam4 = 300
             ' and GapXBeam4 = 20 start it 320 units above Yc.
-            Dim YH As Single = Yc - DrawScale * (LBeam4 + GapXBeam4)
+            Dim BeamStartY As Single = Yc - DrawScale * (LBeam4 + GapXBeam4)
 
             If IPBBeam4ToolStripButtonEn.Checked Then
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
                 ' Shifting the start down by 15 while the plate is 15 units shorter makes the
                 ' plate end where the beam ends, next to the column.
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH + DrawScale * (15), Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Left")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY + DrawScale * (15), Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Left")
             End If
 
             If IPEBeam4ToolStripButtonEn.Checked Then
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH + DrawScale * (15), Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Left")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY + DrawScale * (15), Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Left")
             End If
 
             If IPE2Beam4ToolStripButtonEn.Checked Then
-                XH = Xc - DrawScale * a04 / 2
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
+                BeamStartX = Xc - DrawScale * a04 / 2
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
 
-                XH = Xc + DrawScale * a04 / 2
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
+                BeamStartX = Xc + DrawScale * a04 / 2
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bPBeam4, 10, LBeam4, "Left")
 
-                XH = Xc
-                Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH + DrawScale * (15), Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Left")
+                BeamStartX = Xc
+                Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY + DrawScale * (15), Pen03, Brush09, bFPlateBeam4, tFPlateBeam4, LBeam4 - 15, "Left")
             End If
 
-            If BoxBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Left")
-            If IBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, XH, YH, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Left")
+            If BoxBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Left")
+            If IBeam4ToolStripButtonEn.Checked Then Call DrawI13Vertical(ev, ev, DrawScale, 1, BeamStartX, BeamStartY, Pen03, Brush09, bFboxIBeam4, 10, LBeam4, "Left")
 
         End If
 

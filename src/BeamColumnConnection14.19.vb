@@ -11,18 +11,18 @@ Partial Public Class BeamColumnConnection14
     ''' </summary>
     Sub Connection000Beam2Tools23(ev, Brush0, Brush1, Brush2, Brush3, Pen, Xc, Yc, DrawScale, FontScale, Weld, Dimension, TopBottom)
 
-        Dim yTop, yBottom As Single
+        Dim PlTopPosition, PlBottomPosition As Single
 
         ' These are the summed lengths of the top and bottom plates. They place each seat angle so
         ' that its leg ends at the far end of its plate. For example, L1 = 100, L2 = 50, L3 = 30
         ' and a1 = 80 start the angle 100 * DrawScale right of Xc.
-        yTop = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
-        yBottom = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
+        PlTopPosition = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+        PlBottomPosition = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
 
         'Angle Bottom Left
         If AngleBottomLeftBeam2CheckBox.Checked = True Then
             If TopBottom = "AngleBottom" Then
-                x = Xc + (DrawScale * (yBottom - a1LAngleBottomBeam2))
+                x = Xc + (DrawScale * (PlBottomPosition - a1LAngleBottomBeam2))
                 y = Yc
                 DrawAngleViewLeft(ev, ev, DrawScale, x, y, Pen, Brush3, a1LAngleBottomBeam2, s1LAngleBottomBeam2, AngleLengthBottomBeam2, "No")
             End If
@@ -171,7 +171,7 @@ Partial Public Class BeamColumnConnection14
         'AngleTopLeft Top
         If AngleTopLeftBeam2CheckBox.Checked = True Then
             If TopBottom = "AngleTop" Then
-                x = Xc + (DrawScale * (yTop - a1LAngleTopBeam2))
+                x = Xc + (DrawScale * (PlTopPosition - a1LAngleTopBeam2))
                 y = Yc
                 DrawAngleViewLeft(ev, ev, DrawScale, x, y, Pen, Brush3, a1LAngleTopBeam2, s1LAngleTopBeam2, AngleLengthTopBeam2, "Yes")
             End If

@@ -24,16 +24,16 @@ Partial Public Class BeamColumnConnection14
         Dim TopMargin As Single
         Dim BottomMargin As Single
         ' Page units per drawing unit. One grid step is five of these, about 19.69 page units.
-        Const mk As Single = 3.9380953
-        InCrement = mk * 5
+        Const CellPoint As Single = 3.9380953
+        InCrement = CellPoint * 5
         Dim Scale As Single
         ' DrawingScale is converted to page units here and passed on as the view scale.
-        Scale = mk * DrawingScale
+        Scale = CellPoint * DrawingScale
 
         Dim PageHeight As Single
         Dim PageWidth As Single
-        Dim GridCountY As Single
-        Dim GridCountX As Single
+        Dim HorizontalGridCount As Single
+        Dim VerticalGridCount As Single
         Dim pagesetup As Printing.PageSettings
 
         pagesetup = Me.DrawingPageSetupDialog.PageSettings
@@ -46,19 +46,19 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int((PageHeight - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
+            HorizontalGridCount = Int((PageHeight - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int((PageWidth - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
+            VerticalGridCount = Int((PageWidth - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
 
             ' The right and bottom edges are snapped to whole grid steps inside the margins. For
             ' example, width 850 less two margins of 100 gives 650 / 19.69 = 33.01, so 33 steps,
             ' and the right edge at 100 + 649.8.
-            RightMargin = LeftMargin + GridCountY * InCrement
+            RightMargin = LeftMargin + HorizontalGridCount * InCrement
             TopMargin = pagesetup.Margins.Top
 
-            BottomMargin = TopMargin + GridCountX * InCrement
+            BottomMargin = TopMargin + VerticalGridCount * InCrement
 
         End If
         ' The two Landscape tests cover both cases, so all four edges are always set before
@@ -69,17 +69,17 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int((PageWidth - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
+            HorizontalGridCount = Int((PageWidth - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int((PageHeight - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
+            VerticalGridCount = Int((PageHeight - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
 
-            RightMargin = LeftMargin + GridCountY * InCrement
+            RightMargin = LeftMargin + HorizontalGridCount * InCrement
 
             TopMargin = pagesetup.Margins.Top
 
-            BottomMargin = TopMargin + GridCountX * InCrement
+            BottomMargin = TopMargin + VerticalGridCount * InCrement
 
         End If
         pagesetup = Nothing
@@ -118,11 +118,11 @@ Partial Public Class BeamColumnConnection14
     End Sub
 
     ''' <summary>
-    ''' Places the three views in whole grid steps from the frame's top-left corner (EndiX, EndiY).
+    ''' Places the three views in whole grid steps from the frame's top-left corner (FrameLeft, FrameTop).
     ''' Arguments are untyped Objects, so the arithmetic and the calls are late-bound.
     ''' </summary>
-    Public Sub PrintSteelConnectionsDrawingAISC(ByVal Grp As Object, ByVal DrawPlatForm As Object, ByVal EndiX As Object, ByVal EndjX As Object, _
-               ByVal EndiY As Object, ByVal EndjY As Object, ByVal Pen As Object, ByVal Drawscale As Object, ByVal FontScale As Object)
+    Public Sub PrintSteelConnectionsDrawingAISC(ByVal Grp As Object, ByVal DrawPlatForm As Object, ByVal FrameLeft As Object, ByVal FrameRight As Object, _
+               ByVal FrameTop As Object, ByVal FrameBottom As Object, ByVal Pen As Object, ByVal Drawscale As Object, ByVal FontScale As Object)
 
         Dim View12X As Single
         Dim View12Y As Single
@@ -133,18 +133,18 @@ Partial Public Class BeamColumnConnection14
 
         ' "/" divides as floating point and Int rounds down, so each full 100 of Lxx adds one
         ' step. For example, Lxx = 300 gives 6 steps, about 118.1 units right of the frame edge.
-        View23X = EndiX + InCrement * (Int(Lxx / 100) + 3)
-        View23Y = EndiY + InCrement * (Int(Lyy / 100) + 3)
+        View23X = FrameLeft + InCrement * (Int(Lxx / 100) + 3)
+        View23Y = FrameTop + InCrement * (Int(Lyy / 100) + 3)
 
-        View13X = EndiX + InCrement * (Int(Lxx / 100) + 3)
+        View13X = FrameLeft + InCrement * (Int(Lxx / 100) + 3)
         ' View13 shares View23's X, so it sits in the same column further down. With Lyy = 200 and
         ' LColumn = 400 it is Int(4) + 3 + Int(4) + 2 = 13 steps, about 256 units down.
-        View13Y = EndiY + InCrement * (Int(Lyy / 50) + 3) + InCrement * (Int(LColumn / 100) + 2)
+        View13Y = FrameTop + InCrement * (Int(Lyy / 50) + 3) + InCrement * (Int(LColumn / 100) + 2)
 
         ' View12 uses the same Y as View13, so the two share a row. With Lxx = 300 and Lyy = 200,
         ' Int(500 / 50) = 10 steps, about 196.9 units right.
-        View12X = EndiX + InCrement * Int((Lxx + Lyy) / 50)
-        View12Y = EndiY + InCrement * (Int(Lyy / 50) + 3) + InCrement * (Int(LColumn / 100) + 2)
+        View12X = FrameLeft + InCrement * Int((Lxx + Lyy) / 50)
+        View12Y = FrameTop + InCrement * (Int(Lyy / 50) + 3) + InCrement * (Int(LColumn / 100) + 2)
 
         SteelConnection_View23(Grp, Grp, Drawscale, 1, View23X, View23Y)
 
@@ -164,15 +164,15 @@ Partial Public Class BeamColumnConnection14
         Dim RightMargin As Single
         Dim TopMargin As Single
         Dim BottomMargin As Single
-        Const mk As Single = 3.9380953
-        InCrement = mk * 5
+        Const CellPoint As Single = 3.9380953
+        InCrement = CellPoint * 5
         Dim Scale As Single
-        Scale = mk * DrawingScale
+        Scale = CellPoint * DrawingScale
 
         Dim PageHeight As Single
         Dim PageWidth As Single
-        Dim GridCountY As Single
-        Dim GridCountX As Single
+        Dim HorizontalGridCount As Single
+        Dim VerticalGridCount As Single
         Dim pagesetup As Printing.PageSettings
 
         pagesetup = Me.CalculationPageSetupDialog.PageSettings
@@ -186,15 +186,15 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int((PageHeight - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
+            HorizontalGridCount = Int((PageHeight - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int((PageWidth - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
+            VerticalGridCount = Int((PageWidth - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
-            RightMargin = LeftMargin + GridCountY * InCrement
+            RightMargin = LeftMargin + HorizontalGridCount * InCrement
             TopMargin = pagesetup.Margins.Top
 
-            BottomMargin = TopMargin + GridCountX * InCrement
+            BottomMargin = TopMargin + VerticalGridCount * InCrement
 
         End If
         If pagesetup.Landscape = False Then
@@ -203,14 +203,14 @@ Partial Public Class BeamColumnConnection14
 
             PageWidth = pagesetup.PaperSize.Width
 
-            GridCountY = Int((PageWidth - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
+            HorizontalGridCount = Int((PageWidth - pagesetup.Margins.Left - pagesetup.Margins.Right) / InCrement)
 
-            GridCountX = Int((PageHeight - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
+            VerticalGridCount = Int((PageHeight - pagesetup.Margins.Top - pagesetup.Margins.Bottom) / InCrement)
 
             LeftMargin = pagesetup.Margins.Left
-            RightMargin = LeftMargin + GridCountY * InCrement
+            RightMargin = LeftMargin + HorizontalGridCount * InCrement
             TopMargin = pagesetup.Margins.Top
-            BottomMargin = TopMargin + GridCountX * InCrement
+            BottomMargin = TopMargin + VerticalGridCount * InCrement
 
         End If
 

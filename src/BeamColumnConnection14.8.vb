@@ -13,18 +13,18 @@ Partial Public Class BeamColumnConnection14
         Dim px As Single
         Dim py As Single
 
-        Dim StartPointDrawX12L As Single
-        Dim StartPointDrawY12L As Single
+        Dim StartPointX12 As Single
+        Dim StartPointY12 As Single
 
         ' The Object arguments are converted to Single once here, so every later offset is
         ' computed from the same values.
-        StartPointDrawX12L = StartPointDrawX12
-        StartPointDrawY12L = StartPointDrawY12
+        StartPointX12 = StartPointDrawX12
+        StartPointY12 = StartPointDrawY12
 
 
         '___________________________________________Set Data_____________________________________
 
-        BeamSetData(StartPointDrawX12L, StartPointDrawY12L, DrawScale)
+        BeamSetData(StartPointX12, StartPointY12, DrawScale)
 
 
         'Process View 12
@@ -84,19 +84,19 @@ Partial Public Class BeamColumnConnection14
             ' Web tools sit at the beam 1 level measured up from the start point, since screen y
             ' grows downward. For example, DrawScale 0.5 and LevelYBeam1 200 give py = start -
             ' 100.
-            py = StartPointDrawY12L - DrawScale * LevelYBeam1
+            py = StartPointY12 - DrawScale * LevelYBeam1
 
             If RightBeam1CheckBox.Checked = True Then
 
                 'Beam 1 - Web Tools
-                Connection000Beam1Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection000Beam1Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
             If LeftBeam2CheckBox.Checked = True Then
 
                 'Beam 2 - Web Tools
-                Connection000Beam2Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection000Beam2Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
@@ -104,14 +104,14 @@ Partial Public Class BeamColumnConnection14
             If TopBeam3CheckBox.Checked = True Then
 
                 'Beam 3 - Web Tools
-                Connection000Beam3Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection000Beam3Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
             If BottomBeam4CheckBox.Checked = True Then
 
                 'Beam 4 - Web Tools
-                Connection000Beam4Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection000Beam4Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
@@ -120,7 +120,7 @@ Partial Public Class BeamColumnConnection14
             ' drawing.
             If ColumnCheckBox.Checked = True Then
 
-                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointDrawX12L, StartPointDrawY12L, DrawScale, 0, 0, "A")
+                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointX12, StartPointY12, DrawScale, 0, 0, "A")
 
             End If
 
@@ -184,7 +184,7 @@ Partial Public Class BeamColumnConnection14
 
                 ' This column pass must follow the second weld pass and come before the right
                 ' beam, which is drawn last.
-                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointDrawX12L, StartPointDrawY12L, DrawScale, 0, 0, "B")
+                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointX12, StartPointY12, DrawScale, 0, 0, "B")
 
             End If
 
@@ -266,19 +266,19 @@ Partial Public Class BeamColumnConnection14
 
             ' This uses the same level offset as the 0° view, so the web tools keep their height
             ' when the view is rotated.
-            py = StartPointDrawY12L - DrawScale * LevelYBeam1
+            py = StartPointY12 - DrawScale * LevelYBeam1
 
             If RightBeam1CheckBox.Checked = True Then
 
                 'BEAM 1 - Web Tools A
-                Connection180Beam1Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection180Beam1Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
             If LeftBeam2CheckBox.Checked = True Then
 
                 'BEAM 2 - WEB TOOLS A
-                Connection180Beam2Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection180Beam2Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
 
             End If
@@ -286,21 +286,21 @@ Partial Public Class BeamColumnConnection14
             If TopBeam3CheckBox.Checked = True Then
 
                 'BEAM 3 - WEB TOOLS A
-                Connection180Beam3Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection180Beam3Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
             If BottomBeam4CheckBox.Checked = True Then
 
                 'BEAM 4 - WEB TOOLS A
-                Connection180Beam4Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointDrawX12L, py, DrawScale, 0, 0)
+                Connection180Beam4Tools12a(Grp12, Brush11, Brush11, Pen03, StartPointX12, py, DrawScale, 0, 0)
 
             End If
 
             If ColumnCheckBox.Checked = True Then
 
 
-                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointDrawX12L, StartPointDrawY12L, DrawScale, 0, 0, "A")
+                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointX12, StartPointY12, DrawScale, 0, 0, "A")
 
             End If
 
@@ -359,7 +359,7 @@ Partial Public Class BeamColumnConnection14
             If ColumnCheckBox.Checked = True Then
 
 
-                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointDrawX12L, StartPointDrawY12L, DrawScale, 0, 0, "B")
+                DrawColumn12Vertical(Grp12, Brush02, Brush02, Pen03, StartPointX12, StartPointY12, DrawScale, 0, 0, "B")
 
             End If
 
@@ -385,7 +385,7 @@ Partial Public Class BeamColumnConnection14
 
         ' The point mark is drawn for every rotation value. With hColumn 300 its offset is 1.25 *
         ' 300 + 50 = 425.
-        PointMark12(Grp12, DrawScale, StartPointDrawX12L, StartPointDrawY12L, 0, 1.25 * hColumn + 50, "Y", 2)
+        PointMark12(Grp12, DrawScale, StartPointX12, StartPointY12, 0, 1.25 * hColumn + 50, "Y", 2)
 
     End Sub
 

@@ -8,8 +8,8 @@ Partial Public Class BeamColumnConnection14
     ''' entry.
     ''' </summary>
     Public Sub SteelConnection_View23(ByVal Grp23 As Object, ByVal DrawPlatForm As Object, ByVal DrawScale As Object, ByVal FontScale As Object, ByVal StartPointDrawX23 As Object, ByVal StartPointDrawY23 As Object)
-        Dim GapXBeam1Scaled As Single
-        Dim GapXBeam2Scaled As Single
+        Dim PartStartXBeam1 As Single
+        Dim PartStartXBeam2 As Single
         Dim StartPointX23 As Single = StartPointDrawX23
         Dim StartPointY23 As Single = StartPointDrawY23
         ' Runs before any drawing. The Beam...StartPint values read below are never assigned in
@@ -76,15 +76,15 @@ Partial Public Class BeamColumnConnection14
                 ' sides while keeping their own tools and sizes. Each part gets its own anchor:
                 ' the start X is moved left by that part's scaled size. Example: Beam2StartPintX23
                 ' = 400, DrawScale = 0.5, b1Sbeam1 = 200 puts Plate2 at 400 - 100 = 300.
-                GapXBeam1Scaled = Beam2StartPintX23 - DrawScale * b1Sbeam1
+                PartStartXBeam1 = Beam2StartPintX23 - DrawScale * b1Sbeam1
 
                 '---------------------------End Plate------------------------------------------------------------
-                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate2")
-                ' GapXBeam1Scaled is reassigned before each group. AngleBottom and Plate0 share
+                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate2")
+                ' PartStartXBeam1 is reassigned before each group. AngleBottom and Plate0 share
                 ' the LBottomPlate0Beam1 offset, so the assignment must stay ahead of both calls.
-                GapXBeam1Scaled = Beam2StartPintX23 - DrawScale * LBottomPlate0Beam1
-                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleBottom")
-                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate0")
+                PartStartXBeam1 = Beam2StartPintX23 - DrawScale * LBottomPlate0Beam1
+                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleBottom")
+                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate0")
 
                 If Plate4Beam1CheckBox.Checked = True Then
                     ' Half-turned, the Right and Left argument groups trade places, so each half
@@ -100,17 +100,17 @@ Partial Public Class BeamColumnConnection14
                 End If
 
                 '---------------------------------------Web------------------------------------------
-                GapXBeam1Scaled = Beam2StartPintX23
-                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate3")
+                PartStartXBeam1 = Beam2StartPintX23
+                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate3")
                 Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, Beam2StartPintX23, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleWeb")
 
                 '--------------------------------------- I Beam------------------------------------------
-                Draw180Beam1Horizontal23(Grp23, Brush02, Brush02, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0)
+                Draw180Beam1Horizontal23(Grp23, Brush02, Brush02, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0)
 
                 '---------------------------End Plate------------------------------------------------------------
-                GapXBeam1Scaled = Beam2StartPintX23 - DrawScale * LTopPlate1Beam1
-                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate1")
-                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam1Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleTop")
+                PartStartXBeam1 = Beam2StartPintX23 - DrawScale * LTopPlate1Beam1
+                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate1")
+                Connection180Beam1Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam1, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleTop")
                 If Plate5Beam1CheckBox.Checked = True Then DrawColumnStiffener23Horizontal(Grp23, Brush11, Pen03, StartPointX23, StartPointY23, DrawScale, 0, 0, "No", bSCTopBeam1Right, b1SCTopBeam1Right, h1SCTopBeam1Right, t1SCTopBeam1Left, bSCTopBeam1Left, b1SCTopBeam1Left, h1SCTopBeam1Left, t1SCTopBeam1Left)
 
             End If
@@ -124,15 +124,15 @@ Partial Public Class BeamColumnConnection14
                 ' In the normal layout Beam 2 sits on the left. It uses the same per-part
                 ' anchoring, measured back from Beam2StartPintX23, that Beam 1 uses when
                 ' half-turned.
-                GapXBeam2Scaled = Beam2StartPintX23 - DrawScale * b1Sbeam2
+                PartStartXBeam2 = Beam2StartPintX23 - DrawScale * b1Sbeam2
 
                 '---------------------------End Plate------------------------------------------------------------
-                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate2")
+                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate2")
                 ' Bottom angle and Plate0 share one offset; keep the reassignment ahead of both
                 ' calls.
-                GapXBeam2Scaled = Beam2StartPintX23 - DrawScale * LBottomPlate0Beam2
-                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleBottom")
-                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate0")
+                PartStartXBeam2 = Beam2StartPintX23 - DrawScale * LBottomPlate0Beam2
+                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleBottom")
+                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate0")
 
                 If Plate4Beam2CheckBox.Checked = True Then
                     DrawColumnStiffener23Horizontal(Grp23, Brush11, Pen03, StartPointX23, StartPointY23, DrawScale, 0, 0, "No", bSCBottomBeam2Left, b1SCBottomBeam2Left, h1SCBottomBeam2Left, t1SCBottomBeam2Left, bSCBottomBeam2Right, b1SCBottomBeam2Right, h1SCBottomBeam2Right, t1SCBottomBeam2Left)
@@ -146,17 +146,17 @@ Partial Public Class BeamColumnConnection14
                 End If
 
                 '---------------------------------------Web------------------------------------------
-                GapXBeam2Scaled = Beam2StartPintX23
-                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate3")
+                PartStartXBeam2 = Beam2StartPintX23
+                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate3")
                 Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, Beam2StartPintX23, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleWeb")
 
                 '--------------------------------------- I Beam------------------------------------------
-                Draw000Beam2Horizontal23(Grp23, Brush02, Brush02, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0)
+                Draw000Beam2Horizontal23(Grp23, Brush02, Brush02, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0)
 
                 '---------------------------End Plate------------------------------------------------------------
-                GapXBeam2Scaled = Beam2StartPintX23 - DrawScale * LTopPlate1Beam2
-                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate1")
-                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, GapXBeam2Scaled, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleTop")
+                PartStartXBeam2 = Beam2StartPintX23 - DrawScale * LTopPlate1Beam2
+                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0, "No", "Plate1")
+                Connection000Beam2Tools23(Grp23, Brush06, Brush06, Brush12, Brush05, Pen03, PartStartXBeam2, Beam2StartPintY23, DrawScale, 0, 0, "No", "AngleTop")
                 If Plate5Beam2CheckBox.Checked = True Then DrawColumnStiffener23Horizontal(Grp23, Brush11, Pen03, StartPointX23, StartPointY23, DrawScale, 0, 0, "No", bSCTopBeam2Left, b1SCTopBeam2Left, h1SCTopBeam2Left, t1SCTopBeam2Left, bSCTopBeam2Right, b1SCTopBeam2Right, h1SCTopBeam2Right, t1SCTopBeam2Left)
 
             End If
@@ -379,104 +379,104 @@ Partial Public Class BeamColumnConnection14
         End If
 
         '------------------------------ Dimension GapX Rotate behind Column---------------
-        Dim GapXBeam1 As Single
-        Dim GapXBeam2 As Single
-        Dim GapXBeam3 As Single
-        Dim GapXBeam4 As Single
+        Dim CenterLineRight As Single
+        Dim CenterLineLeft As Single
+        Dim CenterLineUp As Single
+        Dim CenterLineDown As Single
 
         ' The four values are ordered by position on the drawing, not by beam number. At 180 Beam
-        ' 1's figures fill GapXBeam2 and Beam 2's fill GapXBeam1, matching the side swap in the
+        ' 1's figures fill CenterLineLeft and Beam 2's fill CenterLineRight, matching the side swap in the
         ' drawing above. Each value is half of hColumn, plus the module gap, plus the beam length.
-        ' Example: hColumn = 300, GapXBeam1 = 10, LBeam1 = 2000 gives 150 + 10 + 2000 = 2160.
+        ' Example: hColumn = 300, CenterLineRight = 10, LBeam1 = 2000 gives 150 + 10 + 2000 = 2160.
         If Rotate23NumericUpDown180.Value = 0 Then
             If RightBeam1CheckBox.Checked = True Then
                 ' The ModuleConnections prefix is needed because the local of the same name hides
                 ' the module field. Without it the expression would read the local, which is still
                 ' 0 at this point.
-                GapXBeam1 = ModuleConnections.LBeam1 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam1)
+                CenterLineRight = ModuleConnections.LBeam1 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam1)
             Else
                 ' With no beam on this side the mark falls back to half the column depth plus 50.
                 ' For example, hColumn = 300 gives 200.
-                GapXBeam1 = 0.5 * ModuleBasePlate.hColumn + 50
+                CenterLineRight = 0.5 * ModuleBasePlate.hColumn + 50
             End If
             If LeftBeam2CheckBox.Checked = True Then
-                GapXBeam2 = ModuleConnections.LBeam2 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam2)
+                CenterLineLeft = ModuleConnections.LBeam2 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam2)
             Else
-                GapXBeam2 = 0.5 * ModuleBasePlate.hColumn + 50
+                CenterLineLeft = 0.5 * ModuleBasePlate.hColumn + 50
             End If
         End If
         If Rotate23NumericUpDown180.Value = 180 Then
             If RightBeam1CheckBox.Checked = True Then
-                GapXBeam2 = ModuleConnections.LBeam1 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam1)
+                CenterLineLeft = ModuleConnections.LBeam1 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam1)
             Else
-                GapXBeam2 = 0.5 * ModuleBasePlate.hColumn + 50
+                CenterLineLeft = 0.5 * ModuleBasePlate.hColumn + 50
             End If
             If LeftBeam2CheckBox.Checked = True Then
-                GapXBeam1 = ModuleConnections.LBeam2 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam2)
+                CenterLineRight = ModuleConnections.LBeam2 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam2)
             Else
-                GapXBeam1 = 0.5 * ModuleBasePlate.hColumn + 50
+                CenterLineRight = 0.5 * ModuleBasePlate.hColumn + 50
             End If
         End If
 
         If Rotate23NumericUpDown180.Value = 0 Then
             ' The column type picks the offset. These are separate If lines, so when more than one
             ' button is checked the last match wins, in the order IPB, IPE2, IPE3, Box, I, PlusI.
-            ' When none is checked, GapXBeam3 keeps 0.
+            ' When none is checked, CenterLineUp keeps 0.
             If TopBeam3CheckBox.Checked = True Then
-                If IPBColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam3 + (ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
-                If IPE2ColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
-                If IPE3ColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
-                If BoxColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam3 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam3)
-                If IColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam3 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam3)
-                If PlusIColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam3 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam3)
+                If IPBColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam3 + (ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
+                If IPE2ColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
+                If IPE3ColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
+                If BoxColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam3 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam3)
+                If IColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam3 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam3)
+                If PlusIColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam3 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam3)
             Else
                 ' The fallback for beams 3 and 4 uses bColumn where beams 1 and 2 use hColumn. For
                 ' example, bColumn = 300 gives 200.
-                GapXBeam3 = 0.5 * ModuleBasePlate.bColumn + 50
+                CenterLineUp = 0.5 * ModuleBasePlate.bColumn + 50
             End If
             ' Same rules as Beam 3: the last checked column type wins, and the value stays 0 if
             ' none is checked.
             If BottomBeam4CheckBox.Checked = True Then
-                If IPBColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam4 + (ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
-                If IPE2ColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
-                If IPE3ColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
-                If BoxColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam4 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam4)
-                If IColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam4 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam4)
-                If PlusIColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam4 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam4)
+                If IPBColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam4 + (ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
+                If IPE2ColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
+                If IPE3ColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
+                If BoxColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam4 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam4)
+                If IColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam4 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam4)
+                If PlusIColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam4 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam4)
             Else
-                GapXBeam4 = 0.5 * ModuleBasePlate.bColumn + 50
+                CenterLineDown = 0.5 * ModuleBasePlate.bColumn + 50
             End If
         End If
-        ' Same swap as for beams 1 and 2: at 180 Beam 3's figures fill GapXBeam4 and Beam 4's fill
-        ' GapXBeam3. This happens even though beams 3 and 4 keep their own start points in the
+        ' Same swap as for beams 1 and 2: at 180 Beam 3's figures fill CenterLineDown and Beam 4's fill
+        ' CenterLineUp. This happens even though beams 3 and 4 keep their own start points in the
         ' drawing above.
         If Rotate23NumericUpDown180.Value = 180 Then
             If TopBeam3CheckBox.Checked = True Then
-                If IPBColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam3 + (ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
-                If IPE2ColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
-                If IPE3ColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
-                If BoxColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam3 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam3)
-                If IColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam3 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam3)
-                If PlusIColumnToolStripButtonEn.Checked = True Then GapXBeam4 = ModuleConnections.LBeam3 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam3)
+                If IPBColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam3 + (ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
+                If IPE2ColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
+                If IPE3ColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam3 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam3)
+                If BoxColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam3 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam3)
+                If IColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam3 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam3)
+                If PlusIColumnToolStripButtonEn.Checked = True Then CenterLineDown = ModuleConnections.LBeam3 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam3)
             Else
-                GapXBeam4 = 0.5 * ModuleBasePlate.bColumn + 50
+                CenterLineDown = 0.5 * ModuleBasePlate.bColumn + 50
             End If
-            ' Beam 4's figures go into GapXBeam3 when half-turned. An unchecked column type leaves
-            ' GapXBeam3 at 0 here as well.
+            ' Beam 4's figures go into CenterLineUp when half-turned. An unchecked column type leaves
+            ' CenterLineUp at 0 here as well.
             If BottomBeam4CheckBox.Checked = True Then
-                If IPBColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam4 + (ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
-                If IPE2ColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
-                If IPE3ColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
-                If BoxColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam4 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam4)
-                If IColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam4 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam4)
-                If PlusIColumnToolStripButtonEn.Checked = True Then GapXBeam3 = ModuleConnections.LBeam4 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam4)
+                If IPBColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam4 + (ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
+                If IPE2ColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 / 2 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
+                If IPE3ColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam4 + (ModuleBasePlate.a11 + ModuleBasePlate.tWPlateColumn + ModuleBasePlate.sPColumn / 2 + ModuleConnections.GapXBeam4)
+                If BoxColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam4 + ((ModuleBasePlate.bColumn - ModuleBasePlate.tWboxIColumn) / 2 + ModuleConnections.GapXBeam4)
+                If IColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam4 + (ModuleBasePlate.tWboxImColumn / 2 + ModuleConnections.GapXBeam4)
+                If PlusIColumnToolStripButtonEn.Checked = True Then CenterLineUp = ModuleConnections.LBeam4 + (ModuleBasePlate.hColumn / 2 + ModuleConnections.GapXBeam4)
             Else
-                GapXBeam3 = 0.5 * ModuleBasePlate.bColumn + 50
+                CenterLineUp = 0.5 * ModuleBasePlate.bColumn + 50
             End If
         End If
 
         '-----------------------------------View Point Mark and Dimension
-        PointMark23(Grp23, DrawScale, StartPointX23, StartPointY23, GapXBeam1, GapXBeam2, GapXBeam3, GapXBeam4)
+        PointMark23(Grp23, DrawScale, StartPointX23, StartPointY23, CenterLineRight, CenterLineLeft, CenterLineUp, CenterLineDown)
         '----------------------------------------------------------------------------------------------------
 
     End Sub
