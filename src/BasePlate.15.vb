@@ -4,11 +4,11 @@ Partial Public Class BasePlate
     ''' <summary>
     ''' Draws the plate bending check in three areas. Diagrams and the n chain go at
     ''' StartX12/StartY12, diagrams and the m chain at StartX13/StartY13, and the four cantilever
-    ''' text blocks at StartX23/StartY23. The parameters have no types, so they are late-bound
+    ''' text blocks at StartX/StartY. The parameters have no types, so they are late-bound
     ''' Objects, and grp must offer DrawString and DrawImage. Stresses, moments and section values
     ''' are read from form fields; only the drawing position and text fields are written.
     ''' </summary>
-    Public Sub PrintBasePlateStress(ByVal grp, ByVal Drawscale, ByVal StartX23, ByVal StartY23, ByVal StartX12, ByVal StartY12, ByVal StartX13, ByVal StartY13)
+    Public Sub PrintBasePlateStress(ByVal grp, ByVal Drawscale, ByVal StartX, ByVal StartY, ByVal StartX12, ByVal StartY12, ByVal StartX13, ByVal StartY13)
         ' ImageList must hold at least two images: index 1 is the accepted mark and index 0 the
         ' rejected one.
         GoodImage = ImageList.Images(1)
@@ -138,24 +138,24 @@ Partial Public Class BasePlate
         '*********************************************************************************************
         '                     محاسبات تنش عمودی پایین صفحه اتصال بازوی m1
         '*********************************************************************************************
-        StartPointDrawX = StartX23
+        StartPointDrawX = StartX
         ' Each text block takes four rows of InCrement: m1 uses rows 0–3, m2 rows 4–7, n1 rows
         ' 8–11 and n2 rows 12–15. The verdict shares the row of the f line.
-        StartPointDrawY = StartY23
+        StartPointDrawY = StartY
         txt = "m1=" & Str(Format(m1, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
-        StartPointDrawX = StartX23
-        StartPointDrawY = CSng(StartY23 + 1 * InCrement)
+        StartPointDrawX = StartX
+        StartPointDrawY = CSng(StartY + 1 * InCrement)
         ' The line shows M = fp·B·m1²/2. With fp = 50, B = 30 Cm and m1 = 10 Cm, that is 75000
         ' Kg-Cm. The printed M is Ma2b and is not recomputed here.
         txt = "M=[fp(B×m1)m1]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2b, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 2 * InCrement)
+        StartPointDrawY = CSng(StartY + 2 * InCrement)
         ' Per the formula shown, I2 = 72 Cm4 and t = 3 Cm give S2 = 48 Cm3. The printed S2 is
         ' Sx2b.
         txt = "S2=I2/(t/2) , I2=" & Str(Format(Ixx2b, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S2=" & Str(Format(Sx2b, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 3 * InCrement)
+        StartPointDrawY = CSng(StartY + 3 * InCrement)
         ' Int truncates the printed stress, but the check below compares the unrounded f2b. With
         ' FyMojaz = 1600 and f2b = 1600.4, the line reads 1600 yet the verdict is "> fy".
         txt = "f=M/S2 بنابراین f=" & Str(Int((f2b))) & " Kg/Cm2"
@@ -163,163 +163,163 @@ Partial Public Class BasePlate
         ' Equality counts as accepted. The label says fy, but the limit applied is FyMojaz.
         If f2b <= FyMojaz Then
             ' The columns are fixed: the comparison sign goes at 11, "fy" at 12, and the verdict
-            ' text and mark both at 18 InCrement from StartX23. Pass items use Brush07 and fail
+            ' text and mark both at 18 InCrement from StartX. Pass items use Brush07 and fail
             ' items use Brush04.
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید است"
             ' FormatF sets how the verdict text sits relative to x, and the mark image is drawn
             ' from that same x.
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
         '*********************************************************************************************
         '                     محاسبات تنش عمودی بالای صفحه اتصال بازوی m2
         '*********************************************************************************************
-        StartPointDrawX = StartX23
+        StartPointDrawX = StartX
         ' This block repeats the m1 block using the t-suffixed values.
-        StartPointDrawY = CSng(StartY23 + 4 * InCrement)
+        StartPointDrawY = CSng(StartY + 4 * InCrement)
         txt = "m2=" & Str(Format(m2, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 5 * InCrement)
+        StartPointDrawY = CSng(StartY + 5 * InCrement)
         txt = "M=[fp(B×m2)m2]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2t, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 6 * InCrement)
+        StartPointDrawY = CSng(StartY + 6 * InCrement)
         txt = "S2=I2/(t/2) , I2=" & Str(Format(Ixx2t, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S2=" & Str(Format(Sx2t, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 7 * InCrement)
+        StartPointDrawY = CSng(StartY + 7 * InCrement)
         txt = "f=M/S2 بنابراین f=" & Str(Int((f2t))) & " Kg/Cm2"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         If f2t <= FyMojaz Then
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
         '*********************************************************************************************
         '                     محاسبات تنش افقی راست صفحه اتصال بازوی n1
         '*********************************************************************************************
-        StartPointDrawX = StartX23
+        StartPointDrawX = StartX
         ' n1 reports the l-suffixed values, the same f3l drawn at the left flange edge, and uses H
         ' in the moment.
-        StartPointDrawY = CSng(StartY23 + 8 * InCrement)
+        StartPointDrawY = CSng(StartY + 8 * InCrement)
         txt = "n1=" & Str(Format(n1, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 9 * InCrement)
+        StartPointDrawY = CSng(StartY + 9 * InCrement)
         txt = "M=[fp(H×n1)n1]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 10 * InCrement)
+        StartPointDrawY = CSng(StartY + 10 * InCrement)
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3l, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3l, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 11 * InCrement)
+        StartPointDrawY = CSng(StartY + 11 * InCrement)
         txt = "f=M/S3 بنابراین f=" & Str(Int((f3l))) & " Kg/Cm2"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawX = StartX23 + 11 * InCrement
+        StartPointDrawX = StartX + 11 * InCrement
         If f3l <= FyMojaz Then
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
 
         '*********************************************************************************************
         '                     محاسبات تنش افقی چپ صفحه اتصال بازوی n2
         '*********************************************************************************************
-        StartPointDrawX = StartX23
+        StartPointDrawX = StartX
         ' n2 reports the r-suffixed values, matching the f3r diagram at the right flange edge.
-        StartPointDrawY = CSng(StartY23 + 12 * InCrement)
+        StartPointDrawY = CSng(StartY + 12 * InCrement)
         txt = "n2=" & Str(Format(n2, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush08, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 13 * InCrement)
+        StartPointDrawY = CSng(StartY + 13 * InCrement)
         txt = "M=[fp(H×n2)n2]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 14 * InCrement)
+        StartPointDrawY = CSng(StartY + 14 * InCrement)
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3r, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3r, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = CSng(StartY23 + 15 * InCrement)
+        StartPointDrawY = CSng(StartY + 15 * InCrement)
         txt = "f=M/S3 بنابراین f=" & Str(Int((f3r))) & " Kg/Cm2"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawX = CSng(StartX23 + 11 * InCrement)
+        StartPointDrawX = CSng(StartX + 11 * InCrement)
         If f3r <= FyMojaz Then
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
     End Sub

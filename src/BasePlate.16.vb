@@ -4,7 +4,7 @@ Partial Public Class BasePlate
 
     'PART TO PRINT BASEPLATE MAIN STIFFENER FOR STRESS CHECK
     Public Sub PrintBasePlateMainStiffnerStress(ByVal grp, ByVal Drawscale, _
-                                ByVal StartX23, ByVal StartY23, _
+                                ByVal StartX, ByVal StartY, _
                                 ByVal StartX12, ByVal StartY12, _
                                 ByVal StartX13, ByVal StartY13)
 
@@ -112,13 +112,13 @@ Partial Public Class BasePlate
         '********** Start Methodical Printing of formulas **********
         '****** FIRST A1 & A2 ******
         'PRINT FIRST LINE
-        StartPointDrawX = StartX23
-        StartPointDrawY = StartY23
+        StartPointDrawX = StartX
+        StartPointDrawY = StartY
         ' The "#" format rounds to a whole number, so a1 = 152.6 prints as 153.
         txt = "a1=" + Str(Format(a1, "0")) + " mm  ,  " + "a2=" + Str(Format(a2, "0")) + " mm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW CHECK IF "a" SHALL BE A1 OR A2
-        StartPointDrawY = StartY23 + InCrement
+        StartPointDrawY = StartY + InCrement
         If a1 = a2 Then
             ' For ordinary numbers exactly one of these three tests holds. The larger overhang
             ' becomes "a" and is also shown in Cm: 153 mm gives "15.3".
@@ -132,22 +132,22 @@ Partial Public Class BasePlate
         End If
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT M2
-        StartPointDrawX = StartX23
-        StartPointDrawY = StartY23 + 2 * InCrement
+        StartPointDrawX = StartX
+        StartPointDrawY = StartY + 2 * InCrement
         ' The formula text is only a label. The value shown is Ma2, a cantilever strip moment. For
         ' example, fp = 50, B = 30 and a = 10 give 50×30×10×10/2 = 75000 Kg-Cm.
         txt = "M=[fp(B×a)a]/2" + " , " + "fp=" + Str(Format(fp1, "0")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma2, "0")) + " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT S2
         'PRINT FIRST LINE
-        StartPointDrawY = StartY23 + 3 * InCrement
+        StartPointDrawY = StartY + 3 * InCrement
         ' The section modulus is taken about mid-thickness. For example, I2 = 200 Cm4 and t = 2 Cm
         ' give S2 = 200 Cm3.
         txt = "S2=I2/(t/2)" + " , " + "I2=" + Str(Format(Ixx2, "#")) + " Cm4" + "  ,  " + "t=" + Str(tPlate) + " Cm بنابراین " + "S2=" + Str(Format(Sx2, "#")) + " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT f2
         'PRINT FIRST LINE
-        StartPointDrawY = StartY23 + 4 * InCrement
+        StartPointDrawY = StartY + 4 * InCrement
         ' Int drops the fraction, so the printed stress can read lower than the value that is
         ' actually checked.
         txt = "f=M/S2" + " بنابراین " + "f=" + Str(Int(f2)) + " Kg/Cm2"
@@ -156,42 +156,42 @@ Partial Public Class BasePlate
         If f2 <= FyMojaz Then
             ' The verdict row has fixed columns: the sign at 11 increments, "fy" at 12, and the
             ' verdict text and icon both at 18.
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
             'PRINT GOOD PICTURE
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11 * InCrement
+            StartPointDrawX = StartX + 11 * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12 * InCrement
+            StartPointDrawX = StartX + 12 * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
             'PRINT BAD PICTURE
-            StartPointDrawX = StartX23 + 18 * InCrement
+            StartPointDrawX = StartX + 18 * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
 
         '****** NOW C1 & C2 ******
         'PRINT FIRST LINE
-        StartPointDrawX = StartX23
+        StartPointDrawX = StartX
         ' Row 5 is left blank to separate the a block from the c block.
-        StartPointDrawY = StartY23 + 6 * InCrement
+        StartPointDrawY = StartY + 6 * InCrement
         txt = "c1=" + Str(Format(c1, "0")) + " mm  ,  " + "c2=" + Str(Format(c2, "0")) + " mm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW CHECK IF "c" SHALL BE C1 OR C2
-        StartPointDrawY = StartY23 + 7 * InCrement
+        StartPointDrawY = StartY + 7 * InCrement
         If c1 = c2 Then
             txt = "c1=c2 , c=c1 بنابراین " + "c=" + Str(Format(c1, "0")) + " mm یا  " + "c=" + Str(Format(c1 / 10, "#.0")) + " Cm"
         End If
@@ -203,7 +203,7 @@ Partial Public Class BasePlate
         End If
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
         'NOW PRINT M3, S3 & f3
-        StartPointDrawY = StartY23 + 8 * InCrement
+        StartPointDrawY = StartY + 8 * InCrement
         ' This must use the same test as the plan diagram, so the drawn diagram and the formulas
         ' describe the same overhang. When c1 equals c2, the right-side values are used.
         If c1 > c2 Then
@@ -211,40 +211,40 @@ Partial Public Class BasePlate
             txt = "M=[fp(H×c)c]/2" + " , " + "fp=" + Str(Format(fp1, "0")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma3l, "0")) + " Kg-Cm"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'THEN S3
-            StartPointDrawY = StartY23 + 9 * InCrement
+            StartPointDrawY = StartY + 9 * InCrement
             txt = "S3=I3/(t/2)" + " , " + "I3=" + Str(Format(Ixx3l, "#")) + " Cm4" + "  ,  " + "t=" + Str(tPlate) + " Cm بنابراین " + "S3=" + Str(Format(Sx3l, "#")) + " Cm3"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'FINALLY f3
-            StartPointDrawY = StartY23 + 10 * InCrement
+            StartPointDrawY = StartY + 10 * InCrement
             txt = "f=M/S3" + " بنابراین " + "f=" + Str(Int(f3l)) + " Kg/Cm2"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'NOW CHECK IF GREATER OR LESS THAN Fy & PRINT PICTURE
             If f3l <= FyMojaz Then
-                StartPointDrawX = StartX23 + 11 * InCrement
+                StartPointDrawX = StartX + 11 * InCrement
                 txt = "≤"
                 grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 12 * InCrement
+                StartPointDrawX = StartX + 12 * InCrement
                 txt = "fy"
                 grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 txt = "مورد تائید است"
                 grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
                 'PRINT GOOD PICTURE
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
             Else
 
-                StartPointDrawX = StartX23 + 11 * InCrement
+                StartPointDrawX = StartX + 11 * InCrement
                 txt = ">"
                 grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 12 * InCrement
+                StartPointDrawX = StartX + 12 * InCrement
                 txt = "fy"
                 grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 txt = "مورد تائید نیست"
                 grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
                 'PRINT BAD PICTURE
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
             End If
         Else
@@ -252,39 +252,39 @@ Partial Public Class BasePlate
             txt = "M=[fp(H×c)c]/2" + " , " + "fp=" + Str(Format(fp1, "0")) + " Kg/Cm2" + " بنابراین " + "M=" + Str(Format(Ma3r, "0")) + " Kg-Cm"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'THEN S3
-            StartPointDrawY = StartY23 + 9 * InCrement
+            StartPointDrawY = StartY + 9 * InCrement
             txt = "S3=I3/(t/2)" + " , " + "I3=" + Str(Format(Ixx3r, "#")) + " Cm4" + "  ,  " + "t=" + Str(tPlate) + " Cm بنابراین " + "S3=" + Str(Format(Sx3r, "#")) + " Cm3"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'FINALLY f3
-            StartPointDrawY = StartY23 + 10 * InCrement
+            StartPointDrawY = StartY + 10 * InCrement
             txt = "f=M/S3" + " بنابراین " + "f=" + Str(Int(f3r)) + " Kg/Cm2"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
             'NOW CHECK IF GREATER OR LESS THAN Fy & PRINT PICTURE
             If f3r <= FyMojaz Then
-                StartPointDrawX = StartX23 + 11 * InCrement
+                StartPointDrawX = StartX + 11 * InCrement
                 txt = "≤"
                 grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 12 * InCrement
+                StartPointDrawX = StartX + 12 * InCrement
                 txt = "fy"
                 grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 txt = "مورد تائید است"
                 grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
                 'PRINT GOOD PICTURE
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
             Else
-                StartPointDrawX = StartX23 + 11 * InCrement
+                StartPointDrawX = StartX + 11 * InCrement
                 txt = ">"
                 grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 12 * InCrement
+                StartPointDrawX = StartX + 12 * InCrement
                 txt = "fy"
                 grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 txt = "مورد تائید نیست"
                 grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
                 'PRINT BAD PICTURE
-                StartPointDrawX = StartX23 + 18 * InCrement
+                StartPointDrawX = StartX + 18 * InCrement
                 grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
             End If
 

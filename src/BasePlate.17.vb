@@ -9,11 +9,11 @@ Partial Public Class BasePlate
 
     ''' <summary>
     ''' Draws the stiffener stress diagrams and their dimension rows, then writes the a, c1 and c2
-    ''' bending checks starting at (StartX23, StartY23), one row per InCrement. It only displays
+    ''' bending checks starting at (StartX, StartY), one row per InCrement. It only displays
     ''' Ma2, Sx2, f2, Ma3l, f3l and the others; none are computed here. It overwrites the shared
     ''' fields GoodImage, BadImage, FontScale, StartPointDrawX/Y, xi, xj, yi and txt.
     ''' </summary>
-    Public Sub PrintBasePlateMainAndSeconderyStiffnerStress(ByVal grp, ByVal Drawscale, ByVal StartX23, ByVal StartY23, ByVal StartX12, ByVal StartY12, ByVal StartX13, ByVal StartY13)
+    Public Sub PrintBasePlateMainAndSeconderyStiffnerStress(ByVal grp, ByVal Drawscale, ByVal StartX, ByVal StartY, ByVal StartX12, ByVal StartY12, ByVal StartX13, ByVal StartY13)
 
         ' Image index 1 is the pass icon and index 0 the fail icon; reordering the ImageList swaps
         ' every verdict.
@@ -143,12 +143,12 @@ Partial Public Class BasePlate
         DimensionH("H=", Str(dPlate), "mm", "Bottom", "Center", FontScale, grp, InCrement, Drawscale, xi, yi, xj, yi, FormatH)
 
         'write design specification
-        StartPointDrawX = StartX23
-        StartPointDrawY = StartY23
+        StartPointDrawX = StartX
+        StartPointDrawY = StartY
         txt = "a1=" & Str(Format(a1, "0")) & " mm  ,  a2=" & Str(Format(a2, "0")) & " mm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-        StartPointDrawY = StartY23 + InCrement
+        StartPointDrawY = StartY + InCrement
         ' Only the larger of a1 and a2 is checked. These three tests cover every ordering of two
         ' ordinary numbers, so exactly one sets txt.
         If a1 = a2 Then
@@ -163,15 +163,15 @@ Partial Public Class BasePlate
             txt = "a2>a1 , a=a2 بنابراین a=" & Str(Format(a2, "0")) & " mm " & "یا" & "  a=" & Str(Format(a2 / 10.0!, "#.0")) & " Cm"
         End If
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = StartY23 + 2.0! * InCrement
+        StartPointDrawY = StartY + 2.0! * InCrement
         ' The formula is text only; the printed M is Ma2 as computed elsewhere, in Kg-Cm.
         txt = "M=[fp(B×a)a]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma2, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = StartY23 + 3.0! * InCrement
+        StartPointDrawY = StartY + 3.0! * InCrement
         txt = "S2=I2/(t/2) , I2=" & Str(Format(Ixx2, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S2=" & Str(Format(Sx2, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-        StartPointDrawY = StartY23 + 4.0! * InCrement
+        StartPointDrawY = StartY + 4.0! * InCrement
 
         ' Int floors the stress, but the test below uses the unrounded f2. With FyMojaz=1400, an
         ' f2 of 1400.4 prints as 1400 and still fails.
@@ -181,122 +181,122 @@ Partial Public Class BasePlate
         If f2 <= FyMojaz Then
             ' The comparison sign sits at 11 increments, "fy" at 12, and the verdict text and icon
             ' share the x at 18. FormatF decides how the text sits against that point.
-            StartPointDrawX = StartX23 + 11.0! * InCrement
+            StartPointDrawX = StartX + 11.0! * InCrement
             txt = "≤"
             ' Brush07 marks a pass and Brush04 a failure, while "fy" is always Brush03.
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12.0! * InCrement
+            StartPointDrawX = StartX + 12.0! * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             ' The verdict text is Persian for "approved" here and "not approved" in the Else
             ' branch.
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11.0! * InCrement
+            StartPointDrawX = StartX + 11.0! * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12.0! * InCrement
+            StartPointDrawX = StartX + 12.0! * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
 
         ' Row 5 is left blank to separate the a check from the c1 check; row 10 does the same
         ' before c2.
-        StartPointDrawX = StartX23
-        StartPointDrawY = StartY23 + 6.0! * InCrement
+        StartPointDrawX = StartX
+        StartPointDrawY = StartY + 6.0! * InCrement
         ' Unlike a, c1 and c2 are each checked in full, using the plate width H. These are the
         ' same f3l and f3r values drawn as diagrams at the top.
         txt = "c=c1 بنابراین c=" & Str(Format(c1, "0")) & " mm " & "یا" & "  c=" & Str(Format(c1 / 10.0!, "#.0")) & " Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = StartY23 + 7.0! * InCrement
+        StartPointDrawY = StartY + 7.0! * InCrement
         txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3l, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = StartY23 + 8.0! * InCrement
+        StartPointDrawY = StartY + 8.0! * InCrement
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3l, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3l, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-        StartPointDrawY = StartY23 + 9.0! * InCrement
+        StartPointDrawY = StartY + 9.0! * InCrement
         txt = "f=M/S3 بنابراین f=" & Str(Int(f3l)) & " Kg/Cm2"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
         ' Same layout as the f2 check; f3l is compared unrounded.
         If f3l <= FyMojaz Then
-            StartPointDrawX = StartX23 + 11.0! * InCrement
+            StartPointDrawX = StartX + 11.0! * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12.0! * InCrement
+            StartPointDrawX = StartX + 12.0! * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11.0! * InCrement
+            StartPointDrawX = StartX + 11.0! * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12.0! * InCrement
+            StartPointDrawX = StartX + 12.0! * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
 
-        StartPointDrawX = StartX23
-        StartPointDrawY = StartY23 + 11.0! * InCrement
+        StartPointDrawX = StartX
+        StartPointDrawY = StartY + 11.0! * InCrement
         txt = "c=c2 بنابراین c=" & Str(Format(c2, "0")) & " mm " & "یا" & "  c=" & Str(Format(c2 / 10.0!, "#.0")) & " Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = StartY23 + 12.0! * InCrement
+        StartPointDrawY = StartY + 12.0! * InCrement
         txt = "M=[fp(H×c)c]/2 , fp=" & Str(Format(fp1, "0")) & " Kg/Cm2 بنابراین M=" & Str(Format(Ma3r, "0")) & " Kg-Cm"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-        StartPointDrawY = StartY23 + 13.0! * InCrement
+        StartPointDrawY = StartY + 13.0! * InCrement
         txt = "S3=I3/(t/2) , I3=" & Str(Format(Ixx3r, "#")) & " Cm4  ,  t=" & Str(tPlate) & " Cm بنابراین S3=" & Str(Format(Sx3r, "#")) & " Cm3"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-        StartPointDrawY = StartY23 + 14.0! * InCrement
+        StartPointDrawY = StartY + 14.0! * InCrement
         txt = "f=M/S3 بنابراین f=" & Str(Int(f3r)) & " Kg/Cm2"
         grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
         ' Same layout again for f3r.
         If f3r <= FyMojaz Then
-            StartPointDrawX = StartX23 + 11.0! * InCrement
+            StartPointDrawX = StartX + 11.0! * InCrement
             txt = "≤"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12.0! * InCrement
+            StartPointDrawX = StartX + 12.0! * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
 
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             txt = "مورد تائید است"
             grp.DrawString(txt, oFont4, Brush07, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             grp.DrawImage(GoodImage, StartPointDrawX, StartPointDrawY)
         Else
-            StartPointDrawX = StartX23 + 11.0! * InCrement
+            StartPointDrawX = StartX + 11.0! * InCrement
             txt = ">"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 12.0! * InCrement
+            StartPointDrawX = StartX + 12.0! * InCrement
             txt = "fy"
             grp.DrawString(txt, oFont4, Brush03, StartPointDrawX, StartPointDrawY)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             txt = "مورد تائید نیست"
             grp.DrawString(txt, oFont4, Brush04, StartPointDrawX, StartPointDrawY, FormatF)
-            StartPointDrawX = StartX23 + 18.0! * InCrement
+            StartPointDrawX = StartX + 18.0! * InCrement
             grp.DrawImage(BadImage, StartPointDrawX, StartPointDrawY)
         End If
 

@@ -10,7 +10,7 @@ Partial Public Class BasePlate
     Sub CalDimension03(ByVal ev As Object, ByVal Xlocation As Object, ByVal Ylocation As Object, _
                        ByVal DrawScale As Object, ByVal FontScale As Object)
 
-        Dim Font03 As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
+        Dim DimFont As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
         Dim Str1 As String
         '********************PLATE DIMENSION SETION ***********************************************
 
@@ -295,7 +295,7 @@ Partial Public Class BasePlate
                        DrawScale, xDimL, yDimU, xDimL, yDimD, FormatV)
         End If
 
-        Font03.Dispose()
+        DimFont.Dispose()
 
     End Sub
 

@@ -6,65 +6,65 @@ Partial Public Class BasePlate
     ''' Checks the one chosen column type in the En and Fa menus and tool buttons, hides the others,
     ''' and writes the one-hot type flags that NewData2 reads back (109, 116, 110, 111, 112, 113, 154).
     ''' </summary>
-    Sub ColumnTypeChecked(ByVal k As Object, ByVal Button As Object)
+    Sub ColumnTypeChecked(ByVal ColumnTypeIndex As Object, ByVal Button As Object)
         Me.ColumnToolStripSplitButtonEn.Image = Button.Image
         Me.ColumnToolStripSplitButtonFa.Image = Button.Image
         Me.ColumnTypeToolStripMenuItemEn.Image = Button.Image
         Me.ColumnTypeToolStripMenuItemFa.Image = Button.Image
 
-        ColumnTypeIPBToolStripMenuItemEn.Checked = (k = 1)
-        ColumnTypeIPEToolStripMenuItemEn.Checked = (k = 2)
-        ColumnType2IPEToolStripMenuItemEn.Checked = (k = 3)
-        ColumnType3IPEToolStripMenuItemEn.Checked = (k = 4)
-        ColumnTypePlateGirderBoxToolStripMenuItemEn.Checked = (k = 5)
-        ColumnTypePlateGirderIToolStripMenuItemEn.Checked = (k = 6)
-        ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = (k = 7)
+        ColumnTypeIPBToolStripMenuItemEn.Checked = (ColumnTypeIndex = 1)
+        ColumnTypeIPEToolStripMenuItemEn.Checked = (ColumnTypeIndex = 2)
+        ColumnType2IPEToolStripMenuItemEn.Checked = (ColumnTypeIndex = 3)
+        ColumnType3IPEToolStripMenuItemEn.Checked = (ColumnTypeIndex = 4)
+        ColumnTypePlateGirderBoxToolStripMenuItemEn.Checked = (ColumnTypeIndex = 5)
+        ColumnTypePlateGirderIToolStripMenuItemEn.Checked = (ColumnTypeIndex = 6)
+        ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = (ColumnTypeIndex = 7)
 
-        ColumnTypeIPBToolStripMenuItemFa.Checked = (k = 1)
-        ColumnTypeIPEToolStripMenuItemFa.Checked = (k = 2)
-        ColumnType2IPEToolStripMenuItemFa.Checked = (k = 3)
-        ColumnType3IPEToolStripMenuItemFa.Checked = (k = 4)
-        ColumnTypePlateGirderBoxToolStripMenuItemFa.Checked = (k = 5)
-        ColumnTypePlateGirderIToolStripMenuItemFa.Checked = (k = 6)
-        ColumnTypePlateGirderPlusIToolStripMenuItemFa.Checked = (k = 7)
+        ColumnTypeIPBToolStripMenuItemFa.Checked = (ColumnTypeIndex = 1)
+        ColumnTypeIPEToolStripMenuItemFa.Checked = (ColumnTypeIndex = 2)
+        ColumnType2IPEToolStripMenuItemFa.Checked = (ColumnTypeIndex = 3)
+        ColumnType3IPEToolStripMenuItemFa.Checked = (ColumnTypeIndex = 4)
+        ColumnTypePlateGirderBoxToolStripMenuItemFa.Checked = (ColumnTypeIndex = 5)
+        ColumnTypePlateGirderIToolStripMenuItemFa.Checked = (ColumnTypeIndex = 6)
+        ColumnTypePlateGirderPlusIToolStripMenuItemFa.Checked = (ColumnTypeIndex = 7)
 
-        IPBToolStripButtonEn.Checked = (k = 1)
-        IPEToolStripButtonEn.Checked = (k = 2)
-        IPE2ToolStripButtonEn.Checked = (k = 3)
-        IPE3ToolStripButtonEn.Checked = (k = 4)
-        BoxToolStripButtonEn.Checked = (k = 5)
-        IToolStripButtonEn.Checked = (k = 6)
-        PlusIToolStripButtonEn.Checked = (k = 7)
+        IPBToolStripButtonEn.Checked = (ColumnTypeIndex = 1)
+        IPEToolStripButtonEn.Checked = (ColumnTypeIndex = 2)
+        IPE2ToolStripButtonEn.Checked = (ColumnTypeIndex = 3)
+        IPE3ToolStripButtonEn.Checked = (ColumnTypeIndex = 4)
+        BoxToolStripButtonEn.Checked = (ColumnTypeIndex = 5)
+        IToolStripButtonEn.Checked = (ColumnTypeIndex = 6)
+        PlusIToolStripButtonEn.Checked = (ColumnTypeIndex = 7)
 
-        IPBToolStripButtonFa.Checked = (k = 1)
-        IPEToolStripButtonFa.Checked = (k = 2)
-        IPE2ToolStripButtonFa.Checked = (k = 3)
-        IPE3ToolStripButtonFa.Checked = (k = 4)
-        BoxToolStripButtonFa.Checked = (k = 5)
-        IToolStripButtonFa.Checked = (k = 6)
-        PlusIToolStripButtonFa.Checked = (k = 7)
+        IPBToolStripButtonFa.Checked = (ColumnTypeIndex = 1)
+        IPEToolStripButtonFa.Checked = (ColumnTypeIndex = 2)
+        IPE2ToolStripButtonFa.Checked = (ColumnTypeIndex = 3)
+        IPE3ToolStripButtonFa.Checked = (ColumnTypeIndex = 4)
+        BoxToolStripButtonFa.Checked = (ColumnTypeIndex = 5)
+        IToolStripButtonFa.Checked = (ColumnTypeIndex = 6)
+        PlusIToolStripButtonFa.Checked = (ColumnTypeIndex = 7)
 
         ' GroupBox14 holds the rolled-section inputs and GroupBox13 the plate-girder inputs.
-        GroupBox14.Visible = (k <= 4)
-        GroupBox13.Visible = (k > 4)
+        GroupBox14.Visible = (ColumnTypeIndex <= 4)
+        GroupBox13.Visible = (ColumnTypeIndex > 4)
         GroupBox13.Location = New System.Drawing.Point(3, 58)
-        Column_IPB_ComboBox.Visible = (k = 1)
-        Column_IPE_ComboBox.Visible = (k > 1 And k <= 4)
-        Column_IPB_ComboBox.Enabled = (k = 1)
-        Column_IPE_ComboBox.Enabled = (k > 1 And k <= 4)
-        SectinNumber.Enabled = (k <= 4)
-        DistNumericUpDown.Enabled = (k = 3 Or k = 4)
-        AxisToAxis.Enabled = (k = 3 Or k = 4)
-        tWboxINumericUpDown.Enabled = (k = 5)
-        thicknessWeb2.Enabled = (k = 5)
+        Column_IPB_ComboBox.Visible = (ColumnTypeIndex = 1)
+        Column_IPE_ComboBox.Visible = (ColumnTypeIndex > 1 And ColumnTypeIndex <= 4)
+        Column_IPB_ComboBox.Enabled = (ColumnTypeIndex = 1)
+        Column_IPE_ComboBox.Enabled = (ColumnTypeIndex > 1 And ColumnTypeIndex <= 4)
+        SectinNumber.Enabled = (ColumnTypeIndex <= 4)
+        DistNumericUpDown.Enabled = (ColumnTypeIndex = 3 Or ColumnTypeIndex = 4)
+        AxisToAxis.Enabled = (ColumnTypeIndex = 3 Or ColumnTypeIndex = 4)
+        tWboxINumericUpDown.Enabled = (ColumnTypeIndex = 5)
+        thicknessWeb2.Enabled = (ColumnTypeIndex = 5)
 
-        BankData(109) = IIf(k = 1, 1, 0)
-        BankData(116) = IIf(k = 2, 1, 0)
-        BankData(110) = IIf(k = 3, 1, 0)
-        BankData(111) = IIf(k = 4, 1, 0)
-        BankData(112) = IIf(k = 5, 1, 0)
-        BankData(113) = IIf(k = 6, 1, 0)
-        BankData(154) = IIf(k = 7, 1, 0)
+        BankData(109) = IIf(ColumnTypeIndex = 1, 1, 0)
+        BankData(116) = IIf(ColumnTypeIndex = 2, 1, 0)
+        BankData(110) = IIf(ColumnTypeIndex = 3, 1, 0)
+        BankData(111) = IIf(ColumnTypeIndex = 4, 1, 0)
+        BankData(112) = IIf(ColumnTypeIndex = 5, 1, 0)
+        BankData(113) = IIf(ColumnTypeIndex = 6, 1, 0)
+        BankData(154) = IIf(ColumnTypeIndex = 7, 1, 0)
     End Sub
 
     Sub ColumnTypeIPB()
@@ -306,13 +306,13 @@ Partial Public Class BasePlate
     ''' Switches one bracing on or off in its En and Fa menu item and tool button, and stores the
     ''' flag at its slot (81 left, 82 right, 83 top, 84 bottom).
     ''' </summary>
-    Sub Bracing(ByVal MenuEn As Object, ByVal MenuFa As Object, ByVal ButtonEn As Object, ByVal ButtonFa As Object, ByVal i As Object)
+    Sub Bracing(ByVal MenuEn As Object, ByVal MenuFa As Object, ByVal ButtonEn As Object, ByVal ButtonFa As Object, ByVal FlagSlot As Object)
         Dim Check As Boolean = Not MenuEn.Checked
         MenuEn.Checked = Check
         MenuFa.Checked = Check
         ButtonEn.Checked = Check
         ButtonFa.Checked = Check
-        BankData(i) = IIf(Check, 1, 0)
+        BankData(FlagSlot) = IIf(Check, 1, 0)
         Changed()
     End Sub
     Public Sub LeftBracing()
@@ -334,7 +334,7 @@ Partial Public Class BasePlate
     ''' Sets the drawing scale 1/n: only its En and Fa items are checked, its flag slot is 1 and the
     ''' other scale slots 0 (91 to 100, 162, 163 as NewData2 reads them).
     ''' </summary>
-    Sub DrawingScaleN(ByVal n As Object, ByVal ItemEn As Object, ByVal ItemFa As Object, ByVal i As Object)
+    Sub DrawingScaleN(ByVal n As Object, ByVal ItemEn As Object, ByVal ItemFa As Object, ByVal FlagSlot As Object)
         For Each Item As ToolStripMenuItem In New ToolStripMenuItem() {MenuItemScale1En, MenuItemScale2En, MenuItemScale3En, MenuItemScale4En, MenuItemScale5En, MenuItemScale6En, MenuItemScale8En, MenuItemScale10En, MenuItemScale15En, MenuItemScale20En, MenuItemScale25En, _
                 MenuItemScale1Fa, MenuItemScale2Fa, MenuItemScale3Fa, MenuItemScale4Fa, MenuItemScale5Fa, MenuItemScale6Fa, MenuItemScale8Fa, MenuItemScale10Fa, MenuItemScale15Fa, MenuItemScale20Fa, MenuItemScale25Fa}
             Item.Checked = False
@@ -344,7 +344,7 @@ Partial Public Class BasePlate
         For Each k As Integer In New Integer() {91, 92, 93, 94, 95, 96, 98, 99, 100, 162, 163}
             BankData(k) = 0
         Next
-        BankData(i) = 1
+        BankData(FlagSlot) = 1
         DwgScale = "1/" & n
         DrawingScale = 1 / n
         Changed()

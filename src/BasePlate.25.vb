@@ -9,10 +9,10 @@ Partial Public Class BasePlate
     ''' the elevations 12 and 13 in Draw12 and Draw13.
     ''' </summary>
     Private Sub BasePlatePictureBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles BasePlatePictureBox.Paint
-        Const mk As Single = 3.9380953
+        Const PageUnitsPerMm As Single = 3.9380953
         Dim i As Single
         If MenuItemGridLineEn.Checked = True Then
-            InCrement = mk * 5
+            InCrement = PageUnitsPerMm * 5
             For i = 0 To BasePlatePictureBox.Width Step InCrement
                 e.Graphics.DrawLine(Pen18, i, 0, i, BasePlatePictureBox.Height)
             Next
@@ -20,7 +20,7 @@ Partial Public Class BasePlate
                 e.Graphics.DrawLine(Pen18, 0, i, BasePlatePictureBox.Width, i)
             Next
         End If
-        DrawScale23 = mk * DrawingScale
+        DrawScale23 = PageUnitsPerMm * DrawingScale
         DrawScale12 = DrawScale23
         DrawScale13 = DrawScale23
         For Each Grp As Graphics In New Graphics() {DrawGrp23, DrawGrp12, DrawGrp13}
@@ -181,7 +181,7 @@ Partial Public Class BasePlate
     ''' and bottom) puts the second line dxLR (dyTB) inside the first. Bolts stand on the plate's
     ''' edge lines only: the outer rows and columns, and the second ones of a double row.
     ''' </summary>
-    Public Sub DrawAnchorBoltHole23(ByVal ev, ByVal xHolepen1, ByVal Pen03, ByVal yHolepen1, ByVal yHolepen2, ByVal StartPointDrawX, ByVal StartPointDrawY, ByVal DrawScale)
+    Public Sub DrawAnchorBoltHole23(ByVal ev, ByVal xHolepen1, ByVal CrossPen, ByVal yHolepen1, ByVal yHolepen2, ByVal OriginX, ByVal OriginY, ByVal DrawScale)
         Dim i, j, nX, nY As Integer
         Dim x(), y() As Single
         Dim Pen As Object
@@ -203,9 +203,9 @@ Partial Public Class BasePlate
                 If yHoleCheckBox.Checked And (i = 1 Or i = nX - 2) Then Pen = yHolepen2
                 If Not Pen Is Nothing Then
                     NumberTor = NumberTor + 1
-                    ev.DrawEllipse(Pen, StartPointDrawX + DrawScale * (x(i) - dTor / 2), StartPointDrawY + DrawScale * (y(j) - dTor / 2), DrawScale * dTor, DrawScale * dTor)
-                    ev.DrawLine(Pen03, StartPointDrawX + DrawScale * (x(i) - dTor), StartPointDrawY + DrawScale * y(j), StartPointDrawX + DrawScale * (x(i) + dTor), StartPointDrawY + DrawScale * y(j))
-                    ev.DrawLine(Pen03, StartPointDrawX + DrawScale * x(i), StartPointDrawY + DrawScale * (y(j) - dTor), StartPointDrawX + DrawScale * x(i), StartPointDrawY + DrawScale * (y(j) + dTor))
+                    ev.DrawEllipse(Pen, OriginX + DrawScale * (x(i) - dTor / 2), OriginY + DrawScale * (y(j) - dTor / 2), DrawScale * dTor, DrawScale * dTor)
+                    ev.DrawLine(CrossPen, OriginX + DrawScale * (x(i) - dTor), OriginY + DrawScale * y(j), OriginX + DrawScale * (x(i) + dTor), OriginY + DrawScale * y(j))
+                    ev.DrawLine(CrossPen, OriginX + DrawScale * x(i), OriginY + DrawScale * (y(j) - dTor), OriginX + DrawScale * x(i), OriginY + DrawScale * (y(j) + dTor))
                 End If
             Next
         Next

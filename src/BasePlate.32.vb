@@ -99,12 +99,12 @@ Partial Public Class BasePlate
     ''' Asks for a .dxf file name and writes the plate's drawing into it (SaveDxf).
     ''' </summary>
     Sub ExportToAutoCad()
-        Dim FSO As New SaveFileDialog
-        FSO.Title = "Export to AutoCad"
-        FSO.Filter = "AutoCad(*.dxf)|*.dxf"
-        If FSO.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If Len(FSO.FileName) = 0 Then Exit Sub
-            ExportBasePlateName = FSO.FileName
+        Dim TmpSaveFile As New SaveFileDialog
+        TmpSaveFile.Title = "Export to AutoCad"
+        TmpSaveFile.Filter = "AutoCad(*.dxf)|*.dxf"
+        If TmpSaveFile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If Len(TmpSaveFile.FileName) = 0 Then Exit Sub
+            ExportBasePlateName = TmpSaveFile.FileName
             SaveDxf()
         End If
     End Sub
@@ -163,16 +163,16 @@ Partial Public Class BasePlate
         End If
     End Sub
 
-    Private Sub PageSettingsToBankData(ByVal Settings, ByVal Document, ByVal k)
-        BankData(k) = Settings.Margins.Left
-        BankData(k + 1) = Settings.Margins.Right
-        BankData(k + 2) = Settings.Margins.Top
-        BankData(k + 3) = Settings.Margins.Bottom
+    Private Sub PageSettingsToBankData(ByVal Settings, ByVal Document, ByVal FirstSlot)
+        BankData(FirstSlot) = Settings.Margins.Left
+        BankData(FirstSlot + 1) = Settings.Margins.Right
+        BankData(FirstSlot + 2) = Settings.Margins.Top
+        BankData(FirstSlot + 3) = Settings.Margins.Bottom
         For i As Integer = 0 To Document.PrinterSettings.PaperSizes.Count - 1
-            If Document.PrinterSettings.PaperSizes(i).PaperName = Settings.PaperSize.PaperName Then BankData(k + 4) = i
+            If Document.PrinterSettings.PaperSizes(i).PaperName = Settings.PaperSize.PaperName Then BankData(FirstSlot + 4) = i
         Next
-        BankData(k + 5) = IIf(Settings.Landscape, 1, 0)
-        BankData(k + 7) = Settings.PaperSize.RawKind
+        BankData(FirstSlot + 5) = IIf(Settings.Landscape, 1, 0)
+        BankData(FirstSlot + 7) = Settings.PaperSize.RawKind
     End Sub
 
     Private Sub PrintCalToolStripMenuItemEn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintCalToolStripMenuItemEn.Click

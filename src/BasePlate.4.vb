@@ -474,10 +474,10 @@ Partial Public Class BasePlate
         StiffnerLeftButton.Visible = True
 
         ' Puts these group boxes back at fixed positions: (3, -2) and (3, 158).
-        Dim XY18 As New Point(3, -2)
-        GroupBox47.Location = XY18
-        Dim XY19 As New Point(3, 158)
-        GroupBox48.Location = XY19
+        Dim GroupBox47Location As New Point(3, -2)
+        GroupBox47.Location = GroupBox47Location
+        Dim GroupBox48Location As New Point(3, 158)
+        GroupBox48.Location = GroupBox48Location
         ' The hole picture and the limits are refreshed after SetData, so they use the loaded
         ' values.
         PreParation_BasePlateHole(HolePictureBox)

@@ -7,14 +7,14 @@ Partial Public Class BasePlate
     ''' </summary>
     Public Sub PrintDrawPrintPage(ByVal sender As Object, ByVal ev As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDraw.PrintPage
 
-        Dim CellPoint As Single = 3.9380952380952381
+        Dim PageUnitsPerMm As Single = 3.9380952380952381
 
-        InCrement = CellPoint * 5
+        InCrement = PageUnitsPerMm * 5
 
-        Dim newFontSize, iX, iY, oX, oY As Single
+        Dim Scale, iX, iY, oX, oY As Single
 
         ' DrawingScale must hold a number, since it is converted implicitly for this product.
-        newFontSize = CellPoint * DrawingScale
+        Scale = PageUnitsPerMm * DrawingScale
 
         Dim PageHor, PageVer, USableCellX, UsableCellY As Single
         With Me.DrawingPageSetupDialog.PageSettings
@@ -68,11 +68,11 @@ Partial Public Class BasePlate
         ev.Graphics.DrawRectangle(Pen16, iX, iY, oX - iX, oY - iY)
 
         If AISCToolStripMenuItemEn.Checked = True Then
-            PrintBaseplateDrawerAISC(ev.Graphics, ev.Graphics, iX, oX, iY, oY, Pen03, newFontSize, 10)
+            PrintBaseplateDrawerAISC(ev.Graphics, ev.Graphics, iX, oX, iY, oY, Pen03, Scale, 10)
         End If
 
         If IRANToolStripMenuItemEn.Checked = True Then
-            PrintBaseplateDrawerAISC(ev.Graphics, ev.Graphics, iX, oX, iY, oY, Pen03, newFontSize, 10)
+            PrintBaseplateDrawerAISC(ev.Graphics, ev.Graphics, iX, oX, iY, oY, Pen03, Scale, 10)
         End If
 
     End Sub

@@ -130,30 +130,30 @@ Partial Public Class Joist
     End Sub
     Private Sub Joist1_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
         ReSetData()
-        Dim I, P As Integer
-        Dim Resualt As MsgBoxResult
+        Dim I, HasChanges As Integer
+        Dim MsgBoxAnswer As MsgBoxResult
         For I = 1 To Ndata
             ' Control holds the snapshot SetData took, so any difference from the values just
             ' gathered means unsaved edits. P stays 0 when the loop finds none.
             If BankData(I) <> Control(I) Then
-                P = 1
+                HasChanges = 1
                 Exit For
             End If
         Next
-        If P = 1 Then
-            Resualt = MessageBox.Show("تغييرات داده شده درطراجي تيرچه ذخيره نشده است." & "آيا تغييرات ذخيره شود ؟", "طراح تيرچه", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
+        If HasChanges = 1 Then
+            MsgBoxAnswer = MessageBox.Show("تغييرات داده شده درطراجي تيرچه ذخيره نشده است." & "آيا تغييرات ذخيره شود ؟", "طراح تيرچه", MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxOptions.RightAlign)
             ' MessageBox.Show returns a DialogResult, whose Yes, No and Cancel values match
             ' MsgBoxResult, so these comparisons hold.
-            If Resualt = MsgBoxResult.Yes Then
+            If MsgBoxAnswer = MsgBoxResult.Yes Then
                 Save()
                 If JoistFileName = "" Then
                     e.Cancel = True
                     Exit Sub
                 End If
             End If
-            If Resualt = MsgBoxResult.No Then
+            If MsgBoxAnswer = MsgBoxResult.No Then
             End If
-            If Resualt = MsgBoxResult.Cancel Then
+            If MsgBoxAnswer = MsgBoxResult.Cancel Then
                 ' Cancel keeps the form open and skips the icon reset below. No falls through and
                 ' closes without saving.
                 e.Cancel = True
@@ -163,27 +163,27 @@ Partial Public Class Joist
         Main.Icon = MainIcon
     End Sub
     Public Sub Calculation()
-        Dim Fy2200 As Double
+        Dim FyFactor As Double
         ' At Fy = 4200 the formula below also gives 4200/7000 + 0.4 = 1. Any other Fy scales the
         ' depth, e.g. 3000 gives about 0.829.
         If Fy = 4200 Then
-            Fy2200 = 1
+            FyFactor = 1
         Else
-            Fy2200 = (Fy / 7000) + 0.4
+            FyFactor = (Fy / 7000) + 0.4
         End If
         ' Each support case has its own span-to-depth divisor: 10, 28, 24 or 20. If no radio is
         ' checked, h3 keeps its previous value.
         If Radio1.Checked = True Then 'Tedadekadr kar shode darchekmeh
-            h3 = (Fy2200 * L.Value) / 10
+            h3 = (FyFactor * L.Value) / 10
         End If
         If Radio2.Checked = True Then
-            h3 = (Fy2200 * L.Value) / 28
+            h3 = (FyFactor * L.Value) / 28
         End If
         If Radio3.Checked = True Then
-            h3 = (Fy2200 * L.Value) / 24
+            h3 = (FyFactor * L.Value) / 24
         End If
         If Radio4.Checked = True Then
-            h3 = (Fy2200 * L.Value) / 20
+            h3 = (FyFactor * L.Value) / 20
         End If
         h2 = h.Value + t.Value
         Hi2.Text = h2

@@ -6,12 +6,12 @@ Partial Module ModuleBasePlate
 
         Dim xf As Single
         Dim yf As Single
-        Dim r As Single
-        Dim d As Single
+        Dim weldLength As Single
+        Dim weldSize As Single
         ' The weld outline around each plate extends r beyond the plate on each welded side. For
         ' example, tF = 12 gives r = 6 and d = 2, both in model units and scaled before use.
-        r = tF / 2
-        d = tF / 6
+        weldLength = tF / 2
+        weldSize = tF / 6
 
         xf = xc - DrawScale * (tWm / 2)
         yf = yc - DrawScale * (hW / 2)
@@ -29,14 +29,14 @@ Partial Module ModuleBasePlate
 
         ' Each weld outline is drawn before its plate, so the plate fill paints over any part that
         ' falls inside the plate.
-        Welding_2(ev, Pen16, DrawScale * d, xf - DrawScale * r, yf - DrawScale * r, DrawScale * (bF + 2 * r), DrawScale * (tF + 2 * r), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xf - DrawScale * weldLength, yf - DrawScale * weldLength, DrawScale * (bF + 2 * weldLength), DrawScale * (tF + 2 * weldLength), Weld, 45)
 
         ev.fillRectangle(Brush, xf, yf, DrawScale * bF, DrawScale * tF)
         ev.DrawRectangle(Pen, xf, yf, DrawScale * bF, DrawScale * tF)
 
         yf = yc + DrawScale * (hW / 2)
 
-        Welding_2(ev, Pen16, DrawScale * d, xf - DrawScale * r, yf - DrawScale * r, DrawScale * (bF + 2 * r), DrawScale * (tF + 2 * r), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xf - DrawScale * weldLength, yf - DrawScale * weldLength, DrawScale * (bF + 2 * weldLength), DrawScale * (tF + 2 * weldLength), Weld, 45)
 
         ev.fillRectangle(Brush, xf, yf, DrawScale * bF, DrawScale * tF)
         ev.DrawRectangle(Pen, xf, yf, DrawScale * bF, DrawScale * tF)
@@ -45,7 +45,7 @@ Partial Module ModuleBasePlate
         yf = yc - DrawScale * (hW / 2)
 
         ' Only the sides get a margin, because the web ends are covered by the flanges.
-        Welding_2(ev, Pen16, DrawScale * d, xf - DrawScale * r, yf, DrawScale * (tWm + 2 * r), DrawScale * hW, Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xf - DrawScale * weldLength, yf, DrawScale * (tWm + 2 * weldLength), DrawScale * hW, Weld, 45)
 
         ev.fillRectangle(Brush, xf, yf, DrawScale * tWm, DrawScale * hW)
         ev.DrawRectangle(Pen, xf, yf, DrawScale * tWm, DrawScale * hW)
@@ -62,7 +62,7 @@ Partial Module ModuleBasePlate
         xf = xc - DrawScale * (hW / 2 + tF)
         yf = yc - DrawScale * bF / 2
 
-        Welding_2(ev, Pen16, DrawScale * d, xf - DrawScale * r, yf - DrawScale * r, DrawScale * (tF + 2 * r), DrawScale * (bF + 2 * r), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xf - DrawScale * weldLength, yf - DrawScale * weldLength, DrawScale * (tF + 2 * weldLength), DrawScale * (bF + 2 * weldLength), Weld, 45)
 
         ev.fillRectangle(Brush, xf, yf, DrawScale * tF, DrawScale * bF)
         ev.DrawRectangle(Pen, xf, yf, DrawScale * tF, DrawScale * bF)
@@ -70,7 +70,7 @@ Partial Module ModuleBasePlate
         xf = xc + DrawScale * (hW / 2)
         yf = yc - DrawScale * bF / 2
 
-        Welding_2(ev, Pen16, DrawScale * d, xf - DrawScale * r, yf - DrawScale * r, DrawScale * (tF + 2 * r), DrawScale * (bF + 2 * r), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xf - DrawScale * weldLength, yf - DrawScale * weldLength, DrawScale * (tF + 2 * weldLength), DrawScale * (bF + 2 * weldLength), Weld, 45)
 
         ev.fillRectangle(Brush, xf, yf, DrawScale * tF, DrawScale * bF)
         ev.DrawRectangle(Pen, xf, yf, DrawScale * tF, DrawScale * bF)
@@ -78,7 +78,7 @@ Partial Module ModuleBasePlate
         xf = xc - DrawScale * (hW / 2)
         yf = yc - DrawScale * (tWm / 2)
 
-        Welding_2(ev, Pen16, DrawScale * d, xf, yf - DrawScale * r, DrawScale * hW, DrawScale * (tWm + 2 * r), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xf, yf - DrawScale * weldLength, DrawScale * hW, DrawScale * (tWm + 2 * weldLength), Weld, 45)
 
         ' Drawn after the vertical web, so its fill paints over the crossing square.
         ev.fillRectangle(Brush, xf, yf, DrawScale * hW, DrawScale * tWm)

@@ -27,36 +27,36 @@ Module ModuleBasePlate
         End If
     End Sub
 
-    Sub Welding_2(ByVal ev, ByVal Pen, ByVal h, ByVal x, ByVal y, ByVal distX, ByVal distY, ByVal Scale, ByVal Angel)
+    Sub Welding_2(ByVal ev, ByVal Pen, ByVal h, ByVal x, ByVal y, ByVal distX, ByVal distY, ByVal Scale, ByVal Angle)
         If Scale > 0 Then
-            ' Angel is given in degrees.
-            Angel = (Math.PI / 180) * Angel
+            ' Angle is given in degrees.
+            Angle = (Math.PI / 180) * Angle
             Dim n As Single = 0
-            ' The loop runs past distX by distY/tan(Angel) so the sloped lines also cover the
+            ' The loop runs past distX by distY/tan(Angle) so the sloped lines also cover the
             ' triangle at the right end. For example, at 45° with distY = 10, it runs 10 extra
             ' units.
-            Dim m As Single = (distX + distY / Math.Tan(Angel)) / Scale
+            Dim m As Single = (distX + distY / Math.Tan(Angle)) / Scale
             Dim p1, p2, p3, p4 As Single
             For i As Single = n To m Step h
                 p2 = x + i * Scale
                 p3 = y
-                ' The top end lies distY·cot(Angel) left of the bottom end. Ends that fall outside
+                ' The top end lies distY·cot(Angle) left of the bottom end. Ends that fall outside
                 ' x..x+distX are clipped back along the same slope.
-                p1 = p2 - (distY / Math.Sin(Angel)) * Math.Cos(Angel)
+                p1 = p2 - (distY / Math.Sin(Angle)) * Math.Cos(Angle)
                 p4 = y + distY
                 If p1 < x And p2 > x + distX Then
                     p1 = x
-                    p4 = y + (p2 - x) * Math.Tan(Angel)
-                    p3 = y + ((p2 - x) - distX) * Math.Tan(Angel)
+                    p4 = y + (p2 - x) * Math.Tan(Angle)
+                    p3 = y + ((p2 - x) - distX) * Math.Tan(Angle)
                     p2 = x + distX
                 Else
                     If p1 < x Then
                         p1 = x
-                        p4 = y + (p2 - x) * Math.Tan(Angel)
+                        p4 = y + (p2 - x) * Math.Tan(Angle)
                     End If
                     If p2 > x + distX Then
                         p2 = x + distX
-                        p3 = y + distY - ((distX - (p1 - x)) * Math.Tan(Angel))
+                        p3 = y + distY - ((distX - (p1 - x)) * Math.Tan(Angle))
                     End If
                 End If
                 ev.DrawLine(Pen, p2, p3, p1, p4)

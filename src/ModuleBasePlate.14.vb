@@ -7,42 +7,42 @@ Partial Module ModuleBasePlate
                           ByVal xc, ByVal yc, ByVal b, ByVal Length, _
                           ByVal DrawScale, ByVal FontScale)
 
-        Dim a As Single
+        Dim x As Single
         Dim y As Single
 
         ' Centres the scaled width on xc. Only the width is scaled by DrawScale; Length is used as
         ' given, so the shape spans yc - Length to yc.
-        a = xc - (DrawScale * b / 2)
+        x = xc - (DrawScale * b / 2)
         y = yc - Length
 
         ' A negative FontScale neither shades nor fills; only the outline is drawn.
         If FontScale > 0 Then
 
 
-            ev.FillRectangle(Brush01, a, y, DrawScale * b, Length)
+            ev.FillRectangle(Brush01, x, y, DrawScale * b, Length)
 
 
             ' Str keeps a leading space for non-negative values, so 300 prints as " 300".
             DimensionH("", Str(b), "", _
                         "Top", "Center", FontScale, ev, InCrement, DrawScale, _
-           a, y, a + (DrawScale * b), y, FormatH)
+           x, y, x + (DrawScale * b), y, FormatH)
 
 
         End If
 
         If FontScale = 0 Then
-            ev.FillRectangle(Brush, a, y, DrawScale * b, Length)
+            ev.FillRectangle(Brush, x, y, DrawScale * b, Length)
         End If
         ' The outline is drawn after any fill so it stays visible on top.
-        ev.DrawRectangle(Pen, a, y, DrawScale * b, Length)
+        ev.DrawRectangle(Pen, x, y, DrawScale * b, Length)
 
     End Sub
     Public Sub DrawPlusI12(ByVal ev, ByVal DrawPlatForm, ByVal Pen, ByVal Brush, _
                            ByVal xc, ByVal yc, ByVal b, ByVal tF, ByVal bF, ByVal Length, _
                            ByVal DrawScale, ByVal FontScale)
 
-        Dim a As Single
-        Dim c As Single
+        Dim dx As Single
+        Dim w As Single
         Dim x As Single
         Dim y As Single
 
@@ -72,9 +72,9 @@ Partial Module ModuleBasePlate
 
         ' Uses the module-level bColumn, not b. With b = 300, bColumn = 300, bF = 200 and
         ' DrawScale = 1, a = 50 and c = 200, a rectangle centred in the section.
-        a = DrawScale * (bColumn - bF) / 2
-        c = DrawScale * (b - bColumn + bF)
-        ev.DrawRectangle(Pen, x + a, y, c, Length)
+        dx = DrawScale * (bColumn - bF) / 2
+        w = DrawScale * (b - bColumn + bF)
+        ev.DrawRectangle(Pen, x + dx, y, w, Length)
 
 
     End Sub
@@ -83,8 +83,8 @@ Partial Module ModuleBasePlate
                           ByVal xi, ByVal yi, ByVal xj, ByVal yj, ByVal Format)
 
         Dim fs As Single
-        Dim f As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
-        Dim s As String
+        Dim DimFont As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
+        Dim DimText As String
         Dim x As Single
         Dim y As Single
 
@@ -94,15 +94,15 @@ Partial Module ModuleBasePlate
         G.DrawLine(Pen08, xi + Increment / 4, yi - Increment - Increment / 4, xi - Increment / 4, yi - Increment + Increment / 4)
         G.DrawLine(Pen08, xj + Increment / 4, yj - Increment - Increment / 4, xj - Increment / 4, yj - Increment + Increment / 4)
 
-        fs = f.Size
-        s = St + txt + Unit
+        fs = DimFont.Size
+        DimText = St + txt + Unit
 
-        If LCR = "Left" Then x = xi - 0.8 * Len(s) * fs
-        If LCR = "Right" Then x = xj - 0.15 * Len(s) * fs
+        If LCR = "Left" Then x = xi - 0.8 * Len(DimText) * fs
+        If LCR = "Right" Then x = xj - 0.15 * Len(DimText) * fs
         If LCR = "Center" Then
             ' Text width is estimated as Len(s) * fs. For s = " 300", fs = 8 and a span of 100, x
             ' = xi + 34.
-            x = xi + (Math.Abs(xj - xi) - Len(s) * fs) / 2
+            x = xi + (Math.Abs(xj - xi) - Len(DimText) * fs) / 2
         End If
 
         If TB = "Top" Then y = yi - 2 * Increment + 2
@@ -115,8 +115,8 @@ Partial Module ModuleBasePlate
             y = yi - 1.5 * Increment
         End If
 
-        G.DrawString(s, f, Brush07, x, y, Format)
-        f.Dispose()
+        G.DrawString(DimText, DimFont, Brush07, x, y, Format)
+        DimFont.Dispose()
 
     End Sub
 

@@ -38,10 +38,10 @@ Partial Module ModuleBasePlate
                                ByVal yj As Object, _
                                ByVal Format As Object)
 
-        Dim h As Single
+        Dim fs As Single
         Dim Font As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
         Dim DimText As String
-        Dim jtext As Single, itext As Single
+        Dim yText As Single, xText As Single
 
         G.DrawLine(Pen08, xi - Increment / 2, yi, xi - 3 * Increment / 2, yi)
         G.DrawLine(Pen08, xi - Increment / 2, yj, xi - 3 * Increment / 2, yj)
@@ -51,21 +51,21 @@ Partial Module ModuleBasePlate
         G.DrawLine(Pen08, xj - 3 * Increment / 4, yj - Increment / 4, xj - 5 * Increment / 4, yj + Increment / 4)
 
         ' Font.Size is the em size (FontScale), not the line height that Font.Height gives.
-        h = Font.Size
+        fs = Font.Size
 
         ' Pass strings here: with Object operands, + concatenates only when both sides are
         ' strings, and otherwise it tries numeric addition.
         DimText = St + txt + Unit
 
-        If TCB = "Top" Then jtext = yi - 0.8 * Len(DimText) * h
-        If TCB = "Bottom" Then jtext = yj - 0.1 * Len(DimText) * h
+        If TCB = "Top" Then yText = yi - 0.8 * Len(DimText) * fs
+        If TCB = "Bottom" Then yText = yj - 0.1 * Len(DimText) * fs
         ' Len times h estimates the text extent along the line. For example, yi=100, yj=300, h=10
         ' and a 6-character label give 100 + (200 - 60) / 2 = 170.
-        If TCB = "Center" Then jtext = yi + (Math.Abs(yj - yi) - (Len(DimText) * h)) / 2
+        If TCB = "Center" Then yText = yi + (Math.Abs(yj - yi) - (Len(DimText) * fs)) / 2
 
-        If LR = "Left" Then itext = xi - 2 * Increment
-        If LR = "Right" Then itext = xi - Increment
-        G.DrawString(DimText, Font, Brush07, itext, jtext, Format)
+        If LR = "Left" Then xText = xi - 2 * Increment
+        If LR = "Right" Then xText = xi - Increment
+        G.DrawString(DimText, Font, Brush07, xText, yText, Format)
         Font.Dispose()
     End Sub
 
@@ -83,7 +83,7 @@ Partial Module ModuleBasePlate
                                ByVal yj As Object, _
                                ByVal Format As Object)
 
-        Dim h As Single, jtext As Single, itext As Single
+        Dim h As Single, yText As Single, xText As Single
         Dim Font As New Font("Microsoft Sans Seri", FontScale, FontStyle.Bold)
 
         G.DrawLine(Pen08, xi - Increment / 2, yi, xi - 3 * Increment / 2, yi)
@@ -95,11 +95,11 @@ Partial Module ModuleBasePlate
         h = Font.Height
         ' DrawScale * txt is the drawn span, so this centres the label on it. For example, yi=50,
         ' DrawScale=2, txt=100 and h=14 give 50 + 100 - 7 = 143.
-        jtext = yi + DrawScale * txt / 2 - h / 2
-        itext = xi + k * Increment
+        yText = yi + DrawScale * txt / 2 - h / 2
+        xText = xi + k * Increment
 
         ' Str puts a leading space before non-negative numbers, which separates the value from st.
-        G.DrawString(st + Str(txt), Font, Brush07, itext, jtext, Format)
+        G.DrawString(st + Str(txt), Font, Brush07, xText, yText, Format)
         Font.Dispose()
 
     End Sub

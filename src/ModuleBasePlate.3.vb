@@ -20,10 +20,10 @@ Partial Module ModuleBasePlate
         rP = DrawScale * rP 'Radius of connection
         '''''
 
-        Dim ww As Single 'weld throat (a)
+        Dim weldLength As Single 'weld throat (a)
         Dim rr As Single 'radius of drawing (b)
-        Dim bb As Single
-        Dim cc As Single
+        Dim cornerx As Single
+        Dim cornery As Single
 
         Dim PtBP1 As Point
         Dim PtBP2 As Point
@@ -196,36 +196,36 @@ Partial Module ModuleBasePlate
         PtBP24 = New Point(VV47, VV48)
         '''''
         '''''
-        Dim PtR(23) As Point
+        Dim BPwp(23) As Point
         ' The 24 corners must stay in this order around the perimeter; swapping any pair makes the
         ' fill polygon cross itself.
-        PtR(0) = PtBP1
-        PtR(1) = PtBP2
-        PtR(2) = PtBP3
-        PtR(3) = PtBP4
-        PtR(4) = PtBP5
-        PtR(5) = PtBP6
-        PtR(6) = PtBP7
-        PtR(7) = PtBP8
-        PtR(8) = PtBP9
-        PtR(9) = PtBP10
-        PtR(10) = PtBP11
-        PtR(11) = PtBP12
-        PtR(12) = PtBP13
-        PtR(13) = PtBP14
-        PtR(14) = PtBP15
-        PtR(15) = PtBP16
-        PtR(16) = PtBP17
-        PtR(17) = PtBP18
-        PtR(18) = PtBP19
-        PtR(19) = PtBP20
-        PtR(20) = PtBP21
-        PtR(21) = PtBP22
-        PtR(22) = PtBP23
-        PtR(23) = PtBP24
+        BPwp(0) = PtBP1
+        BPwp(1) = PtBP2
+        BPwp(2) = PtBP3
+        BPwp(3) = PtBP4
+        BPwp(4) = PtBP5
+        BPwp(5) = PtBP6
+        BPwp(6) = PtBP7
+        BPwp(7) = PtBP8
+        BPwp(8) = PtBP9
+        BPwp(9) = PtBP10
+        BPwp(10) = PtBP11
+        BPwp(11) = PtBP12
+        BPwp(12) = PtBP13
+        BPwp(13) = PtBP14
+        BPwp(14) = PtBP15
+        BPwp(15) = PtBP16
+        BPwp(16) = PtBP17
+        BPwp(17) = PtBP18
+        BPwp(18) = PtBP19
+        BPwp(19) = PtBP20
+        BPwp(20) = PtBP21
+        BPwp(21) = PtBP22
+        BPwp(22) = PtBP23
+        BPwp(23) = PtBP24
 
         ' Filled first so the outline drawn afterwards lies on top of the fill edge.
-        ev.FillPolygon(Brush, PtR)
+        ev.FillPolygon(Brush, BPwp)
         '''''
         ev.DrawLine(Pen, VV1, VV2, VV3, VV4)
         ev.DrawLine(Pen, VV3, VV4, VV5, VV6)
@@ -249,33 +249,33 @@ Partial Module ModuleBasePlate
         rr = 2 * rP
         ' DrawArc takes the bounding square of the whole circle, so rr is the diameter 2·rP and
         ' the square's corner sits where the flange face meets the web face.
-        bb = xC - (hP / 2 - tP)
-        cc = yC + sP / 2
+        cornerx = xC - (hP / 2 - tP)
+        cornery = yC + sP / 2
         ' Sweeping from 180° to 270°, clockwise on screen, this arc runs from PtBP3 to PtBP6.
-        ev.DrawArc(Pen, bb, cc, rr, rr, 180, 90)
+        ev.DrawArc(Pen, cornerx, cornery, rr, rr, 180, 90)
 
-        bb = xC + (hP / 2 - tP - rr)
-        cc = yC + sP / 2
-        ev.DrawArc(Pen, bb, cc, rr, rr, 270, 90)
+        cornerx = xC + (hP / 2 - tP - rr)
+        cornery = yC + sP / 2
+        ev.DrawArc(Pen, cornerx, cornery, rr, rr, 270, 90)
 
-        bb = xC - (hP / 2 - tP)
-        cc = yC - sP / 2 - rr
-        ev.DrawArc(Pen, bb, cc, rr, rr, 90, 90)
+        cornerx = xC - (hP / 2 - tP)
+        cornery = yC - sP / 2 - rr
+        ev.DrawArc(Pen, cornerx, cornery, rr, rr, 90, 90)
 
-        bb = xC + (hP / 2 - tP - rr)
-        cc = yC - sP / 2 - rr
-        ev.DrawArc(Pen, bb, cc, rr, rr, 0, 90)
+        cornerx = xC + (hP / 2 - tP - rr)
+        cornery = yC - sP / 2 - rr
+        ev.DrawArc(Pen, cornerx, cornery, rr, rr, 0, 90)
         '''''
-        ww = tP / 2 'throat of weld (a)
+        weldLength = tP / 2 'throat of weld (a)
         ' rr is reused for the weld here, so the fillet arcs must be drawn before this line. Weld
         ' size follows flange thickness: scaled tP = 12 gives ww = 6 and rr = 2.
         rr = tP / 6 'half length of circle (b)
 
         'Under Upper Flange
-        Call Welding_2(ev, Pen16, rr, VV1, VV2, bP, ww, nWeld, 45)
+        Call Welding_2(ev, Pen16, rr, VV1, VV2, bP, weldLength, nWeld, 45)
 
         'Under Lower Flange
-        Call Welding_2(ev, Pen16, rr, VV27, VV28 - ww, bP, ww, nWeld, 45)
+        Call Welding_2(ev, Pen16, rr, VV27, VV28 - weldLength, bP, weldLength, nWeld, 45)
 
     End Sub
 

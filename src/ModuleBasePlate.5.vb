@@ -8,23 +8,23 @@ Partial Module ModuleBasePlate
     ''' </summary>
     Sub DrawFPlateH(ev, Pen, Br, xc, yc, bF, tF, hP, DrawScale, Weld)
         If bF > 0 And tF > 0 Then
-            Dim xd, yd, bFPRI, tFPRI As Single
+            Dim xd, yd, weldLength, weldSize As Single
             xd = xc - DrawScale * (hP / 2 + tF)
             yd = yc - DrawScale * (bF / 2)
             ' The weld margin and weld line scale with plate thickness, e.g. tF = 12 gives a
             ' margin of 6 and a line of 2.
-            bFPRI = tF / 2
-            tFPRI = tF / 6
+            weldLength = tF / 2
+            weldSize = tF / 6
             ' The weld band goes first so the plate fill covers its inner part and only the rim
             ' shows.
-            Welding_2(ev, Pen16, DrawScale * tFPRI, xd - DrawScale * bFPRI, yd - DrawScale * bFPRI, DrawScale * (bF + 2 * bFPRI), DrawScale * (bFPRI + tF), Weld, 45)
+            Welding_2(ev, Pen16, DrawScale * weldSize, xd - DrawScale * weldLength, yd - DrawScale * weldLength, DrawScale * (bF + 2 * weldLength), DrawScale * (weldLength + tF), Weld, 45)
             ev.fillRectangle(Br, xd, yd, DrawScale * tF, DrawScale * bF)
             ev.DrawRectangle(Pen, xd, yd, DrawScale * tF, DrawScale * bF)
             Welding_1(ev, Pen, xd, yd + DrawScale * tF, tF, DrawScale, 3, Weld)
             Welding_1(ev, Pen, xd + DrawScale * bF, yd + DrawScale * tF, tF, DrawScale, 4, Weld)
             xd = xc + DrawScale * hP / 2
             yd = yc - DrawScale * (bF / 2)
-            Welding_2(ev, Pen16, DrawScale * tFPRI, xd - DrawScale * bFPRI, yd, DrawScale * (bF + 2 * bFPRI), DrawScale * (bFPRI + tF), Weld, 45)
+            Welding_2(ev, Pen16, DrawScale * weldSize, xd - DrawScale * weldLength, yd, DrawScale * (bF + 2 * weldLength), DrawScale * (weldLength + tF), Weld, 45)
             ev.fillRectangle(Br, xd, yd, DrawScale * tF, DrawScale * bF)
             ev.DrawRectangle(Pen, xd, yd, DrawScale * tF, DrawScale * bF)
             Welding_1(ev, Pen, xd, yd, tF, DrawScale, 1, Weld)
@@ -38,22 +38,22 @@ Partial Module ModuleBasePlate
     ''' draws nothing.
     ''' </summary>
     Sub DrawWPlateH(ev, Pen, Br, xc, yc, tW, hW, sP, DrawScale, wPlate, Weld)
-        Dim bFPRI, tFPRI As Single
-        bFPRI = tW / 2
-        tFPRI = tW / 6
+        Dim weldLength, weldSize As Single
+        weldLength = tW / 2
+        weldSize = tW / 6
         If hW > 0 And tW > 0 Then
             Dim xd, yd As Single
             If (wPlate = "twPlate") Then
                 xd = xc - DrawScale * (hW / 2)
                 yd = yc - DrawScale * (sP / 2 + tW)
-                Welding_2(ev, Pen16, DrawScale * tFPRI, xd - DrawScale * bFPRI, yd - DrawScale * bFPRI, DrawScale * (tW + bFPRI), DrawScale * (hW + 2 * bFPRI), Weld, 45)
+                Welding_2(ev, Pen16, DrawScale * weldSize, xd - DrawScale * weldLength, yd - DrawScale * weldLength, DrawScale * (tW + weldLength), DrawScale * (hW + 2 * weldLength), Weld, 45)
                 ev.fillRectangle(Br, xd, yd, DrawScale * hW, DrawScale * tW)
                 ev.DrawRectangle(Pen, xd, yd, DrawScale * hW, DrawScale * tW)
             End If
             If (wPlate = "bwPlate") Then
                 xd = xc - DrawScale * (hW / 2)
                 yd = yc + DrawScale * (sP / 2)
-                Welding_2(ev, Pen16, DrawScale * tFPRI, xd, yd - DrawScale * bFPRI, DrawScale * (tW + bFPRI), DrawScale * (hW + 2 * bFPRI), Weld, 45)
+                Welding_2(ev, Pen16, DrawScale * weldSize, xd, yd - DrawScale * weldLength, DrawScale * (tW + weldLength), DrawScale * (hW + 2 * weldLength), Weld, 45)
                 ev.fillRectangle(Br, xd, yd, DrawScale * hW, DrawScale * tW)
                 ev.DrawRectangle(Pen, xd, yd, DrawScale * hW, DrawScale * tW)
             End If

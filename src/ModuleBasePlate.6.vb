@@ -33,139 +33,139 @@ Partial Module ModuleBasePlate
                                      ByVal bSl As Object, ByVal b1Sl As Object, ByVal h1Sl As Object, _
                                       ByVal bSr As Object, ByVal b1Sr As Object, ByVal h1Sr As Object, _
                                       ByVal wPlate As Object, ByVal Dimension As Object)
-        Dim e0, d, s As Single
+        Dim yPlate, xPlate, hPlate As Single
         Dim sdist As Single
         ' Gap between the column and each plate, in model units; it is scaled along with the
         ' dimensions.
         sdist = 50.0#
-        s = hPColumn - 2 * tPColumn
+        hPlate = hPColumn - 2 * tPColumn
 
         If wPlate = "lwPlate" Then
 
             ' Centres each plate vertically on Yc.
-            e0 = Yc - DrawScale * s / 2
+            yPlate = Yc - DrawScale * hPlate / 2
             ' Places the left plate so its right edge sits sdist beyond the left web face.
-            d = Xc - DrawScale * (sPColumn / 2 + bSl + sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSl, s, 0, 0, b1Sl, h1Sl, _
+            xPlate = Xc - DrawScale * (sPColumn / 2 + bSl + sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSl, hPlate, 0, 0, b1Sl, h1Sl, _
                       b1Sl, h1Sl, 0, 0, 0, "Yes", Dimension)
 
-            d = Xc + DrawScale * (sPColumn / 2 + sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSr, s, b1Sr, h1Sr, 0, 0, _
+            xPlate = Xc + DrawScale * (sPColumn / 2 + sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSr, hPlate, b1Sr, h1Sr, 0, 0, _
                       0, 0, b1Sr, h1Sr, 0, "Yes", Dimension)
 
         End If
 
         If wPlate = "rwPlate" Then
 
-            e0 = Yc - DrawScale * s / 2
-            d = Xc - DrawScale * (sPColumn / 2 + bSl + sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSl, s, 0, 0, b1Sl, h1Sl, _
+            yPlate = Yc - DrawScale * hPlate / 2
+            xPlate = Xc - DrawScale * (sPColumn / 2 + bSl + sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSl, hPlate, 0, 0, b1Sl, h1Sl, _
                       b1Sl, h1Sl, 0, 0, 0, "Yes", Dimension)
 
-            d = Xc + DrawScale * (sPColumn / 2 + sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSr, s, b1Sr, h1Sr, 0, 0, _
+            xPlate = Xc + DrawScale * (sPColumn / 2 + sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSr, hPlate, b1Sr, h1Sr, 0, 0, _
                       0, 0, b1Sr, h1Sr, 0, "Yes", Dimension)
 
         End If
 
-        Dim factor, bSl2, bSl3, bSr3 As Single
+        Dim bInner, bSl2, bSl3, bSr3 As Single
         ' Width of the plate between two webs. It is centred on Xc, for example a11 = 200 and
         ' sPColumn = 8 give 192, drawn from -96 to +96.
-        factor = a11 - sPColumn
+        bInner = a11 - sPColumn
 
         If wPlate = "lrwPlate2IPE" Then
 
 
-            e0 = Yc - DrawScale * s / 2
-            d = Xc - DrawScale * (bSl + a11 / 2 + 2.2 * sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSl, s, 0, 0, b1Sl, _
+            yPlate = Yc - DrawScale * hPlate / 2
+            xPlate = Xc - DrawScale * (bSl + a11 / 2 + 2.2 * sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSl, hPlate, 0, 0, b1Sl, _
                       h1Sl, b1Sl, h1Sl, 0, 0, 0, "Yes", Dimension)
 
-            d = Xc - DrawScale * (a11 / 2 - sPColumn / 2)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sl, h1Sl, _
+            xPlate = Xc - DrawScale * (a11 / 2 - sPColumn / 2)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bInner, hPlate, b1Sl, h1Sl, _
                       b1Sr, h1Sr, b1Sr, h1Sr, b1Sl, h1Sl, 0, "Yes", Dimension)
 
-            d = Xc + DrawScale * (a11 / 2 + 2.2 * sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSr, s, b1Sr, h1Sr, 0, _
+            xPlate = Xc + DrawScale * (a11 / 2 + 2.2 * sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSr, hPlate, b1Sr, h1Sr, 0, _
                       0, 0, 0, b1Sr, h1Sr, 0, "Yes", Dimension)
 
         End If
 
         If wPlate = "lrwPlate3IPE" Then
 
-            e0 = Yc - DrawScale * s / 2
-            d = Xc - DrawScale * (bSl + 2 * a11 / 3 + 2.2 * sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSl, s, 0, 0, b1Sl, _
+            yPlate = Yc - DrawScale * hPlate / 2
+            xPlate = Xc - DrawScale * (bSl + 2 * a11 / 3 + 2.2 * sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSl, hPlate, 0, 0, b1Sl, _
                       h1Sl, b1Sl, h1Sl, 0, 0, 0, "Yes", Dimension)
 
-            d = Xc - DrawScale * (a11 / 2 + a11 / 2 - sPColumn / 2)
+            xPlate = Xc - DrawScale * (a11 / 2 + a11 / 2 - sPColumn / 2)
             ' This inner plate passes "No" for dimensioning, so the two identical inner plates are
             ' labelled only once.
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sl, h1Sl, _
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bInner, hPlate, b1Sl, h1Sl, _
                       b1Sr, h1Sr, b1Sr, h1Sr, b1Sl, h1Sl, 0, "Yes", "No")
 
-            d = Xc + DrawScale * (sPColumn / 2)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sl, h1Sl, _
+            xPlate = Xc + DrawScale * (sPColumn / 2)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bInner, hPlate, b1Sl, h1Sl, _
                       b1Sr, h1Sr, b1Sr, h1Sr, b1Sl, h1Sl, 0, "Yes", Dimension)
 
-            d = Xc + DrawScale * (2 * a11 / 3 + 2.2 * sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSr, s, b1Sr, h1Sr, 0, _
+            xPlate = Xc + DrawScale * (2 * a11 / 3 + 2.2 * sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSr, hPlate, b1Sr, h1Sr, 0, _
                       0, 0, 0, b1Sr, h1Sr, 0, "Yes", Dimension)
 
         End If
 
         If wPlate = "lrwPlateBox" Then
 
-            s = hWboxIColumn
+            hPlate = hWboxIColumn
             ' A non-zero middle web splits the box into two plates, one on each side of Xc.
             ' Otherwise one plate is centred.
             If tWboxImColumn > 0 Then
                 ' Example: bFbox 300, middle web 10, web 12 gives 150 - (5 + 18) = 127.
-                factor = (bFboxIColumn / 2 - (tWboxImColumn / 2 + 3 * tWboxIColumn / 2))
+                bInner = (bFboxIColumn / 2 - (tWboxImColumn / 2 + 3 * tWboxIColumn / 2))
 
-                e0 = Yc - DrawScale * hWboxIColumn / 2
-                d = Xc - DrawScale * (factor + 1.15 * sdist)
-                MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sr, h1Sr, _
+                yPlate = Yc - DrawScale * hWboxIColumn / 2
+                xPlate = Xc - DrawScale * (bInner + 1.15 * sdist)
+                MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bInner, hPlate, b1Sr, h1Sr, _
                           b1Sl, h1Sl, b1Sl, h1Sl, b1Sr, h1Sr, 0, "Yes", Dimension)
 
-                d = Xc + DrawScale * (1.15 * sdist)
-                MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sl, _
+                xPlate = Xc + DrawScale * (1.15 * sdist)
+                MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bInner, hPlate, b1Sl, _
                           h1Sl, b1Sr, h1Sr, b1Sr, h1Sr, b1Sl, h1Sl, 0, "Yes", Dimension)
             Else
-                factor = bFboxIColumn - 3 * tWboxIColumn
+                bInner = bFboxIColumn - 3 * tWboxIColumn
 
-                e0 = Yc - DrawScale * hWboxIColumn / 2
-                d = Xc - DrawScale * factor / 2
-                MainPlate(ev, Pen, Brush, DrawScale, d, e0, factor, s, b1Sr, h1Sr, _
+                yPlate = Yc - DrawScale * hWboxIColumn / 2
+                xPlate = Xc - DrawScale * bInner / 2
+                MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bInner, hPlate, b1Sr, h1Sr, _
                           b1Sl, h1Sl, b1Sl, h1Sl, b1Sr, h1Sr, 0, "Yes", Dimension)
             End If
         End If
 
         If wPlate = "lrwPlateI" Then
-            s = hWboxIColumn
+            hPlate = hWboxIColumn
 
-            e0 = Yc - DrawScale * s / 2
-            d = Xc - DrawScale * (bSl + tWboxImColumn / 2 + sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSl, s, 0, 0, b1Sl, _
+            yPlate = Yc - DrawScale * hPlate / 2
+            xPlate = Xc - DrawScale * (bSl + tWboxImColumn / 2 + sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSl, hPlate, 0, 0, b1Sl, _
                       h1Sl, b1Sl, h1Sl, 0, 0, 0, "Yes", Dimension)
 
-            d = Xc + DrawScale * (tWboxImColumn / 2 + sdist)
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSr, s, b1Sr, h1Sr, 0, _
+            xPlate = Xc + DrawScale * (tWboxImColumn / 2 + sdist)
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSr, hPlate, b1Sr, h1Sr, 0, _
                       0, 0, 0, b1Sr, h1Sr, 0, "Yes", Dimension)
 
         End If
 
         If wPlate = "lrwPlatePlusI" Then
-            s = hWboxIColumn / 2 - tWboxImColumn / 2
-            bSl2 = s
+            hPlate = hWboxIColumn / 2 - tWboxImColumn / 2
+            bSl2 = hPlate
             ' Outstand on each side, half the difference between web height and flange width.
             bSl3 = (hWboxIColumn - bFboxIColumn) / 2
             bSr3 = bSl3
 
-            e0 = Yc - DrawScale * bSl2 / 2
-            d = Xc - DrawScale * s / 2
+            yPlate = Yc - DrawScale * bSl2 / 2
+            xPlate = Xc - DrawScale * hPlate / 2
 
-            MainPlate(ev, Pen, Brush, DrawScale, d, e0, bSl2, s, bSl3, bSr3, b1Sl, h1Sl, b1Sl, h1Sl, b1Sl, h1Sl, _
+            MainPlate(ev, Pen, Brush, DrawScale, xPlate, yPlate, bSl2, hPlate, bSl3, bSr3, b1Sl, h1Sl, b1Sl, h1Sl, b1Sl, h1Sl, _
                   0, "Yes", Dimension)
 
         End If

@@ -7,12 +7,12 @@ Partial Module ModuleBasePlate
     ''' </summary>
     Sub DrawBox23V(ev, Pen, Brush, xc, yc, tF, bF, hW, tW, tWm, DrawScale, Weld)
 
-        Dim width As Single
-        Dim fillet As Single
+        Dim weldSize As Single
+        Dim weldLength As Single
 
-        ' E.g. tF = 12 gives a fillet of 6 and a weld-mark width of 2.
-        fillet = tF / 2
-        width = tF / 6
+        ' E.g. tF = 12 gives a weldLength of 6 and a weld-mark weldSize of 2.
+        weldLength = tF / 2
+        weldSize = tF / 6
 
         Dim xe As Single
         Dim ye As Single
@@ -34,7 +34,7 @@ Partial Module ModuleBasePlate
         ye = yc - DrawScale * (hW / 2)
 
         ' Drawn before the fill, so the fill covers any part inside the web.
-        Welding_2(ev, Pen16, DrawScale * width, xe - DrawScale * fillet, ye, DrawScale * fillet, DrawScale * hW, Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xe - DrawScale * weldLength, ye, DrawScale * weldLength, DrawScale * hW, Weld, 45)
 
         ev.fillRectangle(Brush, xe, ye, DrawScale * tW, DrawScale * hW)
 
@@ -45,7 +45,7 @@ Partial Module ModuleBasePlate
         ' Mirrors the left web, so the right outer face is also bF/2 - tW/2 from xc.
         xe = xc + DrawScale * (bF / 2 - tW - tW / 2)
 
-        Welding_2(ev, Pen16, DrawScale * width, xe + DrawScale * tW, ye, DrawScale * fillet, DrawScale * hW, Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xe + DrawScale * tW, ye, DrawScale * weldLength, DrawScale * hW, Weld, 45)
 
         ev.fillRectangle(Brush, xe, ye, DrawScale * tW, DrawScale * hW)
         Welding_1(ev, Pen, xe + DrawScale * tW, ye, tW, DrawScale, 1, tW)
@@ -56,13 +56,13 @@ Partial Module ModuleBasePlate
         ' The top flange sits directly on the webs.
         ye = yc - DrawScale * (hW / 2 + tF)
 
-        Welding_2(ev, Pen16, DrawScale * width, xe - DrawScale * fillet, ye - DrawScale * fillet, DrawScale * (bF + 2 * fillet), DrawScale * (tF + fillet), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xe - DrawScale * weldLength, ye - DrawScale * weldLength, DrawScale * (bF + 2 * weldLength), DrawScale * (tF + weldLength), Weld, 45)
 
         ev.fillRectangle(Brush, xe, ye, DrawScale * bF, DrawScale * tF)
         ev.DrawRectangle(Pen, xe, ye, DrawScale * bF, DrawScale * tF)
         ye = yc + DrawScale * (hW / 2)
 
-        Welding_2(ev, Pen16, DrawScale * width, xe - DrawScale * fillet, ye, DrawScale * (bF + 2 * fillet), DrawScale * (tF + fillet), Weld, 45)
+        Welding_2(ev, Pen16, DrawScale * weldSize, xe - DrawScale * weldLength, ye, DrawScale * (bF + 2 * weldLength), DrawScale * (tF + weldLength), Weld, 45)
 
         ev.fillRectangle(Brush, xe, ye, DrawScale * bF, DrawScale * tF)
         ev.DrawRectangle(Pen, xe, ye, DrawScale * bF, DrawScale * tF)
