@@ -15,25 +15,25 @@ Partial Public Class BeamColumnConnection14
     Sub Connection000Beam2Tools13(ByVal ev, ByVal Brush0, ByVal Brush1, ByVal Brush2, ByVal Brush3, ByVal Brush4, ByVal Brush5, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, _
             ByVal FontScale, ByVal Weld, ByVal ColumnTools, ByVal BeamTools)
 
-        Dim TopSize12 As Single
-        Dim TopSize13 As Single
-        Dim TopSize23 As Single
+        Dim L123 As Single
+        Dim L23 As Single
+        Dim L3 As Single
 
 
-        Dim BottomSize12 As Single
-        Dim BottomSize13 As Single
-        Dim BottomSize23 As Single
+        Dim L1b23 As Single
+        Dim L2b3 As Single
+        Dim L3b As Single
 
         ' Lengths are measured back from the outer end of each flange plate. For example, L1 =
         ' 100, L2 = 50 and L3 = 30 give 180, 80 and 30.
-        TopSize12 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
-        TopSize13 = L2TopBeam2 + L3TopBeam2
-        TopSize23 = L3TopBeam2
+        L123 = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+        L23 = L2TopBeam2 + L3TopBeam2
+        L3 = L3TopBeam2
 
 
-        BottomSize12 = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
-        BottomSize13 = L2BottomBeam2 + L3BottomBeam2
-        BottomSize23 = L3BottomBeam2
+        L1b23 = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
+        L2b3 = L2BottomBeam2 + L3BottomBeam2
+        L3b = L3BottomBeam2
 
 
         If BeamTools = "Yes" Then
@@ -105,84 +105,84 @@ Partial Public Class BeamColumnConnection14
             If ColumnTypeIPBToolStripMenuItemEn.Checked = True Or ColumnType2IPEToolStripMenuItemEn.Checked = True Or ColumnType3IPEToolStripMenuItemEn.Checked = True Then
                 If Plate1Beam2CheckBox.Checked = True Then
 
-                    x = Xc - (DrawScale * TopSize12)
+                    x = Xc - (DrawScale * L123)
                     y = Yc - (DrawScale * (t1TopBeam2 + hBeam2 / 2))
-                    DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize12, t1TopBeam2, "No") 'Draw Plate PG 7
+                    DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L123, t1TopBeam2, "No") 'Draw Plate PG 7
 
                     ' Segment outlines are added only when the plate's two widths differ. All
                     ' three share the outer start x, so the shorter lengths mark the segment
                     ' boundaries.
                     If b1TopBeam2 <> b2TopBeam2 Then
 
-                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize13, t1TopBeam2, "No") 'Draw Plate PG 8
-                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize23, t1TopBeam2, "No") 'Draw Plate PG 9
+                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L23, t1TopBeam2, "No") 'Draw Plate PG 8
+                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L3, t1TopBeam2, "No") 'Draw Plate PG 9
                     End If
                 End If
 
                 If Plate0Beam2CheckBox.Checked = True Then
-                    x = Xc - (DrawScale * BottomSize12)
+                    x = Xc - (DrawScale * L1b23)
                     y = (Yc + (DrawScale * hBeam2 / 2))
 
-                    DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize12, t1BottomBeam2, "No") 'Draw Plate PG 10
+                    DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L1b23, t1BottomBeam2, "No") 'Draw Plate PG 10
 
                     If b1BottomBeam2 <> b2BottomBeam2 Then
 
-                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize13, t1BottomBeam2, "No") 'Draw Plate PG 11
-                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize23, t1BottomBeam2, "No") 'Draw Plate PG 12
+                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L2b3, t1BottomBeam2, "No") 'Draw Plate PG 11
+                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L3b, t1BottomBeam2, "No") 'Draw Plate PG 12
                     End If
                 End If
             End If
             If ColumnTypePlateGirderBoxToolStripMenuItemEn.Checked = True Or ColumnTypePlateGirderIToolStripMenuItemEn.Checked = True Then
                 If Plate1Beam2CheckBox.Checked = True Then
 
-                    x = Xc - (DrawScale * TopSize12)
+                    x = Xc - (DrawScale * L123)
                     y = Yc - (DrawScale * (t1TopBeam2 + (hBeam2 / 2)))
 
-                    DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize12, t1TopBeam2, "No") 'Draw Plate PG 77
+                    DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L123, t1TopBeam2, "No") 'Draw Plate PG 77
 
                     If b1TopBeam2 <> b2TopBeam2 Then
 
-                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize13, t1TopBeam2, "No") 'Draw Plate PG 78
-                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize23, t1TopBeam2, "No") 'Draw Plate PG 79
+                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L23, t1TopBeam2, "No") 'Draw Plate PG 78
+                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L3, t1TopBeam2, "No") 'Draw Plate PG 79
                     End If
                 End If
                 If Plate0Beam2CheckBox.Checked = True Then
-                    x = Xc - (DrawScale * BottomSize12)
+                    x = Xc - (DrawScale * L1b23)
                     y = (Yc + (DrawScale * hBeam2 / 2))
 
-                    DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize12, t1BottomBeam2, "No") 'Draw Plate PG 80
+                    DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L1b23, t1BottomBeam2, "No") 'Draw Plate PG 80
 
                     If b1BottomBeam2 <> b2BottomBeam2 Then
 
-                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize13, t1BottomBeam2, "No") 'Draw Plate PG 81
-                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize23, t1BottomBeam2, "No") 'Draw Plate PG 82
+                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L2b3, t1BottomBeam2, "No") 'Draw Plate PG 81
+                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L3b, t1BottomBeam2, "No") 'Draw Plate PG 82
                     End If
                 End If
             End If
             If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
                 If Plate1Beam2CheckBox.Checked = True Then
 
-                    x = Xc - (DrawScale * TopSize12)
+                    x = Xc - (DrawScale * L123)
                     y = Yc - (DrawScale * (t1TopBeam2 + (hBeam2 / 2)))
 
-                    DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize12, t1TopBeam2, "No") 'Draw Plate PG 77
+                    DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L123, t1TopBeam2, "No") 'Draw Plate PG 77
 
                     If b1TopBeam2 <> b2TopBeam2 Then
 
-                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize13, t1TopBeam2, "No") 'Draw Plate PG 78
-                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, TopSize23, t1TopBeam2, "No") 'Draw Plate PG 79
+                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L23, t1TopBeam2, "No") 'Draw Plate PG 78
+                        DrawPlateH(ev, Pen, DrawScale, Brush1, x, y, L3, t1TopBeam2, "No") 'Draw Plate PG 79
                     End If
                 End If
                 If Plate0Beam2CheckBox.Checked = True Then
-                    x = Xc - (DrawScale * BottomSize12)
+                    x = Xc - (DrawScale * L1b23)
                     y = (Yc + (DrawScale * hBeam2 / 2))
 
-                    DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize12, t1BottomBeam2, "No") 'Draw Plate PG 80
+                    DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L1b23, t1BottomBeam2, "No") 'Draw Plate PG 80
 
                     If b1BottomBeam2 <> b2BottomBeam2 Then
 
-                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize13, t1BottomBeam2, "No") 'Draw Plate PG 81
-                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, BottomSize23, t1BottomBeam2, "No") 'Draw Plate PG 82
+                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L2b3, t1BottomBeam2, "No") 'Draw Plate PG 81
+                        DrawPlateH(ev, Pen, DrawScale, Brush0, x, y, L3b, t1BottomBeam2, "No") 'Draw Plate PG 82
                     End If
                 End If
 

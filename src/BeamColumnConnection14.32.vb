@@ -8,18 +8,18 @@ Partial Public Class BeamColumnConnection14
     Public Sub Connection180Beam2Tools13(ByVal ev, ByVal Brush0, ByVal Brush1, ByVal Brush2, ByVal Brush3, ByVal Brush4, ByVal Brush5, ByVal Pen, ByVal Xc, ByVal Yc, ByVal DrawScale, ByVal FontScale, ByVal Weld, ByVal ColumnTools, ByVal BeamTools)
 
         '****************
-        Dim aL, bL, aB, bB As Single
-        Dim hxP, hxB As Single
+        Dim X12, X11, X22, X21 As Single
+        Dim LBottom, LTop As Single
 
         ' Cumulative lengths for the stepped top plate, all measured from Xc. Example: L1 100, L2
-        ' 150, L3 200 give hxB 450, aL 250 and bL 100.
-        hxB = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
-        aL = L1TopBeam2 + L2TopBeam2
-        bL = L1TopBeam2
+        ' 150, L3 200 give LTop 450, aL 250 and bL 100.
+        LTop = L1TopBeam2 + L2TopBeam2 + L3TopBeam2
+        X12 = L1TopBeam2 + L2TopBeam2
+        X11 = L1TopBeam2
 
-        hxP = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
-        aB = L1BottomBeam2 + L2BottomBeam2
-        bB = L1BottomBeam2
+        LBottom = L1BottomBeam2 + L2BottomBeam2 + L3BottomBeam2
+        X22 = L1BottomBeam2 + L2BottomBeam2
+        X21 = L1BottomBeam2
 
         ' Only the exact string "Yes" draws the beam parts; any other value skips them.
         If BeamTools = "Yes" Then
@@ -67,22 +67,22 @@ Partial Public Class BeamColumnConnection14
                     ' y is the plate's top edge, so the offset adds the plate thickness above the
                     ' beam's top flange line.
                     y = Yc - DrawScale * (t1TopBeam2 + hBeam2 / 2)
-                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, hxB, t1TopBeam2, "No")
+                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, LTop, t1TopBeam2, "No")
                     ' When the two widths differ, shorter plates are drawn over the full one from
                     ' the same origin, so their ends mark the step positions at bL and aL.
                     If b1TopBeam2 <> b2TopBeam2 Then
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, aL, t1TopBeam2, "No")
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, bL, t1TopBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, X12, t1TopBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, X11, t1TopBeam2, "No")
                     End If
                 End If
 
                 If Plate0Beam2CheckBox.Checked = True Then
                     ' The bottom plate's top edge lies on the beam's bottom flange line.
                     y = Yc + DrawScale * hBeam2 / 2
-                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, hxP, t1BottomBeam2, "No")
+                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, LBottom, t1BottomBeam2, "No")
                     If b1BottomBeam2 <> b2BottomBeam2 Then
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, aB, t1BottomBeam2, "No")
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, bB, t1BottomBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, X22, t1BottomBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, X21, t1BottomBeam2, "No")
                     End If
                 End If
             End If
@@ -90,19 +90,19 @@ Partial Public Class BeamColumnConnection14
             If ColumnTypePlateGirderBoxToolStripMenuItemEn.Checked Or ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
                 If Plate1Beam2CheckBox.Checked = True Then
                     y = Yc - DrawScale * (t1TopBeam2 + hBeam2 / 2)
-                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, hxB, t1TopBeam2, "No")
+                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, LTop, t1TopBeam2, "No")
                     If b1TopBeam2 <> b2TopBeam2 Then
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, aL, t1TopBeam2, "No")
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, bL, t1TopBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, X12, t1TopBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, X11, t1TopBeam2, "No")
                     End If
                 End If
 
                 If Plate0Beam2CheckBox.Checked = True Then
                     y = Yc + DrawScale * hBeam2 / 2
-                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, hxP, t1BottomBeam2, "No")
+                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, LBottom, t1BottomBeam2, "No")
                     If b1BottomBeam2 <> b2BottomBeam2 Then
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, aB, t1BottomBeam2, "No")
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, bB, t1BottomBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, X22, t1BottomBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, X21, t1BottomBeam2, "No")
                     End If
                 End If
             End If
@@ -110,19 +110,19 @@ Partial Public Class BeamColumnConnection14
             If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked Then '****************************   
                 If Plate1Beam2CheckBox.Checked = True Then
                     y = Yc - DrawScale * (t1TopBeam2 + hBeam2 / 2)
-                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, hxB, t1TopBeam2, "No")
+                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, LTop, t1TopBeam2, "No")
                     If b1TopBeam2 <> b2TopBeam2 Then
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, aL, t1TopBeam2, "No")
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, bL, t1TopBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, X12, t1TopBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush1, Xc, y, X11, t1TopBeam2, "No")
                     End If
                 End If
 
                 If Plate0Beam2CheckBox.Checked = True Then
                     y = Yc + DrawScale * hBeam2 / 2
-                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, hxP, t1BottomBeam2, "No")
+                    ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, LBottom, t1BottomBeam2, "No")
                     If b1BottomBeam2 <> b2BottomBeam2 Then
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, aB, t1BottomBeam2, "No")
-                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, bB, t1BottomBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, X22, t1BottomBeam2, "No")
+                        ModuleConnections.DrawPlateH(ev, Pen, DrawScale, Brush0, Xc, y, X21, t1BottomBeam2, "No")
                     End If
                 End If
             End If

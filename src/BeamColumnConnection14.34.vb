@@ -7,8 +7,8 @@ Partial Class BeamColumnConnection14
     ''' the top and bottom cover plates, Brush3 web plates and web angles, and Brush5 flange angles.
     ''' </summary>
     Public Sub Connection000Beam3Tools13(ByVal ev As Object, ByVal Brush0 As Object, ByVal Brush1 As Object, ByVal Brush2 As Object, ByVal Brush3 As Object, ByVal Brush4 As Object, ByVal Brush5 As Object, ByVal Pen As Object, ByVal Xc As Object, ByVal Yc As Object, ByVal DrawScale As Object, ByVal FontScale As Object, ByVal Weld As Object, ByVal ColumnTools As Object, ByVal BeamTools As Object)
-        Dim SbeamWeld As Single = 4
-        Dim lowBeam3 As Single
+        Dim PlateGap As Single = 4
+        Dim hPlate6Beam3 As Single
         ' Column stiffeners and main plates are drawn only when ColumnTools equals "Yes"; because
         ' the parameters are Object, this comparison is late bound.
         If ColumnTools = "Yes" Then
@@ -70,26 +70,26 @@ Partial Class BeamColumnConnection14
                 End If
 
             End If
-            lowBeam3 = hBeam3 - SbeamWeld
-            ' lowBeam3 is the beam depth less SbeamWeld, and y centres it on Yc, leaving
-            ' SbeamWeld/2 clear at top and bottom. With hBeam3 = 300, lowBeam3 = 296 and the top
+            hPlate6Beam3 = hBeam3 - PlateGap
+            ' hPlate6Beam3 is the beam depth less PlateGap, and y centres it on Yc, leaving
+            ' PlateGap/2 clear at top and bottom. With hBeam3 = 300, hPlate6Beam3 = 296 and the top
             ' sits at Yc - 148*DrawScale.
-            y = Yc - DrawScale * (hBeam3 - SbeamWeld) / 2
+            y = Yc - DrawScale * (hBeam3 - PlateGap) / 2
             ' Main plates are drawn only when plates 4, 5 and 6 are all checked and the column is
             ' the plus-I type.
             If Plate4Beam3CheckBox.Checked = True Then
                 If Plate5Beam3CheckBox.Checked = True Then
                     If Plate6Beam3CheckBox.Checked = True Then
                         If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
-                            ' The left plate of width bSCBeam3Left ends SbeamWeld short of the web
+                            ' The left plate of width bSCBeam3Left ends PlateGap short of the web
                             ' face, so its right edge is at Xc - DrawScale*(tWboxImColumn/2 +
-                            ' SbeamWeld); the right plate mirrors this.
-                            x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam3Left + SbeamWeld)
+                            ' PlateGap); the right plate mirrors this.
+                            x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam3Left + PlateGap)
                             ' The cut sizes go in different MainPlate argument slots for the left
                             ' and right plates, so keep the two calls paired when editing either.
-                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Left, lowBeam3, 0, 0, b1SCBeam3Left, h1SCBeam3Left, b1SCBeam3Left, h1SCBeam3Left, 0, 0, 0, "Yes", "No")
-                            x = Xc + DrawScale * (tWboxImColumn / 2 + SbeamWeld)
-                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Right, lowBeam3, b1SCBeam3Right, h1SCBeam3Right, 0, 0, 0, 0, b1SCBeam3Right, h1SCBeam3Right, 0, "Yes", "No")
+                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Left, hPlate6Beam3, 0, 0, b1SCBeam3Left, h1SCBeam3Left, b1SCBeam3Left, h1SCBeam3Left, 0, 0, 0, "Yes", "No")
+                            x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
+                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Right, hPlate6Beam3, b1SCBeam3Right, h1SCBeam3Right, 0, 0, 0, 0, b1SCBeam3Right, h1SCBeam3Right, 0, "Yes", "No")
                         End If
                     End If
                 End If

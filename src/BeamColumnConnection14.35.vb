@@ -12,10 +12,10 @@ Partial Public Class BeamColumnConnection14
     ''' painted in code order, so later ones cover earlier ones.
     ''' </summary>
     Public Sub Connection180Beam3Tools13(ev, Brush0, Brush1, Brush2, Brush3, Brush4, Brush5, Pen, Xc, Yc, DrawScale, FontScale, Weld, ColumnTools, BeamTools)
-        Dim ttc, tSc As Single
-        ' ttc is in the same units as the section sizes and is scaled by DrawScale like them. It
+        Dim PlateGap, hPlate6Beam3 As Single
+        ' PlateGap is in the same units as the section sizes and is scaled by DrawScale like them. It
         ' sets both the long stiffener length and their gap to the web.
-        ttc = 4 'beam to column gap
+        PlateGap = 4 'beam to column gap
         'Column Tools
         If ColumnTools = "Yes" Then
             If Plate5Beam3CheckBox.Checked = True Then 'short tops stiffener right
@@ -61,18 +61,18 @@ Partial Public Class BeamColumnConnection14
                 End If
             End If
             ' The long stiffeners are the beam depth less the gap. y puts their top edge half that
-            ' length above Yc, so they stay centred on the beam. Example: hBeam3 = 300 gives tSc =
+            ' length above Yc, so they stay centred on the beam. Example: hBeam3 = 300 gives hPlate6Beam3 =
             ' 296, top edge at Yc - 148 * DrawScale.
-            tSc = hBeam3 - ttc 'Clear distance
-            y = Yc - DrawScale * (hBeam3 - ttc) / 2
+            hPlate6Beam3 = hBeam3 - PlateGap 'Clear distance
+            y = Yc - DrawScale * (hBeam3 - PlateGap) / 2
             If Plate4Beam3CheckBox.Checked = True And Plate5Beam3CheckBox.Checked = True And Plate6Beam3CheckBox.Checked = True Then
                 If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
-                    ' Each long stiffener stops ttc short of its face of the column web, whose
+                    ' Each long stiffener stops PlateGap short of its face of the column web, whose
                     ' thickness is tWboxImColumn.
-                    x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam3Right + ttc)
-                    MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Right, tSc, 0, 0, b1SCBeam3Right, h1SCBeam3Right, b1SCBeam3Right, h1SCBeam3Right, 0, 0, 0, "Yes", "No")
-                    x = Xc + DrawScale * (tWboxImColumn / 2 + ttc)
-                    MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Left, tSc, b1SCBeam3Left, h1SCBeam3Left, 0, 0, 0, 0, b1SCBeam3Left, h1SCBeam3Left, 0, "Yes", "No")
+                    x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam3Right + PlateGap)
+                    MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Right, hPlate6Beam3, 0, 0, b1SCBeam3Right, h1SCBeam3Right, b1SCBeam3Right, h1SCBeam3Right, 0, 0, 0, "Yes", "No")
+                    x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
+                    MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam3Left, hPlate6Beam3, b1SCBeam3Left, h1SCBeam3Left, 0, 0, 0, 0, b1SCBeam3Left, h1SCBeam3Left, 0, "Yes", "No")
                 End If
             End If
         End If

@@ -13,8 +13,8 @@ Partial Public Class BeamColumnConnection14
         ' Clearance of 4 drawing units between the column web and each main plate, and taken off
         ' the beam depth. With hBeam4 = 300, b = 296 and the plate top sits at Yc - 148 *
         ' DrawScale, so the plate is centred on the beam axis.
-        Dim a As Single = 4
-        Dim b As Single
+        Dim PlateGap As Single = 4
+        Dim hPlate6Beam4 As Single
 
         If ColumnTools = "Yes" Then
 
@@ -85,9 +85,9 @@ Partial Public Class BeamColumnConnection14
 
             End If
 
-            b = hBeam4
-            b -= a
-            y = Yc - DrawScale * (hBeam4 - a) / 2
+            hPlate6Beam4 = hBeam4
+            hPlate6Beam4 -= PlateGap
+            y = Yc - DrawScale * (hBeam4 - PlateGap) / 2
             ' Main plates are drawn only when plates 4, 5 and 6 are all ticked and the column is
             ' the plus-I type. Otherwise nothing is drawn here.
             If Plate4Beam4CheckBox.Checked = True Then
@@ -98,10 +98,10 @@ Partial Public Class BeamColumnConnection14
                             ' tWboxImColumn = 20, bSCBeam4Left = 100 and a = 4, x = Xc - 114 *
                             ' DrawScale and the edge lands at -14, four units outside the web face
                             ' at -10.
-                            x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam4Left + a)
-                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Left, b, 0, 0, b1SCBeam4Left, h1SCBeam4Left, b1SCBeam4Left, h1SCBeam4Left, 0, 0, 0, "Yes", "No")
-                            x = Xc + DrawScale * (tWboxImColumn / 2 + a)
-                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Right, b, b1SCBeam4Right, h1SCBeam4Right, 0, 0, 0, 0, b1SCBeam4Right, h1SCBeam4Right, 0, "Yes", "No")
+                            x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam4Left + PlateGap)
+                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Left, hPlate6Beam4, 0, 0, b1SCBeam4Left, h1SCBeam4Left, b1SCBeam4Left, h1SCBeam4Left, 0, 0, 0, "Yes", "No")
+                            x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
+                            MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Right, hPlate6Beam4, b1SCBeam4Right, h1SCBeam4Right, 0, 0, 0, 0, b1SCBeam4Right, h1SCBeam4Right, 0, "Yes", "No")
                         End If
                     End If
                 End If

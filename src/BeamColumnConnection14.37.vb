@@ -11,8 +11,8 @@ Partial Public Class BeamColumnConnection14
                           ByVal Pen As Object, ByVal Xc As Object, ByVal Yc As Object, ByVal DrawScale As Object, ByVal FontScale As Object,
                           ByVal Weld As Object, ByVal ColumnTools As Object, ByVal BeamTools As Object)
 
-      Dim y01 As Single
-      Dim bridge As Single = 4.0F
+      Dim hPlate6Beam4 As Single
+      Dim PlateGap As Single = 4.0F
       If ColumnTools = "Yes" Then
         If Plate5Beam4CheckBox.Checked = True Then
           ' The plate's lower edge meets the beam's top face. For example, hBeam4 = 300,
@@ -70,23 +70,23 @@ Partial Public Class BeamColumnConnection14
             DrawPlateH(ev, Pen, DrawScale, Brush4, x3, y3, hWboxIColumn, t1SCBottomBeam4Left, "No")
           End If
         End If
-        ' y01 is a height in model units, while y below is already in screen units.
-        y01 = hBeam4
-        ' The side plates are bridge (4) units shorter than the beam and are centred, leaving a
+        ' hPlate6Beam4 is a height in model units, while y below is already in screen units.
+        hPlate6Beam4 = hBeam4
+        ' The side plates are PlateGap (4) units shorter than the beam and are centred, leaving a
         ' 2-unit gap at top and bottom. With hBeam4 = 300 they are 296 high.
-        y01 = y01 - bridge
-        y = Yc - DrawScale * (hBeam4 - bridge) / 2
+        hPlate6Beam4 = hPlate6Beam4 - PlateGap
+        y = Yc - DrawScale * (hBeam4 - PlateGap) / 2
         ' Side plates are drawn only when plates 4, 5 and 6 are all checked and the column is the
         ' plus-I type.
         If Plate4Beam4CheckBox.Checked Then
           If Plate5Beam4CheckBox.Checked Then
             If Plate6Beam4CheckBox.Checked Then
               If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked Then
-                ' Both side plates stand off the column web by bridge, one on each side.
-                x = Xc - DrawScale * (tWboxImColumn / 2.0F + bSCBeam4Right + bridge)
-                MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Right, y01, 0, 0, b1SCBeam4Right, h1SCBeam4Right, b1SCBeam4Right, h1SCBeam4Right, 0, 0, 0, "Yes", "No")
-                x = Xc + DrawScale * (tWboxImColumn / 2.0F + bridge)
-                MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Left, y01, b1SCBeam4Left, h1SCBeam4Left, 0, 0, 0, 0, b1SCBeam4Left, h1SCBeam4Left, 0, "Yes", "No")
+                ' Both side plates stand off the column web by PlateGap, one on each side.
+                x = Xc - DrawScale * (tWboxImColumn / 2.0F + bSCBeam4Right + PlateGap)
+                MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Right, hPlate6Beam4, 0, 0, b1SCBeam4Right, h1SCBeam4Right, b1SCBeam4Right, h1SCBeam4Right, 0, 0, 0, "Yes", "No")
+                x = Xc + DrawScale * (tWboxImColumn / 2.0F + PlateGap)
+                MainPlate(ev, Pen, Brush2, DrawScale, x, y, bSCBeam4Left, hPlate6Beam4, b1SCBeam4Left, h1SCBeam4Left, 0, 0, 0, 0, b1SCBeam4Left, h1SCBeam4Left, 0, "Yes", "No")
               End If
             End If
           End If

@@ -8,8 +8,8 @@ Partial Public Class BeamColumnConnection14
 	''' </summary>
 	Public Sub Connection000Beam1Tools12b(ByVal ev As Object, ByVal Brush0 As Object, ByVal Brush1 As Object, ByVal Brush2 As Object, ByVal Brush3 As Object, ByVal Brush4 As Object, ByVal Brush5 As Object, ByVal Pen As Object, ByVal Xc As Object, ByVal Yc As Object, ByVal DrawScale As Object, ByVal FontScale As Object, ByVal Weld As Object, ByVal ColumnTools As Object, ByVal BeamTools As Object)
 
-		Dim hpVerticalPlate As Single
-		Dim wpVerticalPlate As Single
+		Dim hPlate6Beam1 As Single
+		Dim PlateGap As Single
 
 		'Beam1
 		'=====
@@ -43,19 +43,19 @@ Partial Public Class BeamColumnConnection14
 						' checked. They keep a 4-unit gap from the beam height and from the web
 						' face. For hBeam1 = 300 the plate is 296 high and centred, leaving 2 at
 						' each flange.
-						wpVerticalPlate = 4
+						PlateGap = 4
 
-						hpVerticalPlate = hBeam1 - wpVerticalPlate
+						hPlate6Beam1 = hBeam1 - PlateGap
 
-						y = Yc - DrawScale * (hBeam1 - wpVerticalPlate) / 2
+						y = Yc - DrawScale * (hBeam1 - PlateGap) / 2
 						If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
-							x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam1Left + wpVerticalPlate)
+							x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam1Left + PlateGap)
 							' The left and right calls pass their cut sizes in different MainPlate
 							' argument slots, mirroring each other, so change both together.
-							MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam1Left, hpVerticalPlate, 0, 0, b1SCBeam1Left, h1SCBeam1Left, b1SCBeam1Left, h1SCBeam1Left, 0, 0, 0, "Yes", "No")
+							MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam1Left, hPlate6Beam1, 0, 0, b1SCBeam1Left, h1SCBeam1Left, b1SCBeam1Left, h1SCBeam1Left, 0, 0, 0, "Yes", "No")
 
-							x = Xc + DrawScale * (tWboxImColumn / 2 + wpVerticalPlate)
-							MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam1Right, hpVerticalPlate, b1SCBeam1Right, h1SCBeam1Right, 0, 0, 0, 0, b1SCBeam1Right, h1SCBeam1Right, 0, "Yes", "No")
+							x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
+							MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam1Right, hPlate6Beam1, b1SCBeam1Right, h1SCBeam1Right, 0, 0, 0, 0, b1SCBeam1Right, h1SCBeam1Right, 0, "Yes", "No")
 						End If
 					End If
 				End If
@@ -67,7 +67,7 @@ Partial Public Class BeamColumnConnection14
 		'==================================================
 		If BeamTools = "Yes" Then
 
-			wpVerticalPlate = 4
+			PlateGap = 4
 
 			If Plate1Beam1CheckBox.Checked = True Then
 				x = Xc - DrawScale * b1TopBeam1 / 2

@@ -51,18 +51,18 @@ Partial Public Class BeamColumnConnection14
 
             ' A fixed clearance of 4 is taken off the beam depth. For hBeam1 = 300 the plate is
             ' 296 high and starts 148 above Yc, leaving 2 at each flange.
-            Dim bPlate6Beam1 As Single = 4
-            Dim hPlate6Beam1 As Single = hBeam1 - bPlate6Beam1
+            Dim PlateGap As Single = 4
+            Dim hPlate6Beam1 As Single = hBeam1 - PlateGap
 
 
-            y = Yc - DrawScale * (hBeam1 - bPlate6Beam1) / 2
+            y = Yc - DrawScale * (hBeam1 - PlateGap) / 2
             If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
               ' The left plate is shifted by its own width plus the clearance so that both plates
               ' stand off the column web by the same amount.
-              x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam1Right + bPlate6Beam1)
+              x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam1Right + PlateGap)
               MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam1Right, hPlate6Beam1, 0, 0, b1SCBeam1Right, h1SCBeam1Right, b1SCBeam1Right, h1SCBeam1Right, 0, 0, 0, "Yes", "No")
 
-              x = Xc + DrawScale * (tWboxImColumn / 2 + bPlate6Beam1)
+              x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
               MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam1Left, hPlate6Beam1, b1SCBeam1Left, h1SCBeam1Left, 0, 0, 0, 0, b1SCBeam1Left, h1SCBeam1Left, 0, "Yes", "No")
             End If
           End If

@@ -9,8 +9,8 @@ Partial Public Class BeamColumnConnection14
     ''' </summary>
     Public Sub Connection000Beam2Tools12b(ByVal ev As Object, ByVal Brush0 As Object, ByVal Brush1 As Object, ByVal Brush2 As Object, ByVal Brush3 As Object, ByVal Brush4 As Object, ByVal Brush5 As Object, ByVal Pen As Object, ByVal Xc As Object, ByVal Yc As Object, ByVal DrawScale As Object, ByVal FontScale As Object, ByVal Weld As Object, ByVal ColumnTools As Object, ByVal BeamTools As Object)
 
-        Dim L1 As Single
-        Dim W1 As Single
+        Dim PlateGap As Single
+        Dim hPlate6Beam2 As Single
 
         If ColumnTools = "Yes" Then
 
@@ -39,17 +39,17 @@ Partial Public Class BeamColumnConnection14
             If Plate4Beam2CheckBox.Checked Then
                 If Plate5Beam2CheckBox.Checked Then
                     If Plate6Beam2CheckBox.Checked Then
-                        L1 = 4.0!
-                        W1 = hBeam2 - L1
-                        y = Yc - DrawScale * (hBeam2 - L1) / 2
+                        PlateGap = 4.0!
+                        hPlate6Beam2 = hBeam2 - PlateGap
+                        y = Yc - DrawScale * (hBeam2 - PlateGap) / 2
                         If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked Then
                             ' The left plate ends L1 short of the left web face and the right
                             ' plate starts L1 past the right web face. Their b1 and h1 arguments
                             ' go in mirrored slots of MainPlate.
-                            x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam2Left + L1)
-                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Left, W1, 0, 0, b1SCBeam2Left, h1SCBeam2Left, b1SCBeam2Left, h1SCBeam2Left, 0, 0, 0, "Yes", "No")
-                            x = Xc + DrawScale * (tWboxImColumn / 2 + L1)
-                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Right, W1, b1SCBeam2Right, h1SCBeam2Right, 0, 0, 0, 0, b1SCBeam2Right, h1SCBeam2Right, 0, "Yes", "No")
+                            x = Xc - DrawScale * (tWboxImColumn / 2 + bSCBeam2Left + PlateGap)
+                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Left, hPlate6Beam2, 0, 0, b1SCBeam2Left, h1SCBeam2Left, b1SCBeam2Left, h1SCBeam2Left, 0, 0, 0, "Yes", "No")
+                            x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
+                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Right, hPlate6Beam2, b1SCBeam2Right, h1SCBeam2Right, 0, 0, 0, 0, b1SCBeam2Right, h1SCBeam2Right, 0, "Yes", "No")
 
                         End If
 
@@ -60,7 +60,7 @@ Partial Public Class BeamColumnConnection14
         End If
 
         If BeamTools = "Yes" Then
-            L1 = 4.0!
+            PlateGap = 4.0!
             If Plate1Beam2CheckBox.Checked Then
                 x = Xc - DrawScale * b1TopBeam2 / 2
                 ' The top cover plate rests on the top flange, so it is raised by its own

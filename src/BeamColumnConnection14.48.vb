@@ -4,8 +4,8 @@ Partial Public Class BeamColumnConnection14
     Sub Connection180Beam2Tools12b(ByVal ev As Object, ByVal Brush0 As Object, ByVal Brush1 As Object, ByVal Brush2 As Object, ByVal Brush3 As Object, ByVal Brush4 As Object, ByVal Brush5 As Object, ByVal Pen As Object, ByVal Xc As Object, ByVal Yc As Object, ByVal DrawScale As Object, ByVal FontScale As Object, ByVal Weld As Object, ByVal ColumnTools As Object, ByVal BeamTools As Object)
 
         ' x and y are not declared here. Every block sets both before it draws.
-        Dim hSC1 As Single
-        Dim hSC2 As Single
+        Dim PlateGap As Single
+        Dim hPlate6Beam2 As Single
 
         If ColumnTools = "Yes" Then
             'Beam2 plate stiffeners
@@ -36,17 +36,17 @@ Partial Public Class BeamColumnConnection14
 
                         ' The stiffener is kept 4 short of the beam depth and centred on Yc. For
                         ' hBeam2 = 300 it is 296 deep and spans Yc ± 148 * DrawScale.
-                        hSC1 = 4
-                        hSC2 = hBeam2 - hSC1
+                        PlateGap = 4
+                        hPlate6Beam2 = hBeam2 - PlateGap
 
-                        y = Yc - (DrawScale * (hBeam2 - hSC1) / 2)
+                        y = Yc - (DrawScale * (hBeam2 - PlateGap) / 2)
 
                         If ColumnTypePlateGirderPlusIToolStripMenuItemEn.Checked = True Then
-                            x = Xc - (DrawScale * (tWboxImColumn / 2 + bSCBeam2Right + hSC1))
-                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Right, hSC2, 0, 0, b1SCBeam2Right, h1SCBeam2Right, b1SCBeam2Right, h1SCBeam2Right, 0, 0, 0, "Yes", "No")
+                            x = Xc - (DrawScale * (tWboxImColumn / 2 + bSCBeam2Right + PlateGap))
+                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Right, hPlate6Beam2, 0, 0, b1SCBeam2Right, h1SCBeam2Right, b1SCBeam2Right, h1SCBeam2Right, 0, 0, 0, "Yes", "No")
 
-                            x = Xc + (DrawScale * (tWboxImColumn / 2 + hSC1))
-                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Left, hSC2, b1SCBeam2Left, h1SCBeam2Left, 0, 0, 0, 0, b1SCBeam2Left, h1SCBeam2Left, 0, "Yes", "No")
+                            x = Xc + (DrawScale * (tWboxImColumn / 2 + PlateGap))
+                            MainPlate(ev, Pen, Brush4, DrawScale, x, y, bSCBeam2Left, hPlate6Beam2, b1SCBeam2Left, h1SCBeam2Left, 0, 0, 0, 0, b1SCBeam2Left, h1SCBeam2Left, 0, "Yes", "No")
 
                         End If
                     End If
@@ -59,7 +59,7 @@ Partial Public Class BeamColumnConnection14
         'Beam2 plate stiffeners  
         If BeamTools = "Yes" Then
 
-            hSC1 = 4
+            PlateGap = 4
 
             If Plate1Beam2CheckBox.Checked = True Then
                 x = Xc - (DrawScale * b1TopBeam2 / 2)

@@ -15,21 +15,21 @@ Partial Public Class BeamColumnConnection14
                                 ByVal FontScale, _
                                 ByVal Weld)
 
-        Dim bot, bor, h1ot, h1or As Single
+        Dim bot, bor, h1SCLeft, h1SCRight As Single
 
         Dim hBeam As Single = hBeam3
-        Dim t1Beam1 As Single
-        Dim t1Beam2 As Single
-        Dim tPlate As Single
+        Dim t1SCTop As Single
+        Dim t1SCBottom As Single
+        Dim PlateGap As Single
 
-        t1Beam1 = t1SCTopBeam3Right
-        t1Beam2 = t1SCBottomBeam3Right
+        t1SCTop = t1SCTopBeam3Right
+        t1SCBottom = t1SCBottomBeam3Right
         ' This fixed value is the offset between the column face and the plate end in every x
         ' below. For example, with sPColumn = 200, bor = 150 and DrawScale = 0.5, x = Xc - 0.5 *
         ' (100 + 150 + 4) = Xc - 127.
-        tPlate = 4
+        PlateGap = 4
 
-        y = Yc - DrawScale * (t1Beam1 + hBeam1 / 2.0F)
+        y = Yc - DrawScale * (t1SCTop + hBeam1 / 2.0F)
 
         ' The left and right widths are read separately, so the two plates of a pair may differ in
         ' size.
@@ -42,62 +42,62 @@ Partial Public Class BeamColumnConnection14
         ' checked, each one draws its own pair of plates.
         If Plate5Beam3CheckBox.Checked Then
             If ColumnTypeIPBToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (sPColumn / 2.0F + bor + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1Beam1, "No")
-                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1Beam1, "No")
+                x = Xc - DrawScale * (sPColumn / 2.0F + bor + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1SCTop, "No")
+                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1SCTop, "No")
             End If
             If ColumnType2IPEToolStripMenuItemEn.Checked Then
                 ' Two IPE sections shift each plate out by half of a11; three IPE sections (below)
                 ' shift it by the full a11.
-                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 / 2.0F + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1Beam1, "No")
-                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 / 2.0F + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1Beam1, "No")
+                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 / 2.0F + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1SCTop, "No")
+                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 / 2.0F + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1SCTop, "No")
             End If
             If ColumnType3IPEToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1Beam1, "No")
-                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1Beam1, "No")
+                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1SCTop, "No")
+                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1SCTop, "No")
             End If
             If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
                 ' A plate girder column is measured from tWBoxImColumn instead of sPColumn.
-                x = Xc - DrawScale * (tWBoxImColumn / 2.0F + bor + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1Beam1, "No")
-                x = Xc + DrawScale * (tWBoxImColumn / 2.0F + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1Beam1, "No")
+                x = Xc - DrawScale * (tWBoxImColumn / 2.0F + bor + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor, t1SCTop, "No")
+                x = Xc + DrawScale * (tWBoxImColumn / 2.0F + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bor1, t1SCTop, "No")
             End If
         End If
 
-        ' Moves from the top plates to the bottom plates. For example, hBeam = 300, t1Beam1 = 10
+        ' Moves from the top plates to the bottom plates. For example, hBeam = 300, t1SCTop = 10
         ' and DrawScale = 0.5 give a drop of 155.
-        y = y + DrawScale * (hBeam + t1Beam1)
+        y = y + DrawScale * (hBeam + t1SCTop)
 
         If Plate4Beam3CheckBox.Checked Then
             If ColumnTypeIPBToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (sPColumn / 2.0F + bot + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1Beam2, "No")
-                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1Beam2, "No")
+                x = Xc - DrawScale * (sPColumn / 2.0F + bot + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1SCBottom, "No")
+                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1SCBottom, "No")
             End If
             If ColumnType2IPEToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bot + a11 / 2.0F + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1Beam2, "No")
-                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 / 2.0F + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1Beam2, "No")
+                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bot + a11 / 2.0F + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1SCBottom, "No")
+                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 / 2.0F + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1SCBottom, "No")
             End If
             If ColumnType3IPEToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bot + a11 + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1Beam2, "No")
-                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1Beam2, "No")
+                x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bot + a11 + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1SCBottom, "No")
+                x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1SCBottom, "No")
             End If
             If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (tWBoxImColumn / 2.0F + bot + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1Beam2, "No")
-                x = Xc + DrawScale * (tWBoxImColumn / 2.0F + tPlate)
-                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1Beam2, "No")
+                x = Xc - DrawScale * (tWBoxImColumn / 2.0F + bot + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot, t1SCBottom, "No")
+                x = Xc + DrawScale * (tWBoxImColumn / 2.0F + PlateGap)
+                DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bot1, t1SCBottom, "No")
             End If
         End If
 
@@ -106,32 +106,32 @@ Partial Public Class BeamColumnConnection14
         bor1 = bSCBeam3Right
         bot = b1SCBeam3Left
         bot1 = b1SCBeam3Right
-        h1ot = h1SCBeam3Left
-        h1or = h1SCBeam3Right
+        h1SCLeft = h1SCBeam3Left
+        h1SCRight = h1SCBeam3Right
 
         ' This block runs only when plates 4, 5 and 6 are all checked.
         If Plate4Beam3CheckBox.Checked Then
             If Plate5Beam3CheckBox.Checked Then
                 If Plate6Beam3CheckBox.Checked Then
                     'plate4Beam 3 top
-                    hBeam -= tPlate
-                    y = Yc - DrawScale * (hBeam1 - tPlate) / 2
+                    hBeam -= PlateGap
+                    y = Yc - DrawScale * (hBeam1 - PlateGap) / 2
 
                     If ColumnTypeIPBToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (sPColumn / 2.0F + bor + tPlate)
-                        x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + tPlate)
+                        x = Xc - DrawScale * (sPColumn / 2.0F + bor + PlateGap)
+                        x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + PlateGap)
                     End If
                     If ColumnType2IPEToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 / 2.0F + tPlate)
-                        x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 / 2.0F + tPlate)
+                        x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 / 2.0F + PlateGap)
+                        x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 / 2.0F + PlateGap)
                     End If
                     If ColumnType3IPEToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 + tPlate)
-                        x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 + tPlate)
+                        x = Xc - DrawScale * (sPColumn / 2.0F + tWPlateColumn + bor + a11 + PlateGap)
+                        x = Xc + DrawScale * (sPColumn / 2.0F + tWPlateColumn + a11 + PlateGap)
                     End If
                     If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (tWBoxImColumn / 2.0F + bor + tPlate)
-                        x = Xc + DrawScale * (tWBoxImColumn / 2.0F + tPlate)
+                        x = Xc - DrawScale * (tWBoxImColumn / 2.0F + bor + PlateGap)
+                        x = Xc + DrawScale * (tWBoxImColumn / 2.0F + PlateGap)
                     End If
 
                 End If 'plateB6

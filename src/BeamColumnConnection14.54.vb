@@ -25,7 +25,7 @@ Partial Public Class BeamColumnConnection14
         Dim hB As Single
         Dim sSB As Single
         Dim sST As Single
-        Dim dsST As Single
+        Dim PlateGap As Single
         Dim t1ST As Single
         Dim t1SB As Single
         hB = hBeam4
@@ -37,7 +37,7 @@ Partial Public Class BeamColumnConnection14
         sSB = bSCBottomBeam4Right
         ' Fixed gap of 4, in section units, between the column and each plate. It is scaled along
         ' with everything else.
-        dsST = 4
+        PlateGap = 4
         ' Screen y grows downward, so this puts the plate's top edge one plate thickness above the
         ' beam top. With hBeam1 = 300, t1ST = 10 and DrawScale = 1, y = Yc - 160.
         y = Yc - DrawScale * (t1ST + hBeam1 / 2)
@@ -48,37 +48,37 @@ Partial Public Class BeamColumnConnection14
             If ColumnTypeIPBToolStripMenuItemEn.Checked Then
                 ' x is the plate's left edge, so the left plate's own width is subtracted and the
                 ' right plate starts right after the gap.
-                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + dsST)
+                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
-                x = Xc + DrawScale * (sPColumn / 2 + dsST)
+                x = Xc + DrawScale * (sPColumn / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
 
             If ColumnType2IPEToolStripMenuItemEn.Checked Then
 
                 ' Two built-up profiles move each plate out by half of a11.
-                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + a11 / 2 + dsST)
+                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + a11 / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
 
-                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + dsST)
+                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
 
             If ColumnType3IPEToolStripMenuItemEn.Checked Then
 
                 ' Three profiles move each plate out by the full a11.
-                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + a11 + dsST)
+                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sST + a11 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
 
-                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + dsST)
+                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
 
             If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
                 ' A plate girder is measured from half its web thickness only.
-                x = Xc - DrawScale * (tWboxImColumn / 2 + sST + dsST)
+                x = Xc - DrawScale * (tWboxImColumn / 2 + sST + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sST, t1ST, "No")
-                x = Xc + DrawScale * (tWboxImColumn / 2 + dsST)
+                x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bST, t1ST, "No")
             End If
         End If
@@ -89,34 +89,34 @@ Partial Public Class BeamColumnConnection14
 
         If Plate4Beam4CheckBox.Checked Then
             If ColumnTypeIPBToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + dsST)
+                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
-                x = Xc + DrawScale * (sPColumn / 2 + dsST)
+                x = Xc + DrawScale * (sPColumn / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
 
             If ColumnType2IPEToolStripMenuItemEn.Checked Then
 
-                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 / 2 + dsST)
+                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
 
-                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + dsST)
+                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
 
             If ColumnType3IPEToolStripMenuItemEn.Checked Then
 
-                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 + dsST)
+                x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
 
-                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + dsST)
+                x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
 
             If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
-                x = Xc - DrawScale * (tWboxImColumn / 2 + sSB + dsST)
+                x = Xc - DrawScale * (tWboxImColumn / 2 + sSB + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, sSB, t1SB, "No")
-                x = Xc + DrawScale * (tWboxImColumn / 2 + dsST)
+                x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
                 DrawPlateH(ev, Pen, DrawScale, Brush2, x, y, bSB, t1SB, "No")
             End If
         End If
@@ -132,29 +132,29 @@ Partial Public Class BeamColumnConnection14
         If Plate4Beam4CheckBox.Checked Then
             If Plate5Beam4CheckBox.Checked Then
                 If Plate6Beam4CheckBox.Checked Then
-                    hB = hB - dsST
+                    hB = hB - PlateGap
                     ' Starts half a gap inside the beam top. With hBeam1 = 300, y = Yc - 148 *
                     ' DrawScale.
-                    y = Yc - DrawScale * (hBeam1 - dsST) / 2
+                    y = Yc - DrawScale * (hBeam1 - PlateGap) / 2
 
                     If ColumnTypeIPBToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (sPColumn / 2 + sSB + dsST)
-                        x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + dsST)
+                        x = Xc - DrawScale * (sPColumn / 2 + sSB + PlateGap)
+                        x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + PlateGap)
                     End If
 
                     If ColumnType2IPEToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 / 2 + dsST)
-                        x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + dsST)
+                        x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 / 2 + PlateGap)
+                        x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 / 2 + PlateGap)
                     End If
 
                     If ColumnType3IPEToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 + dsST)
-                        x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + dsST)
+                        x = Xc - DrawScale * (sPColumn / 2 + tWPlateColumn + sSB + a11 + PlateGap)
+                        x = Xc + DrawScale * (sPColumn / 2 + tWPlateColumn + a11 + PlateGap)
                     End If
 
                     If ColumnTypePlateGirderIToolStripMenuItemEn.Checked Then
-                        x = Xc - DrawScale * (tWboxImColumn / 2 + sSB + dsST)
-                        x = Xc + DrawScale * (tWboxImColumn / 2 + dsST)
+                        x = Xc - DrawScale * (tWboxImColumn / 2 + sSB + PlateGap)
+                        x = Xc + DrawScale * (tWboxImColumn / 2 + PlateGap)
                     End If
                 End If
             End If

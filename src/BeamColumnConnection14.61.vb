@@ -15,7 +15,7 @@ Partial Public Class BeamColumnConnection14
     Sub Beam4ConnectionTools(ByVal DrawPlatForm As Object, ByVal dX As Object, ByVal dY As Object, ByVal Zoom As Object)
         Dim kX As Single = Zoom * DrawPlatForm.Width / dX
         Dim kY As Single = Zoom * DrawPlatForm.Height / dY
-        Dim k As Single = Min(kX, kY)
+        Dim myScale As Single = Min(kX, kY)
         ' set the stage
         Dim FormGraph As Graphics
         FormGraph = DrawPlatForm.CreateGraphics()
@@ -23,73 +23,73 @@ Partial Public Class BeamColumnConnection14
         ' Clear runs before ScaleTransform, so it still fills the whole panel. Everything drawn
         ' after this is in scaled units.
         FormGraph.Clear(Color.Azure)
-        FormGraph.ScaleTransform(k, k)
+        FormGraph.ScaleTransform(myScale, myScale)
 
         ' X0 and Y0 are the panel size in scaled units, so Xc and Yc are its centre in the same
         ' units the shapes are drawn in.
-        Dim X0, Y0 As Single
-        X0 = DrawPlatForm.Width / k
-        Y0 = DrawPlatForm.Height / k
+        Dim DimX, DimY As Single
+        DimX = DrawPlatForm.Width / myScale
+        DimY = DrawPlatForm.Height / myScale
 
         Dim Xc, Yc As Single
-        Xc = X0 / 2
-        Yc = Y0 / 2
+        Xc = DimX / 2
+        Yc = DimY / 2
 
-        DrawChessLine(FormGraph, DrawPlatForm, Pen17, k, Xc, Yc)
+        DrawChessLine(FormGraph, DrawPlatForm, Pen17, myScale, Xc, Yc)
         ' The size is divided by k so the label keeps a 10-point size on screen once the scale
         ' transform is applied.
-        Dim DrawFormat As New Font("Microsoft Sans Seri", 10 / k, FontStyle.Bold)
+        Dim drawFont As New Font("Microsoft Sans Seri", 10 / myScale, FontStyle.Bold)
         Dim Xi, Yi As Single
         ' Each checked button draws onto the same surface in the order below. Later items paint
         ' over earlier ones, and every thickness label is written at 0,0.
         If Plate0Beam4ToolStripButton.Checked Then
             Xi = Xc
-            Yi = Yc - k * (L1BottomBeam4 + L2BottomBeam4 + L3BottomBeam4) / 2
+            Yi = Yc - myScale * (L1BottomBeam4 + L2BottomBeam4 + L3BottomBeam4) / 2
             ' A zero or negative thickness still draws the outline, but with Pen19/Brush15 and
             ' "No" instead of the normal style.
             If t1BottomBeam4 > 0 Then
-                DrawPlate4031(FormGraph, Pen03, k, Brush12, Xi, Yi, b1BottomBeam4, b2BottomBeam4, L1BottomBeam4, L2BottomBeam4, L3BottomBeam4, 1, "Yes")
+                DrawPlate4031(FormGraph, Pen03, myScale, Brush12, Xi, Yi, b1BottomBeam4, b2BottomBeam4, L1BottomBeam4, L2BottomBeam4, L3BottomBeam4, 1, "Yes")
             Else
-                DrawPlate4031(FormGraph, Pen19, k, Brush15, Xi, Yi, b1BottomBeam4, b2BottomBeam4, L1BottomBeam4, L2BottomBeam4, L3BottomBeam4, 1, "No")
+                DrawPlate4031(FormGraph, Pen19, myScale, Brush15, Xi, Yi, b1BottomBeam4, b2BottomBeam4, L1BottomBeam4, L2BottomBeam4, L3BottomBeam4, 1, "No")
             End If
-            FormGraph.DrawString("Plate Thickness =" + Str(t1BottomBeam4) + "mm", DrawFormat, Brush07, 0, 0, FormatH)
+            FormGraph.DrawString("Plate Thickness =" + Str(t1BottomBeam4) + "mm", drawFont, Brush07, 0, 0, FormatH)
             LocalCoordinationAxis2(FormGraph, DrawPlatForm, DrawPlatForm.width - 10, DrawPlatForm.Height - 10, 2, 3, 1)
         End If
         If Plate1Beam4ToolStripButton.Checked Then
             Xi = Xc
-            Yi = Yc - k * (L1TopBeam4 + L2TopBeam4 + L3TopBeam4) / 2
+            Yi = Yc - myScale * (L1TopBeam4 + L2TopBeam4 + L3TopBeam4) / 2
             If t1TopBeam4 > 0 Then
-                DrawPlate4031(FormGraph, Pen03, k, Brush12, Xi, Yi, b1TopBeam4, b2TopBeam4, L1TopBeam4, L2TopBeam4, L3TopBeam4, 1, "Yes")
+                DrawPlate4031(FormGraph, Pen03, myScale, Brush12, Xi, Yi, b1TopBeam4, b2TopBeam4, L1TopBeam4, L2TopBeam4, L3TopBeam4, 1, "Yes")
             Else
-                DrawPlate4031(FormGraph, Pen19, k, Brush15, Xi, Yi, b1TopBeam4, b2TopBeam4, L1TopBeam4, L2TopBeam4, L3TopBeam4, 1, "No")
+                DrawPlate4031(FormGraph, Pen19, myScale, Brush15, Xi, Yi, b1TopBeam4, b2TopBeam4, L1TopBeam4, L2TopBeam4, L3TopBeam4, 1, "No")
             End If
-            FormGraph.DrawString("Plate Thickness =" + Str(t1TopBeam4) + "mm", DrawFormat, Brush07, 0, 0, FormatH)
+            FormGraph.DrawString("Plate Thickness =" + Str(t1TopBeam4) + "mm", drawFont, Brush07, 0, 0, FormatH)
             LocalCoordinationAxis2(FormGraph, DrawPlatForm, DrawPlatForm.width - 10, DrawPlatForm.Height - 10, 2, 3, 1)
         End If
 
         If Plate2Beam4ToolStripButton.Checked Then
-            Xi = Xc - k * b1Sbeam4 / 2
-            Yi = Yc - k * h1Sbeam4 / 2
+            Xi = Xc - myScale * b1Sbeam4 / 2
+            Yi = Yc - myScale * h1Sbeam4 / 2
             ' This plate is drawn in the normal style only when the thickness and n1Sbeam4 are
             ' both above zero.
             If t1Sbeam4 > 0 And n1Sbeam4 > 0 Then
-                MainPlate(FormGraph, Pen03, Brush12, k, Xi, Yi, b1Sbeam4, h1Sbeam4, 0, 0, 0, 0, 0, 0, b2Sbeam4, h2Sbeam4, 0, "Yes", "Yes")
+                MainPlate(FormGraph, Pen03, Brush12, myScale, Xi, Yi, b1Sbeam4, h1Sbeam4, 0, 0, 0, 0, 0, 0, b2Sbeam4, h2Sbeam4, 0, "Yes", "Yes")
             Else
-                MainPlate(FormGraph, Pen19, Brush15, k, Xi, Yi, b1Sbeam4, h1Sbeam4, 0, 0, 0, 0, 0, 0, b2Sbeam4, h2Sbeam4, 0, "Yes", "No")
+                MainPlate(FormGraph, Pen19, Brush15, myScale, Xi, Yi, b1Sbeam4, h1Sbeam4, 0, 0, 0, 0, 0, 0, b2Sbeam4, h2Sbeam4, 0, "Yes", "No")
             End If
 
-            FormGraph.DrawString("Plate Thickness =" + Str(t1Sbeam4) + "mm", DrawFormat, Brush07, 0, 0, FormatH)
+            FormGraph.DrawString("Plate Thickness =" + Str(t1Sbeam4) + "mm", drawFont, Brush07, 0, 0, FormatH)
             LocalCoordinationAxis1(FormGraph, DrawPlatForm, 7, DrawPlatForm.Height - 10, 1, 2, 1)
         End If
         If Plate3Beam4ToolStripButton.Checked Then
-            Xi = Xc - k * b1pBeam4 / 2
-            Yi = Yc - k * h1pBeam4 / 2
+            Xi = Xc - myScale * b1pBeam4 / 2
+            Yi = Yc - myScale * h1pBeam4 / 2
             If t1pBeam4 > 0 Then
-                DrawPlateH(FormGraph, Pen03, k, Brush12, Xi, Yi, b1pBeam4, h1pBeam4, "Yes")
+                DrawPlateH(FormGraph, Pen03, myScale, Brush12, Xi, Yi, b1pBeam4, h1pBeam4, "Yes")
             Else
-                DrawPlateH(FormGraph, Pen19, k, Brush15, Xi, Yi, b1pBeam4, h1pBeam4, "No")
+                DrawPlateH(FormGraph, Pen19, myScale, Brush15, Xi, Yi, b1pBeam4, h1pBeam4, "No")
             End If
-            FormGraph.DrawString("Plate Thickness =" + Str(t1pBeam4) + "mm", DrawFormat, Brush07, 0, 0, FormatH)
+            FormGraph.DrawString("Plate Thickness =" + Str(t1pBeam4) + "mm", drawFont, Brush07, 0, 0, FormatH)
             LocalCoordinationAxis1(FormGraph, DrawPlatForm, 7, DrawPlatForm.Height - 10, 1, 2, 1)
         End If
         If Plate4Beam4ToolStripButton.Checked Then
@@ -108,12 +108,12 @@ Partial Public Class BeamColumnConnection14
             ' The style depends on both left thicknesses, so one positive value is enough to draw
             ' in the normal style. The label below shows only the bottom-left thickness.
             If t1SCBottomBeam4Left > 0 Or t1SCTopBeam4Left > 0 Then
-                DrawColumnStiffenerV2(FormGraph, Pen03, Brush11, k, Xi, Yi, bSCBottomBeam4Left, b1SCBottomBeam4Left, h1SCBottomBeam4Left, bSCBottomBeam4Right, b1SCBottomBeam4Right, h1SCBottomBeam4Right, Colname, "Yes")
+                DrawColumnStiffenerV2(FormGraph, Pen03, Brush11, myScale, Xi, Yi, bSCBottomBeam4Left, b1SCBottomBeam4Left, h1SCBottomBeam4Left, bSCBottomBeam4Right, b1SCBottomBeam4Right, h1SCBottomBeam4Right, Colname, "Yes")
             Else
-                DrawColumnStiffenerV2(FormGraph, Pen19, Brush15, k, Xi, Yi, bSCBottomBeam4Left, b1SCBottomBeam4Left, h1SCBottomBeam4Left, bSCBottomBeam4Right, b1SCBottomBeam4Right, h1SCBottomBeam4Right, Colname, "No")
+                DrawColumnStiffenerV2(FormGraph, Pen19, Brush15, myScale, Xi, Yi, bSCBottomBeam4Left, b1SCBottomBeam4Left, h1SCBottomBeam4Left, bSCBottomBeam4Right, b1SCBottomBeam4Right, h1SCBottomBeam4Right, Colname, "No")
             End If
 
-            FormGraph.DrawString("Plate Thickness =" + Str(t1SCBottomBeam4Left) + "mm", DrawFormat, Brush07, 0, 0, FormatH)
+            FormGraph.DrawString("Plate Thickness =" + Str(t1SCBottomBeam4Left) + "mm", drawFont, Brush07, 0, 0, FormatH)
             LocalCoordinationAxis1(FormGraph, DrawPlatForm, 7, DrawPlatForm.Height - 10, 3, 2, 1)
         End If
         If Plate5Beam4ToolStripButton.Checked Then
@@ -129,30 +129,30 @@ Partial Public Class BeamColumnConnection14
 
             ' Same test as the bottom stiffener. The label here shows the top-left thickness.
             If t1SCBottomBeam4Left > 0 Or t1SCTopBeam4Left > 0 Then
-                DrawColumnStiffenerV2(FormGraph, Pen03, Brush11, k, Xi, Yi, bSCTopBeam4Left, b1SCTopBeam4Left, h1SCTopBeam4Left, bSCTopBeam4Right, b1SCTopBeam4Right, h1SCTopBeam4Right, Colname, "Yes")
+                DrawColumnStiffenerV2(FormGraph, Pen03, Brush11, myScale, Xi, Yi, bSCTopBeam4Left, b1SCTopBeam4Left, h1SCTopBeam4Left, bSCTopBeam4Right, b1SCTopBeam4Right, h1SCTopBeam4Right, Colname, "Yes")
             Else
-                DrawColumnStiffenerV2(FormGraph, Pen19, Brush15, k, Xi, Yi, bSCTopBeam4Left, b1SCTopBeam4Left, h1SCTopBeam4Left, bSCTopBeam4Right, b1SCTopBeam4Right, h1SCTopBeam4Right, Colname, "No")
+                DrawColumnStiffenerV2(FormGraph, Pen19, Brush15, myScale, Xi, Yi, bSCTopBeam4Left, b1SCTopBeam4Left, h1SCTopBeam4Left, bSCTopBeam4Right, b1SCTopBeam4Right, h1SCTopBeam4Right, Colname, "No")
             End If
 
-            FormGraph.DrawString("Plate Thickness =" + Str(t1SCTopBeam4Left) + "mm", DrawFormat, Brush07, 0, 0, FormatH)
+            FormGraph.DrawString("Plate Thickness =" + Str(t1SCTopBeam4Left) + "mm", drawFont, Brush07, 0, 0, FormatH)
             LocalCoordinationAxis1(FormGraph, DrawPlatForm, 7, DrawPlatForm.Height - 10, 3, 2, 1)
         End If
         If AngleTopLeftBeam4Button.Checked Then
-            Xi = Xc + k * a1LAngleTopBeam4 / 2
-            Yi = Yc + k * a1LAngleTopBeam4 / 2
-            DrawAngleSectionTopLeft(FormGraph, FormGraph, k * 1, Xi, Yi, Pen03, Brush05, a1LAngleTopBeam4, s1LAngleTopBeam4, r1LAngleTopBeam4, r2LAngleTopBeam4, e1LAngleTopBeam4)
+            Xi = Xc + myScale * a1LAngleTopBeam4 / 2
+            Yi = Yc + myScale * a1LAngleTopBeam4 / 2
+            DrawAngleSectionTopLeft(FormGraph, FormGraph, myScale * 1, Xi, Yi, Pen03, Brush05, a1LAngleTopBeam4, s1LAngleTopBeam4, r1LAngleTopBeam4, r2LAngleTopBeam4, e1LAngleTopBeam4)
         End If
         If AngleBottomLeftBeam4Button.Checked Then
-            Xi = Xc + k * a1LAngleBottomBeam4 / 2
-            Yi = Yc - k * a1LAngleBottomBeam4 / 2
-            DrawAngleSectionBattomLeft(FormGraph, FormGraph, k * 1, Xi, Yi, Pen03, Brush05, a1LAngleBottomBeam4, s1LAngleBottomBeam4, r1LAngleBottomBeam4, r2LAngleBottomBeam4, e1LAngleBottomBeam4)
+            Xi = Xc + myScale * a1LAngleBottomBeam4 / 2
+            Yi = Yc - myScale * a1LAngleBottomBeam4 / 2
+            DrawAngleSectionBattomLeft(FormGraph, FormGraph, myScale * 1, Xi, Yi, Pen03, Brush05, a1LAngleBottomBeam4, s1LAngleBottomBeam4, r1LAngleBottomBeam4, r2LAngleBottomBeam4, e1LAngleBottomBeam4)
         End If
         If AngleWebBeam4Button.Checked Then
-            Xi = Xc + k * a1LAngleWebBeam4 / 2
-            Yi = Yc + k * a1LAngleWebBeam4 / 2
-            DrawAngleSectionTopLeft(FormGraph, FormGraph, k * 1, Xi, Yi, Pen03, Brush05, a1LAngleWebBeam4, s1LAngleWebBeam4, r1LAngleWebBeam4, r2LAngleWebBeam4, e1LAngleWebBeam4)
+            Xi = Xc + myScale * a1LAngleWebBeam4 / 2
+            Yi = Yc + myScale * a1LAngleWebBeam4 / 2
+            DrawAngleSectionTopLeft(FormGraph, FormGraph, myScale * 1, Xi, Yi, Pen03, Brush05, a1LAngleWebBeam4, s1LAngleWebBeam4, r1LAngleWebBeam4, r2LAngleWebBeam4, e1LAngleWebBeam4)
         End If
-        DrawFormat.Dispose()
+        drawFont.Dispose()
         FormGraph.Dispose()
     End Sub
 

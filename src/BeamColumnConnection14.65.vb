@@ -537,9 +537,9 @@ Partial Public Class BeamColumnConnection14
         GroupBox201.Visible = True
         ' GroupBox201 is moved to a fixed point (3, 33) in its container each time a plate-girder
         ' type is chosen.
-        Dim Panel22 As New System.Drawing.Point(3, 33)
+        Dim PanelLocation As New System.Drawing.Point(3, 33)
 
-        GroupBox201.Location = Panel22
+        GroupBox201.Location = PanelLocation
         ColumnIPBComboBox.Enabled = False
         SectinNumber.Enabled = False
         ColumnIPEComboBox.Enabled = False
@@ -641,9 +641,9 @@ Partial Public Class BeamColumnConnection14
 
         GroupBox200.Visible = False
         GroupBox201.Visible = True
-        Dim Panel22 As New System.Drawing.Point(3, 33)
+        Dim PanelLocation As New System.Drawing.Point(3, 33)
 
-        GroupBox201.Location = Panel22
+        GroupBox201.Location = PanelLocation
         ColumnIPBComboBox.Enabled = False
         SectinNumber.Enabled = False
         ColumnIPEComboBox.Enabled = False
@@ -751,9 +751,9 @@ Partial Public Class BeamColumnConnection14
 
         GroupBox200.Visible = False
         GroupBox201.Visible = True
-        Dim Panel22 As New System.Drawing.Point(3, 33)
+        Dim PanelLocation As New System.Drawing.Point(3, 33)
 
-        GroupBox201.Location = Panel22
+        GroupBox201.Location = PanelLocation
         ColumnIPBComboBox.Enabled = False
         SectinNumber.Enabled = False
         ColumnIPEComboBox.Enabled = False

@@ -713,12 +713,12 @@ Partial Class BeamColumnConnection14
     ''' name, leaves ExportConnectionName unchanged and writes nothing.
     ''' </summary>
     Sub ExportToAutoCad()
-        Dim FSO As New SaveFileDialog
-        FSO.Title = "Export to AutoCad"
-        FSO.Filter = "AutoCad(*.dxf)|*.dxf"
-        If FSO.ShowDialog = Windows.Forms.DialogResult.OK Then
-            If Len(FSO.FileName) = 0 Then Exit Sub
-            ExportConnectionName = FSO.FileName
+        Dim TmpSaveFile As New SaveFileDialog
+        TmpSaveFile.Title = "Export to AutoCad"
+        TmpSaveFile.Filter = "AutoCad(*.dxf)|*.dxf"
+        If TmpSaveFile.ShowDialog = Windows.Forms.DialogResult.OK Then
+            If Len(TmpSaveFile.FileName) = 0 Then Exit Sub
+            ExportConnectionName = TmpSaveFile.FileName
             Call ExportDrawing()
         End If
     End Sub
