@@ -4,12 +4,117 @@ Partial Public Class BeamColumnConnection14
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Works out the beam start points in views 23, 13 and 12, then the beam section sizes, the
+    ''' Works out the beam section sizes, then the beam start points in views 23, 13 and 12, the
     ''' beam and column lengths, and the overall extents Lxx and Lyy. Xc, Yc and DrawScale are
     ''' Object, so arithmetic on them is late bound and a non-numeric argument fails only at run
     ''' time.
     ''' </summary>
     Sub BeamSetData(ByVal Xc As Object, ByVal Yc As Object, ByVal DrawScale As Object)
+
+        ' In each beam's section blocks a later checked button overwrites an earlier one. With
+        ' none checked, bBeam and hBeam keep their previous values. IPB and IPE use the same
+        ' formulas.
+        If IPBBeam1ToolStripButtonEn.Checked = True Then
+            bBeam1 = bPBeam1
+            ' Height is hPBeam1 plus twice tFPlateBeam1; for example, 300 and 10 give 320.
+            hBeam1 = hPBeam1 + 2 * tFPlateBeam1
+        End If
+
+        If IPEBeam1ToolStripButtonEn.Checked = True Then
+            bBeam1 = bPBeam1
+            hBeam1 = hPBeam1 + 2 * tFPlateBeam1
+        End If
+
+        If IPE2Beam1ToolStripButtonEn.Checked = True Then
+            ' Width is twice bPBeam1 plus a01; for example, 100 and 20 give 220.
+            bBeam1 = 2 * bPBeam1 + a01
+            hBeam1 = hPBeam1 + 2 * tFPlateBeam1
+        End If
+
+        If BoxBeam1ToolStripButtonEn.Checked = True Then
+            bBeam1 = bFboxIBeam1
+            hBeam1 = 2 * tFboxIBeam1 + hWboxIBeam1
+        End If
+
+        If IBeam1ToolStripButtonEn.Checked = True Then
+            bBeam1 = bFboxIBeam1
+            hBeam1 = 2 * tFboxIBeam1 + hWboxIBeam1
+        End If
+
+        If IPBBeam2ToolStripButtonEn.Checked = True Then
+            bBeam2 = bPBeam2
+            hBeam2 = hPBeam2 + 2 * tFPlateBeam2
+        End If
+
+        If IPEBeam2ToolStripButtonEn.Checked = True Then
+            bBeam2 = bPBeam2
+            hBeam2 = hPBeam2 + 2 * tFPlateBeam2
+        End If
+
+        If IPE2Beam2ToolStripButtonEn.Checked = True Then
+            bBeam2 = 2 * bPBeam2 + a02
+            hBeam2 = hPBeam2 + 2 * tFPlateBeam2
+        End If
+
+        If BoxBeam2ToolStripButtonEn.Checked = True Then
+            bBeam2 = bFboxIBeam2
+            hBeam2 = 2 * tFboxIBeam2 + hWboxIBeam2
+        End If
+
+        If IBeam2ToolStripButtonEn.Checked = True Then
+            bBeam2 = bFboxIBeam2
+            hBeam2 = 2 * tFboxIBeam2 + hWboxIBeam2
+        End If
+
+        If IPBBeam3ToolStripButtonEn.Checked = True Then
+            bBeam3 = bPBeam3
+            hBeam3 = hPBeam3 + 2 * tFPlateBeam3
+        End If
+
+        If IPEBeam3ToolStripButtonEn.Checked = True Then
+            bBeam3 = bPBeam3
+            hBeam3 = hPBeam3 + 2 * tFPlateBeam3
+        End If
+
+        If IPE2Beam3ToolStripButtonEn.Checked = True Then
+            bBeam3 = 2 * bPBeam3 + a03
+            hBeam3 = hPBeam3 + 2 * tFPlateBeam3
+        End If
+
+        If BoxBeam3ToolStripButtonEn.Checked = True Then
+            bBeam3 = bFboxIBeam3
+            hBeam3 = 2 * tFboxIBeam3 + hWboxIBeam3
+        End If
+
+        If IBeam3ToolStripButtonEn.Checked = True Then
+            bBeam3 = bFboxIBeam3
+            hBeam3 = 2 * tFboxIBeam3 + hWboxIBeam3
+        End If
+
+        If IPBBeam4ToolStripButtonEn.Checked = True Then
+            bBeam4 = bPBeam4
+            hBeam4 = hPBeam4 + 2 * tFPlateBeam4
+        End If
+
+        If IPEBeam4ToolStripButtonEn.Checked = True Then
+            bBeam4 = bPBeam4
+            hBeam4 = hPBeam4 + 2 * tFPlateBeam4
+        End If
+
+        If IPE2Beam4ToolStripButtonEn.Checked = True Then
+            bBeam4 = 2 * bPBeam4 + a04
+            hBeam4 = hPBeam4 + 2 * tFPlateBeam4
+        End If
+
+        If BoxBeam4ToolStripButtonEn.Checked = True Then
+            bBeam4 = bFboxIBeam4
+            hBeam4 = 2 * tFboxIBeam4 + hWboxIBeam4
+        End If
+
+        If IBeam4ToolStripButtonEn.Checked = True Then
+            bBeam4 = bFboxIBeam4
+            hBeam4 = 2 * tFboxIBeam4 + hWboxIBeam4
+        End If
 
         'Calculate minimum beam height
         hBeamMin = Min(hBeam1, Min(hBeam2, Min(hBeam3, hBeam4)))
@@ -416,112 +521,6 @@ Partial Public Class BeamColumnConnection14
                 Beam4StartPintX12 = Xc - DrawScale * (hColumn / 2)
                 Beam4StartPintY12 = Yc + DrawScale * ((hBeam4 - hBeam1) / 2 - LevelYBeam4)
             End If
-        End If
-
-
-        ' In each beam's section blocks a later checked button overwrites an earlier one. With
-        ' none checked, bBeam and hBeam keep their previous values. IPB and IPE use the same
-        ' formulas.
-        If IPBBeam1ToolStripButtonEn.Checked = True Then
-            bBeam1 = bPBeam1
-            ' Height is hPBeam1 plus twice tFPlateBeam1; for example, 300 and 10 give 320.
-            hBeam1 = hPBeam1 + 2 * tFPlateBeam1
-        End If
-
-        If IPEBeam1ToolStripButtonEn.Checked = True Then
-            bBeam1 = bPBeam1
-            hBeam1 = hPBeam1 + 2 * tFPlateBeam1
-        End If
-
-        If IPE2Beam1ToolStripButtonEn.Checked = True Then
-            ' Width is twice bPBeam1 plus a01; for example, 100 and 20 give 220.
-            bBeam1 = 2 * bPBeam1 + a01
-            hBeam1 = hPBeam1 + 2 * tFPlateBeam1
-        End If
-
-        If BoxBeam1ToolStripButtonEn.Checked = True Then
-            bBeam1 = bFboxIBeam1
-            hBeam1 = 2 * tFboxIBeam1 + hWboxIBeam1
-        End If
-
-        If IBeam1ToolStripButtonEn.Checked = True Then
-            bBeam1 = bFboxIBeam1
-            hBeam1 = 2 * tFboxIBeam1 + hWboxIBeam1
-        End If
-
-        If IPBBeam2ToolStripButtonEn.Checked = True Then
-            bBeam2 = bPBeam2
-            hBeam2 = hPBeam2 + 2 * tFPlateBeam2
-        End If
-
-        If IPEBeam2ToolStripButtonEn.Checked = True Then
-            bBeam2 = bPBeam2
-            hBeam2 = hPBeam2 + 2 * tFPlateBeam2
-        End If
-
-        If IPE2Beam2ToolStripButtonEn.Checked = True Then
-            bBeam2 = 2 * bPBeam2 + a02
-            hBeam2 = hPBeam2 + 2 * tFPlateBeam2
-        End If
-
-        If BoxBeam2ToolStripButtonEn.Checked = True Then
-            bBeam2 = bFboxIBeam2
-            hBeam2 = 2 * tFboxIBeam2 + hWboxIBeam2
-        End If
-
-        If IBeam2ToolStripButtonEn.Checked = True Then
-            bBeam2 = bFboxIBeam2
-            hBeam2 = 2 * tFboxIBeam2 + hWboxIBeam2
-        End If
-
-        If IPBBeam3ToolStripButtonEn.Checked = True Then
-            bBeam3 = bPBeam3
-            hBeam3 = hPBeam3 + 2 * tFPlateBeam3
-        End If
-
-        If IPEBeam3ToolStripButtonEn.Checked = True Then
-            bBeam3 = bPBeam3
-            hBeam3 = hPBeam3 + 2 * tFPlateBeam3
-        End If
-
-        If IPE2Beam3ToolStripButtonEn.Checked = True Then
-            bBeam3 = 2 * bPBeam3 + a03
-            hBeam3 = hPBeam3 + 2 * tFPlateBeam3
-        End If
-
-        If BoxBeam3ToolStripButtonEn.Checked = True Then
-            bBeam3 = bFboxIBeam3
-            hBeam3 = 2 * tFboxIBeam3 + hWboxIBeam3
-        End If
-
-        If IBeam3ToolStripButtonEn.Checked = True Then
-            bBeam3 = bFboxIBeam3
-            hBeam3 = 2 * tFboxIBeam3 + hWboxIBeam3
-        End If
-
-        If IPBBeam4ToolStripButtonEn.Checked = True Then
-            bBeam4 = bPBeam4
-            hBeam4 = hPBeam4 + 2 * tFPlateBeam4
-        End If
-
-        If IPEBeam4ToolStripButtonEn.Checked = True Then
-            bBeam4 = bPBeam4
-            hBeam4 = hPBeam4 + 2 * tFPlateBeam4
-        End If
-
-        If IPE2Beam4ToolStripButtonEn.Checked = True Then
-            bBeam4 = 2 * bPBeam4 + a04
-            hBeam4 = hPBeam4 + 2 * tFPlateBeam4
-        End If
-
-        If BoxBeam4ToolStripButtonEn.Checked = True Then
-            bBeam4 = bFboxIBeam4
-            hBeam4 = 2 * tFboxIBeam4 + hWboxIBeam4
-        End If
-
-        If IBeam4ToolStripButtonEn.Checked = True Then
-            bBeam4 = bFboxIBeam4
-            hBeam4 = 2 * tFboxIBeam4 + hWboxIBeam4
         End If
 
         Dim beamOffset As Single

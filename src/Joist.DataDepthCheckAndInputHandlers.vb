@@ -304,6 +304,7 @@ Partial Public Class Joist
             If Skip = 0 Then
                 GoodData()
             End If
+            h_ValueChanged(sender, e)
         End If
         Calculation()
     End Sub
@@ -318,12 +319,13 @@ Partial Public Class Joist
             If Skip = 0 Then
                 GoodData()
             End If
+            t_ValueChanged(sender, e)
         End If
         Calculation()
     End Sub
     Private Sub t_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles t.ValueChanged
         ' The flange must be at least 5 and at least d/12, e.g. d = 72 needs t >= 6. This runs
-        ' only when t changes, not when d changes.
+        ' when t changes, and when d changes to a good value.
         If t.Value < 5 Or t.Value < d.Value / 12 Then
             tChecked.BackgroundImage = Bad.BackgroundImage
             If Skip = 1 Then
@@ -339,7 +341,7 @@ Partial Public Class Joist
     End Sub
     Private Sub h_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles h.ValueChanged
         ' The rib depth may be at most 3.5 times the width, e.g. b = 10 allows h up to 35. It is
-        ' checked only when h changes.
+        ' checked when h changes, and when b changes to a good value.
         If h.Value > 3.5 * b.Value Then
             hChecked.BackgroundImage = Bad.BackgroundImage
             If Skip = 1 Then

@@ -271,11 +271,11 @@ Partial Module ModuleBasePlate
         ' size follows flange thickness: scaled tP = 12 gives ww = 6 and rr = 2.
         rr = tP / 6 'half length of circle (b)
 
-        'Under Upper Flange
-        Call Welding_2(ev, Pen16, rr, VV1, VV2, bP, weldLength, nWeld, 45)
+        'Beside Left Flange
+        Call Welding_2(ev, Pen16, rr, VV1 - weldLength, VV28, weldLength, bP, nWeld, 45)
 
-        'Under Lower Flange
-        Call Welding_2(ev, Pen16, rr, VV27, VV28 - weldLength, bP, weldLength, nWeld, 45)
+        'Beside Right Flange
+        Call Welding_2(ev, Pen16, rr, VV25, VV26, weldLength, bP, nWeld, 45)
 
     End Sub
 

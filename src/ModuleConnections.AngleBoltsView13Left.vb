@@ -49,15 +49,15 @@ Partial Module ModuleConnections
                     YY(i, j) = y1
                 Next j
             Next i
+            For i = 1 To nBoltX1
+                For j = 1 To nBoltY1
+                    ev.FillEllipse(Brush02, XX(i, j), YY(i, j), BoltDiameter, BoltDiameter)
+                    ev.DrawEllipse(Pen08, XX(i, j), YY(i, j), BoltDiameter, BoltDiameter)
+                Next j
+            Next i
         End If
-        For i = 1 To nBoltX1
-            For j = 1 To nBoltY1
-                ev.FillEllipse(Brush02, XX(i, j), YY(i, j), BoltDiameter, BoltDiameter)
-                ev.DrawEllipse(Pen08, XX(i, j), YY(i, j), BoltDiameter, BoltDiameter)
-            Next j
-        Next i
         ' Dimension
-        If Dimension = "Yes" Then
+        If Dimension = "Yes" And BankData(15) = 1 Then
             ' Dividing by Scale keeps the dimension offset and the text the same size on screen at
             ' any zoom.
             InCrement = 18 / Scale

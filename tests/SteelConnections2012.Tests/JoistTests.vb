@@ -50,6 +50,21 @@ Public Class JoistTests
         Assert.Same(f.Bad.BackgroundImage, f.hChecked.BackgroundImage)
         f.h.Value = 35
         Assert.Same(f.Good.BackgroundImage, f.hChecked.BackgroundImage)
+        ' A narrower rib fails the depth that was accepted.
+        f.b.Value = 12
+        f.h.Value = 40
+        Assert.Same(f.Good.BackgroundImage, f.hChecked.BackgroundImage)
+        f.b.Value = 11
+        Assert.Same(f.Bad.BackgroundImage, f.hChecked.BackgroundImage)
+    End Sub
+
+    <Fact>
+    Public Sub FlangeThinnerThanATwelfthOfTheDepthFailsAlsoWhenTheDepthIsRaised()
+        Dim f = OpenJoist()
+        f.t.Value = 6
+        Assert.Same(f.Good.BackgroundImage, f.tChecked.BackgroundImage)
+        f.d.Value = 75
+        Assert.Same(f.Bad.BackgroundImage, f.tChecked.BackgroundImage)
     End Sub
 
     <Fact>
